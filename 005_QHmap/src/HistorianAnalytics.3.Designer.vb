@@ -1,0 +1,5 @@
+Partial Class HistorianAnalytics
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents AlternateVariableToolStripMenuItem As ToolStripMenuItem
+End Class

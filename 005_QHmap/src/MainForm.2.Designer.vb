@@ -1,0 +1,52 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents EtapTxt As System.Windows.Forms.TextBox
+    Friend WithEvents StabTestSpecifiedChkBox As System.Windows.Forms.CheckBox
+    Friend WithEvents PropOnlySpecifiedChkBox As System.Windows.Forms.CheckBox
+    Friend WithEvents CalcToutTxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents SubdivMethSpecifiedCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents CalcNormFlowTxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents InpFileTxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents CalcEnth1hpTxt As System.Windows.Forms.TextBox
+    Friend WithEvents CalcEnth2hpTxt As System.Windows.Forms.TextBox
+    Friend WithEvents CalcDeltaHhpTxt As System.Windows.Forms.TextBox
+    Friend WithEvents PressureUnitCbox As System.Windows.Forms.ComboBox
+    Friend WithEvents FlowUnitCbox As System.Windows.Forms.ComboBox
+    Friend WithEvents TemperatureUnitCbox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents CaclMassFlowTxt As System.Windows.Forms.TextBox
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents OperatingCaseCbox As System.Windows.Forms.ComboBox
+    Friend WithEvents InputDVBtn As System.Windows.Forms.Button
+    Friend WithEvents Design As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents Design1Cbox As System.Windows.Forms.ComboBox
+    Friend WithEvents Design2Cbox As System.Windows.Forms.ComboBox
+    Friend WithEvents Design3Cbox As System.Windows.Forms.ComboBox
+    Friend WithEvents TableLayoutPanel4 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel5 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents PrjRefTxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents OrificeMethSpecifiedChkBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Chart1 As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents QHmapBtn As Button
+    Friend WithEvents TableLayoutPanel7 As TableLayoutPanel
+End Class

@@ -1,0 +1,52 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents AdjustDownBtn As System.Windows.Forms.Button
+    Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents AdjustUpBtn As System.Windows.Forms.Button
+    Friend WithEvents TableLayoutPanel6 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents AdjustCenterBtn As System.Windows.Forms.Button
+    Friend WithEvents AdjustRightBtn As System.Windows.Forms.Button
+    Friend WithEvents AdjustLeftBtn As System.Windows.Forms.Button
+    Friend WithEvents SelectDesign1ChkBox As System.Windows.Forms.CheckBox
+    Friend WithEvents SelectDesign2ChkBox As System.Windows.Forms.CheckBox
+    Friend WithEvents SelectDesign3ChkBox As System.Windows.Forms.CheckBox
+    Friend WithEvents AjustFlow100Dsn1Txt As System.Windows.Forms.TextBox
+    Friend WithEvents AjustHead100Dsn1Txt As System.Windows.Forms.TextBox
+    Friend WithEvents FlowShiftDsn1Txt As System.Windows.Forms.TextBox
+    Friend WithEvents HeadShiftDsn1Txt As System.Windows.Forms.TextBox
+    Friend WithEvents AjustFlow100Dsn2Txt As System.Windows.Forms.TextBox
+    Friend WithEvents AjustHead100Dsn2Txt As System.Windows.Forms.TextBox
+    Friend WithEvents FlowShiftDsn2Txt As System.Windows.Forms.TextBox
+    Friend WithEvents HeadShiftDsn2Txt As System.Windows.Forms.TextBox
+    Friend WithEvents AjustFlow100Dsn3Txt As System.Windows.Forms.TextBox
+    Friend WithEvents AjustHead100Dsn3Txt As System.Windows.Forms.TextBox
+    Friend WithEvents FlowShiftDsn3Txt As System.Windows.Forms.TextBox
+    Friend WithEvents HeadShiftDsn3Txt As System.Windows.Forms.TextBox
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents ControlLineCbox As System.Windows.Forms.ComboBox
+    Friend WithEvents MatchSpeedCbox As System.Windows.Forms.ComboBox
+    Friend WithEvents MinSpeedCbox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox11 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveAsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FlowMeteringCalculationsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EfficiencySpecifiedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StabilityTestBetaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PropertiesOnlyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SubdivisionMethodOutletTemperatureToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,55 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label88 As Label
+    Friend WithEvents Label89 As Label
+    Friend WithEvents Label90 As Label
+    Friend WithEvents Label91 As Label
+    Friend WithEvents TableLayoutPanel10 As TableLayoutPanel
+    Friend WithEvents TauDsn2Txt As TextBox
+    Friend WithEvents EtapDsn2Txt As TextBox
+    Friend WithEvents U2Dsn2Txt As TextBox
+    Friend WithEvents rpmDsn2Txt As TextBox
+    Friend WithEvents Q1Dsn2Txt As TextBox
+    Friend WithEvents Label82 As Label
+    Friend WithEvents HpDsn2Txt As TextBox
+    Friend WithEvents IterateDiamBtn As Button
+    Friend WithEvents IterateSpeedBtn As Button
+    Friend WithEvents FiDsn2Txt As TextBox
+    Friend WithEvents Label92 As Label
+    Friend WithEvents D2Dsn3Txt As TextBox
+    Friend WithEvents NimpDsn3Txt As TextBox
+    Friend WithEvents Label93 As Label
+    Friend WithEvents NimpDsn2Txt As TextBox
+    Friend WithEvents D2Dsn2Txt As TextBox
+    Friend WithEvents Label95 As Label
+    Friend WithEvents CaseDsn3Txt As TextBox
+    Friend WithEvents CaseDsn2Txt As TextBox
+    Friend WithEvents AboutToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents RegisterToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents UpdateToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents UpdateOnlineToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Q2Dsn3Txt As TextBox
+    Friend WithEvents Label96 As Label
+    Friend WithEvents Q2Dsn2Txt As TextBox
+    Friend WithEvents InitAllBtn As Button
+    Friend WithEvents FrameDsn3Lbl As Label
+    Friend WithEvents Label94 As Label
+    Friend WithEvents FrameDsn2Lbl As Label
+    Friend WithEvents TableLayoutPanel14 As TableLayoutPanel
+    Friend WithEvents CaseDsn1Txt As TextBox
+    Friend WithEvents TauDsn1Txt As TextBox
+    Friend WithEvents EtapDsn1Txt As TextBox
+    Friend WithEvents U2Dsn1Txt As TextBox
+    Friend WithEvents rpmDsn1Txt As TextBox
+    Friend WithEvents Q1Dsn1Txt As TextBox
+    Friend WithEvents HpDsn1Txt As TextBox
+    Friend WithEvents Label100 As Label
+    Friend WithEvents FiDsn1Txt As TextBox
+    Friend WithEvents NimpDsn1Txt As TextBox
+    Friend WithEvents D2Dsn1Txt As TextBox
+    Friend WithEvents Q2Dsn1Txt As TextBox
+    Friend WithEvents FrameDsn1Lbl As Label
+    Friend WithEvents Label84 As Label
+    Friend WithEvents Label102 As Label
+End Class

@@ -1,0 +1,57 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents InitDsn2Btn As System.Windows.Forms.Button
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel15 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents QHCase3ChkBox As System.Windows.Forms.CheckBox
+    Friend WithEvents QHCase4ChkBox As System.Windows.Forms.CheckBox
+    Friend WithEvents QHCase2ChkBox As System.Windows.Forms.CheckBox
+    Friend WithEvents QHCase1ChkBox As System.Windows.Forms.CheckBox
+    Friend WithEvents QHCase5ChkBox As System.Windows.Forms.CheckBox
+    Friend WithEvents QHCase6ChkBox As System.Windows.Forms.CheckBox
+    Friend WithEvents QHCase7ChkBox As System.Windows.Forms.CheckBox
+    Friend WithEvents QHCase8ChkBox As System.Windows.Forms.CheckBox
+    Friend WithEvents QHCase9ChkBox As System.Windows.Forms.CheckBox
+    Friend WithEvents QHCase10ChkBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents CrackedGasBFWInjectionRateCalcToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckListBtn As System.Windows.Forms.Button
+    Friend WithEvents PerformancePredictorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents FmdConfTxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents DpUnitCbox As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ShowContourColorsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents TableLayoutPanel16 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents TextBox22 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox23 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox24 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox25 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox26 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox27 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox28 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox29 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox30 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox31 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox32 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox33 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox34 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox35 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox36 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox37 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox38 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox39 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox40 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox41 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox9 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox8 As System.Windows.Forms.ComboBox
+End Class

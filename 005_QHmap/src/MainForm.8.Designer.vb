@@ -1,0 +1,50 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label60 As Label
+    Friend WithEvents NaceChk As CheckBox
+    Friend WithEvents TabPage5 As TabPage
+    Friend WithEvents TableLayoutPanel9 As TableLayoutPanel
+    Friend WithEvents DdlEmType As ComboBox
+    Friend WithEvents DdlStType As ComboBox
+    Friend WithEvents Label143 As Label
+    Friend WithEvents Label146 As Label
+    Friend WithEvents DdlDriver As ComboBox
+    Friend WithEvents TxtPower As TextBox
+    Friend WithEvents Label147 As Label
+    Friend WithEvents Label01 As Label
+    Friend WithEvents DdlLoad As ComboBox
+    Friend WithEvents Label148 As Label
+    Friend WithEvents TxtECost As TextBox
+    Friend WithEvents TxtICost As TextBox
+    Friend WithEvents TxtInstFact As TextBox
+    Friend WithEvents Label149 As Label
+    Friend WithEvents Label150 As Label
+    Friend WithEvents Label151 As Label
+    Friend WithEvents TxtExtra As TextBox
+    Friend WithEvents Label152 As Label
+    Friend WithEvents TxtInflation As TextBox
+    Friend WithEvents Label153 As Label
+    Friend WithEvents DdlCoupling As ComboBox
+    Friend WithEvents Label154 As Label
+    Friend WithEvents Label155 As Label
+    Friend WithEvents Label156 As Label
+    Friend WithEvents Label157 As Label
+    Friend WithEvents Label158 As Label
+    Friend WithEvents Label159 As Label
+    Friend WithEvents Label160 As Label
+    Friend WithEvents Label161 As Label
+    Friend WithEvents DdlNrCasing As ComboBox
+    Friend WithEvents DllCompFrame1 As ComboBox
+    Friend WithEvents DllCompFrame2 As ComboBox
+    Friend WithEvents DllCompFrame3 As ComboBox
+    Friend WithEvents DllCompFrame4 As ComboBox
+    Friend WithEvents DllCompFrame5 As ComboBox
+    Friend WithEvents DllCompFrame6 As ComboBox
+    Friend WithEvents AsvConfTxt As TextBox
+    Friend WithEvents ToolStripSeparator11 As ToolStripSeparator
+    Friend WithEvents AntisurgeValveCvToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ComboBox12 As ComboBox
+    Friend WithEvents Label145 As Label
+    Friend WithEvents Label144 As Label
+End Class
