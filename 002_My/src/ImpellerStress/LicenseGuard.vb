@@ -8,7 +8,7 @@ Imports System.Net.NetworkInformation
 Imports TextResources
 
 Namespace ImpellerStress
-Module LicenseGuard
+Public Module LicenseGuard
 
     Public Sub RunStartup()
 

@@ -9,7 +9,7 @@ Partial Public Class Form27
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Public demo As String
     Public nimp As Integer
-    Private Sub ExitClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ExitClick(ByVal sender As Object, ByVal e As EventArgs) Handles Button04.Click
         Me.Close()
 
     End Sub
@@ -404,15 +404,15 @@ Partial Public Class Form27
     Private Sub LoadMaterialClick(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
         READ_MATERIAL()
     End Sub
-    Private Sub CalculateClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub CalculateClick(ByVal sender As Object, ByVal e As EventArgs) Handles Button06.Click
         stress_calc()
 
     End Sub
 
-    Private Sub PlaceholderClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub PlaceholderClick(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
 
     End Sub
-    Private Sub IdleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub IdleClick(ByVal sender As Object, ByVal e As EventArgs) Handles ComboBox8.SelectedIndexChanged, ComboBox9.SelectedIndexChanged
     End Sub
 End Class
 End Namespace
