@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub CalculatePercentages(sender As Object, e As System.EventArgs)
+    Private Sub CalculatePercentages(sender As Object, e As System.EventArgs) Handles Button3.Click
 
         ' Index 0 is never used; components are read into slots 1 to 21 so each index matches its
         ' TextBox number.
@@ -68,7 +68,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ApplyModeToggle(sender As Object, e As EventArgs)
+    Private Sub ApplyModeToggle(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
 
         TextBox63.Enabled = CheckBox1.Checked
         TextBox56.Enabled = Not CheckBox1.Checked
@@ -84,7 +84,7 @@ Partial Public Class Form1
         End If
 
     End Sub
-    Private Sub ApplyFlagStateChange(sender As Object, e As EventArgs)
+    Private Sub ApplyFlagStateChange(sender As Object, e As EventArgs) Handles CheckBox3.CheckedChanged
 
         Button6.Enabled = Not CheckBox3.Checked
         TextBox52.Enabled = Not CheckBox3.Checked
@@ -114,7 +114,7 @@ Partial Public Class Form1
 
         End If
     End Sub
-    Private Sub SaveToFile(sender As Object, e As EventArgs)
+    Private Sub SaveToFile(sender As Object, e As EventArgs) Handles Button4.Click
 
         SaveFileDialog1.Filter = Localization.StringTable.GetString63()
 
@@ -174,7 +174,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub LoadFromFile(sender As Object, e As EventArgs)
+    Private Sub LoadFromFile(sender As Object, e As EventArgs) Handles Button5.Click
 
 
         OpenFileDialog1.Filter = Localization.StringTable.GetString63()
@@ -241,7 +241,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub CalculateMolarVolume(sender As Object, e As EventArgs)
+    Private Sub CalculateMolarVolume(sender As Object, e As EventArgs) Handles TextBox23.TextChanged
 
         ' Ratio times 22.414, the ideal-gas molar volume in L/mol at 0 °C and 1 atm. Example: 1.5
         ' / 1.2 × 22.414 = 28.0175. And evaluates both tests, and either field being non-numeric
@@ -250,11 +250,11 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub PaintPanel(sender As Object, e As PaintEventArgs)
+    Private Sub PaintPanel(sender As Object, e As PaintEventArgs) Handles TableLayoutPanel1.Paint
 
     End Sub
 
-    Private Sub ApplySecondModeToggle(sender As Object, e As EventArgs)
+    Private Sub ApplySecondModeToggle(sender As Object, e As EventArgs) Handles GasPowerChk.CheckedChanged
 
         RevGasPower.Enabled = GasPowerChk.Checked
         TextBox56.Enabled = Not GasPowerChk.Checked
@@ -269,7 +269,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub OpenHelpForm(sender As Object, e As EventArgs)
+    Private Sub OpenHelpForm(sender As Object, e As EventArgs) Handles Button6.Click
 
         HelpForm.Show()
 

@@ -10,30 +10,31 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Runs RunController.A with state 0, then again with state 1 only when RunController.d()
-    ''' returns False; the application is told to exit whenever RunState.ng is 2 after either pass.
+    ''' Runs LicenseGuard.ValidateAgainstDrives with state 0, then again with state 1 only when
+    ''' LicenseGuard.CheckRegistryLicense() returns False; the application is told to exit whenever
+    ''' LicenseState.RegistrationStatus is 2 after either pass.
     ''' </summary>
     Private Sub RunSequence()
 
         Dim utcnow = System.DateTime.UtcNow
 
-        RunState.g = 0
-        RunController.A(RunState.g)
-        If RunState.ng = 2 Then
+        LicenseState.ScanMode = 0
+        LicenseGuard.ValidateAgainstDrives(LicenseState.ScanMode)
+        If LicenseState.RegistrationStatus = 2 Then
             ' Application.Exit does not leave this method, so execution still reaches the calls
             ' below.
             Application.Exit()
         End If
-        RunController.d()
+        LicenseGuard.CheckRegistryLicense()
 
         ' Only this second call's result decides the retry; the call on the line above has its
         ' result discarded.
-        If RunController.d() = False Then
-            RunState.g = 1
-            RunController.A(RunState.g)
+        If LicenseGuard.CheckRegistryLicense() = False Then
+            LicenseState.ScanMode = 1
+            LicenseGuard.ValidateAgainstDrives(LicenseState.ScanMode)
         End If
 
-        If RunState.ng = 2 Then
+        If LicenseState.RegistrationStatus = 2 Then
             Application.Exit()
         End If
 
@@ -47,28 +48,28 @@ Partial Public Class Form1
         ' The demo build pins component 1 at 100 and locks it, and disables the other 20 inputs,
         ' so only that one composition can be run.
         If demo_version = StringTable.GetString42() Then
-            GetTextBox1().Text = 100
-            GetTextBox1().ReadOnly = True
-            GetTextBox2().Enabled = 0
-            GetTextBox3().Enabled = 0
-            GetTextBox4().Enabled = 0
-            GetTextBox5().Enabled = 0
-            GetTextBox6().Enabled = 0
-            GetTextBox7().Enabled = 0
-            GetTextBox8().Enabled = 0
-            GetTextBox9().Enabled = 0
-            GetTextBox10().Enabled = 0
-            GetTextBox11().Enabled = 0
-            GetTextBox12().Enabled = 0
-            GetTextBox13().Enabled = 0
-            GetTextBox14().Enabled = 0
-            GetTextBox15().Enabled = 0
-            GetTextBox16().Enabled = 0
-            GetTextBox17().Enabled = 0
-            GetTextBox18().Enabled = 0
-            GetTextBox19().Enabled = 0
-            GetTextBox20().Enabled = 0
-            GetTextBox21().Enabled = 0
+            TextBox1.Text = 100
+            TextBox1.ReadOnly = True
+            TextBox2.Enabled = 0
+            TextBox3.Enabled = 0
+            TextBox4.Enabled = 0
+            TextBox5.Enabled = 0
+            TextBox6.Enabled = 0
+            TextBox7.Enabled = 0
+            TextBox8.Enabled = 0
+            TextBox9.Enabled = 0
+            TextBox10.Enabled = 0
+            TextBox11.Enabled = 0
+            TextBox12.Enabled = 0
+            TextBox13.Enabled = 0
+            TextBox14.Enabled = 0
+            TextBox15.Enabled = 0
+            TextBox16.Enabled = 0
+            TextBox17.Enabled = 0
+            TextBox18.Enabled = 0
+            TextBox19.Enabled = 0
+            TextBox20.Enabled = 0
+            TextBox21.Enabled = 0
             Me.Text = StringTable.GetString43()
         End If
     End Sub
@@ -93,8 +94,8 @@ Partial Public Class Form1
         Dim tf, tw As Double
         tf = 0
         Dim ds As Integer
-        tw = GetTextBox37().Text
-        br = GetTextBox37().Text + 200
+        tw = TextBox37.Text
+        br = TextBox37.Text + 200
         u1 = Func(tw)
         u2 = Func(br)
         u1 = u1 - u
@@ -158,27 +159,27 @@ Partial Public Class Form1
         Dim z(21) As Double
 
 
-        Alkane(1) = GetTextBox1().Text
-        Alkane(2) = GetTextBox2().Text
-        Alkane(3) = GetTextBox3().Text
-        Alkane(4) = GetTextBox4().Text
-        Alkane(5) = GetTextBox5().Text
-        Alkane(6) = GetTextBox6().Text
-        Alkane(7) = GetTextBox7().Text
-        Alkane(8) = GetTextBox8().Text
-        Alkane(9) = GetTextBox9().Text
-        Alkane(10) = GetTextBox10().Text
-        Alkane(11) = GetTextBox11().Text
-        Alkane(12) = GetTextBox12().Text
-        Alkane(13) = GetTextBox13().Text
-        Alkane(14) = GetTextBox14().Text
-        Alkane(15) = GetTextBox15().Text
-        Alkane(16) = GetTextBox16().Text
-        Alkane(17) = GetTextBox17().Text
-        Alkane(18) = GetTextBox18().Text
-        Alkane(19) = GetTextBox19().Text
-        Alkane(20) = GetTextBox20().Text
-        Alkane(21) = GetTextBox21().Text
+        Alkane(1) = TextBox1.Text
+        Alkane(2) = TextBox2.Text
+        Alkane(3) = TextBox3.Text
+        Alkane(4) = TextBox4.Text
+        Alkane(5) = TextBox5.Text
+        Alkane(6) = TextBox6.Text
+        Alkane(7) = TextBox7.Text
+        Alkane(8) = TextBox8.Text
+        Alkane(9) = TextBox9.Text
+        Alkane(10) = TextBox10.Text
+        Alkane(11) = TextBox11.Text
+        Alkane(12) = TextBox12.Text
+        Alkane(13) = TextBox13.Text
+        Alkane(14) = TextBox14.Text
+        Alkane(15) = TextBox15.Text
+        Alkane(16) = TextBox16.Text
+        Alkane(17) = TextBox17.Text
+        Alkane(18) = TextBox18.Text
+        Alkane(19) = TextBox19.Text
+        Alkane(20) = TextBox20.Text
+        Alkane(21) = TextBox21.Text
 
         Dim teta As Double = 0
 
@@ -201,12 +202,12 @@ Partial Public Class Form1
         Dim d As Double
         Dim rho_calc As Double
 
-        d = GetTextBox52().Text
+        d = TextBox52.Text
         dzofpt(d, T, z(1), Alkane(1))
         hotpx(d, T, rho_calc, Alkane(1))
 
         Dim cs As Double
-        cs = GetRevGasPower().Text * 3600 / GetTextBox54().Text + GetTextBox67().Text
+        cs = RevGasPower.Text * 3600 / TextBox54.Text + TextBox67.Text
         Return rho_calc - cs
 
     End Function
@@ -233,87 +234,87 @@ Partial Public Class Form1
         k = 1
         wim = 0
 
-        cs = GetTextBox54().Text
+        cs = TextBox54.Text
         If r = 1 Then
-            t = GetTextBox37().Text
-            p3 = GetTextBox38().Text
+            t = TextBox37.Text
+            p3 = TextBox38.Text
 
         End If
 
 
         If r = 2 Then
-            t = GetTextBox53().Text
-            p3 = GetTextBox52().Text
+            t = TextBox53.Text
+            p3 = TextBox52.Text
 
         End If
-        Alkane(1) = GetTextBox1().Text
-        Alkane(2) = GetTextBox2().Text
-        Alkane(3) = GetTextBox3().Text
-        Alkane(4) = GetTextBox4().Text
-        Alkane(5) = GetTextBox5().Text
-        Alkane(6) = GetTextBox6().Text
-        Alkane(7) = GetTextBox7().Text
-        Alkane(8) = GetTextBox8().Text
-        Alkane(9) = GetTextBox9().Text
-        Alkane(10) = GetTextBox10().Text
-        Alkane(11) = GetTextBox11().Text
-        Alkane(12) = GetTextBox12().Text
-        Alkane(13) = GetTextBox13().Text
-        Alkane(14) = GetTextBox14().Text
-        Alkane(15) = GetTextBox15().Text
-        Alkane(16) = GetTextBox16().Text
-        Alkane(17) = GetTextBox17().Text
-        Alkane(18) = GetTextBox18().Text
-        Alkane(19) = GetTextBox19().Text
-        Alkane(20) = GetTextBox20().Text
-        Alkane(21) = GetTextBox21().Text
+        Alkane(1) = TextBox1.Text
+        Alkane(2) = TextBox2.Text
+        Alkane(3) = TextBox3.Text
+        Alkane(4) = TextBox4.Text
+        Alkane(5) = TextBox5.Text
+        Alkane(6) = TextBox6.Text
+        Alkane(7) = TextBox7.Text
+        Alkane(8) = TextBox8.Text
+        Alkane(9) = TextBox9.Text
+        Alkane(10) = TextBox10.Text
+        Alkane(11) = TextBox11.Text
+        Alkane(12) = TextBox12.Text
+        Alkane(13) = TextBox13.Text
+        Alkane(14) = TextBox14.Text
+        Alkane(15) = TextBox15.Text
+        Alkane(16) = TextBox16.Text
+        Alkane(17) = TextBox17.Text
+        Alkane(18) = TextBox18.Text
+        Alkane(19) = TextBox19.Text
+        Alkane(20) = TextBox20.Text
+        Alkane(21) = TextBox21.Text
 
 
         ' Pressures above 70 are rejected; -99 is written to the result boxes.
         If p3 > 70 Then
             MsgBox(StringTable.GetString44(), , StringTable.GetString45())
-            GetTextBox24().Text = -99
-            GetTextBox25().Text = -99
-            GetTextBox26().Text = -99
-            GetTextBox27().Text = -99
-            GetTextBox28().Text = -99
-            GetTextBox29().Text = -99
-            GetTextBox30().Text = -99
-            GetTextBox31().Text = -99
-            GetTextBox32().Text = -99
-            GetTextBox33().Text = -99
-            GetTextBox34().Text = -99
-            GetTextBox35().Text = -99
-            GetTextBox36().Text = -99
-            GetTextBox22().Text = -99
-            GetTextBox23().Text = -99
+            TextBox24.Text = -99
+            TextBox25.Text = -99
+            TextBox26.Text = -99
+            TextBox27.Text = -99
+            TextBox28.Text = -99
+            TextBox29.Text = -99
+            TextBox30.Text = -99
+            TextBox31.Text = -99
+            TextBox32.Text = -99
+            TextBox33.Text = -99
+            TextBox34.Text = -99
+            TextBox35.Text = -99
+            TextBox36.Text = -99
+            TextBox22.Text = -99
+            TextBox23.Text = -99
             Exit Sub
 
         End If
 
         ' The temperature range 6 to 700 is not checked for the outlet when CheckBox1 is set. In
         ' that mode the outlet temperature is solved from the vapour fraction rather than entered.
-        If Not (GetCheckBox1().Checked And r = 2) Then
+        If Not (CheckBox1.Checked And r = 2) Then
 
             If t > 700 Or t < 6 Then
 
 
                 MsgBox(StringTable.GetString46(), , StringTable.GetString45())
-                GetTextBox24().Text = -99
-                GetTextBox25().Text = -99
-                GetTextBox26().Text = -99
-                GetTextBox27().Text = -99
-                GetTextBox28().Text = -99
-                GetTextBox29().Text = -99
-                GetTextBox30().Text = -99
-                GetTextBox31().Text = -99
-                GetTextBox32().Text = -99
-                GetTextBox33().Text = -99
-                GetTextBox34().Text = -99
-                GetTextBox35().Text = -99
-                GetTextBox36().Text = -99
-                GetTextBox22().Text = -99
-                GetTextBox23().Text = -99
+                TextBox24.Text = -99
+                TextBox25.Text = -99
+                TextBox26.Text = -99
+                TextBox27.Text = -99
+                TextBox28.Text = -99
+                TextBox29.Text = -99
+                TextBox30.Text = -99
+                TextBox31.Text = -99
+                TextBox32.Text = -99
+                TextBox33.Text = -99
+                TextBox34.Text = -99
+                TextBox35.Text = -99
+                TextBox36.Text = -99
+                TextBox22.Text = -99
+                TextBox23.Text = -99
                 Exit Sub
             End If
 
@@ -334,15 +335,15 @@ Partial Public Class Form1
         Next s
 
         molx(xmol, xmas, Alkane(1))
-        If GetCheckBox2().Checked = True Then
+        If CheckBox2.Checked = True Then
             stab_step1(p3, t, v1, Alkane(1))
             k = 1
             If v1 = 0 Then
                 MsgBox(StringTable.GetString47(), , StringTable.GetString45())
                 ' The GetString30 text acts as the empty marker that calc tests before using a
                 ' result.
-                If GetTextBox22().Text <> -2 Then
-                    GetTextBox22().Text = teta : GetTextBox23().Text = StringTable.GetString30() : GetTextBox24().Text = StringTable.GetString30() : GetTextBox25().Text = StringTable.GetString30() : GetTextBox67().Text = StringTable.GetString30() : GetTextBox26().Text = StringTable.GetString30() : GetTextBox27().Text = StringTable.GetString30() : GetTextBox28().Text = StringTable.GetString30() : GetTextBox29().Text = StringTable.GetString30() : GetTextBox30().Text = StringTable.GetString30() : GetTextBox31().Text = StringTable.GetString30() : GetTextBox32().Text = StringTable.GetString30() : GetTextBox33().Text = StringTable.GetString30() : GetTextBox34().Text = StringTable.GetString30() : GetTextBox35().Text = StringTable.GetString30() : GetTextBox36().Text = StringTable.GetString30() : GetTextBox62().Text = StringTable.GetString30() : GetTextBox51().Text = StringTable.GetString30() : GetTextBox50().Text = StringTable.GetString30() : GetTextBox68().Text = StringTable.GetString30() : GetTextBox49().Text = StringTable.GetString30() : GetTextBox48().Text = StringTable.GetString30() : GetTextBox47().Text = StringTable.GetString30() : GetTextBox46().Text = StringTable.GetString30() : GetTextBox45().Text = StringTable.GetString30() : GetTextBox44().Text = StringTable.GetString30() : GetTextBox43().Text = StringTable.GetString30() : GetTextBox42().Text = StringTable.GetString30() : GetTextBox41().Text = StringTable.GetString30() : GetTextBox40().Text = StringTable.GetString30() : GetTextBox39().Text = StringTable.GetString30() : GetTextBox61().Text = StringTable.GetString30()
+                If TextBox22.Text <> -2 Then
+                    TextBox22.Text = teta : TextBox23.Text = StringTable.GetString30() : TextBox24.Text = StringTable.GetString30() : TextBox25.Text = StringTable.GetString30() : TextBox67.Text = StringTable.GetString30() : TextBox26.Text = StringTable.GetString30() : TextBox27.Text = StringTable.GetString30() : TextBox28.Text = StringTable.GetString30() : TextBox29.Text = StringTable.GetString30() : TextBox30.Text = StringTable.GetString30() : TextBox31.Text = StringTable.GetString30() : TextBox32.Text = StringTable.GetString30() : TextBox33.Text = StringTable.GetString30() : TextBox34.Text = StringTable.GetString30() : TextBox35.Text = StringTable.GetString30() : TextBox36.Text = StringTable.GetString30() : TextBox62.Text = StringTable.GetString30() : TextBox51.Text = StringTable.GetString30() : TextBox50.Text = StringTable.GetString30() : TextBox68.Text = StringTable.GetString30() : TextBox49.Text = StringTable.GetString30() : TextBox48.Text = StringTable.GetString30() : TextBox47.Text = StringTable.GetString30() : TextBox46.Text = StringTable.GetString30() : TextBox45.Text = StringTable.GetString30() : TextBox44.Text = StringTable.GetString30() : TextBox43.Text = StringTable.GetString30() : TextBox42.Text = StringTable.GetString30() : TextBox41.Text = StringTable.GetString30() : TextBox40.Text = StringTable.GetString30() : TextBox39.Text = StringTable.GetString30() : TextBox61.Text = StringTable.GetString30()
                     Exit Sub
                 End If
             End If
@@ -373,47 +374,47 @@ Partial Public Class Form1
         ' wp divides the flow in TextBox54 by V from dotpx.
         wp = cs / V
 
-        GetTextBox22().Text = teta
-        GetTextBox23().Text = Format(xmol, StringTable.GetString50())
+        TextBox22.Text = teta
+        TextBox23.Text = Format(xmol, StringTable.GetString50())
 
         If r = 1 Then
 
-            GetTextBox24().Text = Format(yj, StringTable.GetString51())
+            TextBox24.Text = Format(yj, StringTable.GetString51())
             ' hl goes into TextBox67 (and TextBox68 for r = 2) in a second format, because calc
             ' subtracts those two boxes to get the enthalpy difference.
-            GetTextBox67().Text = Format(hl, StringTable.GetString52())
-            GetTextBox25().Text = Format(hl, StringTable.GetString51())
-            GetTextBox26().Text = Format(m, StringTable.GetString51())
-            GetTextBox27().Text = Format(kappa, StringTable.GetString51())
-            GetTextBox28().Text = Format(Hs, StringTable.GetString51())
-            GetTextBox29().Text = Format(capv, StringTable.GetString53())
-            GetTextBox30().Text = Format(capt, StringTable.GetString53())
-            GetTextBox31().Text = Format(rjt, StringTable.GetString53())
-            GetTextBox32().Text = Format(n, StringTable.GetString53())
-            GetTextBox33().Text = Format(cv, StringTable.GetString53())
-            GetTextBox34().Text = Format(p, StringTable.GetString53())
-            GetTextBox35().Text = Format(ws, StringTable.GetString51())
-            GetTextBox36().Text = Format(V, StringTable.GetString54())
-            GetTextBox62().Text = Format(wp, StringTable.GetString55())
+            TextBox67.Text = Format(hl, StringTable.GetString52())
+            TextBox25.Text = Format(hl, StringTable.GetString51())
+            TextBox26.Text = Format(m, StringTable.GetString51())
+            TextBox27.Text = Format(kappa, StringTable.GetString51())
+            TextBox28.Text = Format(Hs, StringTable.GetString51())
+            TextBox29.Text = Format(capv, StringTable.GetString53())
+            TextBox30.Text = Format(capt, StringTable.GetString53())
+            TextBox31.Text = Format(rjt, StringTable.GetString53())
+            TextBox32.Text = Format(n, StringTable.GetString53())
+            TextBox33.Text = Format(cv, StringTable.GetString53())
+            TextBox34.Text = Format(p, StringTable.GetString53())
+            TextBox35.Text = Format(ws, StringTable.GetString51())
+            TextBox36.Text = Format(V, StringTable.GetString54())
+            TextBox62.Text = Format(wp, StringTable.GetString55())
 
         End If
 
         If r = 2 Then
-            GetTextBox51().Text = Format(yj, StringTable.GetString51())
-            GetTextBox68().Text = Format(hl, StringTable.GetString52())
-            GetTextBox50().Text = Format(hl, StringTable.GetString51())
-            GetTextBox49().Text = Format(m, StringTable.GetString51())
-            GetTextBox48().Text = Format(kappa, StringTable.GetString51())
-            GetTextBox47().Text = Format(Hs, StringTable.GetString51())
-            GetTextBox46().Text = Format(capv, StringTable.GetString53())
-            GetTextBox45().Text = Format(capt, StringTable.GetString53())
-            GetTextBox44().Text = Format(rjt, StringTable.GetString53())
-            GetTextBox43().Text = Format(n, StringTable.GetString53())
-            GetTextBox42().Text = Format(cv, StringTable.GetString53())
-            GetTextBox41().Text = Format(p, StringTable.GetString53())
-            GetTextBox40().Text = Format(ws, StringTable.GetString51())
-            GetTextBox39().Text = Format(V, StringTable.GetString54())
-            GetTextBox61().Text = Format(wp, StringTable.GetString55())
+            TextBox51.Text = Format(yj, StringTable.GetString51())
+            TextBox68.Text = Format(hl, StringTable.GetString52())
+            TextBox50.Text = Format(hl, StringTable.GetString51())
+            TextBox49.Text = Format(m, StringTable.GetString51())
+            TextBox48.Text = Format(kappa, StringTable.GetString51())
+            TextBox47.Text = Format(Hs, StringTable.GetString51())
+            TextBox46.Text = Format(capv, StringTable.GetString53())
+            TextBox45.Text = Format(capt, StringTable.GetString53())
+            TextBox44.Text = Format(rjt, StringTable.GetString53())
+            TextBox43.Text = Format(n, StringTable.GetString53())
+            TextBox42.Text = Format(cv, StringTable.GetString53())
+            TextBox41.Text = Format(p, StringTable.GetString53())
+            TextBox40.Text = Format(ws, StringTable.GetString51())
+            TextBox39.Text = Format(V, StringTable.GetString54())
+            TextBox61.Text = Format(wp, StringTable.GetString55())
 
         End If
 
@@ -428,27 +429,27 @@ Partial Public Class Form1
         Dim result As Double
         Dim spvo As Double
 
-        molfrac(1) = GetTextBox1().Text
-        molfrac(2) = GetTextBox2().Text
-        molfrac(3) = GetTextBox3().Text
-        molfrac(4) = GetTextBox4().Text
-        molfrac(5) = GetTextBox5().Text
-        molfrac(6) = GetTextBox6().Text
-        molfrac(7) = GetTextBox7().Text
-        molfrac(8) = GetTextBox8().Text
-        molfrac(9) = GetTextBox9().Text
-        molfrac(10) = GetTextBox10().Text
-        molfrac(11) = GetTextBox11().Text
-        molfrac(12) = GetTextBox12().Text
-        molfrac(13) = GetTextBox13().Text
-        molfrac(14) = GetTextBox14().Text
-        molfrac(15) = GetTextBox15().Text
-        molfrac(16) = GetTextBox16().Text
-        molfrac(17) = GetTextBox17().Text
-        molfrac(18) = GetTextBox18().Text
-        molfrac(19) = GetTextBox19().Text
-        molfrac(20) = GetTextBox20().Text
-        molfrac(21) = GetTextBox21().Text
+        molfrac(1) = TextBox1.Text
+        molfrac(2) = TextBox2.Text
+        molfrac(3) = TextBox3.Text
+        molfrac(4) = TextBox4.Text
+        molfrac(5) = TextBox5.Text
+        molfrac(6) = TextBox6.Text
+        molfrac(7) = TextBox7.Text
+        molfrac(8) = TextBox8.Text
+        molfrac(9) = TextBox9.Text
+        molfrac(10) = TextBox10.Text
+        molfrac(11) = TextBox11.Text
+        molfrac(12) = TextBox12.Text
+        molfrac(13) = TextBox13.Text
+        molfrac(14) = TextBox14.Text
+        molfrac(15) = TextBox15.Text
+        molfrac(16) = TextBox16.Text
+        molfrac(17) = TextBox17.Text
+        molfrac(18) = TextBox18.Text
+        molfrac(19) = TextBox19.Text
+        molfrac(20) = TextBox20.Text
+        molfrac(21) = TextBox21.Text
 
         ' The inlet state is always computed first, because every later branch reads its outputs.
         r = 1
@@ -456,59 +457,59 @@ Partial Public Class Form1
         Dim m3pt, dewp, temp_mo, rotemp, rovapor, x, xl As Double
 
         ' Outlet work is skipped when CheckBox3 is set or the flow box holds the empty marker.
-        If GetCheckBox3().Checked = False AndAlso GetTextBox54().Text <> StringTable.GetString30() Then
+        If CheckBox3.Checked = False AndAlso TextBox54.Text <> StringTable.GetString30() Then
 
 
-            If GetGasPowerChk().Checked = True Then
+            If GasPowerChk.Checked = True Then
 
                 ' TextBox53 must be written before ComputeResults(2), which reads the outlet
                 ' temperature from it.
-                GetTextBox53().Text = Format(RF_TEMP(), StringTable.GetString56())
+                TextBox53.Text = Format(RF_TEMP(), StringTable.GetString56())
 
                 r = 2
                 ComputeResults(r)
-                m3pt = GetTextBox38().Text
+                m3pt = TextBox38.Text
 
-                dewp = GetTextBox52().Text
-                temp_mo = GetTextBox37().Text
-                rotemp = GetTextBox53().Text
+                dewp = TextBox52.Text
+                temp_mo = TextBox37.Text
+                rotemp = TextBox53.Text
                 ' Both h3pt calls pass the same boxes in the same order (TextBox38, 52, 37, 53),
                 ' although the variable names are reshuffled.
                 h3pt(m3pt, dewp, temp_mo, rotemp, x, xl, molfrac(1))
-                GetTextBox56().Text = Format(100 * x, StringTable.GetString57())
-                GetTextBox58().Text = Format(xl, StringTable.GetString57())
+                TextBox56.Text = Format(100 * x, StringTable.GetString57())
+                TextBox58.Text = Format(xl, StringTable.GetString57())
 
             Else
 
-                If GetCheckBox1().Checked = False Then
+                If CheckBox1.Checked = False Then
 
                     r = 2
                     ComputeResults(r)
                 End If
-                If GetCheckBox1().Checked = False Then
+                If CheckBox1.Checked = False Then
 
-                    rotemp = GetTextBox38().Text
-                    dewp = GetTextBox37().Text
-                    m3pt = GetTextBox52().Text
-                    temp_mo = GetTextBox53().Text
+                    rotemp = TextBox38.Text
+                    dewp = TextBox37.Text
+                    m3pt = TextBox52.Text
+                    temp_mo = TextBox53.Text
                     h3pt(rotemp, m3pt, dewp, temp_mo, x, xl, molfrac(1))
-                    GetTextBox56().Text = Format(100 * x, StringTable.GetString57())
-                    GetTextBox58().Text = Format(xl, StringTable.GetString57())
+                    TextBox56.Text = Format(100 * x, StringTable.GetString57())
+                    TextBox58.Text = Format(xl, StringTable.GetString57())
                 Else
                     ' TextBox63 holds the vapour fraction in percent; the solvers take a fraction,
                     ' so 85 becomes 0.85.
-                    x = GetTextBox63().Text / 100
-                    If GetCheckBox4().Checked = True Then
+                    x = TextBox63.Text / 100
+                    If CheckBox4.Checked = True Then
 
-                        m3pt = GetTextBox38().Text
-                        dewp = GetTextBox37().Text
-                        temp_mo = GetTextBox52().Text
+                        m3pt = TextBox38.Text
+                        dewp = TextBox37.Text
+                        temp_mo = TextBox52.Text
 
                         hpolt2_sd(m3pt, rovapor, dewp, temp_mo, x, xl, molfrac(1))
                     Else
-                        temp_mo = GetTextBox38().Text
-                        dewp = GetTextBox37().Text
-                        m3pt = GetTextBox52().Text
+                        temp_mo = TextBox38.Text
+                        dewp = TextBox37.Text
+                        m3pt = TextBox52.Text
                         revh3pt(rovapor, temp_mo, dewp, m3pt, x, xl, molfrac(1))
 
 
@@ -516,28 +517,28 @@ Partial Public Class Form1
 
                     ' The solved outlet temperature is written back before ComputeResults(2),
                     ' which reads it from TextBox53.
-                    GetTextBox53().Text = Format(rovapor, StringTable.GetString58())
-                    GetTextBox58().Text = Format(xl, StringTable.GetString57())
-                    GetTextBox56().Text = GetTextBox63().Text
+                    TextBox53.Text = Format(rovapor, StringTable.GetString58())
+                    TextBox58.Text = Format(xl, StringTable.GetString57())
+                    TextBox56.Text = TextBox63.Text
                     r = 2
                     ComputeResults(r)
                 End If
 
             End If
 
-            If GetTextBox50().Text <> StringTable.GetString30() And GetTextBox25().Text <> StringTable.GetString30() Then
+            If TextBox50.Text <> StringTable.GetString30() And TextBox25.Text <> StringTable.GetString30() Then
                 ' The enthalpy difference is outlet minus inlet. Power = difference*flow/3600; for
                 ' example, 120 with a flow of 3000 gives 100.
-                GetTextBox55().Text = Format(GetTextBox68().Text - GetTextBox67().Text, StringTable.GetString57())
-                GetTextBox69().Text = Format(GetTextBox68().Text - GetTextBox67().Text, StringTable.GetString59())
-                GetTextBox60().Text = Format(GetTextBox69().Text * GetTextBox54().Text / 3600, StringTable.GetString60())
+                TextBox55.Text = Format(TextBox68.Text - TextBox67.Text, StringTable.GetString57())
+                TextBox69.Text = Format(TextBox68.Text - TextBox67.Text, StringTable.GetString59())
+                TextBox60.Text = Format(TextBox69.Text * TextBox54.Text / 3600, StringTable.GetString60())
 
             End If
 
-            m3pt = GetTextBox38().Text
+            m3pt = TextBox38.Text
             temp_mo = DEWTEMP
-            dewp = GetTextBox37().Text
-            rotemp = GetTextBox52().Text
+            dewp = TextBox37.Text
+            rotemp = TextBox52.Text
             ' A vapour fraction of 1 asks hpolt2_sd for the temperature at the outlet pressure,
             ' which comes back through temp_mo. DEWTEMP is still Nothing here, so temp_mo starts
             ' at 0.
@@ -545,43 +546,43 @@ Partial Public Class Form1
             hpolt2_sd(m3pt, temp_mo, dewp, rotemp, x, yy, molfrac(1))
 
             DEWTEMP = temp_mo
-            GetTextBox64().Text = Format(DEWTEMP, StringTable.GetString56())
-            x = GetTextBox52().Text
+            TextBox64.Text = Format(DEWTEMP, StringTable.GetString56())
+            x = TextBox52.Text
             rotemp = DEWTEMP
             ' Enthalpy at the outlet pressure and that temperature, used below relative to the
             ' inlet enthalpy.
             hotpx(x, rotemp, spvo, molfrac(1))
             DEWTEMP = rotemp
-            If GetTextBox25().Text <> StringTable.GetString30() Then
+            If TextBox25.Text <> StringTable.GetString30() Then
 
                 ' When TextBox25 holds the empty marker, yy keeps the value hpolt2_sd wrote into
                 ' it.
-                yy = spvo - GetTextBox25().Text
+                yy = spvo - TextBox25.Text
             End If
-            GetTextBox59().Text = Format(yy, StringTable.GetString57())
-            If GetTextBox55().Text <> StringTable.GetString30() Then
+            TextBox59.Text = Format(yy, StringTable.GetString57())
+            If TextBox55.Text <> StringTable.GetString30() Then
 
                 ' Share of the total enthalpy change reached at that temperature, in percent: a yy
                 ' of 30 against a difference of 120 gives 25.
-                result = 100 * yy / (GetTextBox68().Text - GetTextBox67().Text)
+                result = 100 * yy / (TextBox68.Text - TextBox67.Text)
             End If
-            GetTextBox57().Text = Format(result, StringTable.GetString57())
+            TextBox57.Text = Format(result, StringTable.GetString57())
             ' 22.414 is the ideal-gas molar volume in m3/kmol at 0 °C and 1 atm. Flow divided by
             ' the TextBox23 value (xmol) times it gives a normal volume flow: 1600 / 16 * 22.414 =
             ' 2241.4.
-            GetTextBox65().Text = Format(GetTextBox54().Text / GetTextBox23().Text * 22.414, StringTable.GetString60())
+            TextBox65.Text = Format(TextBox54.Text / TextBox23.Text * 22.414, StringTable.GetString60())
         End If
 
 
     End Sub
 
-    Private Sub HandleCalculate(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleCalculate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         calc()
 
 
     End Sub
-    Private Sub HandleClose(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleClose(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         Me.Close()
 
