@@ -682,7 +682,7 @@ Namespace TextResources
         End Function
 
         Public Shared Function GetText211() As String
-            Return "G"
+            Return "0.00"
         End Function
 
         Public Shared Function GetText212() As String
