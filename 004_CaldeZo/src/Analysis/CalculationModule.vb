@@ -7,7 +7,7 @@ Module CalculationModule
         fileName = Form1.DB(5, 0).Value
         ' SaveInputsToFile builds the same path: each charRepl replaced by Chr(26), the folder
         ' from DB(4,0) and the ZZQL suffix.
-        fileName = Replace(fileName, charRepl, Chr(26),,, CompareMethod.Binary)
+        fileName = Replace(fileName, charRepl, Chr(26),,, Microsoft.VisualBasic.CompareMethod.Binary)
         Dim filePath As String = Form1.DB(4, 0).Value & IO.Path.DirectorySeparatorChar & fileName & ZZQL
         ' Every input label is reset to the marker first, so fields missing from the file keep it
         ' and UpdateResultsAndChart can tell nothing was loaded.
@@ -111,7 +111,7 @@ Module CalculationModule
         If Form1.cbQL.Checked Then
             Dim fileName As String
             fileName = Form1.DB(5, 0).Value
-            fileName = Replace(fileName, charRepl, Chr(26),,, CompareMethod.Binary)
+            fileName = Replace(fileName, charRepl, Chr(26),,, Microsoft.VisualBasic.CompareMethod.Binary)
             Dim filePath As String = Form1.DB(4, 0).Value & IO.Path.DirectorySeparatorChar & fileName & ZZQL
             If File.Exists(filePath) Then
                 File.Delete(filePath)

@@ -4,7 +4,6 @@ Imports System.IO
 Imports System.Byte
 Imports System.ComponentModel
 Imports System.Math
-Imports Microsoft.SqlServer.Server
 Imports System.Management
 Imports System.Data
 Imports System.Data.OleDb

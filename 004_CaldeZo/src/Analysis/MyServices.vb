@@ -1,0 +1,33 @@
+Namespace Analysis
+
+    ''' <summary>
+    ''' The second name under which the code reaches My: the application, the forms, and the form
+    ''' registry (a type, because FormWorkflow aliases it with Imports).
+    ''' </summary>
+    Friend NotInheritable Class MyServices
+
+        Friend Shared ReadOnly Property Application As My.MyApplication
+            Get
+                Return My.Application
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property Forms As My.MyProject.MyForms
+            Get
+                Return My.Forms
+            End Get
+        End Property
+
+        Friend NotInheritable Class FormRegistry
+
+            Friend Shared ReadOnly Property TrendForm As CaldeZo.Form1
+                Get
+                    Return My.Forms.Form1
+                End Get
+            End Property
+
+        End Class
+
+    End Class
+
+End Namespace
