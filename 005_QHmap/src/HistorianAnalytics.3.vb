@@ -463,13 +463,13 @@ Partial Public Class HistorianAnalytics
             Exit Sub
         End If
 
-        form3.Show()
+        TrainingSet.Show()
 
-        form3.RichTextBox1.Text = StringTable.EmptyText()
-        form3.RichTextBox1.Text = form3.RichTextBox1.Text & StringTable.CachedText490()
-        form3.RichTextBox1.Text = form3.RichTextBox1.Text & StringTable.CachedText491() & ParameterNames(1) & StringTable.LineBreakText()
-        form3.RichTextBox1.Text = form3.RichTextBox1.Text & StringTable.CachedText492() & ParameterNames(2) & StringTable.LineBreakText()
-        form3.RichTextBox1.Text = form3.RichTextBox1.Text & StringTable.CachedText493() & ParameterNames(3) & StringTable.CachedText241()
+        TrainingSet.RichTextBox1.Text = StringTable.EmptyText()
+        TrainingSet.RichTextBox1.Text = TrainingSet.RichTextBox1.Text & StringTable.CachedText490()
+        TrainingSet.RichTextBox1.Text = TrainingSet.RichTextBox1.Text & StringTable.CachedText491() & ParameterNames(1) & StringTable.LineBreakText()
+        TrainingSet.RichTextBox1.Text = TrainingSet.RichTextBox1.Text & StringTable.CachedText492() & ParameterNames(2) & StringTable.LineBreakText()
+        TrainingSet.RichTextBox1.Text = TrainingSet.RichTextBox1.Text & StringTable.CachedText493() & ParameterNames(3) & StringTable.CachedText241()
 
         ' VB arrays take an upper bound, so each array below holds samplecount + 1 elements; start
         ' 100 and end 150 give samplecount 50 and indices 0 to 50.
@@ -484,27 +484,27 @@ Partial Public Class HistorianAnalytics
 
         FillSecondaryStatistics(samplelabels, values1, values2, values3, values4, values5, samplecount)
 
-        form3.RichTextBox1.Text = form3.RichTextBox1.Text & StringTable.LineBreakText()
+        TrainingSet.RichTextBox1.Text = TrainingSet.RichTextBox1.Text & StringTable.LineBreakText()
 
         FillSeriesStatistics(samplelabels, values1, values2, values3, values4, values5, samplecount)
 
-        form3.RichTextBox1.Text = form3.RichTextBox1.Text & StringTable.CachedText494()
+        TrainingSet.RichTextBox1.Text = TrainingSet.RichTextBox1.Text & StringTable.CachedText494()
 
-        form3.RichTextBox1.Text = form3.RichTextBox1.Text & LabelNames(3) & StringTable.CachedText74() & ParameterNames(2) & StringTable.CachedText495() & GetMinimum(values1, samplecount) & StringTable.CachedText496() & FindMax(values1, samplecount) & StringTable.CachedText497()
-        form3.RichTextBox1.Text = form3.RichTextBox1.Text & LabelNames(6) & StringTable.CachedText74() & ParameterNames(2) & StringTable.CachedText495() & GetMinimum(values2, samplecount) & StringTable.CachedText496() & FindMax(values2, samplecount) & StringTable.CachedText497()
-        form3.RichTextBox1.Text = form3.RichTextBox1.Text & LabelNames(11) & StringTable.CachedText74() & ParameterNames(1) & StringTable.CachedText495() & GetMinimum(values3, samplecount) & StringTable.CachedText496() & FindMax(values3, samplecount) & StringTable.CachedText497()
-        form3.RichTextBox1.Text = form3.RichTextBox1.Text & LabelNames(12) & StringTable.CachedText74() & ParameterNames(1) & StringTable.CachedText495() & GetMinimum(values4, samplecount) & StringTable.CachedText496() & FindMax(values4, samplecount) & StringTable.CachedText497()
-        form3.RichTextBox1.Text = form3.RichTextBox1.Text & LabelNames(13) & StringTable.CachedText74() & ParameterNames(3) & StringTable.CachedText495() & GetMinimum(values5, samplecount) & StringTable.CachedText496() & FindMax(values5, samplecount) & StringTable.CachedText497()
+        TrainingSet.RichTextBox1.Text = TrainingSet.RichTextBox1.Text & LabelNames(3) & StringTable.CachedText74() & ParameterNames(2) & StringTable.CachedText495() & GetMinimum(values1, samplecount) & StringTable.CachedText496() & FindMax(values1, samplecount) & StringTable.CachedText497()
+        TrainingSet.RichTextBox1.Text = TrainingSet.RichTextBox1.Text & LabelNames(6) & StringTable.CachedText74() & ParameterNames(2) & StringTable.CachedText495() & GetMinimum(values2, samplecount) & StringTable.CachedText496() & FindMax(values2, samplecount) & StringTable.CachedText497()
+        TrainingSet.RichTextBox1.Text = TrainingSet.RichTextBox1.Text & LabelNames(11) & StringTable.CachedText74() & ParameterNames(1) & StringTable.CachedText495() & GetMinimum(values3, samplecount) & StringTable.CachedText496() & FindMax(values3, samplecount) & StringTable.CachedText497()
+        TrainingSet.RichTextBox1.Text = TrainingSet.RichTextBox1.Text & LabelNames(12) & StringTable.CachedText74() & ParameterNames(1) & StringTable.CachedText495() & GetMinimum(values4, samplecount) & StringTable.CachedText496() & FindMax(values4, samplecount) & StringTable.CachedText497()
+        TrainingSet.RichTextBox1.Text = TrainingSet.RichTextBox1.Text & LabelNames(13) & StringTable.CachedText74() & ParameterNames(3) & StringTable.CachedText495() & GetMinimum(values5, samplecount) & StringTable.CachedText496() & FindMax(values5, samplecount) & StringTable.CachedText497()
 
         ' The arrays are filled again by FillSecondaryStatistics before the second block of ranges
         ' is written.
         FillSecondaryStatistics(samplelabels, values1, values2, values3, values4, values5, samplecount)
 
-        form3.RichTextBox1.Text = form3.RichTextBox1.Text & StringTable.CachedText498() & GetMinimum(values1, samplecount) & StringTable.CachedText496() & FindMax(values1, samplecount) & StringTable.CachedText497()
-        form3.RichTextBox1.Text = form3.RichTextBox1.Text & StringTable.CachedText499() & GetMinimum(values2, samplecount) & StringTable.CachedText500() & FindMax(values2, samplecount) & StringTable.CachedText497()
-        form3.RichTextBox1.Text = form3.RichTextBox1.Text & StringTable.CachedText501() & GetMinimum(values5, samplecount) & StringTable.CachedText500() & FindMax(values5, samplecount) & StringTable.CachedText452()
+        TrainingSet.RichTextBox1.Text = TrainingSet.RichTextBox1.Text & StringTable.CachedText498() & GetMinimum(values1, samplecount) & StringTable.CachedText496() & FindMax(values1, samplecount) & StringTable.CachedText497()
+        TrainingSet.RichTextBox1.Text = TrainingSet.RichTextBox1.Text & StringTable.CachedText499() & GetMinimum(values2, samplecount) & StringTable.CachedText500() & FindMax(values2, samplecount) & StringTable.CachedText497()
+        TrainingSet.RichTextBox1.Text = TrainingSet.RichTextBox1.Text & StringTable.CachedText501() & GetMinimum(values5, samplecount) & StringTable.CachedText500() & FindMax(values5, samplecount) & StringTable.CachedText452()
 
-        form3.RichTextBox1.Text = form3.RichTextBox1.Text & StringTable.CachedText241()
+        TrainingSet.RichTextBox1.Text = TrainingSet.RichTextBox1.Text & StringTable.CachedText241()
 
         WriteDataSet()
 

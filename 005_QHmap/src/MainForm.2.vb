@@ -237,7 +237,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OnFormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.Closing
+    Private Sub OnFormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         ' The prompt appears only when GetInpFileTxt differs from EmptyText. Yes saves, Cancel
         ' keeps the form open, and No closes without saving.
         If GetInpFileTxt.Text <> StringTable.EmptyText() Then

@@ -56,12 +56,12 @@ Partial Public Class MainForm
         Label79.Visible = False
         Label80.Visible = False
         Label81.Visible = False
-        CalcRelHumTextBox.Text = StringTable.p()
-        SweetServTextBox.Text = StringTable.p()
-        NaceDomainTextBox.Text = StringTable.p()
-        CalcRelHumTextBox.Visible = False
-        SweetServTextBox.Visible = False
-        NaceDomainTextBox.Visible = False
+        CalcRelHumText.Text = StringTable.p()
+        SweetServText.Text = StringTable.p()
+        NacDomainText.Text = StringTable.p()
+        CalcRelHumText.Visible = False
+        SweetServText.Visible = False
+        NacDomainText.Visible = False
         ' Slots 1 to 21 mirror TextBox1 to TextBox21, and slot 0 is never filled.
         array2(1) = TextBox1.Text
         array2(2) = TextBox2.Text
@@ -501,7 +501,7 @@ ende:
         WS1Txt.Text = StringTable.p()
         Rho1Txt.Text = StringTable.p()
         Q1Txt.Text = StringTable.p()
-        Ratio1CpCvTextBox.Text = StringTable.p()
+        Ratio1CpCvText.Text = StringTable.p()
         Intern2Txt.Text = StringTable.p()
         CalcEnth2hpTxt.Text = StringTable.p()
         Enth2Txt.Text = StringTable.p()
@@ -525,7 +525,7 @@ ende:
         CalcPowerTxt.Text = StringTable.p()
         CalcToutTxt.Text = StringTable.p()
         CaclMassFlowTxt.Text = StringTable.p()
-        Ratio2CpCvTextBox.Text = StringTable.p()
+        Ratio2CpCvText.Text = StringTable.p()
     End Sub
     Private Sub SaveData()
         Dim nCOl As Integer
@@ -596,7 +596,7 @@ ende:
                 myStream1.WriteLine(HeadShiftDsn3Txt.Text)
                 myStream1.WriteLine(StringTable.CachedText589())
                 myStream1.WriteLine(HeadVsFlowArrayTextBox.Text)
-                myStream1.WriteLine(FlowValuesArrayTextBox.Text)
+                myStream1.WriteLine(FlowValuesArrayText.Text)
                 myStream1.WriteLine(FmdConfTxt.Text)
                 myStream1.WriteLine(DpUnitCbox.SelectedIndex)
                 myStream1.WriteLine(OrificeMethSpecifiedChkBox.Checked)
@@ -621,10 +621,10 @@ ende:
                 Else
                     myStream1.WriteLine(EtapDsn2Txt.Text)
                 End If
-                If EtapDsn3TextBox.Text = StringTable.p() Then
+                If EtapDsn3Text.Text = StringTable.p() Then
                     myStream1.WriteLine(0)
                 Else
-                    myStream1.WriteLine(EtapDsn3TextBox.Text)
+                    myStream1.WriteLine(EtapDsn3Text.Text)
                 End If
                 If Q2Dsn1Txt.Text = StringTable.p() Then
                     myStream1.WriteLine(0)
@@ -661,15 +661,15 @@ ende:
                 Else
                     myStream1.WriteLine(Q2Dsn3Txt.Text)
                 End If
-                If HpDsn3TextBox.Text = StringTable.p() Then
+                If HpDsn3Text.Text = StringTable.p() Then
                     myStream1.WriteLine(0)
                 Else
-                    myStream1.WriteLine(HpDsn3TextBox.Text)
+                    myStream1.WriteLine(HpDsn3Text.Text)
                 End If
-                If Q1Dsn3TextBox.Text = StringTable.p() Then
+                If Q1Dsn3Text.Text = StringTable.p() Then
                     myStream1.WriteLine(0)
                 Else
-                    myStream1.WriteLine(Q1Dsn3TextBox.Text)
+                    myStream1.WriteLine(Q1Dsn3Text.Text)
                 End If
                 If CaseDsn1Txt.Text = StringTable.p() Then
                     myStream1.WriteLine(0)
@@ -693,7 +693,7 @@ ende:
                 myStream1.WriteLine(rpmDsn2Txt.Text)
                 myStream1.WriteLine(D2Dsn2Txt.Text)
                 myStream1.WriteLine(NimpDsn2Txt.Text)
-                myStream1.WriteLine(RpmDsn3TextBox.Text)
+                myStream1.WriteLine(RpmDsn3Text.Text)
                 myStream1.WriteLine(D2Dsn3Txt.Text)
                 myStream1.WriteLine(NimpDsn3Txt.Text)
                 myStream1.WriteLine(FrameDsn1Lbl.Text)
@@ -704,12 +704,12 @@ ende:
                 myStream1.WriteLine(SpeedValuesArrayTxt.Text)
                 myStream1.WriteLine(NaceChk.Checked)
                 ' NColbb walks the grid rows and NROWbb walks the columns. Each row is written
-                ' cell by cell with StringTable.Q() between cells and StringTable.P() after the
+                ' cell by cell with StringTable.Q() between cells and StringTable.RowTerminator() after the
                 ' last one.
                 For NColbb As Integer = 0 To NRow Step 1
                     For NROWbb As Integer = 0 To nCOl Step 1
                         If NROWbb = nCOl Then
-                            myStream1.Write(DataGridView1.Item(NROWbb, NColbb).Value & StringTable.P())
+                            myStream1.Write(DataGridView1.Item(NROWbb, NColbb).Value & StringTable.RowTerminator())
                         Else
                             myStream1.Write(DataGridView1.Item(NROWbb, NColbb).Value & StringTable.Q())
                         End If

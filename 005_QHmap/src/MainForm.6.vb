@@ -492,10 +492,10 @@ Partial Public Class MainForm
         Label79.Visible = True
         Label80.Visible = True
         Label81.Visible = True
-        CalcRelHumTextBox.Visible = True
-        SweetServTextBox.Visible = True
-        NaceDomainTextBox.Visible = True
-        My.Forms.DrawingForm.Show()
+        CalcRelHumText.Visible = True
+        SweetServText.Visible = True
+        NacDomainText.Visible = True
+        My.Forms.MaterialService.Show()
     End Sub
 
 
@@ -512,9 +512,9 @@ Partial Public Class MainForm
         ' Column 0 disables the copy menu, as in SelectColumnOnClick.
         If DataGridView1.CurrentCell.ColumnIndex = 0 Then
 
-            CopyGridContextMenu.Enabled = False
+            ContextMenuCopyGv.Enabled = False
         Else
-            CopyGridContextMenu.Enabled = True
+            ContextMenuCopyGv.Enabled = True
 
         End If
     End Sub
@@ -530,9 +530,9 @@ Partial Public Class MainForm
         Next
         If e.ColumnIndex = 0 Then
 
-            CopyGridContextMenu.Enabled = False
+            ContextMenuCopyGv.Enabled = False
         Else
-            CopyGridContextMenu.Enabled = True
+            ContextMenuCopyGv.Enabled = True
 
         End If
         PasteMenuItem.Visible = False

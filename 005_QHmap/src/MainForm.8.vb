@@ -61,7 +61,7 @@ Partial Public Class MainForm
                 ' lower limit of 300 gives 360.
                 through_CAME = outlet_value * through_user
                 power_CAME = outlet_value * power_user
-                Call diam_RF(alpha, through, speed, head, eff, speed_Rf, minPressure, diam_Rf, power_Rf, Blades, inlet_value_Rf, through_CAME, power_CAME)
+                Call Me.diam_RF(alpha, through, speed, head, eff, speed_Rf, minPressure, diam_Rf, power_Rf, Blades, inlet_value_Rf, through_CAME, power_CAME)
                 NimpDsn1Txt.Text = Blades
                 U2Dsn1Txt.Text = Format(speed_Rf, StringTable.CachedText470())
                 D2Dsn1Txt.Text = Format(inlet_value_Rf, StringTable.ResultFormat())
@@ -92,7 +92,7 @@ Partial Public Class MainForm
                 ' outlet_value * upper, in the same positions as for designs 1 and 3.
                 power_CAME = outlet_value * through_user
                 through_CAME = outlet_value * power_user
-                Call diam_RF(alpha, through, speed, head, eff, speed_Rf, minPressure, diam_Rf, power_Rf, Blades, inlet_value_Rf, power_CAME, through_CAME)
+                Call Me.diam_RF(alpha, through, speed, head, eff, speed_Rf, minPressure, diam_Rf, power_Rf, Blades, inlet_value_Rf, power_CAME, through_CAME)
                 NimpDsn2Txt.Text = Blades
                 U2Dsn2Txt.Text = Format(speed_Rf, StringTable.CachedText470())
                 D2Dsn2Txt.Text = Format(inlet_value_Rf, StringTable.ResultFormat())
@@ -121,7 +121,7 @@ Partial Public Class MainForm
 
                 through_CAME = outlet_value * through_user
                 power_CAME = outlet_value * power_user
-                Call diam_RF(alpha, through, speed, head, eff, speed_Rf, minPressure, diam_Rf, power_Rf, Blades, inlet_value_Rf, through_CAME, power_CAME)
+                Call Me.diam_RF(alpha, through, speed, head, eff, speed_Rf, minPressure, diam_Rf, power_Rf, Blades, inlet_value_Rf, through_CAME, power_CAME)
                 NimpDsn3Txt.Text = Blades
                 GetU2Dsn3TextBox.Text = Format(speed_Rf, StringTable.CachedText470())
                 D2Dsn3Txt.Text = Format(inlet_value_Rf, StringTable.ResultFormat())

@@ -1,5 +1,6 @@
 Imports System.Windows.Forms.DataVisualization.Charting
 Imports App.Resources
+Imports App.Calculation
 
 ''' <summary>
 ''' Grid boxes are found by name through Controls.Find, so the names carry meaning: TextBox1-7, 8-14
@@ -399,11 +400,11 @@ Public Class MasterCurve
     ''' </summary>
     Private Sub DisplayCoreyFunctions() 'Отображение характеристик фаз
         Dim sWArr(), Krw_Arr(), kperc(), kcorey(), cpCorey() As String
-        sWArr = (PhasePropForm.Box_Sw.Text.Split(","))
-        Krw_Arr = (PhasePropForm.Box_Krw.Text.Split(","))
-        kperc = (PhasePropForm.Box_k_perc.Text.Split(","))
-        kcorey = (PhasePropForm.Box_k_corey.Text.Split(","))
-        cpCorey = (PhasePropForm.Box_Pcp_Corey.Text.Split(","))
+        sWArr = (Forms2.FormFactory.f.HeadVsFlowArrayTextBox.Text.Split(","))
+        Krw_Arr = (Forms2.FormFactory.f.FlowValuesArrayText.Text.Split(","))
+        kperc = (Forms2.FormFactory.f.EffVsFlowArrayTxt.Text.Split(","))
+        kcorey = (Forms2.FormFactory.f.SpeedValuesArrayTxt.Text.Split(","))
+        cpCorey = (Forms2.FormFactory.f.EffVsSpeedArrayTxt.Text.Split(","))
 
         For i = 1 To 7
             Me.Controls.Find("TextBox" & i, True)(0).Text = CDbl(sWArr(i - 1)) * 100
@@ -424,35 +425,35 @@ Public Class MasterCurve
     ''' skipped, so a written list can hold fewer values than the row.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        PhasePropForm.Box_Sw.Text = ""
-        PhasePropForm.Box_Krw.Text = ""
-        PhasePropForm.Box_k_perc.Text = ""
-        PhasePropForm.Box_Pcp_Corey.Text = ""
-        PhasePropForm.Box_k_corey.Text = ""
+        Forms2.FormFactory.f.HeadVsFlowArrayTextBox.Text = ""
+        Forms2.FormFactory.f.FlowValuesArrayText.Text = ""
+        Forms2.FormFactory.f.EffVsFlowArrayTxt.Text = ""
+        Forms2.FormFactory.f.EffVsSpeedArrayTxt.Text = ""
+        Forms2.FormFactory.f.SpeedValuesArrayTxt.Text = ""
 
         For i = 1 To 7
             If Me.Controls.Find("TextBox" & i, True)(0).Text <> "" Then
                 If i < 7 Then
-                    PhasePropForm.Box_Sw.Text = PhasePropForm.Box_Sw.Text & CDbl(Me.Controls.Find("TextBox" & i, True)(0).Text) / 100 & StringTable.Q()
+                    Forms2.FormFactory.f.HeadVsFlowArrayTextBox.Text = Forms2.FormFactory.f.HeadVsFlowArrayTextBox.Text & CDbl(Me.Controls.Find("TextBox" & i, True)(0).Text) / 100 & StringTable.Q()
                 Else
-                    PhasePropForm.Box_Sw.Text = PhasePropForm.Box_Sw.Text & CDbl(Me.Controls.Find("TextBox" & i, True)(0).Text) / 100
+                    Forms2.FormFactory.f.HeadVsFlowArrayTextBox.Text = Forms2.FormFactory.f.HeadVsFlowArrayTextBox.Text & CDbl(Me.Controls.Find("TextBox" & i, True)(0).Text) / 100
                 End If
             End If
 
             If Me.Controls.Find("TextBox" & i + 7, True)(0).Text <> "" Then
                 ' i + 7 < 14 is the same test as i < 7; the offsets only mirror the box numbers.
                 If i + 7 < 14 Then
-                    PhasePropForm.Box_Krw.Text = PhasePropForm.Box_Krw.Text & CDbl(Me.Controls.Find("TextBox" & i + 7, True)(0).Text) / 100 & StringTable.Q()
+                    Forms2.FormFactory.f.FlowValuesArrayText.Text = Forms2.FormFactory.f.FlowValuesArrayText.Text & CDbl(Me.Controls.Find("TextBox" & i + 7, True)(0).Text) / 100 & StringTable.Q()
                 Else
-                    PhasePropForm.Box_Krw.Text = PhasePropForm.Box_Krw.Text & CDbl(Me.Controls.Find("TextBox" & i + 7, True)(0).Text) / 100
+                    Forms2.FormFactory.f.FlowValuesArrayText.Text = Forms2.FormFactory.f.FlowValuesArrayText.Text & CDbl(Me.Controls.Find("TextBox" & i + 7, True)(0).Text) / 100
                 End If
             End If
 
             If Me.Controls.Find("TextBox" & i + 14, True)(0).Text <> "" Then
                 If i + 14 < 21 Then
-                    PhasePropForm.Box_k_perc.Text = PhasePropForm.Box_k_perc.Text & CDbl(Me.Controls.Find("TextBox" & i + 14, True)(0).Text) / 100 & StringTable.Q()
+                    Forms2.FormFactory.f.EffVsFlowArrayTxt.Text = Forms2.FormFactory.f.EffVsFlowArrayTxt.Text & CDbl(Me.Controls.Find("TextBox" & i + 14, True)(0).Text) / 100 & StringTable.Q()
                 Else
-                    PhasePropForm.Box_k_perc.Text = PhasePropForm.Box_k_perc.Text & CDbl(Me.Controls.Find("TextBox" & i + 14, True)(0).Text) / 100
+                    Forms2.FormFactory.f.EffVsFlowArrayTxt.Text = Forms2.FormFactory.f.EffVsFlowArrayTxt.Text & CDbl(Me.Controls.Find("TextBox" & i + 14, True)(0).Text) / 100
                 End If
             End If
         Next
@@ -460,17 +461,17 @@ Public Class MasterCurve
         For i = 1 To 9
             If Me.Controls.Find("TextBox" & i + 21, True)(0).Text <> "" Then
                 If i + 21 < 30 Then
-                    PhasePropForm.Box_Pcp_Corey.Text = PhasePropForm.Box_Pcp_Corey.Text & CDbl(Me.Controls.Find("TextBox" & i + 21, True)(0).Text) / 100 & StringTable.Q()
+                    Forms2.FormFactory.f.EffVsSpeedArrayTxt.Text = Forms2.FormFactory.f.EffVsSpeedArrayTxt.Text & CDbl(Me.Controls.Find("TextBox" & i + 21, True)(0).Text) / 100 & StringTable.Q()
                 Else
-                    PhasePropForm.Box_Pcp_Corey.Text = PhasePropForm.Box_Pcp_Corey.Text & CDbl(Me.Controls.Find("TextBox" & i + 21, True)(0).Text) / 100
+                    Forms2.FormFactory.f.EffVsSpeedArrayTxt.Text = Forms2.FormFactory.f.EffVsSpeedArrayTxt.Text & CDbl(Me.Controls.Find("TextBox" & i + 21, True)(0).Text) / 100
                 End If
             End If
 
             If Me.Controls.Find("TextBox" & i + 30, True)(0).Text <> "" Then
                 If i + 30 < 39 Then
-                    PhasePropForm.Box_k_corey.Text = PhasePropForm.Box_k_corey.Text & CDbl(Me.Controls.Find("TextBox" & i + 30, True)(0).Text) / 100 & StringTable.Q()
+                    Forms2.FormFactory.f.SpeedValuesArrayTxt.Text = Forms2.FormFactory.f.SpeedValuesArrayTxt.Text & CDbl(Me.Controls.Find("TextBox" & i + 30, True)(0).Text) / 100 & StringTable.Q()
                 Else
-                    PhasePropForm.Box_k_corey.Text = PhasePropForm.Box_k_corey.Text & CDbl(Me.Controls.Find("TextBox" & i + 30, True)(0).Text) / 100
+                    Forms2.FormFactory.f.SpeedValuesArrayTxt.Text = Forms2.FormFactory.f.SpeedValuesArrayTxt.Text & CDbl(Me.Controls.Find("TextBox" & i + 30, True)(0).Text) / 100
                 End If
             End If
         Next
@@ -485,11 +486,11 @@ Public Class MasterCurve
     ''' charts. Button7 loads the same five strings.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        PhasePropForm.Box_k_perc.Text = StringTable.GetString907()
-        PhasePropForm.Box_Pcp_Corey.Text = StringTable.GetString901()
-        PhasePropForm.Box_k_corey.Text = StringTable.GetString903()
-        PhasePropForm.Box_Sw.Text = StringTable.GetString909()
-        PhasePropForm.Box_Krw.Text = StringTable.GetString905()
+        Forms2.FormFactory.f.EffVsFlowArrayTxt.Text = StringTable.GetString907()
+        Forms2.FormFactory.f.EffVsSpeedArrayTxt.Text = StringTable.GetString901()
+        Forms2.FormFactory.f.SpeedValuesArrayTxt.Text = StringTable.GetString903()
+        Forms2.FormFactory.f.HeadVsFlowArrayTextBox.Text = StringTable.GetString909()
+        Forms2.FormFactory.f.FlowValuesArrayText.Text = StringTable.GetString905()
         DisplayCoreyFunctions()
 
     End Sub
@@ -535,38 +536,38 @@ Public Class MasterCurve
     ''' lists.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        PhasePropForm.Box_k_perc.Text = StringTable.GetString1588()
-        PhasePropForm.Box_Pcp_Corey.Text = StringTable.GetString1589()
-        PhasePropForm.Box_k_corey.Text = StringTable.GetString903()
-        PhasePropForm.Box_Sw.Text = StringTable.GetString1590()
-        PhasePropForm.Box_Krw.Text = StringTable.GetString1591()
+        Forms2.FormFactory.f.EffVsFlowArrayTxt.Text = StringTable.GetString1588()
+        Forms2.FormFactory.f.EffVsSpeedArrayTxt.Text = StringTable.GetString1589()
+        Forms2.FormFactory.f.SpeedValuesArrayTxt.Text = StringTable.GetString903()
+        Forms2.FormFactory.f.HeadVsFlowArrayTextBox.Text = StringTable.GetString1590()
+        Forms2.FormFactory.f.FlowValuesArrayText.Text = StringTable.GetString1591()
         DisplayCoreyFunctions()
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        PhasePropForm.Box_Pcp_Corey.Text = StringTable.GetString1592()
-        PhasePropForm.Box_k_corey.Text = StringTable.GetString903()
-        PhasePropForm.Box_k_perc.Text = StringTable.GetString1593()
-        PhasePropForm.Box_Sw.Text = StringTable.GetString1594()
-        PhasePropForm.Box_Krw.Text = StringTable.GetString1595()
+        Forms2.FormFactory.f.EffVsSpeedArrayTxt.Text = StringTable.GetString1592()
+        Forms2.FormFactory.f.SpeedValuesArrayTxt.Text = StringTable.GetString903()
+        Forms2.FormFactory.f.EffVsFlowArrayTxt.Text = StringTable.GetString1593()
+        Forms2.FormFactory.f.HeadVsFlowArrayTextBox.Text = StringTable.GetString1594()
+        Forms2.FormFactory.f.FlowValuesArrayText.Text = StringTable.GetString1595()
         DisplayCoreyFunctions()
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        PhasePropForm.Box_Pcp_Corey.Text = StringTable.GetString1596()
-        PhasePropForm.Box_k_corey.Text = StringTable.GetString903()
-        PhasePropForm.Box_k_perc.Text = StringTable.GetString1597()
-        PhasePropForm.Box_Sw.Text = StringTable.GetString1598()
-        PhasePropForm.Box_Krw.Text = StringTable.GetString1599()
+        Forms2.FormFactory.f.EffVsSpeedArrayTxt.Text = StringTable.GetString1596()
+        Forms2.FormFactory.f.SpeedValuesArrayTxt.Text = StringTable.GetString903()
+        Forms2.FormFactory.f.EffVsFlowArrayTxt.Text = StringTable.GetString1597()
+        Forms2.FormFactory.f.HeadVsFlowArrayTextBox.Text = StringTable.GetString1598()
+        Forms2.FormFactory.f.FlowValuesArrayText.Text = StringTable.GetString1599()
         DisplayCoreyFunctions()
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        PhasePropForm.Box_k_perc.Text = StringTable.GetString907()
-        PhasePropForm.Box_Pcp_Corey.Text = StringTable.GetString901()
-        PhasePropForm.Box_k_corey.Text = StringTable.GetString903()
-        PhasePropForm.Box_Sw.Text = StringTable.GetString909()
-        PhasePropForm.Box_Krw.Text = StringTable.GetString905()
+        Forms2.FormFactory.f.EffVsFlowArrayTxt.Text = StringTable.GetString907()
+        Forms2.FormFactory.f.EffVsSpeedArrayTxt.Text = StringTable.GetString901()
+        Forms2.FormFactory.f.SpeedValuesArrayTxt.Text = StringTable.GetString903()
+        Forms2.FormFactory.f.HeadVsFlowArrayTextBox.Text = StringTable.GetString909()
+        Forms2.FormFactory.f.FlowValuesArrayText.Text = StringTable.GetString905()
         DisplayCoreyFunctions()
     End Sub
 

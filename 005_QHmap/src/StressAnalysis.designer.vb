@@ -122,12 +122,12 @@ Partial Class StressAnalysis
         Me.ComboBox6 = New ComboBox
         Me.TextBox4 = New TextBox
         Me.ComboBox7 = New ComboBox
-        Me.TextBoxThree = New TextBox
-        Me.ComboBoxEight = New ComboBox
-        Me.TextBoxTwo = New TextBox
-        Me.ComboBoxNine = New ComboBox
-        Me.TextBoxSeventyOne = New TextBox
-        Me.CheckBoxThree = New CheckBox
+        Me.TextBox3 = New TextBox
+        Me.ComboBox8 = New ComboBox
+        Me.TextBox2 = New TextBox
+        Me.ComboBox9 = New ComboBox
+        Me.TextBox71 = New TextBox
+        Me.CheckBox3 = New CheckBox
         Me.TableLayoutPanel1.SuspendLayout()
         Me.Panel1.SuspendLayout()
         Me.SuspendLayout()
@@ -282,12 +282,12 @@ Partial Class StressAnalysis
         Me.TableLayoutPanel1.Controls.Add(Me.ComboBox6, 1, 6)
         Me.TableLayoutPanel1.Controls.Add(Me.TextBox4, 5, 4)
         Me.TableLayoutPanel1.Controls.Add(Me.ComboBox7, 1, 7)
-        Me.TableLayoutPanel1.Controls.Add(Me.TextBoxThree, 5, 3)
-        Me.TableLayoutPanel1.Controls.Add(Me.ComboBoxEight, 1, 8)
-        Me.TableLayoutPanel1.Controls.Add(Me.TextBoxTwo, 5, 2)
-        Me.TableLayoutPanel1.Controls.Add(Me.ComboBoxNine, 1, 9)
-        Me.TableLayoutPanel1.Controls.Add(Me.TextBoxSeventyOne, 2, 3)
-        Me.TableLayoutPanel1.Controls.Add(Me.CheckBoxThree, 7, 11)
+        Me.TableLayoutPanel1.Controls.Add(Me.TextBox3, 5, 3)
+        Me.TableLayoutPanel1.Controls.Add(Me.ComboBox8, 1, 8)
+        Me.TableLayoutPanel1.Controls.Add(Me.TextBox2, 5, 2)
+        Me.TableLayoutPanel1.Controls.Add(Me.ComboBox9, 1, 9)
+        Me.TableLayoutPanel1.Controls.Add(Me.TextBox71, 2, 3)
+        Me.TableLayoutPanel1.Controls.Add(Me.CheckBox3, 7, 11)
         Me.TableLayoutPanel1.Location = New System.Drawing.Point(3, 7)
         Me.TableLayoutPanel1.Margin = New System.Windows.Forms.Padding(4)
         Me.TableLayoutPanel1.Name = StringTable.GetString59()
@@ -1902,92 +1902,92 @@ Partial Class StressAnalysis
         Me.ComboBox7.Size = New System.Drawing.Size(173, 20)
         Me.ComboBox7.TabIndex = 21
         '
-        'TextBoxThree
+        'TextBox3
         '
-        Me.TextBoxThree.Anchor = CType((((AnchorStyles.Top Or AnchorStyles.Bottom) _
+        Me.TextBox3.Anchor = CType((((AnchorStyles.Top Or AnchorStyles.Bottom) _
                     Or AnchorStyles.Left) _
                     Or AnchorStyles.Right), AnchorStyles)
-        Me.TextBoxThree.BackColor = SystemColors.Control
-        Me.TextBoxThree.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.TextBoxThree.Font = New System.Drawing.Font(StringTable.GetString98(), 6.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBoxThree.Location = New System.Drawing.Point(395, 76)
-        Me.TextBoxThree.Margin = New System.Windows.Forms.Padding(4)
-        Me.TextBoxThree.Name = StringTable.GetString12()
-        Me.TextBoxThree.ReadOnly = True
-        Me.TextBoxThree.Size = New System.Drawing.Size(83, 11)
-        Me.TextBoxThree.TabIndex = 26
-        Me.TextBoxThree.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.TextBox3.BackColor = SystemColors.Control
+        Me.TextBox3.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.TextBox3.Font = New System.Drawing.Font(StringTable.GetString98(), 6.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox3.Location = New System.Drawing.Point(395, 76)
+        Me.TextBox3.Margin = New System.Windows.Forms.Padding(4)
+        Me.TextBox3.Name = StringTable.GetString12()
+        Me.TextBox3.ReadOnly = True
+        Me.TextBox3.Size = New System.Drawing.Size(83, 11)
+        Me.TextBox3.TabIndex = 26
+        Me.TextBox3.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'ComboBoxEight
+        'ComboBox8
         '
-        Me.ComboBoxEight.Anchor = CType((((AnchorStyles.Top Or AnchorStyles.Bottom) _
+        Me.ComboBox8.Anchor = CType((((AnchorStyles.Top Or AnchorStyles.Bottom) _
                     Or AnchorStyles.Left) _
                     Or AnchorStyles.Right), AnchorStyles)
-        Me.ComboBoxEight.DropDownStyle = ComboBoxStyle.DropDownList
-        Me.ComboBoxEight.Font = New System.Drawing.Font(StringTable.GetString98(), 6.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.ComboBoxEight.FormattingEnabled = True
-        Me.ComboBoxEight.Location = New System.Drawing.Point(33, 196)
-        Me.ComboBoxEight.Margin = New System.Windows.Forms.Padding(4)
-        Me.ComboBoxEight.Name = StringTable.GetString1270()
-        Me.ComboBoxEight.Size = New System.Drawing.Size(173, 20)
-        Me.ComboBoxEight.TabIndex = 22
+        Me.ComboBox8.DropDownStyle = ComboBoxStyle.DropDownList
+        Me.ComboBox8.Font = New System.Drawing.Font(StringTable.GetString98(), 6.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.ComboBox8.FormattingEnabled = True
+        Me.ComboBox8.Location = New System.Drawing.Point(33, 196)
+        Me.ComboBox8.Margin = New System.Windows.Forms.Padding(4)
+        Me.ComboBox8.Name = StringTable.GetString1270()
+        Me.ComboBox8.Size = New System.Drawing.Size(173, 20)
+        Me.ComboBox8.TabIndex = 22
         '
-        'TextBoxTwo
+        'TextBox2
         '
-        Me.TextBoxTwo.Anchor = CType((((AnchorStyles.Top Or AnchorStyles.Bottom) _
+        Me.TextBox2.Anchor = CType((((AnchorStyles.Top Or AnchorStyles.Bottom) _
                     Or AnchorStyles.Left) _
                     Or AnchorStyles.Right), AnchorStyles)
-        Me.TextBoxTwo.BackColor = SystemColors.Control
-        Me.TextBoxTwo.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.TextBoxTwo.Font = New System.Drawing.Font(StringTable.GetString98(), 6.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBoxTwo.Location = New System.Drawing.Point(395, 52)
-        Me.TextBoxTwo.Margin = New System.Windows.Forms.Padding(4)
-        Me.TextBoxTwo.Name = StringTable.GetString9()
-        Me.TextBoxTwo.ReadOnly = True
-        Me.TextBoxTwo.Size = New System.Drawing.Size(83, 11)
-        Me.TextBoxTwo.TabIndex = 25
-        Me.TextBoxTwo.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.TextBox2.BackColor = SystemColors.Control
+        Me.TextBox2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.TextBox2.Font = New System.Drawing.Font(StringTable.GetString98(), 6.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox2.Location = New System.Drawing.Point(395, 52)
+        Me.TextBox2.Margin = New System.Windows.Forms.Padding(4)
+        Me.TextBox2.Name = StringTable.GetString9()
+        Me.TextBox2.ReadOnly = True
+        Me.TextBox2.Size = New System.Drawing.Size(83, 11)
+        Me.TextBox2.TabIndex = 25
+        Me.TextBox2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'ComboBoxNine
+        'ComboBox9
         '
-        Me.ComboBoxNine.Anchor = CType((((AnchorStyles.Top Or AnchorStyles.Bottom) _
+        Me.ComboBox9.Anchor = CType((((AnchorStyles.Top Or AnchorStyles.Bottom) _
                     Or AnchorStyles.Left) _
                     Or AnchorStyles.Right), AnchorStyles)
-        Me.ComboBoxNine.DropDownStyle = ComboBoxStyle.DropDownList
-        Me.ComboBoxNine.Font = New System.Drawing.Font(StringTable.GetString98(), 6.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.ComboBoxNine.FormattingEnabled = True
-        Me.ComboBoxNine.Location = New System.Drawing.Point(33, 220)
-        Me.ComboBoxNine.Margin = New System.Windows.Forms.Padding(4)
-        Me.ComboBoxNine.Name = StringTable.GetString1271()
-        Me.ComboBoxNine.Size = New System.Drawing.Size(173, 20)
-        Me.ComboBoxNine.TabIndex = 23
+        Me.ComboBox9.DropDownStyle = ComboBoxStyle.DropDownList
+        Me.ComboBox9.Font = New System.Drawing.Font(StringTable.GetString98(), 6.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.ComboBox9.FormattingEnabled = True
+        Me.ComboBox9.Location = New System.Drawing.Point(33, 220)
+        Me.ComboBox9.Margin = New System.Windows.Forms.Padding(4)
+        Me.ComboBox9.Name = StringTable.GetString1271()
+        Me.ComboBox9.Size = New System.Drawing.Size(173, 20)
+        Me.ComboBox9.TabIndex = 23
         '
-        'TextBoxSeventyOne
+        'TextBox71
         '
-        Me.TextBoxSeventyOne.Anchor = CType((((AnchorStyles.Top Or AnchorStyles.Bottom) _
+        Me.TextBox71.Anchor = CType((((AnchorStyles.Top Or AnchorStyles.Bottom) _
                     Or AnchorStyles.Left) _
                     Or AnchorStyles.Right), AnchorStyles)
-        Me.TextBoxSeventyOne.Font = New System.Drawing.Font(StringTable.GetString98(), 6.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBoxSeventyOne.Location = New System.Drawing.Point(214, 76)
-        Me.TextBoxSeventyOne.Margin = New System.Windows.Forms.Padding(4)
-        Me.TextBoxSeventyOne.Name = StringTable.GetString1934()
-        Me.TextBoxSeventyOne.Size = New System.Drawing.Size(42, 18)
-        Me.TextBoxSeventyOne.TabIndex = 112
+        Me.TextBox71.Font = New System.Drawing.Font(StringTable.GetString98(), 6.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox71.Location = New System.Drawing.Point(214, 76)
+        Me.TextBox71.Margin = New System.Windows.Forms.Padding(4)
+        Me.TextBox71.Name = StringTable.GetString1934()
+        Me.TextBox71.Size = New System.Drawing.Size(42, 18)
+        Me.TextBox71.TabIndex = 112
         '
-        'CheckBoxThree
+        'CheckBox3
         '
-        Me.CheckBoxThree.Anchor = CType(((AnchorStyles.Top Or AnchorStyles.Left) _
+        Me.CheckBox3.Anchor = CType(((AnchorStyles.Top Or AnchorStyles.Left) _
                     Or AnchorStyles.Right), AnchorStyles)
-        Me.CheckBoxThree.AutoSize = True
-        Me.CheckBoxThree.Font = New System.Drawing.Font(StringTable.GetString98(), 6.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.CheckBoxThree.Location = New System.Drawing.Point(593, 259)
-        Me.CheckBoxThree.Margin = New System.Windows.Forms.Padding(4)
-        Me.CheckBoxThree.Name = StringTable.GetString1935()
-        Me.CheckBoxThree.Size = New System.Drawing.Size(116, 16)
-        Me.CheckBoxThree.TabIndex = 98
-        Me.CheckBoxThree.Text = StringTable.GetString1936()
-        Me.CheckBoxThree.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CheckBoxThree.UseVisualStyleBackColor = True
+        Me.CheckBox3.AutoSize = True
+        Me.CheckBox3.Font = New System.Drawing.Font(StringTable.GetString98(), 6.75!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.CheckBox3.Location = New System.Drawing.Point(593, 259)
+        Me.CheckBox3.Margin = New System.Windows.Forms.Padding(4)
+        Me.CheckBox3.Name = StringTable.GetString1935()
+        Me.CheckBox3.Size = New System.Drawing.Size(116, 16)
+        Me.CheckBox3.TabIndex = 98
+        Me.CheckBox3.Text = StringTable.GetString1936()
+        Me.CheckBox3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'StressAnalysis
         '
