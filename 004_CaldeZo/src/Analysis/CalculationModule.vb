@@ -1,14 +1,15 @@
 Imports System.IO
 Imports System.Windows.Forms.DataVisualization.Charting
+Imports CaldeZo
 Namespace Analysis
 Module CalculationModule
     Sub LoadInputsFromFile()
         Dim fileName As String
-        fileName = Form1.DB(5, 0).Value
+        fileName = Form1.DataGridView2(5, 0).Value
         ' SaveInputsToFile builds the same path: each charRepl replaced by Chr(26), the folder
         ' from DB(4,0) and the ZZQL suffix.
         fileName = Replace(fileName, charRepl, Chr(26),,, Microsoft.VisualBasic.CompareMethod.Binary)
-        Dim filePath As String = Form1.DB(4, 0).Value & IO.Path.DirectorySeparatorChar & fileName & ZZQL
+        Dim filePath As String = Form1.DataGridView2(4, 0).Value & IO.Path.DirectorySeparatorChar & fileName & ZZQL
         ' Every input label is reset to the marker first, so fields missing from the file keep it
         ' and UpdateResultsAndChart can tell nothing was loaded.
         Form1.LB1.Text = Chr(26)
@@ -110,9 +111,9 @@ Module CalculationModule
         ' Nothing is written unless cbQL is checked.
         If Form1.cbQL.Checked Then
             Dim fileName As String
-            fileName = Form1.DB(5, 0).Value
+            fileName = Form1.DataGridView2(5, 0).Value
             fileName = Replace(fileName, charRepl, Chr(26),,, Microsoft.VisualBasic.CompareMethod.Binary)
-            Dim filePath As String = Form1.DB(4, 0).Value & IO.Path.DirectorySeparatorChar & fileName & ZZQL
+            Dim filePath As String = Form1.DataGridView2(4, 0).Value & IO.Path.DirectorySeparatorChar & fileName & ZZQL
             If File.Exists(filePath) Then
                 File.Delete(filePath)
             End If
@@ -171,8 +172,8 @@ Module CalculationModule
             ' The upper bound is inclusive, so DgSettings(22,1) holds the last case index. Every
             ' index up to it must exist as a key under q.Nodes(VERZV_). The last matching node
             ' wins. With no match, diam, lenQ, ek_, PP and alfa stay 0.
-            For cc_ = 0 To CInt(Form1.DgSettings(22, 1).Value)
-                If Form1.q.Nodes(VERZV_).Nodes(CStr(cc_)).Text = caseName Then
+            For cc_ = 0 To CInt(Form1.DataGridView3(22, 1).Value)
+                If Form1.TreeView1.Nodes(VERZV_).Nodes(CStr(cc_)).Text = caseName Then
                     For i_ = 1 To 21
                         ' alfa(1..21) come from Dg columns 15 to 35. alfa(0) is never filled, and
                         ' alfa(1) is what the solver receives.
@@ -416,8 +417,8 @@ Module CalculationModule
         Call FormWorkflow.SaveTrendData()
         ' Columns 11 to 14 are filled only when a case node matches medie_rand.VERZD. Otherwise
         ' they stay empty.
-        For cc_ = 0 To CInt(Form1.DgSettings(22, 1).Value)
-            If Form1.q.Nodes(VERZV_).Nodes(CStr(cc_)).Text = medie_rand.VERZD Then
+        For cc_ = 0 To CInt(Form1.DataGridView3(22, 1).Value)
+            If Form1.TreeView1.Nodes(VERZV_).Nodes(CStr(cc_)).Text = medie_rand.VERZD Then
                 Form1.DStat.Item(11, i).Value = CDbl(Form1.Dg(0, cc_).Value)
                 Form1.DStat.Item(12, i).Value = CDbl(Form1.Dg(2, cc_).Value)
                 Form1.DStat.Item(13, i).Value = CDbl(Form1.Dg(4, cc_).Value)
@@ -430,8 +431,8 @@ Module CalculationModule
         ' below throw.
         Dim row As Integer = Form1.Comb1.SelectedIndex
         Form1.TE2.Text = medie_rand.VERZD
-        For cc_ = 0 To CInt(Form1.DgSettings(22, 1).Value)
-            If Form1.q.Nodes(VERZV_).Nodes(CStr(cc_)).Text = medie_rand.VERZD Then
+        For cc_ = 0 To CInt(Form1.DataGridView3(22, 1).Value)
+            If Form1.TreeView1.Nodes(VERZV_).Nodes(CStr(cc_)).Text = medie_rand.VERZD Then
                 Form1.TB1.Text = Form1.DStat.Item(11, row).Value
                 Form1.TE1.Text = Form1.DStat.Item(12, row).Value
                 Form1.TA1.Text = Form1.DStat.Item(13, row).Value
@@ -496,8 +497,8 @@ Module CalculationModule
             Dim V_ As Double
             Dim qlat As Double
             Dim E_ As Double
-            For cc_ = 0 To CInt(Form1.DgSettings(22, 1).Value)
-                If Form1.q.Nodes(VERZV_).Nodes(CStr(cc_)).Text = verzd1 Then
+            For cc_ = 0 To CInt(Form1.DataGridView3(22, 1).Value)
+                If Form1.TreeView1.Nodes(VERZV_).Nodes(CStr(cc_)).Text = verzd1 Then
                     For i_ = 1 To 21
                         alfa(i_) = Form1.Dg(i_ + 14, cc_).Value
                     Next
@@ -728,8 +729,8 @@ Module CalculationModule
         ' Values load only when LDM1 shows msg58, from the node named msg46. Grid row r takes Dg
         ' column r + 15.
         If Form1.LDM1.Text = msg58 Then
-            For i_ = 0 To CInt(Form1.DgSettings(22, 1).Value)
-                If Form1.q.Nodes(VERZV_).Nodes(CStr(i_)).Text = S Then
+            For i_ = 0 To CInt(Form1.DataGridView3(22, 1).Value)
+                If Form1.TreeView1.Nodes(VERZV_).Nodes(CStr(i_)).Text = S Then
                     For i = 1 To 21
                         Form1.Grila_alfa.Item(1, i - 1).Value = Form1.Dg(i + 14, i_).Value
                     Next

@@ -66,19 +66,19 @@ Module CaseTreeOperations
         Dim typE As String = UiStrings.FirstCaseType
         ' The selected case key is kept and reselected at the end, so a case must be selected and
         ' its Name must be numeric.
-        iv = My.Forms.MainForm.CaseTree.SelectedNode.Name
+        iv = My.Forms.MainForm.TreeView1.SelectedNode.Name
 
         ' CASE_TREE_MODIFICATION stays 1 for the whole batch and is reset to 0 on every exit,
         ' including cancel.
         CaldeZo.Utilities_ProcessTV.CASE_TREE_MODIFICATION = 1
-        My.Forms.MainForm.MainTabControl.SelectedIndex = 0
+        My.Forms.MainForm.Tab.SelectedIndex = 0
         ' Active cases are set inactive one by one. The status box is read right after each
         ' selection, so this relies on selection refreshing it.
         For ii = 1 To CaldeZo.Drag_Drop.N_PS
-            My.Forms.MainForm.CaseTree.SelectedNode = My.Forms.MainForm.CaseTree.Nodes.Item(UiStrings.CasesNodeKey).Nodes(CStr(ii))
+            My.Forms.MainForm.TreeView1.SelectedNode = My.Forms.MainForm.TreeView1.Nodes.Item(UiStrings.CasesNodeKey).Nodes(CStr(ii))
             If My.Forms.MainForm.CaseStatusTextBox.Text = UiStrings.ActiveCaseText Then : va = 0 : FormWorkflow.SetCaseState(va) : End If
         Next
-        My.Forms.MainForm.CaseTree.SelectedNode = My.Forms.MainForm.CaseTree.Nodes.Item(UiStrings.CasesNodeKey).Nodes(CStr(1))
+        My.Forms.MainForm.TreeView1.SelectedNode = My.Forms.MainForm.TreeView1.Nodes.Item(UiStrings.CasesNodeKey).Nodes(CStr(1))
 
         ' i is 0 here, so the dialog is shown and i2 receives the chosen group index.
         PromptAndAddCase(typE, i, i2)
@@ -92,29 +92,29 @@ Module CaseTreeOperations
             FormWorkflow.UpdateCaseView()
             If CaldeZo.Drag_Drop.N_PS > 1 Then
                 For ii = 2 To CaldeZo.Drag_Drop.N_PS
-                    My.Forms.MainForm.CaseTree.SelectedNode = My.Forms.MainForm.CaseTree.Nodes.Item(UiStrings.CasesNodeKey).Nodes(CStr(ii))
+                    My.Forms.MainForm.TreeView1.SelectedNode = My.Forms.MainForm.TreeView1.Nodes.Item(UiStrings.CasesNodeKey).Nodes(CStr(ii))
                     CopyColumnData()
                     FormWorkflow.UpdateCaseView()
                 Next
             End If
         End If
         CaldeZo.Utilities_ProcessTV.CASE_TREE_MODIFICATION = 0
-        My.Forms.MainForm.MainTabControl.SelectedIndex = 9
-        My.Forms.MainForm.CaseTree.SelectedNode = My.Forms.MainForm.CaseTree.Nodes.Item(UiStrings.CasesNodeKey).Nodes(CStr(iv))
+        My.Forms.MainForm.Tab.SelectedIndex = 9
+        My.Forms.MainForm.TreeView1.SelectedNode = My.Forms.MainForm.TreeView1.Nodes.Item(UiStrings.CasesNodeKey).Nodes(CStr(iv))
 
         ' i = 1 skips the dialog, and i2 still holds the first pass's choice, so both types copy
         ' the same source group.
         i = 1
         typE = UiStrings.SecondCaseType
-        iv = My.Forms.MainForm.CaseTree.SelectedNode.Name
+        iv = My.Forms.MainForm.TreeView1.SelectedNode.Name
 
         CaldeZo.Utilities_ProcessTV.CASE_TREE_MODIFICATION = 1
-        My.Forms.MainForm.MainTabControl.SelectedIndex = 0
+        My.Forms.MainForm.Tab.SelectedIndex = 0
         For ii = 1 To CaldeZo.Drag_Drop.N_PS
-            My.Forms.MainForm.CaseTree.SelectedNode = My.Forms.MainForm.CaseTree.Nodes.Item(UiStrings.CasesNodeKey).Nodes(CStr(ii))
+            My.Forms.MainForm.TreeView1.SelectedNode = My.Forms.MainForm.TreeView1.Nodes.Item(UiStrings.CasesNodeKey).Nodes(CStr(ii))
             If My.Forms.MainForm.CaseStatusTextBox.Text = UiStrings.ActiveCaseText Then : va = 0 : FormWorkflow.SetCaseState(va) : End If
         Next
-        My.Forms.MainForm.CaseTree.SelectedNode = My.Forms.MainForm.CaseTree.Nodes.Item(UiStrings.CasesNodeKey).Nodes(CStr(1))
+        My.Forms.MainForm.TreeView1.SelectedNode = My.Forms.MainForm.TreeView1.Nodes.Item(UiStrings.CasesNodeKey).Nodes(CStr(1))
 
         PromptAndAddCase(typE, i, i2)
         If _dialogCancelled = 1 Then
@@ -125,41 +125,41 @@ Module CaseTreeOperations
             FormWorkflow.UpdateCaseView()
             If CaldeZo.Drag_Drop.N_PS > 1 Then
                 For ii = 2 To CaldeZo.Drag_Drop.N_PS
-                    My.Forms.MainForm.CaseTree.SelectedNode = My.Forms.MainForm.CaseTree.Nodes.Item(UiStrings.CasesNodeKey).Nodes(CStr(ii))
+                    My.Forms.MainForm.TreeView1.SelectedNode = My.Forms.MainForm.TreeView1.Nodes.Item(UiStrings.CasesNodeKey).Nodes(CStr(ii))
                     CopyColumnData()
                     FormWorkflow.UpdateCaseView()
                 Next
             End If
         End If
         CaldeZo.Utilities_ProcessTV.CASE_TREE_MODIFICATION = 0
-        My.Forms.MainForm.MainTabControl.SelectedIndex = 9
-        My.Forms.MainForm.CaseTree.SelectedNode = My.Forms.MainForm.CaseTree.Nodes.Item(UiStrings.CasesNodeKey).Nodes(CStr(iv))
+        My.Forms.MainForm.Tab.SelectedIndex = 9
+        My.Forms.MainForm.TreeView1.SelectedNode = My.Forms.MainForm.TreeView1.Nodes.Item(UiStrings.CasesNodeKey).Nodes(CStr(iv))
     End Sub
 
     Sub PromptAndAddCase(ByRef typE As String, ByRef i As Integer, ByRef i2 As Integer)
         ' The dialog is shown only for i <= 0. Otherwise i2 must already hold a valid source row.
         If i <= 0 Then
-            My.Forms.GroupSelectForm.GroupComboBox.Items.Clear()
+            My.Forms.GroupSelectForm.ComboBox1.Items.Clear()
             My.Forms.GroupSelectForm.Text = UiStrings.SelectGroupTitle
-            My.Forms.GroupSelectForm.GroupNameTextBox.Visible = False
-            My.Forms.GroupSelectForm.GroupNameTextBox.ReadOnly = False
-            My.Forms.GroupSelectForm.EditButton.Visible = False
-            My.Forms.GroupSelectForm.RemoveButton.Visible = False
+            My.Forms.GroupSelectForm.TextBox1.Visible = False
+            My.Forms.GroupSelectForm.TextBox1.ReadOnly = False
+            My.Forms.GroupSelectForm.Button1.Visible = False
+            My.Forms.GroupSelectForm.Button2.Visible = False
             ' Column 22 of settings row 1 holds the highest group key, so keys 0 to that value are
             ' listed. With 3 there are four entries, and the combo index equals the group key.
-            For cv_oO As Object = 1 To My.Forms.MainForm.SettingsGrid.Item(22, 1).Value + 1
-                My.Forms.GroupSelectForm.GroupComboBox.Items.Add(My.Forms.MainForm.GroupTree.Nodes.Item(UiStrings.GroupsNodeKey).Nodes(CStr(cv_oO - 1)).Text)
+            For cv_oO As Object = 1 To My.Forms.MainForm.DataGridView3.Item(22, 1).Value + 1
+                My.Forms.GroupSelectForm.ComboBox1.Items.Add(My.Forms.MainForm.GroupTree.Nodes.Item(UiStrings.GroupsNodeKey).Nodes(CStr(cv_oO - 1)).Text)
             Next
-            My.Forms.GroupSelectForm.GroupComboBox.SelectedIndex = 0
+            My.Forms.GroupSelectForm.ComboBox1.SelectedIndex = 0
             Dim result = My.Forms.GroupSelectForm.ShowDialog()
             ' Cancel puts the form back into its edit layout and sets FrameCount to 1. Only this
             ' path sets _dialogCancelled.
             If result = DialogResult.Cancel Then
                 My.Forms.GroupSelectForm.Text = UiStrings.GroupDialogTitle
-                My.Forms.GroupSelectForm.GroupNameTextBox.Visible = True
-                My.Forms.GroupSelectForm.GroupNameTextBox.ReadOnly = True
-                My.Forms.GroupSelectForm.EditButton.Visible = True
-                My.Forms.GroupSelectForm.RemoveButton.Visible = True
+                My.Forms.GroupSelectForm.TextBox1.Visible = True
+                My.Forms.GroupSelectForm.TextBox1.ReadOnly = True
+                My.Forms.GroupSelectForm.Button1.Visible = True
+                My.Forms.GroupSelectForm.Button2.Visible = True
                 _dialogCancelled = 1
                 CompressorSolver.FrameCount = 1
                 Return
@@ -172,18 +172,18 @@ Module CaseTreeOperations
         End If
         Dim zz As Integer
         If i = 0 Then
-            zz = My.Forms.GroupSelectForm.GroupComboBox.SelectedIndex
-            i2 = My.Forms.GroupSelectForm.GroupComboBox.SelectedIndex
+            zz = My.Forms.GroupSelectForm.ComboBox1.SelectedIndex
+            i2 = My.Forms.GroupSelectForm.ComboBox1.SelectedIndex
         Else
             zz = i2
         End If
 
         ' Settings row 1 must exist before columns 22 and 23 are read.
-        If My.Forms.MainForm.SettingsGrid.Rows.Count < 2 Then : My.Forms.MainForm.SettingsGrid.Rows.Add(UiStrings.EmptyValue) : End If
+        If My.Forms.MainForm.DataGridView3.Rows.Count < 2 Then : My.Forms.MainForm.DataGridView3.Rows.Add(UiStrings.EmptyValue) : End If
         ' An empty value in column 23 becomes 0, and numeric values are left alone.
-        If My.Forms.MainForm.SettingsGrid.Item(23, 1).Value >= 0 Then
-        ElseIf My.Forms.MainForm.SettingsGrid.Item(23, 1).Value = UiStrings.EmptyValue Then
-            My.Forms.MainForm.SettingsGrid.Item(23, 1).Value = 0
+        If My.Forms.MainForm.DataGridView3.Item(23, 1).Value >= 0 Then
+        ElseIf My.Forms.MainForm.DataGridView3.Item(23, 1).Value = UiStrings.EmptyValue Then
+            My.Forms.MainForm.DataGridView3.Item(23, 1).Value = 0
         End If
 
         Dim trnNode() As TreeNode = My.Forms.MainForm.GroupTree.Nodes.Find(UiStrings.GroupsNodeKey, True)
@@ -192,13 +192,13 @@ Module CaseTreeOperations
         If newGroupName <> UiStrings.EmptyValue Then
             ' The new node's key is the highest key plus one, then the counter is raised to match.
             ' With 3 the node is keyed 4 and the counter becomes 4, and a count of 0 gives key 1.
-            trnNode(0).Nodes.Add(newGroupName).Name = My.Forms.MainForm.SettingsGrid.Item(22, 1).Value + 1
-            If My.Forms.MainForm.SettingsGrid.Item(22, 1).Value >= 1 Then     ' last group is one or more
-                My.Forms.MainForm.SettingsGrid.Item(22, 1).Value = My.Forms.MainForm.SettingsGrid.Item(22, 1).Value + 1
-            ElseIf My.Forms.MainForm.SettingsGrid.Item(22, 1).Value = 0 Then    ' first group
-                My.Forms.MainForm.SettingsGrid.Item(22, 1).Value = 1
-            ElseIf My.Forms.MainForm.SettingsGrid.Item(22, 1).Value = UiStrings.EmptyValue Then    ' first group
-                My.Forms.MainForm.SettingsGrid.Item(22, 1).Value = 1
+            trnNode(0).Nodes.Add(newGroupName).Name = My.Forms.MainForm.DataGridView3.Item(22, 1).Value + 1
+            If My.Forms.MainForm.DataGridView3.Item(22, 1).Value >= 1 Then     ' last group is one or more
+                My.Forms.MainForm.DataGridView3.Item(22, 1).Value = My.Forms.MainForm.DataGridView3.Item(22, 1).Value + 1
+            ElseIf My.Forms.MainForm.DataGridView3.Item(22, 1).Value = 0 Then    ' first group
+                My.Forms.MainForm.DataGridView3.Item(22, 1).Value = 1
+            ElseIf My.Forms.MainForm.DataGridView3.Item(22, 1).Value = UiStrings.EmptyValue Then    ' first group
+                My.Forms.MainForm.DataGridView3.Item(22, 1).Value = 1
             End If
         End If
 
@@ -210,12 +210,12 @@ Module CaseTreeOperations
         ' Columns 0 to 14, then 15 to 35, are copied from source row zz into the new row, in both
         ' the value grid and the units grid.
         For col = 0 To 14
-            My.Forms.MainForm.GroupDataGrid.Item(col, CInt(My.Forms.MainForm.SettingsGrid.Item(22, 1).Value)).Value = My.Forms.MainForm.GroupDataGrid.Item(col, zz).Value
-            My.Forms.MainForm.GroupUnitsGrid.Item(col, CInt(My.Forms.MainForm.SettingsGrid.Item(22, 1).Value)).Value = My.Forms.MainForm.GroupUnitsGrid.Item(col, zz).Value
+            My.Forms.MainForm.GroupDataGrid.Item(col, CInt(My.Forms.MainForm.DataGridView3.Item(22, 1).Value)).Value = My.Forms.MainForm.GroupDataGrid.Item(col, zz).Value
+            My.Forms.MainForm.GroupUnitsGrid.Item(col, CInt(My.Forms.MainForm.DataGridView3.Item(22, 1).Value)).Value = My.Forms.MainForm.GroupUnitsGrid.Item(col, zz).Value
         Next
         For col = 1 To 21
-            My.Forms.MainForm.GroupDataGrid.Item(col + 14, CInt(My.Forms.MainForm.SettingsGrid.Item(22, 1).Value)).Value = My.Forms.MainForm.GroupDataGrid.Item(col + 14, zz).Value
-            My.Forms.MainForm.GroupUnitsGrid.Item(col + 14, CInt(My.Forms.MainForm.SettingsGrid.Item(22, 1).Value)).Value = My.Forms.MainForm.GroupUnitsGrid.Item(col + 14, zz).Value
+            My.Forms.MainForm.GroupDataGrid.Item(col + 14, CInt(My.Forms.MainForm.DataGridView3.Item(22, 1).Value)).Value = My.Forms.MainForm.GroupDataGrid.Item(col + 14, zz).Value
+            My.Forms.MainForm.GroupUnitsGrid.Item(col + 14, CInt(My.Forms.MainForm.DataGridView3.Item(22, 1).Value)).Value = My.Forms.MainForm.GroupUnitsGrid.Item(col + 14, zz).Value
         Next
         ' Selecting the root first makes the next line a real selection change even when group 0
         ' was already selected.
@@ -234,30 +234,30 @@ Module CaseTreeOperations
     ''' only the counter and grid rows advance. _sourceColumn must be set by PromptAndAddCase first.
     ''' </summary>
     Sub CopyColumnData()
-        If My.Forms.MainForm.SettingsGrid.Rows.Count < 2 Then : My.Forms.MainForm.SettingsGrid.Rows.Add(UiStrings.EmptyValue) : End If
-        If My.Forms.MainForm.SettingsGrid.Item(23, 1).Value >= 0 Then
-        ElseIf My.Forms.MainForm.SettingsGrid.Item(23, 1).Value = UiStrings.EmptyValue Then
-            My.Forms.MainForm.SettingsGrid.Item(23, 1).Value = 0
+        If My.Forms.MainForm.DataGridView3.Rows.Count < 2 Then : My.Forms.MainForm.DataGridView3.Rows.Add(UiStrings.EmptyValue) : End If
+        If My.Forms.MainForm.DataGridView3.Item(23, 1).Value >= 0 Then
+        ElseIf My.Forms.MainForm.DataGridView3.Item(23, 1).Value = UiStrings.EmptyValue Then
+            My.Forms.MainForm.DataGridView3.Item(23, 1).Value = 0
         End If
 
-        If My.Forms.MainForm.SettingsGrid.Item(22, 1).Value >= 1 Then     ' last group is one or more
-            My.Forms.MainForm.SettingsGrid.Item(22, 1).Value = My.Forms.MainForm.SettingsGrid.Item(22, 1).Value + 1
-        ElseIf My.Forms.MainForm.SettingsGrid.Item(22, 1).Value = 0 Then    ' first group
-            My.Forms.MainForm.SettingsGrid.Item(22, 1).Value = 1
-        ElseIf My.Forms.MainForm.SettingsGrid.Item(22, 1).Value = UiStrings.EmptyValue Then    ' first group
-            My.Forms.MainForm.SettingsGrid.Item(22, 1).Value = 1
+        If My.Forms.MainForm.DataGridView3.Item(22, 1).Value >= 1 Then     ' last group is one or more
+            My.Forms.MainForm.DataGridView3.Item(22, 1).Value = My.Forms.MainForm.DataGridView3.Item(22, 1).Value + 1
+        ElseIf My.Forms.MainForm.DataGridView3.Item(22, 1).Value = 0 Then    ' first group
+            My.Forms.MainForm.DataGridView3.Item(22, 1).Value = 1
+        ElseIf My.Forms.MainForm.DataGridView3.Item(22, 1).Value = UiStrings.EmptyValue Then    ' first group
+            My.Forms.MainForm.DataGridView3.Item(22, 1).Value = 1
 
         End If
         FormWorkflow.SaveTrendData()
 
         My.Forms.MainForm.CopyFlagTextBox.Text = 1
         For col = 0 To 14
-            My.Forms.MainForm.GroupDataGrid.Item(col, CInt(My.Forms.MainForm.SettingsGrid.Item(22, 1).Value)).Value = My.Forms.MainForm.GroupDataGrid.Item(col, _sourceColumn).Value
-            My.Forms.MainForm.GroupUnitsGrid.Item(col, CInt(My.Forms.MainForm.SettingsGrid.Item(22, 1).Value)).Value = My.Forms.MainForm.GroupUnitsGrid.Item(col, _sourceColumn).Value
+            My.Forms.MainForm.GroupDataGrid.Item(col, CInt(My.Forms.MainForm.DataGridView3.Item(22, 1).Value)).Value = My.Forms.MainForm.GroupDataGrid.Item(col, _sourceColumn).Value
+            My.Forms.MainForm.GroupUnitsGrid.Item(col, CInt(My.Forms.MainForm.DataGridView3.Item(22, 1).Value)).Value = My.Forms.MainForm.GroupUnitsGrid.Item(col, _sourceColumn).Value
         Next
         For col = 1 To 21
-            My.Forms.MainForm.GroupDataGrid.Item(col + 14, CInt(My.Forms.MainForm.SettingsGrid.Item(22, 1).Value)).Value = My.Forms.MainForm.GroupDataGrid.Item(col + 14, _sourceColumn).Value
-            My.Forms.MainForm.GroupUnitsGrid.Item(col + 14, CInt(My.Forms.MainForm.SettingsGrid.Item(22, 1).Value)).Value = My.Forms.MainForm.GroupUnitsGrid.Item(col + 14, _sourceColumn).Value
+            My.Forms.MainForm.GroupDataGrid.Item(col + 14, CInt(My.Forms.MainForm.DataGridView3.Item(22, 1).Value)).Value = My.Forms.MainForm.GroupDataGrid.Item(col + 14, _sourceColumn).Value
+            My.Forms.MainForm.GroupUnitsGrid.Item(col + 14, CInt(My.Forms.MainForm.DataGridView3.Item(22, 1).Value)).Value = My.Forms.MainForm.GroupUnitsGrid.Item(col + 14, _sourceColumn).Value
         Next
         My.Forms.MainForm.CopyFlagTextBox.Text = 0
         FormWorkflow.SaveTrendData()

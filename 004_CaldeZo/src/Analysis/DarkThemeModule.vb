@@ -8,7 +8,7 @@ Module DarkThemeModule
     Public Sub ApplyDarkTheme()
         ' Index 0 of ThemeComboBox is taken as the dark theme, so that item must stay first in the
         ' list.
-        If My.Forms.MainForm.ThemeComboBox.SelectedIndex = 0 Then
+        If My.Forms.SettingsForm.ThemeComboBox.SelectedIndex = 0 Then
             My.Forms.MainForm.ToolButton1.BackColor = Color.Black
             My.Forms.MainForm.ToolButton2.BackColor = Color.Black
             My.Forms.MainForm.ToolButton3.BackColor = Color.Black

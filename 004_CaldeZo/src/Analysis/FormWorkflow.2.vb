@@ -42,7 +42,7 @@ Partial Module FormWorkflow
         ' through leaves it at 0.
         WorkflowState = 0
 
-        MainForm.MainTabs.Visible = False 'Mnu Tab Control
+        MainForm.Tab.Visible = False 'Mnu Tab Control
         MainForm.VariableTree.Visible = False 'Deviation/Variable tree
         MainForm.ProjectTree.Visible = False 'Tree View
         MainForm.ProjectMenu.Enabled = False 'Menu New
@@ -98,14 +98,14 @@ Partial Module FormWorkflow
             ' Adds 101 rows on every call without removing earlier ones. The fill loops below
             ' address rows 0 to 101, which is 102 rows, so the grid must already hold at least one
             ' row or indexing fails.
-            MainForm.SettingsGrid.Rows.Add()
+            MainForm.DataGridView3.Rows.Add()
         Next
 
         For iRow = 0 To 101
 
             ' Assumes the grid has at least 36 columns.
             For iCol = 0 To 35
-                MainForm.SettingsGrid(iCol, iRow).Value = 0
+                MainForm.DataGridView3(iCol, iRow).Value = 0
             Next
 
         Next
@@ -113,7 +113,7 @@ Partial Module FormWorkflow
         For iRow = 0 To 101
             ' Runs after the zero fill so column 11 ends up with the default deviation text rather
             ' than 0.
-            MainForm.SettingsGrid(11, iRow).Value = UiStrings.DefaultDeviation()
+            MainForm.DataGridView3(11, iRow).Value = UiStrings.DefaultDeviation()
 
         Next
 
@@ -224,23 +224,23 @@ Partial Module FormWorkflow
 
         ' Empty fields get the default input text before being copied into the project data. The
         ' name is not defaulted, because an empty name skips folder creation below.
-        If NewProjectForm.NumberBox.Text = UiStrings.EmptyText() Then NewProjectForm.NumberBox.Text = UiStrings.DefaultInput()
+        If NewProjectForm.TextBox1.Text = UiStrings.EmptyText() Then NewProjectForm.TextBox1.Text = UiStrings.DefaultInput()
         If NewProjectForm.RemarkBox.Text = UiStrings.EmptyText() Then NewProjectForm.RemarkBox.Text = UiStrings.DefaultInput()
-        If NewProjectForm.DescriptionBox.Text = UiStrings.EmptyText() Then NewProjectForm.DescriptionBox.Text = UiStrings.DefaultInput()
+        If NewProjectForm.TextBox4.Text = UiStrings.EmptyText() Then NewProjectForm.TextBox4.Text = UiStrings.DefaultInput()
 
-        MainForm.ProjectData(0, 0).Value = NewProjectForm.NumberBox.Text
-        MainForm.ProjectData(1, 0).Value = NewProjectForm.NameBox.Text
-        MainForm.ProjectData(2, 0).Value = UiStrings.LinkText()
-        MainForm.ProjectData(3, 0).Value = NewProjectForm.DescriptionBox.Text
+        MainForm.DataGridView2(0, 0).Value = NewProjectForm.TextBox1.Text
+        MainForm.DataGridView2(1, 0).Value = NewProjectForm.TextBox2.Text
+        MainForm.DataGridView2(2, 0).Value = UiStrings.LinkText()
+        MainForm.DataGridView2(3, 0).Value = NewProjectForm.TextBox4.Text
 
 
         ' With an empty name no folder or file is created, but the steps after this block still
         ' run.
-        If NewProjectForm.NameBox.Text <> UiStrings.EmptyText() Then 'Save  
+        If NewProjectForm.TextBox2.Text <> UiStrings.EmptyText() Then 'Save  
             FBD_ND0.RootFolder = Environment.SpecialFolder.MyComputer
 
-            If MainForm.ProjectData(4, 0).Value <> UiStrings.EmptyText() Then
-                FBD_ND0.SelectedPath = CStr(MainForm.ProjectData(4, 0).Value)
+            If MainForm.DataGridView2(4, 0).Value <> UiStrings.EmptyText() Then
+                FBD_ND0.SelectedPath = CStr(MainForm.DataGridView2(4, 0).Value)
             Else : FBD_ND0.SelectedPath = CStr(17)
             End If
 
@@ -265,19 +265,19 @@ Partial Module FormWorkflow
                 Form_9.Close()
                 Form_10.Close()
                 Form_11.Close()
-                ProjectName = FBD_ND0.SelectedPath & UiStrings.PathSeparator() & CStr(MainForm.ProjectData(1, 0).Value)
+                ProjectName = FBD_ND0.SelectedPath & UiStrings.PathSeparator() & CStr(MainForm.DataGridView2(1, 0).Value)
                 ' Field 4 holds the project folder path and is later used as the initial directory
                 ' and as the base for file copies.
-                MainForm.ProjectData(4, 0).Value = ProjectName     'Add project folder name into Project Database-field 4
+                MainForm.DataGridView2(4, 0).Value = ProjectName     'Add project folder name into Project Database-field 4
 
                 MkDir(ProjectName)      'Make project folder 
-                MainForm.ProjectData(7, 0).Value = 1    'Write Project design to db
+                MainForm.DataGridView2(7, 0).Value = 1    'Write Project design to db
 
-                If MainForm.ProjectData(7, 0).Value = 2 Then
-                    File.Create(ProjectName & UiStrings.PathSeparator() & CStr(MainForm.ProjectData(1, 0).Value) & UiStrings.ProjectExtension()).Dispose()     'Make Project File with the path and Project name
-                    MainForm.ProjectData(5, 0).Value = CStr(MainForm.ProjectData(1, 0).Value) & UiStrings.ProjectExtension()    'Add project file-name to project db
-                    File.Create(ProjectName & UiStrings.PathSeparator() & CStr(MainForm.ProjectData(1, 0).Value) & UiStrings.ReportExtension()).Dispose()  'Make Report File with the path and Project name
-                    MainForm.ProjectData(6, 0).Value = CStr(MainForm.ProjectData(1, 0).Value) & UiStrings.ReportExtension()    'Add report file-name to project db
+                If MainForm.DataGridView2(7, 0).Value = 2 Then
+                    File.Create(ProjectName & UiStrings.PathSeparator() & CStr(MainForm.DataGridView2(1, 0).Value) & UiStrings.ProjectExtension()).Dispose()     'Make Project File with the path and Project name
+                    MainForm.DataGridView2(5, 0).Value = CStr(MainForm.DataGridView2(1, 0).Value) & UiStrings.ProjectExtension()    'Add project file-name to project db
+                    File.Create(ProjectName & UiStrings.PathSeparator() & CStr(MainForm.DataGridView2(1, 0).Value) & UiStrings.ReportExtension()).Dispose()  'Make Report File with the path and Project name
+                    MainForm.DataGridView2(6, 0).Value = CStr(MainForm.DataGridView2(1, 0).Value) & UiStrings.ReportExtension()    'Add report file-name to project db
                     MainForm.ProjectTree.Nodes(UiStrings.ProjectRootKey()).Nodes.Add(UiStrings.CalibrationSectionText()).Name = UiStrings.CalibrationSectionKey()   'Tree view template - Add Calibration section
                     MainForm.CalibrationLabel.Visible = True
                     MainForm.CloseLabel.Visible = True
@@ -287,15 +287,15 @@ Partial Module FormWorkflow
                 End If
 
 
-                If MainForm.ProjectData(7, 0).Value = 1 Then
+                If MainForm.DataGridView2(7, 0).Value = 1 Then
                     ' Dispose closes the handle at once, so the new empty file is not held open.
-                    File.Create(ProjectName & UiStrings.PathSeparator() & CStr(MainForm.ProjectData(1, 0).Value) & UiStrings.ProjectExtension()).Dispose()     'Make Project File with the path and Project name
-                    MainForm.ProjectData(5, 0).Value = CStr(MainForm.ProjectData(1, 0).Value) & UiStrings.ProjectExtension()    'Add project file-name to project db
+                    File.Create(ProjectName & UiStrings.PathSeparator() & CStr(MainForm.DataGridView2(1, 0).Value) & UiStrings.ProjectExtension()).Dispose()     'Make Project File with the path and Project name
+                    MainForm.DataGridView2(5, 0).Value = CStr(MainForm.DataGridView2(1, 0).Value) & UiStrings.ProjectExtension()    'Add project file-name to project db
 
                 End If
 
 
-                MainForm.MainTabs.Visible = True
+                MainForm.Tab.Visible = True
                 MainForm.VariableTree.Visible = True
                 MainForm.ProjectTree.Visible = True
 
@@ -304,7 +304,7 @@ Partial Module FormWorkflow
                 MainForm.ProjectMenu.Enabled = True 'Enable Project Menu 
                 MainForm.EditMenu.Visible = True 'Enable Edit Menu
 
-                MainForm.ProjectNameLabel.Text = CStr(MainForm.ProjectData(5, 0).Value) ' Update project name at top of screen
+                MainForm.ProjectNameLabel.Text = CStr(MainForm.DataGridView2(5, 0).Value) ' Update project name at top of screen
 
                 MainForm.SaveMenu.Enabled = True
                 MainForm.NewProjectLabel.Visible = True
@@ -312,7 +312,7 @@ Partial Module FormWorkflow
                 MainForm.DeleteProjectLabel.Visible = False
 
 
-                If MainForm.ProjectData(7, 0).Value = 2 Then MainForm.NumberLabel.Visible = True
+                If MainForm.DataGridView2(7, 0).Value = 2 Then MainForm.NumberLabel.Visible = True
                 MainForm.DefineDescriptionMenu.Visible = True '    'Enable define description menu
                 MainForm.EditDescriptionMenu.Visible = True
                 MainForm.NewNumberMenu.Visible = False
@@ -367,18 +367,18 @@ Partial Module FormWorkflow
 
                 ' Field 2 was just set to the link text, so this depends on whether that text
                 ' differs from the increment type text.
-                If CStr(MainForm.ProjectData(2, 0).Value) <> UiStrings.IncrementTypeText() Then MainForm.IncrementMenu.Visible = True
+                If CStr(MainForm.DataGridView2(2, 0).Value) <> UiStrings.IncrementTypeText() Then MainForm.IncrementMenu.Visible = True
 
-                If MainForm.ProjectData(7, 0).Value = 2 Then
-                    MainForm.ProjectData(8, 0).Value = 2
+                If MainForm.DataGridView2(7, 0).Value = 2 Then
+                    MainForm.DataGridView2(8, 0).Value = 2
                     Auto_Save_On()
                 End If
 
 
-                MainForm.ProjectData(8, 0).Value = 1
+                MainForm.DataGridView2(8, 0).Value = 1
                 Auto_Save_On()
 
-                If MainForm.ProjectData(7, 0).Value = 2 Then
+                If MainForm.DataGridView2(7, 0).Value = 2 Then
                     MainForm.ProjectTree.Nodes(UiStrings.ProjectRootKey()).Nodes(UiStrings.SectionDefinitionKey()).ForeColor = Color.Black    'Section definition conflict/resolve message 
                     MainForm.ProjectTree.Nodes(UiStrings.ProjectRootKey()).Nodes(UiStrings.CalibrationSectionKey()).ForeColor = Color.DarkGray    'Calibration menu options 
                 End If
@@ -393,13 +393,13 @@ Partial Module FormWorkflow
             MsgBox(UiStrings.MissingNameMessage())   'Message to get project name for project definition 
         End If
 
-        If MainForm.ProjectData(7, 0).Value = 2 Then   'Conflict resolve (Project section definition/ Tree view)
+        If MainForm.DataGridView2(7, 0).Value = 2 Then   'Conflict resolve (Project section definition/ Tree view)
 
-            MainForm.ProjectTree.Nodes(UiStrings.ProjectRootKey()).Nodes(CStr(MainForm.ProjectData(8, 0).Value)).ForeColor = Color.Black
+            MainForm.ProjectTree.Nodes(UiStrings.ProjectRootKey()).Nodes(CStr(MainForm.DataGridView2(8, 0).Value)).ForeColor = Color.Black
             ' Worked numbers for the node keys: when field 8 holds 1, node "1" turns black and
             ' node "2" (1 × -1 + 3) turns dark gray. When it holds 2, node "2" turns black and
             ' node "1" turns gray. Field 8 is set just before the auto-save in the branch above.
-            MainForm.ProjectTree.Nodes(UiStrings.ProjectRootKey()).Nodes(CStr(MainForm.ProjectData(8, 0).Value * (-1) + 3)).ForeColor = Color.DarkGray
+            MainForm.ProjectTree.Nodes(UiStrings.ProjectRootKey()).Nodes(CStr(MainForm.DataGridView2(8, 0).Value * (-1) + 3)).ForeColor = Color.DarkGray
 
             CaldeZo.Utilities_ProcessTV.Section_color_switch()
 
@@ -408,7 +408,7 @@ Partial Module FormWorkflow
         ' This reads the checkbox before the double toggle further down.
         If MainForm.PreliminaryCheck.Checked = False Then Start_Auto_Save()
 
-        If MainForm.ProjectData(7, 0).Value = 1 Then
+        If MainForm.DataGridView2(7, 0).Value = 1 Then
             MainForm.RemoveSectionMenu.Visible = True    'MNU Turn/Remove whole section menu
             MainForm.RemoveSectionEventsMenu.Visible = True   ' MNU Turn/remove active section deviation/Alarm-event 
             MainForm.DuplicateSectionMenu.Visible = True   ' Menu duplicate section 
@@ -428,7 +428,7 @@ Partial Module FormWorkflow
         MainForm.DefinitionTabs.TabPages.Remove(MainForm.DefinitionPage)      'Reset definition section
 
         ' Assumes the main tab control has at least 10 pages.
-        MainForm.MainTabs.SelectedIndex = 9
+        MainForm.Tab.SelectedIndex = 9
 
         MainForm.LinkCrosshairsCheck.Checked = False   'set crosshair display mode to what is display if diaplay true (link both crosshairs) then reset to false 
         ' Toggling twice leaves the checkbox value unchanged but raises CheckedChanged twice, so
@@ -472,7 +472,7 @@ Partial Module FormWorkflow
 
             MainForm.SectionDeviationsMenu.Visible = False 'Assigns parameters which restricts module asccess
             MainForm.BookmarkTopMenu.Visible = False
-            MainForm.MainTabs.SelectedIndex = 9
+            MainForm.Tab.SelectedIndex = 9
             StartMenuForm.ConfigureItem.Enabled = False
             StartMenuForm.BackupItem.Enabled = False 'Backup and restore
             StartMenuForm.PreliminaryItemA.Visible = True ' Hide Menus for Preliminary
@@ -524,7 +524,7 @@ Partial Module FormWorkflow
         End If
 
         ' Takes the project folder path stored in field 4.
-        CompressorSolver.ModelVersion = CStr(MainForm.ProjectData(4, 0).Value)
+        CompressorSolver.ModelVersion = CStr(MainForm.DataGridView2(4, 0).Value)
         MainForm.StatusPanel.Visible = True
 
     End Sub
@@ -583,8 +583,8 @@ Partial Module FormWorkflow
         Create_System_Data_File()
         MainForm.ProjectTree.SelectedNode = MainForm.ProjectTree.Nodes(UiStrings.ProjectRootKey()).Nodes(CStr(1))
         FBD_sa1.CheckFileExists = False
-        If MainForm.ProjectData(4, 0).Value <> UiStrings.EmptyText() Then
-            FBD_sa1.InitialDirectory = CStr(MainForm.ProjectData(4, 0).Value)
+        If MainForm.DataGridView2(4, 0).Value <> UiStrings.EmptyText() Then
+            FBD_sa1.InitialDirectory = CStr(MainForm.DataGridView2(4, 0).Value)
         Else
             FBD_sa1.InitialDirectory = CStr(17)
         End If
@@ -625,20 +625,20 @@ Partial Module FormWorkflow
                 destination = Replace(destination, UiStrings.FileExtension(), UiStrings.EmptyText(), 1, -1)
                 ' The project name is swapped to the new name for the save below, then restored
                 ' after the copies. Any exception in between leaves the new name in field 1.
-                source1 = CStr(MainForm.ProjectData(1, 0).Value)
+                source1 = CStr(MainForm.DataGridView2(1, 0).Value)
                 newname = Path.GetFileName(destination)
-                MainForm.ProjectData(1, 0).Value = newname
+                MainForm.DataGridView2(1, 0).Value = newname
                 Auto_Save_On()
 
                 ' The project file is copied on every pass without an existence check, once per
                 ' section under that section's extension.
-                Newpath = CStr(MainForm.ProjectData(4, 0).Value) & UiStrings.PathSeparator() & CStr(MainForm.ProjectData(5, 0).Value)  'COPY PROJECT REPORT FILE 
+                Newpath = CStr(MainForm.DataGridView2(4, 0).Value) & UiStrings.PathSeparator() & CStr(MainForm.DataGridView2(5, 0).Value)  'COPY PROJECT REPORT FILE 
                 Newpath1 = destination & UiStrings.ReportSuffix() & extnsn_O
                 ' With DoNothing, cancelling an error dialog raises no exception and the loop
                 ' carries on with the next file.
                 My.Computer.FileSystem.CopyFile(Newpath, Newpath1, UIOption.OnlyErrorDialogs, UICancelOption.DoNothing)
 
-                Newpath = CStr(MainForm.ProjectData(4, 0).Value) & UiStrings.PathSeparator() & source1 & UiStrings.ReportSuffix() & extnsn      ' COPY COMPLETED REPORT FILE 
+                Newpath = CStr(MainForm.DataGridView2(4, 0).Value) & UiStrings.PathSeparator() & source1 & UiStrings.ReportSuffix() & extnsn      ' COPY COMPLETED REPORT FILE 
                 If File.Exists(Newpath) Then
                     Newpath1 = destination & UiStrings.ReportSuffix() & extnsn
                     My.Computer.FileSystem.CopyFile(Newpath, Newpath1, UIOption.OnlyErrorDialogs, UICancelOption.DoNothing)
@@ -648,14 +648,14 @@ Partial Module FormWorkflow
                 ' This path is appended to the folder path itself, not placed inside the folder.
                 ' The copy goes next to the folder that holds the chosen file, with the section
                 ' number appended.
-                Newpath = CStr(MainForm.ProjectData(4, 0).Value) & UiStrings.PlacardSuffix() & CStr(s)  'COPY PLACKARD FILE 
+                Newpath = CStr(MainForm.DataGridView2(4, 0).Value) & UiStrings.PlacardSuffix() & CStr(s)  'COPY PLACKARD FILE 
                 If File.Exists(Newpath) Then
                     Newpath1 = parentPath & UiStrings.PlacardSuffix() & CStr(s)
                     My.Computer.FileSystem.CopyFile(Newpath, Newpath1, UIOption.OnlyErrorDialogs, UICancelOption.DoNothing)
                 End If
 
 
-                Newpath = CStr(MainForm.ProjectData(4, 0).Value) & UiStrings.PathSeparator() & source1 & UiStrings.CompletedSuffix() ' COPY COMPLETED REPORT FILE ON IDIRECTORY 
+                Newpath = CStr(MainForm.DataGridView2(4, 0).Value) & UiStrings.PathSeparator() & source1 & UiStrings.CompletedSuffix() ' COPY COMPLETED REPORT FILE ON IDIRECTORY 
                 If File.Exists(Newpath) Then
                     Newpath1 = destination & UiStrings.CompletedSuffix()
                     My.Computer.FileSystem.CopyFile(Newpath, Newpath1, UIOption.OnlyErrorDialogs, UICancelOption.DoNothing)
@@ -663,7 +663,7 @@ Partial Module FormWorkflow
 
                 ' Puts the original name back and saves again, so the open project keeps its own
                 ' name after every pass.
-                MainForm.ProjectData(1, 0).Value = source1
+                MainForm.DataGridView2(1, 0).Value = source1
                 Auto_Save_On()
 
             Next

@@ -24,72 +24,72 @@ Module GridCalculator
         ' tm3till8, so change both together.
         setunit = 10
 
-        My.Forms.E().hL().Item(0, 0).Value = UiStrings.Ob() & CaldeZo.Drag_Drop.C_PS & UiStrings.aq()
-        My.Forms.E().hL().Item(0, 1).Value = UiStrings.OC()
-        My.Forms.E().hL().Item(0, 2).Value = UiStrings.Oc()
-        My.Forms.E().hL().Item(0, 3).Value = UiStrings.OD()
-        My.Forms.E().hL().Item(0, 4).Value = UiStrings.Od()
-        My.Forms.E().hL().Item(0, 5).Value = UiStrings.OE()
-        My.Forms.E().hL().Item(0, 6).Value = UiStrings.Oe()
-        My.Forms.E().hL().Item(0, 7).Value = UiStrings.[OF]()
-        My.Forms.E().hL().Item(0, 8).Value = UiStrings.[Of]()
+        My.Forms.E().hL.Item(0, 0).Value = UiStrings.Ob() & CaldeZo.Drag_Drop.C_PS & UiStrings.aq()
+        My.Forms.E().hL.Item(0, 1).Value = UiStrings.OC()
+        My.Forms.E().hL.Item(0, 2).Value = UiStrings.Oc()
+        My.Forms.E().hL.Item(0, 3).Value = UiStrings.OD()
+        My.Forms.E().hL.Item(0, 4).Value = UiStrings.Od()
+        My.Forms.E().hL.Item(0, 5).Value = UiStrings.OE()
+        My.Forms.E().hL.Item(0, 6).Value = UiStrings.Oe()
+        My.Forms.E().hL.Item(0, 7).Value = UiStrings.[OF]()
+        My.Forms.E().hL.Item(0, 8).Value = UiStrings.[Of]()
         ' Rows 8, 28, 37, 46 and 51 of the label column are bold. LoadGrid clears all rows, so
         ' these styles are gone after a load until this method runs again.
-        My.Forms.E().hL().Item(0, 8).Style.Font = New Font(UiStrings.gA(), 7.0F, FontStyle.Bold)
-        My.Forms.E().hL().Item(0, 9).Value = UiStrings.OG()
-        My.Forms.E().hL().Item(0, 10).Value = UiStrings.Og()
-        My.Forms.E().hL().Item(0, 1 + setunit).Value = UiStrings.fM()
-        My.Forms.E().hL().Item(0, 2 + setunit).Value = UiStrings.OH()
-        My.Forms.E().hL().Item(0, 3 + setunit).Value = UiStrings.Oh()
-        My.Forms.E().hL().Item(0, 4 + setunit).Value = UiStrings.OI()
-        My.Forms.E().hL().Item(0, 5 + setunit).Value = UiStrings.Oi()
-        My.Forms.E().hL().Item(0, 6 + setunit).Value = UiStrings.OJ()
-        My.Forms.E().hL().Item(0, 7 + setunit).Value = UiStrings.Oj()
-        My.Forms.E().hL().Item(0, 8 + setunit).Value = UiStrings.OK()
-        My.Forms.E().hL().Item(0, 9 + setunit).Value = UiStrings.Ok()
-        My.Forms.E().hL().Item(0, 10 + setunit).Value = UiStrings.OL()
-        My.Forms.E().hL().Item(0, 11 + setunit).Value = UiStrings.Ol()
-        My.Forms.E().hL().Item(0, 12 + setunit).Value = UiStrings.bl()
-        My.Forms.E().hL().Item(0, 13 + setunit).Value = UiStrings.bM()
-        My.Forms.E().hL().Item(0, 14 + setunit).Value = UiStrings.bN()
-        My.Forms.E().hL().Item(0, 15 + setunit).Value = UiStrings.bO()
-        My.Forms.E().hL().Item(0, 16 + setunit).Value = UiStrings.bS()
-        My.Forms.E().hL().Item(0, 17 + setunit).Value = UiStrings.bP()
-        My.Forms.E().hL().Item(0, 18 + setunit).Value = UiStrings.OM()
-        My.Forms.E().hL().Item(0, 18 + setunit).Style.Font = New Font(UiStrings.gA(), 7.0F, FontStyle.Bold)
-        My.Forms.E().hL().Item(0, 19 + setunit).Value = UiStrings.Om()
-        My.Forms.E().hL().Item(0, 20 + setunit).Value = UiStrings.[ON]()
-        My.Forms.E().hL().Item(0, 21 + setunit).Value = UiStrings.[On]()
-        My.Forms.E().hL().Item(0, 22 + setunit).Value = UiStrings.OO()
-        My.Forms.E().hL().Item(0, 23 + setunit).Value = UiStrings.Oo()
-        My.Forms.E().hL().Item(0, 24 + setunit).Value = UiStrings.OP()
-        My.Forms.E().hL().Item(0, 25 + setunit).Value = UiStrings.Op()
-        My.Forms.E().hL().Item(0, 26 + setunit).Value = UiStrings.OQ()
-        My.Forms.E().hL().Item(0, 27 + setunit).Value = UiStrings.Oq()
-        My.Forms.E().hL().Item(0, 27 + setunit).Style.Font = New Font(UiStrings.gA(), 7.0F, FontStyle.Bold)
-        My.Forms.E().hL().Item(0, 28 + setunit).Value = UiStrings.[OR]()
-        My.Forms.E().hL().Item(0, 29 + setunit).Value = UiStrings.[Or]()
-        My.Forms.E().hL().Item(0, 30 + setunit).Value = UiStrings.OS()
-        My.Forms.E().hL().Item(0, 31 + setunit).Value = UiStrings.Os()
-        My.Forms.E().hL().Item(0, 32 + setunit).Value = UiStrings.OT()
-        My.Forms.E().hL().Item(0, 33 + setunit).Value = UiStrings.Ot()
-        My.Forms.E().hL().Item(0, 34 + setunit).Value = UiStrings.OU()
-        My.Forms.E().hL().Item(0, 35 + setunit).Value = UiStrings.Ou()
-        My.Forms.E().hL().Item(0, 36 + setunit).Value = UiStrings.OV()
-        My.Forms.E().hL().Item(0, 36 + setunit).Style.Font = New Font(UiStrings.gA(), 7.0F, FontStyle.Bold)
-        My.Forms.E().hL().Item(0, 37 + setunit).Value = UiStrings.Ov()
-        My.Forms.E().hL().Item(0, 39 + setunit).Value = UiStrings.OW()
-        My.Forms.E().hL().Item(0, 38 + setunit).Value = UiStrings.Ow()
-        My.Forms.E().hL().Item(0, 40 + setunit).Value = UiStrings.OX()
-        My.Forms.E().hL().Item(0, 41 + setunit).Value = UiStrings.Ox()
-        My.Forms.E().hL().Item(0, 41 + setunit).Style.Font = New Font(UiStrings.gA(), 7.0F, FontStyle.Bold)
-        My.Forms.E().hL().Item(0, 42 + setunit).Value = UiStrings.OY()
-        My.Forms.E().hL().Item(0, 43 + setunit).Value = UiStrings.Oy()
-        My.Forms.E().hL().Item(0, 44 + setunit).Value = UiStrings.OZ()
-        My.Forms.E().hL().Item(0, 45 + setunit).Value = UiStrings.Oz()
-        My.Forms.E().hL().Item(0, 46 + setunit).Value = UiStrings.oA()
-        My.Forms.E().hL().Item(0, 47 + setunit).Value = UiStrings.oa()
-        My.Forms.E().hL().Item(0, 48 + setunit).Value = UiStrings.oB()
+        My.Forms.E().hL.Item(0, 8).Style.Font = New Font(UiStrings.gA(), 7.0F, FontStyle.Bold)
+        My.Forms.E().hL.Item(0, 9).Value = UiStrings.OG()
+        My.Forms.E().hL.Item(0, 10).Value = UiStrings.Og()
+        My.Forms.E().hL.Item(0, 1 + setunit).Value = UiStrings.fM()
+        My.Forms.E().hL.Item(0, 2 + setunit).Value = UiStrings.OH()
+        My.Forms.E().hL.Item(0, 3 + setunit).Value = UiStrings.Oh()
+        My.Forms.E().hL.Item(0, 4 + setunit).Value = UiStrings.OI()
+        My.Forms.E().hL.Item(0, 5 + setunit).Value = UiStrings.Oi()
+        My.Forms.E().hL.Item(0, 6 + setunit).Value = UiStrings.OJ()
+        My.Forms.E().hL.Item(0, 7 + setunit).Value = UiStrings.Oj()
+        My.Forms.E().hL.Item(0, 8 + setunit).Value = UiStrings.OK()
+        My.Forms.E().hL.Item(0, 9 + setunit).Value = UiStrings.Ok()
+        My.Forms.E().hL.Item(0, 10 + setunit).Value = UiStrings.OL()
+        My.Forms.E().hL.Item(0, 11 + setunit).Value = UiStrings.Ol()
+        My.Forms.E().hL.Item(0, 12 + setunit).Value = UiStrings.bl()
+        My.Forms.E().hL.Item(0, 13 + setunit).Value = UiStrings.bM()
+        My.Forms.E().hL.Item(0, 14 + setunit).Value = UiStrings.bN()
+        My.Forms.E().hL.Item(0, 15 + setunit).Value = UiStrings.bO()
+        My.Forms.E().hL.Item(0, 16 + setunit).Value = UiStrings.bS()
+        My.Forms.E().hL.Item(0, 17 + setunit).Value = UiStrings.bP()
+        My.Forms.E().hL.Item(0, 18 + setunit).Value = UiStrings.OM()
+        My.Forms.E().hL.Item(0, 18 + setunit).Style.Font = New Font(UiStrings.gA(), 7.0F, FontStyle.Bold)
+        My.Forms.E().hL.Item(0, 19 + setunit).Value = UiStrings.Om()
+        My.Forms.E().hL.Item(0, 20 + setunit).Value = UiStrings.[ON]()
+        My.Forms.E().hL.Item(0, 21 + setunit).Value = UiStrings.[On]()
+        My.Forms.E().hL.Item(0, 22 + setunit).Value = UiStrings.OO()
+        My.Forms.E().hL.Item(0, 23 + setunit).Value = UiStrings.Oo()
+        My.Forms.E().hL.Item(0, 24 + setunit).Value = UiStrings.OP()
+        My.Forms.E().hL.Item(0, 25 + setunit).Value = UiStrings.Op()
+        My.Forms.E().hL.Item(0, 26 + setunit).Value = UiStrings.OQ()
+        My.Forms.E().hL.Item(0, 27 + setunit).Value = UiStrings.Oq()
+        My.Forms.E().hL.Item(0, 27 + setunit).Style.Font = New Font(UiStrings.gA(), 7.0F, FontStyle.Bold)
+        My.Forms.E().hL.Item(0, 28 + setunit).Value = UiStrings.[OR]()
+        My.Forms.E().hL.Item(0, 29 + setunit).Value = UiStrings.[Or]()
+        My.Forms.E().hL.Item(0, 30 + setunit).Value = UiStrings.OS()
+        My.Forms.E().hL.Item(0, 31 + setunit).Value = UiStrings.Os()
+        My.Forms.E().hL.Item(0, 32 + setunit).Value = UiStrings.OT()
+        My.Forms.E().hL.Item(0, 33 + setunit).Value = UiStrings.Ot()
+        My.Forms.E().hL.Item(0, 34 + setunit).Value = UiStrings.OU()
+        My.Forms.E().hL.Item(0, 35 + setunit).Value = UiStrings.Ou()
+        My.Forms.E().hL.Item(0, 36 + setunit).Value = UiStrings.OV()
+        My.Forms.E().hL.Item(0, 36 + setunit).Style.Font = New Font(UiStrings.gA(), 7.0F, FontStyle.Bold)
+        My.Forms.E().hL.Item(0, 37 + setunit).Value = UiStrings.Ov()
+        My.Forms.E().hL.Item(0, 39 + setunit).Value = UiStrings.OW()
+        My.Forms.E().hL.Item(0, 38 + setunit).Value = UiStrings.Ow()
+        My.Forms.E().hL.Item(0, 40 + setunit).Value = UiStrings.OX()
+        My.Forms.E().hL.Item(0, 41 + setunit).Value = UiStrings.Ox()
+        My.Forms.E().hL.Item(0, 41 + setunit).Style.Font = New Font(UiStrings.gA(), 7.0F, FontStyle.Bold)
+        My.Forms.E().hL.Item(0, 42 + setunit).Value = UiStrings.OY()
+        My.Forms.E().hL.Item(0, 43 + setunit).Value = UiStrings.Oy()
+        My.Forms.E().hL.Item(0, 44 + setunit).Value = UiStrings.OZ()
+        My.Forms.E().hL.Item(0, 45 + setunit).Value = UiStrings.Oz()
+        My.Forms.E().hL.Item(0, 46 + setunit).Value = UiStrings.oA()
+        My.Forms.E().hL.Item(0, 47 + setunit).Value = UiStrings.oa()
+        My.Forms.E().hL.Item(0, 48 + setunit).Value = UiStrings.oB()
         '---------------------------------------------------- 
         Dim USGvelocity, AreaUSG As Double
         Dim presin, tmp1, premedian, tmp2 As Double
@@ -115,29 +115,29 @@ Module GridCalculator
         Dim culim As Integer
 
         For i As Integer = 1 To 21
-            xarr(i) = My.Forms.E().Dg().Item(i + 14, 0).Value
+            xarr(i) = My.Forms.E().Dg.Item(i + 14, 0).Value
         Next i
 
         Dim psepsep As Double
-        psepsep = My.Forms.E().Dg().Item(4, 0).Value
+        psepsep = My.Forms.E().Dg.Item(4, 0).Value
         Dim psepdwn As Double
-        psepdwn = My.Forms.E().Dg().Item(5, 0).Value
+        psepdwn = My.Forms.E().Dg.Item(5, 0).Value
         Dim pentlrgsep As Double
-        pentlrgsep = My.Forms.E().Dg().Item(12, 0).Value
+        pentlrgsep = My.Forms.E().Dg.Item(12, 0).Value
         psepsep = psepsep + psepdwn
         ' This method adds no columns, so the grid must already have them. The last column (j =
         ' FluidIndex) gets its own factors in every branch below.
-        CompressorSolver.FluidIndex = My.Forms.E().hL().ColumnCount - 1
+        CompressorSolver.FluidIndex = My.Forms.E().hL.ColumnCount - 1
         For j As Integer = 1 To CompressorSolver.FluidIndex
             ' The product of rows 15 and 12 is written back into row 15, so each call multiplies
             ' row 15 by row 12 again. Every branch reads this product as Aflp.
-            Aflp = My.Forms.E().hL().Item(j, 5 + setunit).Value * My.Forms.E().hL().Item(j, 2 + setunit).Value
-            My.Forms.E().hL().Item(j, 5 + setunit).Value = Format$(Aflp, UiStrings.Bq())
+            Aflp = My.Forms.E().hL.Item(j, 5 + setunit).Value * My.Forms.E().hL.Item(j, 2 + setunit).Value
+            My.Forms.E().hL.Item(j, 5 + setunit).Value = Format$(Aflp, UiStrings.Bq())
 
-            USGvelocity = My.Forms.E().hL().Item(j, 19 + setunit).Value
-            AreaUSG = My.Forms.E().hL().Item(j, 20 + setunit).Value
-            effvelocityUSG = My.Forms.E().hL().Item(j, 28 + setunit).Value
-            emptypenetationposfirstFS = My.Forms.E().hL().Item(j, 29 + setunit).Value
+            USGvelocity = My.Forms.E().hL.Item(j, 19 + setunit).Value
+            AreaUSG = My.Forms.E().hL.Item(j, 20 + setunit).Value
+            effvelocityUSG = My.Forms.E().hL.Item(j, 28 + setunit).Value
+            emptypenetationposfirstFS = My.Forms.E().hL.Item(j, 29 + setunit).Value
             '================ USG PVT================
             CompressorSolver.SubAuto(USGvelocity, AreaUSG, xarr(1))
             CompressorSolver.Captotpx(USGvelocity, AreaUSG, presin, xarr(1))
@@ -158,64 +158,64 @@ Module GridCalculator
             CompressorSolver.Zotpx(effvelocityUSG, emptypenetationposfirstFS, responsetm, xarr(1))
             CompressorSolver.Dotpx(effvelocityUSG, emptypenetationposfirstFS, deltatm, xarr(1))
 
-            My.Forms.E().hL().Item(j, 22 + setunit).Value = Format$(premedian, UiStrings.Bp())
-            My.Forms.E().hL().Item(j, 23 + setunit).Value = Format$(presin, UiStrings.av())
-            My.Forms.E().hL().Item(j, 24 + setunit).Value = Format$(tmp1, UiStrings.av())
-            My.Forms.E().hL().Item(j, 25 + setunit).Value = Format$(tmp2, UiStrings.BQ())
+            My.Forms.E().hL.Item(j, 22 + setunit).Value = Format$(premedian, UiStrings.Bp())
+            My.Forms.E().hL.Item(j, 23 + setunit).Value = Format$(presin, UiStrings.av())
+            My.Forms.E().hL.Item(j, 24 + setunit).Value = Format$(tmp1, UiStrings.av())
+            My.Forms.E().hL.Item(j, 25 + setunit).Value = Format$(tmp2, UiStrings.BQ())
             ' Division is on Doubles, so a tmp2 of zero gives Infinity or NaN in the cell rather
             ' than an exception; the same applies to deltatm in row 44.
-            My.Forms.E().hL().Item(j, 26 + setunit).Value = Format$(psepsep / tmp2, UiStrings.gY())
+            My.Forms.E().hL.Item(j, 26 + setunit).Value = Format$(psepsep / tmp2, UiStrings.gY())
 
-            My.Forms.E().hL().Item(j, 21 + setunit).Value = Format$(My.Forms.E().Dg().Item(9, 0).Value, UiStrings.Bp())
+            My.Forms.E().hL.Item(j, 21 + setunit).Value = Format$(My.Forms.E().Dg.Item(9, 0).Value, UiStrings.Bp())
 
-            My.Forms.E().hL().Item(j, 30 + setunit).Value = Format$(responsetm, UiStrings.Bp())
-            My.Forms.E().hL().Item(j, 31 + setunit).Value = Format$(emptycap, UiStrings.av())
-            My.Forms.E().hL().Item(j, 32 + setunit).Value = Format$(emptycapv, UiStrings.av())
-            My.Forms.E().hL().Item(j, 33 + setunit).Value = Format$(deltatm, UiStrings.BQ())
-            My.Forms.E().hL().Item(j, 34 + setunit).Value = Format$(psepsep / deltatm, UiStrings.gY())
-            My.Forms.E().hL().Item(j, 35 + setunit).Value = Format$(psepsep, UiStrings.gY())
+            My.Forms.E().hL.Item(j, 30 + setunit).Value = Format$(responsetm, UiStrings.Bp())
+            My.Forms.E().hL.Item(j, 31 + setunit).Value = Format$(emptycap, UiStrings.av())
+            My.Forms.E().hL.Item(j, 32 + setunit).Value = Format$(emptycapv, UiStrings.av())
+            My.Forms.E().hL.Item(j, 33 + setunit).Value = Format$(deltatm, UiStrings.BQ())
+            My.Forms.E().hL.Item(j, 34 + setunit).Value = Format$(psepsep / deltatm, UiStrings.gY())
+            My.Forms.E().hL.Item(j, 35 + setunit).Value = Format$(psepsep, UiStrings.gY())
 
             ' The regime text comes from a control named with the suffix j + 17 (column 1 reads
             ' suffix 18), found by a recursive Controls.Find. If no such control exists, the (0)
             ' index throws. This row is overwritten on every call, so the branch below follows the
             ' control, not a saved grid.
-            My.Forms.E().hL().Item(j, 1 + setunit).Value = My.Forms.E().Controls.Find(UiStrings.Cq() & CStr(j + 17), True)(0).Text
-            If My.Forms.E().hL().Item(j, 1 + setunit).Value = UiStrings.ob() Then   '-----Bubbly GLCD--------
+            My.Forms.E().hL.Item(j, 1 + setunit).Value = My.Forms.E().Controls.Find(UiStrings.Cq() & CStr(j + 17), True)(0).Text
+            If My.Forms.E().hL.Item(j, 1 + setunit).Value = UiStrings.ob() Then   '-----Bubbly GLCD--------
                 Dim avgnvdFc_UF, avgnvdFc_FS, cimirae, xe, ye, yeg As Double
                 'PIPE AREA
-                Ab = My.Forms.E().hL().Item(j, 2 + setunit).Value
-                Aflp = My.Forms.E().hL().Item(j, 5 + setunit).Value
+                Ab = My.Forms.E().hL.Item(j, 2 + setunit).Value
+                Aflp = My.Forms.E().hL.Item(j, 5 + setunit).Value
                 ' Rows 13 and 14 scale Aflp: with Aflp = 10 they become 3.9 and 14.2. The last
                 ' column scales row 12 instead.
-                My.Forms.E().hL().Item(j, 3 + setunit).Value = Format$(0.39 * Aflp, UiStrings.Bq())
-                My.Forms.E().hL().Item(j, 4 + setunit).Value = Format$(1.42 * Aflp, UiStrings.Bq())
+                My.Forms.E().hL.Item(j, 3 + setunit).Value = Format$(0.39 * Aflp, UiStrings.Bq())
+                My.Forms.E().hL.Item(j, 4 + setunit).Value = Format$(1.42 * Aflp, UiStrings.Bq())
 
                 If j = CompressorSolver.FluidIndex Then
-                    My.Forms.E().hL().Item(j, 4 + setunit).Value = Format$(1.5 * My.Forms.E().hL().Item(j, 2 + setunit).Value, UiStrings.Bq())
+                    My.Forms.E().hL.Item(j, 4 + setunit).Value = Format$(1.5 * My.Forms.E().hL.Item(j, 2 + setunit).Value, UiStrings.Bq())
                 End If
                 calTCS = 0
                 ' Row 34 was written from tmp1 above through Format$, so the value read here
                 ' carries that format's rounding. The same holds for rows 33, 35 and 50 read
                 ' further down; those writes must stay before these reads.
-                liqdensityfirst = My.Forms.E().hL().Item(j, 24 + setunit).Value
+                liqdensityfirst = My.Forms.E().hL.Item(j, 24 + setunit).Value
                 PV = 0.1
-                segmenolp = My.Forms.E().hL().Item(j, 12 + setunit).Value
-                gcancntr = My.Forms.E().hL().Item(j, 13 + setunit).Value
+                segmenolp = My.Forms.E().hL.Item(j, 12 + setunit).Value
+                gcancntr = My.Forms.E().hL.Item(j, 13 + setunit).Value
                 ' Only vco picks Ablowoutpresfirst, and the threshold and the two values differ
                 ' per branch: 0.0207 with 10 or 19 here, 0.0956 with 17 or 15 for slug, and 0.0956
                 ' with 9 or 8 for churn and the rest.
-                vco = CDbl(My.Forms.E().hL().Item(j, 12 + setunit).Value) * CDbl(My.Forms.E().hL().Item(j, 14 + setunit).Value)
-                lcp = CDbl(My.Forms.E().hL().Item(j, 13 + setunit).Value) * CDbl(My.Forms.E().hL().Item(j, 15 + setunit).Value)
+                vco = CDbl(My.Forms.E().hL.Item(j, 12 + setunit).Value) * CDbl(My.Forms.E().hL.Item(j, 14 + setunit).Value)
+                lcp = CDbl(My.Forms.E().hL.Item(j, 13 + setunit).Value) * CDbl(My.Forms.E().hL.Item(j, 15 + setunit).Value)
                 If vco < 0.0207 Then
                     Ablowoutpresfirst = 10
                 Else
                     Ablowoutpresfirst = 19
                 End If
-                Ablowoutsuhu = My.Forms.E().hL().Item(j, 16 + setunit).Value
+                Ablowoutsuhu = My.Forms.E().hL.Item(j, 16 + setunit).Value
                 ' Row 27 is a percentage: 25 gives 0.25. In the last column it is further divided
                 ' by flowDivisor, so 0.25 with flowDivisor 2 gives 0.125, and a flowDivisor of
                 ' zero gives Infinity.
-                release = My.Forms.E().hL().Item(j, 17 + setunit).Value / 100
+                release = My.Forms.E().hL.Item(j, 17 + setunit).Value / 100
                 If j = CompressorSolver.FluidIndex Then release = release / flowDivisor
 
                 ' For segmenolp = 0.5 this is 67.2578 - 40.4892 + 20.8856 * log10(0.8731), about
@@ -226,28 +226,28 @@ Module GridCalculator
                 ' 47.12.
                 Transtuberminrad = Math.PI * Ab * rotorSpeed * 0.001 / 60 ' in meters
                 slugfrictfac = 0.0085 * Aflp + 0.8
-                My.Forms.E().hL().Item(j, 8 + setunit).Value = Format$(slugratio, UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 6 + setunit).Value = Ablowoutpresfirst
+                My.Forms.E().hL.Item(j, 8 + setunit).Value = Format$(slugratio, UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 6 + setunit).Value = Ablowoutpresfirst
                 ' AdvAero runs twice per stage. The first call takes limitSet(1), designSet(1),
                 ' segmenolp and gcancntr, and only its vt is kept, stored in row 47 before the
                 ' second call receives the same variables. The second call takes release,
                 ' Ablowoutsuhu, vco and lcp in those positions and supplies vth, oillvl, ANV and
                 ' Aor for the rows that follow.
                 CompressorSolver.AdvAero(headout, ANV, avgnvdFo_FS, oillvl, vth, slugratio, Aor, vwr, vt, liqdensityfirst, Ablowoutpresfirst, limitSet(1), PV, designSet(1), segmenolp, gcancntr, Aflp, Transtuberminrad, slugfrictfac, calTCS)
-                My.Forms.E().hL().Item(j, 37 + setunit).Value = Format$(vt, UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 37 + setunit).Value = Format$(vt, UiStrings.BQ())
 
                 CompressorSolver.AdvAero(headout, ANV, avgnvdFo_FS, oillvl, vth, slugratio, Aor, vwr, vt, liqdensityfirst, Ablowoutpresfirst, release, PV, Ablowoutsuhu, vco, lcp, Aflp, Transtuberminrad, slugfrictfac, calTCS)
 
-                My.Forms.E().hL().Item(j, 7 + setunit).Value = Format$(vth, UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 9 + setunit).Value = Format$(Transtuberminrad, UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 7 + setunit).Value = Format$(vth, UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 9 + setunit).Value = Format$(Transtuberminrad, UiStrings.BQ())
                 ' cx() holds a percentage: oillvl = 210 with cx text 5 gives 210 / 1.05 = 200.
                 ' Non-numeric text makes CDbl throw, and -100 divides by zero.
-                My.Forms.E().hL().Item(j, 10 + setunit).Value = Format$((oillvl) / ((CDbl(My.Forms.E().cx().Text) / 100) + 1), UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 11 + setunit).Value = Format$(ANV, UiStrings.av())
+                My.Forms.E().hL.Item(j, 10 + setunit).Value = Format$((oillvl) / ((CDbl(My.Forms.E().cx.Text) / 100) + 1), UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 11 + setunit).Value = Format$(ANV, UiStrings.av())
 
                 ' Row 50 is row 35 divided by Aor; a zero Aor gives Infinity, which then reaches
                 ' slugdens.
-                My.Forms.E().hL().Item(j, 40 + setunit).Value = Format$(CDbl(My.Forms.E().hL().Item(j, 25 + setunit).Value) / Aor, UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 40 + setunit).Value = Format$(CDbl(My.Forms.E().hL.Item(j, 25 + setunit).Value) / Aor, UiStrings.BQ())
 
                 CompressorSolver.SubAuto(USGvelocity, AreaUSG, xarr(1))
                 CompressorSolver.Hotpx(USGvelocity, AreaUSG, avgnvdFc_UF, xarr(1))
@@ -268,11 +268,11 @@ Module GridCalculator
                 ' With yeg / row 50 = 2 and row 34 = 0.5, slugdens = 2^0.5, about 1.414. With row
                 ' 33 = 1.4 the exponent is 0.4 / 1.4, about 0.286, so voidfraction is about 1.104.
                 ' A row 33 of zero divides by zero in the exponent.
-                slugdens = (yeg / CDbl(My.Forms.E().hL().Item(j, 40 + setunit).Value)) ^ CDbl(My.Forms.E().hL().Item(j, 24 + setunit).Value)
-                voidfraction = slugdens ^ ((CDbl(My.Forms.E().hL().Item(j, 23 + setunit).Value) - 1) / CDbl(My.Forms.E().hL().Item(j, 23 + setunit).Value))
+                slugdens = (yeg / CDbl(My.Forms.E().hL.Item(j, 40 + setunit).Value)) ^ CDbl(My.Forms.E().hL.Item(j, 24 + setunit).Value)
+                voidfraction = slugdens ^ ((CDbl(My.Forms.E().hL.Item(j, 23 + setunit).Value) - 1) / CDbl(My.Forms.E().hL.Item(j, 23 + setunit).Value))
 
-                My.Forms.E().hL().Item(j, 39 + setunit).Value = Format$(xe / voidfraction, UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 38 + setunit).Value = Format$(ye / slugdens, UiStrings.av())
+                My.Forms.E().hL.Item(j, 39 + setunit).Value = Format$(xe / voidfraction, UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 38 + setunit).Value = Format$(ye / slugdens, UiStrings.av())
 
                 ' Slots 1 to 4 carry this stage's Aflp, segmenolp, gcancntr and Ab. The
                 ' coefficient set differs per branch: ComputeSetFour here, ComputeSetTwo for slug,
@@ -283,68 +283,68 @@ Module GridCalculator
                 arrvalOrig(4) = Ab
                 PowerLawCoefficients.ComputeSetFour(arrvalOrig, arrvalMod)
 
-                My.Forms.E().hL().Item(j, 42 + setunit).Value = Format$(arrvalMod(1) * 1, UiStrings.Bp())
-                My.Forms.E().hL().Item(j, 43 + setunit).Value = Format$(arrvalMod(2) * 1, UiStrings.Bp())
-                My.Forms.E().hL().Item(j, 44 + setunit).Value = Format$(arrvalMod(3), UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 45 + setunit).Value = Format$(arrvalMod(4), UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 46 + setunit).Value = Format$(arrvalMod(5), UiStrings.gY())
-                My.Forms.E().hL().Item(j, 48 + setunit).Value = Format$(arrvalMod(6), UiStrings.gY())
+                My.Forms.E().hL.Item(j, 42 + setunit).Value = Format$(arrvalMod(1) * 1, UiStrings.Bp())
+                My.Forms.E().hL.Item(j, 43 + setunit).Value = Format$(arrvalMod(2) * 1, UiStrings.Bp())
+                My.Forms.E().hL.Item(j, 44 + setunit).Value = Format$(arrvalMod(3), UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 45 + setunit).Value = Format$(arrvalMod(4), UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 46 + setunit).Value = Format$(arrvalMod(5), UiStrings.gY())
+                My.Forms.E().hL.Item(j, 48 + setunit).Value = Format$(arrvalMod(6), UiStrings.gY())
 
                 ' The last column copies the already formatted row 56 into row 58 instead of
                 ' taking arrvalMod(6).
                 If j = CompressorSolver.FluidIndex Then
-                    My.Forms.E().hL().Item(j, 48 + setunit).Value = My.Forms.E().hL().Item(j, 46 + setunit).Value
+                    My.Forms.E().hL.Item(j, 48 + setunit).Value = My.Forms.E().hL.Item(j, 46 + setunit).Value
                 End If
 
-                My.Forms.E().hL().Item(j, 47 + setunit).Value = Format$(arrvalMod(8), UiStrings.gY())
+                My.Forms.E().hL.Item(j, 47 + setunit).Value = Format$(arrvalMod(8), UiStrings.gY())
                 ' Row 13 ends the branch holding arrvalMod(7), replacing the 0.39 * Aflp written
                 ' at the start. The averages after the loop read this final value.
-                My.Forms.E().hL().Item(j, 3 + setunit).Value = Format$(arrvalMod(7), UiStrings.Bq())
+                My.Forms.E().hL.Item(j, 3 + setunit).Value = Format$(arrvalMod(7), UiStrings.Bq())
             End If
 
-            If My.Forms.E().hL().Item(j, 1 + setunit).Value = UiStrings.oC() Then   '-----Slug GLCD--------
+            If My.Forms.E().hL.Item(j, 1 + setunit).Value = UiStrings.oC() Then   '-----Slug GLCD--------
                 Dim avgnvdFc_UF, avgnvdFc_FS, cimirae, xe, ye, yeg As Double
-                Ab = My.Forms.E().hL().Item(j, 2 + setunit).Value
-                Aflp = My.Forms.E().hL().Item(j, 5 + setunit).Value
-                My.Forms.E().hL().Item(j, 3 + setunit).Value = Format$(0.39 * Aflp, UiStrings.Bq())
-                My.Forms.E().hL().Item(j, 4 + setunit).Value = Format$(1.62 * Aflp, UiStrings.Bq())
+                Ab = My.Forms.E().hL.Item(j, 2 + setunit).Value
+                Aflp = My.Forms.E().hL.Item(j, 5 + setunit).Value
+                My.Forms.E().hL.Item(j, 3 + setunit).Value = Format$(0.39 * Aflp, UiStrings.Bq())
+                My.Forms.E().hL.Item(j, 4 + setunit).Value = Format$(1.62 * Aflp, UiStrings.Bq())
 
                 If j = CompressorSolver.FluidIndex Then
-                    My.Forms.E().hL().Item(j, 4 + setunit).Value = Format$(1.7 * My.Forms.E().hL().Item(j, 2 + setunit).Value, UiStrings.Bq())
+                    My.Forms.E().hL.Item(j, 4 + setunit).Value = Format$(1.7 * My.Forms.E().hL.Item(j, 2 + setunit).Value, UiStrings.Bq())
                 End If
 
                 calTCS = 1
 
-                liqdensityfirst = My.Forms.E().hL().Item(j, 24 + setunit).Value
+                liqdensityfirst = My.Forms.E().hL.Item(j, 24 + setunit).Value
                 PV = 0.1
 
-                segmenolp = My.Forms.E().hL().Item(j, 12 + setunit).Value
-                gcancntr = My.Forms.E().hL().Item(j, 13 + setunit).Value
-                vco = CDbl(My.Forms.E().hL().Item(j, 12 + setunit).Value) * CDbl(My.Forms.E().hL().Item(j, 14 + setunit).Value)
-                lcp = CDbl(My.Forms.E().hL().Item(j, 13 + setunit).Value) * CDbl(My.Forms.E().hL().Item(j, 15 + setunit).Value)
+                segmenolp = My.Forms.E().hL.Item(j, 12 + setunit).Value
+                gcancntr = My.Forms.E().hL.Item(j, 13 + setunit).Value
+                vco = CDbl(My.Forms.E().hL.Item(j, 12 + setunit).Value) * CDbl(My.Forms.E().hL.Item(j, 14 + setunit).Value)
+                lcp = CDbl(My.Forms.E().hL.Item(j, 13 + setunit).Value) * CDbl(My.Forms.E().hL.Item(j, 15 + setunit).Value)
                 If vco < 0.0956 Then
                     Ablowoutpresfirst = 17
                 Else
                     Ablowoutpresfirst = 15
                 End If
-                Ablowoutsuhu = My.Forms.E().hL().Item(j, 16 + setunit).Value
-                release = My.Forms.E().hL().Item(j, 17 + setunit).Value / 100
+                Ablowoutsuhu = My.Forms.E().hL.Item(j, 16 + setunit).Value
+                release = My.Forms.E().hL.Item(j, 17 + setunit).Value / 100
                 If j = CompressorSolver.FluidIndex Then release = release / flowDivisor
                 ' Slug uses a fixed slugratio of 50 and calTCS 1; the other branches use a
                 ' correlation on segmenolp.
                 slugratio = 50
                 Transtuberminrad = Math.PI * Ab * rotorSpeed * 0.001 / 60 ' in meters
                 slugfrictfac = 0.01 * Aflp + 0.057
-                My.Forms.E().hL().Item(j, 8 + setunit).Value = Format$(slugratio, UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 6 + setunit).Value = Ablowoutpresfirst
+                My.Forms.E().hL.Item(j, 8 + setunit).Value = Format$(slugratio, UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 6 + setunit).Value = Ablowoutpresfirst
                 CompressorSolver.AdvAero(headout, ANV, avgnvdFo_FS, oillvl, vth, slugratio, Aor, vwr, vt, liqdensityfirst, Ablowoutpresfirst, limitSet(1), PV, designSet(1), segmenolp, gcancntr, Aflp, Transtuberminrad, slugfrictfac, calTCS)
-                My.Forms.E().hL().Item(j, 37 + setunit).Value = Format$(vt, UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 37 + setunit).Value = Format$(vt, UiStrings.BQ())
                 CompressorSolver.AdvAero(headout, ANV, avgnvdFo_FS, oillvl, vth, slugratio, Aor, vwr, vt, liqdensityfirst, Ablowoutpresfirst, release, PV, Ablowoutsuhu, vco, lcp, Aflp, Transtuberminrad, slugfrictfac, calTCS)
-                My.Forms.E().hL().Item(j, 7 + setunit).Value = Format$(vth, UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 9 + setunit).Value = Format$(Transtuberminrad, UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 10 + setunit).Value = Format$((oillvl) / ((CDbl(My.Forms.E().cx().Text) / 100) + 1), UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 11 + setunit).Value = Format$(ANV, UiStrings.av())
-                My.Forms.E().hL().Item(j, 40 + setunit).Value = Format$(CDbl(My.Forms.E().hL().Item(j, 25 + setunit).Value) / Aor, UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 7 + setunit).Value = Format$(vth, UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 9 + setunit).Value = Format$(Transtuberminrad, UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 10 + setunit).Value = Format$((oillvl) / ((CDbl(My.Forms.E().cx.Text) / 100) + 1), UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 11 + setunit).Value = Format$(ANV, UiStrings.av())
+                My.Forms.E().hL.Item(j, 40 + setunit).Value = Format$(CDbl(My.Forms.E().hL.Item(j, 25 + setunit).Value) / Aor, UiStrings.BQ())
                 CompressorSolver.SubAuto(USGvelocity, AreaUSG, xarr(1))
                 CompressorSolver.Hotpx(USGvelocity, AreaUSG, avgnvdFc_UF, xarr(1))
                 CompressorSolver.SubAuto(effvelocityUSG, emptypenetationposfirstFS, xarr(1))
@@ -358,10 +358,10 @@ Module GridCalculator
                 CompressorSolver.SubAuto(ye, xe, xarr(1))
                 CompressorSolver.Dotpx(ye, xe, yeg, xarr(1))
 
-                slugdens = (yeg / CDbl(My.Forms.E().hL().Item(j, 40 + setunit).Value)) ^ CDbl(My.Forms.E().hL().Item(j, 24 + setunit).Value)
-                voidfraction = slugdens ^ ((CDbl(My.Forms.E().hL().Item(j, 23 + setunit).Value) - 1) / CDbl(My.Forms.E().hL().Item(j, 23 + setunit).Value))
-                My.Forms.E().hL().Item(j, 39 + setunit).Value = Format$(xe / voidfraction, UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 38 + setunit).Value = Format$(ye / slugdens, UiStrings.av())
+                slugdens = (yeg / CDbl(My.Forms.E().hL.Item(j, 40 + setunit).Value)) ^ CDbl(My.Forms.E().hL.Item(j, 24 + setunit).Value)
+                voidfraction = slugdens ^ ((CDbl(My.Forms.E().hL.Item(j, 23 + setunit).Value) - 1) / CDbl(My.Forms.E().hL.Item(j, 23 + setunit).Value))
+                My.Forms.E().hL.Item(j, 39 + setunit).Value = Format$(xe / voidfraction, UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 38 + setunit).Value = Format$(ye / slugdens, UiStrings.av())
 
                 arrvalOrig(1) = Aflp
                 arrvalOrig(2) = segmenolp
@@ -369,62 +369,62 @@ Module GridCalculator
                 arrvalOrig(4) = Ab
                 PowerLawCoefficients.ComputeSetTwo(arrvalOrig, arrvalMod)
 
-                My.Forms.E().hL().Item(j, 42 + setunit).Value = Format$(arrvalMod(1) * 1, UiStrings.Bp())
-                My.Forms.E().hL().Item(j, 43 + setunit).Value = Format$(arrvalMod(2) * 1, UiStrings.Bp())
-                My.Forms.E().hL().Item(j, 44 + setunit).Value = Format$(arrvalMod(3), UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 45 + setunit).Value = Format$(arrvalMod(4), UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 46 + setunit).Value = Format$(arrvalMod(5), UiStrings.gY())
-                My.Forms.E().hL().Item(j, 48 + setunit).Value = Format$(arrvalMod(6), UiStrings.gY())
+                My.Forms.E().hL.Item(j, 42 + setunit).Value = Format$(arrvalMod(1) * 1, UiStrings.Bp())
+                My.Forms.E().hL.Item(j, 43 + setunit).Value = Format$(arrvalMod(2) * 1, UiStrings.Bp())
+                My.Forms.E().hL.Item(j, 44 + setunit).Value = Format$(arrvalMod(3), UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 45 + setunit).Value = Format$(arrvalMod(4), UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 46 + setunit).Value = Format$(arrvalMod(5), UiStrings.gY())
+                My.Forms.E().hL.Item(j, 48 + setunit).Value = Format$(arrvalMod(6), UiStrings.gY())
 
                 If j = CompressorSolver.FluidIndex Then
-                    My.Forms.E().hL().Item(j, 48 + setunit).Value = My.Forms.E().hL().Item(j, 46 + setunit).Value
+                    My.Forms.E().hL.Item(j, 48 + setunit).Value = My.Forms.E().hL.Item(j, 46 + setunit).Value
                 End If
 
-                My.Forms.E().hL().Item(j, 47 + setunit).Value = Format$(arrvalMod(8), UiStrings.gY())
-                My.Forms.E().hL().Item(j, 3 + setunit).Value = Format$(arrvalMod(7), UiStrings.Bq())
+                My.Forms.E().hL.Item(j, 47 + setunit).Value = Format$(arrvalMod(8), UiStrings.gY())
+                My.Forms.E().hL.Item(j, 3 + setunit).Value = Format$(arrvalMod(7), UiStrings.Bq())
             End If
 
-            If My.Forms.E().hL().Item(j, 1 + setunit).Value = UiStrings.oc() Then   '-----Churn GLCD--------
+            If My.Forms.E().hL.Item(j, 1 + setunit).Value = UiStrings.oc() Then   '-----Churn GLCD--------
                 Dim avgnvdFc_UF, avgnvdFc_FS, cimirae, xe, ye, yeg As Double
-                Ab = My.Forms.E().hL().Item(j, 2 + setunit).Value
-                Aflp = My.Forms.E().hL().Item(j, 5 + setunit).Value
-                My.Forms.E().hL().Item(j, 3 + setunit).Value = Format$(0.39 * Aflp, UiStrings.Bq())
-                My.Forms.E().hL().Item(j, 4 + setunit).Value = Format$(1.72 * Aflp, UiStrings.Bq())
+                Ab = My.Forms.E().hL.Item(j, 2 + setunit).Value
+                Aflp = My.Forms.E().hL.Item(j, 5 + setunit).Value
+                My.Forms.E().hL.Item(j, 3 + setunit).Value = Format$(0.39 * Aflp, UiStrings.Bq())
+                My.Forms.E().hL.Item(j, 4 + setunit).Value = Format$(1.72 * Aflp, UiStrings.Bq())
 
                 If j = CompressorSolver.FluidIndex Then
-                    My.Forms.E().hL().Item(j, 4 + setunit).Value = Format$(1.7 * My.Forms.E().hL().Item(j, 2 + setunit).Value, UiStrings.Bq())
+                    My.Forms.E().hL.Item(j, 4 + setunit).Value = Format$(1.7 * My.Forms.E().hL.Item(j, 2 + setunit).Value, UiStrings.Bq())
                 End If
                 calTCS = 2
-                liqdensityfirst = My.Forms.E().hL().Item(j, 24 + setunit).Value
+                liqdensityfirst = My.Forms.E().hL.Item(j, 24 + setunit).Value
                 PV = 0.1
 
-                segmenolp = My.Forms.E().hL().Item(j, 12 + setunit).Value
-                gcancntr = My.Forms.E().hL().Item(j, 13 + setunit).Value
-                vco = CDbl(My.Forms.E().hL().Item(j, 12 + setunit).Value) * CDbl(My.Forms.E().hL().Item(j, 14 + setunit).Value)
-                lcp = CDbl(My.Forms.E().hL().Item(j, 13 + setunit).Value) * CDbl(My.Forms.E().hL().Item(j, 15 + setunit).Value)
+                segmenolp = My.Forms.E().hL.Item(j, 12 + setunit).Value
+                gcancntr = My.Forms.E().hL.Item(j, 13 + setunit).Value
+                vco = CDbl(My.Forms.E().hL.Item(j, 12 + setunit).Value) * CDbl(My.Forms.E().hL.Item(j, 14 + setunit).Value)
+                lcp = CDbl(My.Forms.E().hL.Item(j, 13 + setunit).Value) * CDbl(My.Forms.E().hL.Item(j, 15 + setunit).Value)
                 If vco < 0.0956 Then
                     Ablowoutpresfirst = 9
                 Else
                     Ablowoutpresfirst = 8
                 End If
-                Ablowoutsuhu = My.Forms.E().hL().Item(j, 16 + setunit).Value
-                release = My.Forms.E().hL().Item(j, 17 + setunit).Value / 100
+                Ablowoutsuhu = My.Forms.E().hL.Item(j, 16 + setunit).Value
+                release = My.Forms.E().hL.Item(j, 17 + setunit).Value / 100
                 If j = CompressorSolver.FluidIndex Then release = release / flowDivisor
 
                 ' For segmenolp = 0.5 this is (54.2 + 22.63) * 0.9, about 69.15.
                 slugratio = (108.4 * segmenolp + 22.63) * 0.9
                 Transtuberminrad = Math.PI * Ab * rotorSpeed * 0.001 / 60 ' in meters
                 slugfrictfac = 0.008493 * Aflp + 0.834247
-                My.Forms.E().hL().Item(j, 8 + setunit).Value = Format$(slugratio, UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 6 + setunit).Value = Ablowoutpresfirst
+                My.Forms.E().hL.Item(j, 8 + setunit).Value = Format$(slugratio, UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 6 + setunit).Value = Ablowoutpresfirst
                 CompressorSolver.AdvAero(headout, ANV, avgnvdFo_FS, oillvl, vth, slugratio, Aor, vwr, vt, liqdensityfirst, Ablowoutpresfirst, limitSet(1), PV, designSet(1), segmenolp, gcancntr, Aflp, Transtuberminrad, slugfrictfac, calTCS)
-                My.Forms.E().hL().Item(j, 37 + setunit).Value = Format$(vt, UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 37 + setunit).Value = Format$(vt, UiStrings.BQ())
                 CompressorSolver.AdvAero(headout, ANV, avgnvdFo_FS, oillvl, vth, slugratio, Aor, vwr, vt, liqdensityfirst, Ablowoutpresfirst, release, PV, Ablowoutsuhu, vco, lcp, Aflp, Transtuberminrad, slugfrictfac, calTCS)
-                My.Forms.E().hL().Item(j, 7 + setunit).Value = Format$(vth, UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 9 + setunit).Value = Format$(Transtuberminrad, UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 10 + setunit).Value = Format$((oillvl) / ((CDbl(My.Forms.E().cx().Text) / 100) + 1), UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 11 + setunit).Value = Format$(ANV, UiStrings.av())
-                My.Forms.E().hL().Item(j, 40 + setunit).Value = Format$(CDbl(My.Forms.E().hL().Item(j, 25 + setunit).Value) / Aor, UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 7 + setunit).Value = Format$(vth, UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 9 + setunit).Value = Format$(Transtuberminrad, UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 10 + setunit).Value = Format$((oillvl) / ((CDbl(My.Forms.E().cx.Text) / 100) + 1), UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 11 + setunit).Value = Format$(ANV, UiStrings.av())
+                My.Forms.E().hL.Item(j, 40 + setunit).Value = Format$(CDbl(My.Forms.E().hL.Item(j, 25 + setunit).Value) / Aor, UiStrings.BQ())
 
                 CompressorSolver.SubAuto(USGvelocity, AreaUSG, xarr(1))
                 CompressorSolver.Hotpx(USGvelocity, AreaUSG, avgnvdFc_UF, xarr(1))
@@ -440,117 +440,117 @@ Module GridCalculator
                 CompressorSolver.SubAuto(ye, xe, xarr(1))
                 CompressorSolver.Dotpx(ye, xe, yeg, xarr(1))
 
-                slugdens = (yeg / CDbl(My.Forms.E().hL().Item(j, 40 + setunit).Value)) ^ CDbl(My.Forms.E().hL().Item(j, 24 + setunit).Value)
-                voidfraction = slugdens ^ ((CDbl(My.Forms.E().hL().Item(j, 23 + setunit).Value) - 1) / CDbl(My.Forms.E().hL().Item(j, 23 + setunit).Value))
-                My.Forms.E().hL().Item(j, 39 + setunit).Value = Format$(xe / voidfraction, UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 38 + setunit).Value = Format$(ye / slugdens, UiStrings.av())
+                slugdens = (yeg / CDbl(My.Forms.E().hL.Item(j, 40 + setunit).Value)) ^ CDbl(My.Forms.E().hL.Item(j, 24 + setunit).Value)
+                voidfraction = slugdens ^ ((CDbl(My.Forms.E().hL.Item(j, 23 + setunit).Value) - 1) / CDbl(My.Forms.E().hL.Item(j, 23 + setunit).Value))
+                My.Forms.E().hL.Item(j, 39 + setunit).Value = Format$(xe / voidfraction, UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 38 + setunit).Value = Format$(ye / slugdens, UiStrings.av())
 
                 arrvalOrig(1) = Aflp
                 arrvalOrig(2) = segmenolp
                 arrvalOrig(3) = gcancntr
                 arrvalOrig(4) = Ab
                 PowerLawCoefficients.ComputeSetOne(arrvalOrig, arrvalMod)
-                My.Forms.E().hL().Item(j, 42 + setunit).Value = Format$(arrvalMod(1) * 1, UiStrings.Bp())
-                My.Forms.E().hL().Item(j, 43 + setunit).Value = Format$(arrvalMod(2) * 1, UiStrings.Bp())
-                My.Forms.E().hL().Item(j, 44 + setunit).Value = Format$(arrvalMod(3), UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 45 + setunit).Value = Format$(arrvalMod(4), UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 46 + setunit).Value = Format$(arrvalMod(5), UiStrings.gY())
-                My.Forms.E().hL().Item(j, 48 + setunit).Value = Format$(arrvalMod(6), UiStrings.gY())
+                My.Forms.E().hL.Item(j, 42 + setunit).Value = Format$(arrvalMod(1) * 1, UiStrings.Bp())
+                My.Forms.E().hL.Item(j, 43 + setunit).Value = Format$(arrvalMod(2) * 1, UiStrings.Bp())
+                My.Forms.E().hL.Item(j, 44 + setunit).Value = Format$(arrvalMod(3), UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 45 + setunit).Value = Format$(arrvalMod(4), UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 46 + setunit).Value = Format$(arrvalMod(5), UiStrings.gY())
+                My.Forms.E().hL.Item(j, 48 + setunit).Value = Format$(arrvalMod(6), UiStrings.gY())
 
                 If j = CompressorSolver.FluidIndex Then
-                    My.Forms.E().hL().Item(j, 48 + setunit).Value = My.Forms.E().hL().Item(j, 46 + setunit).Value
+                    My.Forms.E().hL.Item(j, 48 + setunit).Value = My.Forms.E().hL.Item(j, 46 + setunit).Value
                 End If
-                My.Forms.E().hL().Item(j, 47 + setunit).Value = Format$(arrvalMod(8), UiStrings.gY())
-                My.Forms.E().hL().Item(j, 3 + setunit).Value = Format$(arrvalMod(7), UiStrings.Bq())
+                My.Forms.E().hL.Item(j, 47 + setunit).Value = Format$(arrvalMod(8), UiStrings.gY())
+                My.Forms.E().hL.Item(j, 3 + setunit).Value = Format$(arrvalMod(7), UiStrings.Bq())
             End If
 
             ' Every regime text that is none of the three above lands here, so no stage column is
             ' left without a branch.
-            If My.Forms.E().hL().Item(j, 1 + setunit).Value <> UiStrings.oc() _
-            And My.Forms.E().hL().Item(j, 1 + setunit).Value <> UiStrings.oC() _
-            And My.Forms.E().hL().Item(j, 1 + setunit).Value <> UiStrings.ob() Then
+            If My.Forms.E().hL.Item(j, 1 + setunit).Value <> UiStrings.oc() _
+            And My.Forms.E().hL.Item(j, 1 + setunit).Value <> UiStrings.oC() _
+            And My.Forms.E().hL.Item(j, 1 + setunit).Value <> UiStrings.ob() Then
                 Dim avgnvdFc_UF, avgnvdFc_FS, cimirae, xe, ye, yeg As Double
                 ' cek is declared outside the loop. A text matching none of these twelve keeps the
                 ' cek of an earlier column, or 0 for the first one, and that value goes to
                 ' ComputeSetThree.
-                If My.Forms.E().hL().Item(j, 1 + setunit).Value = UiStrings.oD() Then
+                If My.Forms.E().hL.Item(j, 1 + setunit).Value = UiStrings.oD() Then
                     cek = 1
                 End If
-                If My.Forms.E().hL().Item(j, 1 + setunit).Value = UiStrings.od() Then
+                If My.Forms.E().hL.Item(j, 1 + setunit).Value = UiStrings.od() Then
                     cek = 2
                 End If
-                If My.Forms.E().hL().Item(j, 1 + setunit).Value = UiStrings.oE() Then
+                If My.Forms.E().hL.Item(j, 1 + setunit).Value = UiStrings.oE() Then
                     cek = 3
                 End If
-                If My.Forms.E().hL().Item(j, 1 + setunit).Value = UiStrings.oe() Then
+                If My.Forms.E().hL.Item(j, 1 + setunit).Value = UiStrings.oe() Then
                     cek = 4
                 End If
-                If My.Forms.E().hL().Item(j, 1 + setunit).Value = UiStrings.[oF]() Then
+                If My.Forms.E().hL.Item(j, 1 + setunit).Value = UiStrings.[oF]() Then
                     cek = 5
                 End If
-                If My.Forms.E().hL().Item(j, 1 + setunit).Value = UiStrings.[of]() Then
+                If My.Forms.E().hL.Item(j, 1 + setunit).Value = UiStrings.[of]() Then
                     cek = 6
                 End If
-                If My.Forms.E().hL().Item(j, 1 + setunit).Value = UiStrings.oG() Then
+                If My.Forms.E().hL.Item(j, 1 + setunit).Value = UiStrings.oG() Then
                     cek = 7
                 End If
-                If My.Forms.E().hL().Item(j, 1 + setunit).Value = UiStrings.og() Then
+                If My.Forms.E().hL.Item(j, 1 + setunit).Value = UiStrings.og() Then
                     cek = 8
                 End If
-                If My.Forms.E().hL().Item(j, 1 + setunit).Value = UiStrings.oH() Then
+                If My.Forms.E().hL.Item(j, 1 + setunit).Value = UiStrings.oH() Then
                     cek = 9
                 End If
-                If My.Forms.E().hL().Item(j, 1 + setunit).Value = UiStrings.oh() Then
+                If My.Forms.E().hL.Item(j, 1 + setunit).Value = UiStrings.oh() Then
                     cek = 10
                 End If
-                If My.Forms.E().hL().Item(j, 1 + setunit).Value = UiStrings.oI() Then
+                If My.Forms.E().hL.Item(j, 1 + setunit).Value = UiStrings.oI() Then
                     cek = 11
                 End If
-                If My.Forms.E().hL().Item(j, 1 + setunit).Value = UiStrings.oi() Then
+                If My.Forms.E().hL.Item(j, 1 + setunit).Value = UiStrings.oi() Then
                     cek = 12
                 End If
 
                 'PIPE AREA
-                Ab = My.Forms.E().hL().Item(j, 2 + setunit).Value
-                Aflp = My.Forms.E().hL().Item(j, 5 + setunit).Value
-                My.Forms.E().hL().Item(j, 3 + setunit).Value = Format$(0.39 * Aflp, UiStrings.Bq())
-                My.Forms.E().hL().Item(j, 4 + setunit).Value = Format$(1.72 * Aflp, UiStrings.Bq())
+                Ab = My.Forms.E().hL.Item(j, 2 + setunit).Value
+                Aflp = My.Forms.E().hL.Item(j, 5 + setunit).Value
+                My.Forms.E().hL.Item(j, 3 + setunit).Value = Format$(0.39 * Aflp, UiStrings.Bq())
+                My.Forms.E().hL.Item(j, 4 + setunit).Value = Format$(1.72 * Aflp, UiStrings.Bq())
 
                 If j = CompressorSolver.FluidIndex Then
-                    My.Forms.E().hL().Item(j, 4 + setunit).Value = Format$(1.7 * My.Forms.E().hL().Item(j, 2 + setunit).Value, UiStrings.Bq())
+                    My.Forms.E().hL.Item(j, 4 + setunit).Value = Format$(1.7 * My.Forms.E().hL.Item(j, 2 + setunit).Value, UiStrings.Bq())
                 End If
                 ' Apart from calTCS = 0 and the coefficient set, this branch uses the churn
                 ' constants.
                 calTCS = 0
-                liqdensityfirst = My.Forms.E().hL().Item(j, 24 + setunit).Value
+                liqdensityfirst = My.Forms.E().hL.Item(j, 24 + setunit).Value
                 PV = 0.1
 
-                segmenolp = My.Forms.E().hL().Item(j, 12 + setunit).Value
-                gcancntr = My.Forms.E().hL().Item(j, 13 + setunit).Value
-                vco = CDbl(My.Forms.E().hL().Item(j, 12 + setunit).Value) * CDbl(My.Forms.E().hL().Item(j, 14 + setunit).Value)
-                lcp = CDbl(My.Forms.E().hL().Item(j, 13 + setunit).Value) * CDbl(My.Forms.E().hL().Item(j, 15 + setunit).Value)
+                segmenolp = My.Forms.E().hL.Item(j, 12 + setunit).Value
+                gcancntr = My.Forms.E().hL.Item(j, 13 + setunit).Value
+                vco = CDbl(My.Forms.E().hL.Item(j, 12 + setunit).Value) * CDbl(My.Forms.E().hL.Item(j, 14 + setunit).Value)
+                lcp = CDbl(My.Forms.E().hL.Item(j, 13 + setunit).Value) * CDbl(My.Forms.E().hL.Item(j, 15 + setunit).Value)
                 If vco < 0.0956 Then
                     Ablowoutpresfirst = 9
                 Else
                     Ablowoutpresfirst = 8
                 End If
-                Ablowoutsuhu = My.Forms.E().hL().Item(j, 16 + setunit).Value
-                release = My.Forms.E().hL().Item(j, 17 + setunit).Value / 100
+                Ablowoutsuhu = My.Forms.E().hL.Item(j, 16 + setunit).Value
+                release = My.Forms.E().hL.Item(j, 17 + setunit).Value / 100
                 If j = CompressorSolver.FluidIndex Then release = release / flowDivisor
 
                 slugratio = (108.4 * segmenolp + 22.63) * 0.9
                 Transtuberminrad = Math.PI * Ab * rotorSpeed * 0.001 / 60 ' in meters
                 slugfrictfac = 0.008493 * Aflp + 0.834247
-                My.Forms.E().hL().Item(j, 8 + setunit).Value = Format$(slugratio, UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 6 + setunit).Value = Ablowoutpresfirst
+                My.Forms.E().hL.Item(j, 8 + setunit).Value = Format$(slugratio, UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 6 + setunit).Value = Ablowoutpresfirst
                 CompressorSolver.AdvAero(headout, ANV, avgnvdFo_FS, oillvl, vth, slugratio, Aor, vwr, vt, liqdensityfirst, Ablowoutpresfirst, limitSet(1), PV, designSet(1), segmenolp, gcancntr, Aflp, Transtuberminrad, slugfrictfac, calTCS)
-                My.Forms.E().hL().Item(j, 37 + setunit).Value = Format$(vt, UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 37 + setunit).Value = Format$(vt, UiStrings.BQ())
                 CompressorSolver.AdvAero(headout, ANV, avgnvdFo_FS, oillvl, vth, slugratio, Aor, vwr, vt, liqdensityfirst, Ablowoutpresfirst, release, PV, Ablowoutsuhu, vco, lcp, Aflp, Transtuberminrad, slugfrictfac, calTCS)
-                My.Forms.E().hL().Item(j, 7 + setunit).Value = Format$(vth, UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 9 + setunit).Value = Format$(Transtuberminrad, UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 10 + setunit).Value = Format$((oillvl) / ((CDbl(My.Forms.E().cx().Text) / 100) + 1), UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 11 + setunit).Value = Format$(ANV, UiStrings.av())
-                My.Forms.E().hL().Item(j, 40 + setunit).Value = Format$(CDbl(My.Forms.E().hL().Item(j, 25 + setunit).Value) / Aor, UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 7 + setunit).Value = Format$(vth, UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 9 + setunit).Value = Format$(Transtuberminrad, UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 10 + setunit).Value = Format$((oillvl) / ((CDbl(My.Forms.E().cx.Text) / 100) + 1), UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 11 + setunit).Value = Format$(ANV, UiStrings.av())
+                My.Forms.E().hL.Item(j, 40 + setunit).Value = Format$(CDbl(My.Forms.E().hL.Item(j, 25 + setunit).Value) / Aor, UiStrings.BQ())
                 CompressorSolver.SubAuto(USGvelocity, AreaUSG, xarr(1))
                 CompressorSolver.Hotpx(USGvelocity, AreaUSG, avgnvdFc_UF, xarr(1))
                 CompressorSolver.SubAuto(effvelocityUSG, emptypenetationposfirstFS, xarr(1))
@@ -565,10 +565,10 @@ Module GridCalculator
                 CompressorSolver.SubAuto(ye, xe, xarr(1))
                 CompressorSolver.Dotpx(ye, xe, yeg, xarr(1))
 
-                slugdens = (yeg / CDbl(My.Forms.E().hL().Item(j, 40 + setunit).Value)) ^ CDbl(My.Forms.E().hL().Item(j, 24 + setunit).Value)
-                voidfraction = slugdens ^ ((CDbl(My.Forms.E().hL().Item(j, 23 + setunit).Value) - 1) / CDbl(My.Forms.E().hL().Item(j, 23 + setunit).Value))
-                My.Forms.E().hL().Item(j, 39 + setunit).Value = Format$(xe / voidfraction, UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 38 + setunit).Value = Format$(ye / slugdens, UiStrings.av())
+                slugdens = (yeg / CDbl(My.Forms.E().hL.Item(j, 40 + setunit).Value)) ^ CDbl(My.Forms.E().hL.Item(j, 24 + setunit).Value)
+                voidfraction = slugdens ^ ((CDbl(My.Forms.E().hL.Item(j, 23 + setunit).Value) - 1) / CDbl(My.Forms.E().hL.Item(j, 23 + setunit).Value))
+                My.Forms.E().hL.Item(j, 39 + setunit).Value = Format$(xe / voidfraction, UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 38 + setunit).Value = Format$(ye / slugdens, UiStrings.av())
 
                 arrvalOrig(1) = Aflp
                 arrvalOrig(2) = segmenolp
@@ -576,24 +576,24 @@ Module GridCalculator
                 arrvalOrig(4) = Ab
                 PowerLawCoefficients.ComputeSetThree(arrvalOrig, arrvalMod, cek)
 
-                My.Forms.E().hL().Item(j, 42 + setunit).Value = Format$(arrvalMod(1) * 1, UiStrings.Bp())
-                My.Forms.E().hL().Item(j, 43 + setunit).Value = Format$(arrvalMod(2) * 1, UiStrings.Bp())
-                My.Forms.E().hL().Item(j, 44 + setunit).Value = Format$(arrvalMod(3), UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 45 + setunit).Value = Format$(arrvalMod(4), UiStrings.BQ())
-                My.Forms.E().hL().Item(j, 46 + setunit).Value = Format$(arrvalMod(5), UiStrings.gY())
-                My.Forms.E().hL().Item(j, 48 + setunit).Value = Format$(arrvalMod(6), UiStrings.gY())
+                My.Forms.E().hL.Item(j, 42 + setunit).Value = Format$(arrvalMod(1) * 1, UiStrings.Bp())
+                My.Forms.E().hL.Item(j, 43 + setunit).Value = Format$(arrvalMod(2) * 1, UiStrings.Bp())
+                My.Forms.E().hL.Item(j, 44 + setunit).Value = Format$(arrvalMod(3), UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 45 + setunit).Value = Format$(arrvalMod(4), UiStrings.BQ())
+                My.Forms.E().hL.Item(j, 46 + setunit).Value = Format$(arrvalMod(5), UiStrings.gY())
+                My.Forms.E().hL.Item(j, 48 + setunit).Value = Format$(arrvalMod(6), UiStrings.gY())
 
                 If j = CompressorSolver.FluidIndex Then
-                    My.Forms.E().hL().Item(j, 48 + setunit).Value = My.Forms.E().hL().Item(j, 46 + setunit).Value
+                    My.Forms.E().hL.Item(j, 48 + setunit).Value = My.Forms.E().hL.Item(j, 46 + setunit).Value
                 End If
-                My.Forms.E().hL().Item(j, 47 + setunit).Value = Format$(arrvalMod(8), UiStrings.gY())
-                My.Forms.E().hL().Item(j, 3 + setunit).Value = Format$(arrvalMod(7), UiStrings.Bq())
+                My.Forms.E().hL.Item(j, 47 + setunit).Value = Format$(arrvalMod(8), UiStrings.gY())
+                My.Forms.E().hL.Item(j, 3 + setunit).Value = Format$(arrvalMod(7), UiStrings.Bq())
             End If
         Next j
         ' Styles all 59 rows of the label column, so the grid must have at least 59 rows.
         For ig As Integer = 0 To 58
-            My.Forms.E().hL().Item(0, ig).Style.BackColor = Color.LightGray
-            My.Forms.E().hL().Item(0, ig).Style.ForeColor = Color.Black
+            My.Forms.E().hL.Item(0, ig).Style.BackColor = Color.LightGray
+            My.Forms.E().hL.Item(0, ig).Style.ForeColor = Color.Black
         Next ig
         Dim xzarr(20), yzarr(20), uzarr(20), rzarr(20) As Double
         Dim lookupTable(50, 50) As Double
@@ -601,27 +601,27 @@ Module GridCalculator
 
         ' xzarr, yzarr, uzarr and rzarr are indexed 1 to outrws with an upper bound of 20, so more
         ' than 20 rows in el() throws IndexOutOfRangeException.
-        outrws = My.Forms.E().el().Rows.Count
+        outrws = My.Forms.E().el.Rows.Count
         inigs = psepsep
         ' pgscnd comes from the first stage column's rows 29 and 30, and liqlogcnd from the last
         ' stage column's rows 38 and 39. Both divide inigs below, so a zero gives Infinity.
-        y1 = My.Forms.E().hL().Item(1, 19 + setunit).Value
-        y2 = My.Forms.E().hL().Item(1, 20 + setunit).Value
+        y1 = My.Forms.E().hL.Item(1, 19 + setunit).Value
+        y2 = My.Forms.E().hL.Item(1, 20 + setunit).Value
         CompressorSolver.SubAuto(y1, y2, xarr(1))
         CompressorSolver.Dotpx(y1, y2, pgscnd, xarr(1))
         CompressorSolver.SubAuto(y1, y2, xarr(1))
         CompressorSolver.Dotpx(y1, y2, pgscnd, xarr(1))
-        avgem = My.Forms.E().hL().Item(CompressorSolver.FluidIndex, 28 + setunit).Value
-        avgec = My.Forms.E().hL().Item(CompressorSolver.FluidIndex, 29 + setunit).Value
+        avgem = My.Forms.E().hL.Item(CompressorSolver.FluidIndex, 28 + setunit).Value
+        avgec = My.Forms.E().hL.Item(CompressorSolver.FluidIndex, 29 + setunit).Value
         CompressorSolver.SubAuto(avgem, avgec, xarr(1))
         CompressorSolver.Dotpx(avgem, avgec, liqlogcnd, xarr(1))
 
         intmpvn = 10
         For aig As Integer = 1 To outrws
-            xzarr(aig) = My.Forms.E().el().Item(2, aig - 1).Value
-            yzarr(aig) = My.Forms.E().el().Item(3, aig - 1).Value
-            uzarr(aig) = My.Forms.E().el().Item(7, aig - 1).Value
-            rzarr(aig) = My.Forms.E().el().Item(8, aig - 1).Value
+            xzarr(aig) = My.Forms.E().el.Item(2, aig - 1).Value
+            yzarr(aig) = My.Forms.E().el.Item(3, aig - 1).Value
+            uzarr(aig) = My.Forms.E().el.Item(7, aig - 1).Value
+            rzarr(aig) = My.Forms.E().el.Item(8, aig - 1).Value
 
             ' pcrcbhp is never assigned before this loop and starts at 0, so negative column-7
             ' values leave it at 0.
@@ -738,22 +738,22 @@ Module GridCalculator
         tmgscnd = Format(tmgscnd, UiStrings.gY())
         ptubehgh = Format(ptubehgh, UiStrings.BQ())
         '--------
-        My.Forms.E().hL().Item(1, 2).Value = tmcrcb
-        My.Forms.E().hL().Item(1, 2).ReadOnly = False
-        My.Forms.E().hL().Item(1, 3).Value = tmcrb
-        My.Forms.E().hL().Item(1, 4).Value = tmgascd
-        My.Forms.E().hL().Item(1, 4).ReadOnly = False
-        My.Forms.E().hL().Item(1, 5).Value = tmgscnd
-        My.Forms.E().hL().Item(1, 6).Value = ptubehgh * 10
-        My.Forms.E().hL().Item(1, 7).Value = CStr(523.15) & UiStrings.oj()
-        My.Forms.E().hL().Item(1, 1).Value = tmphgh
+        My.Forms.E().hL.Item(1, 2).Value = tmcrcb
+        My.Forms.E().hL.Item(1, 2).ReadOnly = False
+        My.Forms.E().hL.Item(1, 3).Value = tmcrb
+        My.Forms.E().hL.Item(1, 4).Value = tmgascd
+        My.Forms.E().hL.Item(1, 4).ReadOnly = False
+        My.Forms.E().hL.Item(1, 5).Value = tmgscnd
+        My.Forms.E().hL.Item(1, 6).Value = ptubehgh * 10
+        My.Forms.E().hL.Item(1, 7).Value = CStr(523.15) & UiStrings.oj()
+        My.Forms.E().hL.Item(1, 1).Value = tmphgh
 
         ' uF holds indices up to 100, so more than 100 stage columns throws. maxpres starts at 0
         ' and ends as the largest row-0 value of EH().
         Dim uF(100) As Double
 
         For AIC As Integer = 1 To CompressorSolver.FluidIndex
-            uF(AIC) = My.Forms.E().EH().Item(AIC - 1, 0).Value
+            uF(AIC) = My.Forms.E().EH.Item(AIC - 1, 0).Value
             maxpres = Math.Max(uF(AIC), maxpres)
         Next AIC
 
@@ -799,13 +799,13 @@ Module GridCalculator
 
         ' The bucket is floor((maxpres - 100) / 100): 750 gives 6, and anything below 200 (150
         ' would give 0) is set to 1. LoadGrid recomputes it the same way, so change both together.
-        My.Forms.E().hL().Item(1, 0).Value = Math.Floor((maxpres - 100) / 100) & UiStrings.oK() & CompressorSolver.FluidIndex
-        My.Forms.E().Qb().Text = Math.Floor((maxpres - 100) / 100) & UiStrings.oK() & CompressorSolver.FluidIndex
+        My.Forms.E().hL.Item(1, 0).Value = Math.Floor((maxpres - 100) / 100) & UiStrings.oK() & CompressorSolver.FluidIndex
+        My.Forms.E().Qb.Text = Math.Floor((maxpres - 100) / 100) & UiStrings.oK() & CompressorSolver.FluidIndex
 
         inx = Math.Floor((maxpres - 100) / 100)
         If maxpres < 200 Then
-            My.Forms.E().hL().Item(1, 0).Value = 1 & UiStrings.oK() & CompressorSolver.FluidIndex
-            My.Forms.E().Qb().Text = 1 & UiStrings.oK() & CompressorSolver.FluidIndex
+            My.Forms.E().hL.Item(1, 0).Value = 1 & UiStrings.oK() & CompressorSolver.FluidIndex
+            My.Forms.E().Qb.Text = 1 & UiStrings.oK() & CompressorSolver.FluidIndex
             inx = 1
         End If
         CompressorSolver.ShaftPower = 0
@@ -817,11 +817,11 @@ Module GridCalculator
         For aici As Integer = 1 To CompressorSolver.FluidIndex
             ' Averages rows 12 and 13 over the stage columns. With no stage columns this divides
             ' by zero.
-            CompressorSolver.ShaftPower = CompressorSolver.ShaftPower + My.Forms.E().hL().Item(aici, 2 + setunit).Value
+            CompressorSolver.ShaftPower = CompressorSolver.ShaftPower + My.Forms.E().hL.Item(aici, 2 + setunit).Value
         Next aici
         CompressorSolver.ShaftPower = CompressorSolver.ShaftPower / CompressorSolver.FluidIndex
         For aici As Integer = 1 To CompressorSolver.FluidIndex
-            CompressorSolver.IsentropicEfficiency = CompressorSolver.IsentropicEfficiency + My.Forms.E().hL().Item(aici, 3 + setunit).Value
+            CompressorSolver.IsentropicEfficiency = CompressorSolver.IsentropicEfficiency + My.Forms.E().hL.Item(aici, 3 + setunit).Value
         Next aici
         CompressorSolver.IsentropicEfficiency = CompressorSolver.IsentropicEfficiency / CompressorSolver.FluidIndex
         ' Slot layout for ShaftEnd: 5 is the average of row 12, 6 is fixed at 1, 7 is inx, 8 is
@@ -864,21 +864,21 @@ Module GridCalculator
     ''' from DB() row 0 columns 4 and 5, and the two must match.
     ''' </summary>
     Private Sub SaveGrid()
-        If My.Forms.E().cy().Checked = False Then
+        If My.Forms.E().cy.Checked = False Then
             Dim columnCount As Integer
             Dim rowCount As Integer
             Dim stringpath As String
-            Dim stringpath2 As String = My.Forms.E().DB().Item(5, 0).Value
+            Dim stringpath2 As String = My.Forms.E().DB.Item(5, 0).Value
             ' The fourth argument of Replace is the start position, not a count, so every
             ' occurrence of gZ() in the name is replaced.
             stringpath2 = Replace(stringpath2, UiStrings.gZ(), UiStrings.z(), 1)
-            stringpath = My.Forms.E().DB().Item(4, 0).Value & UiStrings.gz() & stringpath2 & UiStrings.ok()
+            stringpath = My.Forms.E().DB.Item(4, 0).Value & UiStrings.gz() & stringpath2 & UiStrings.ok()
             If System.IO.File.Exists(stringpath) = True Then
                 System.IO.File.Delete(stringpath)
             End If
 
-            columnCount = My.Forms.E().hL().ColumnCount - 1
-            rowCount = My.Forms.E().hL().RowCount - 1
+            columnCount = My.Forms.E().hL.ColumnCount - 1
+            rowCount = My.Forms.E().hL.RowCount - 1
             Using fs As System.IO.FileStream = System.IO.File.Create(stringpath)
                 For i As Integer = 0 To rowCount
                     For j As Integer = 0 To columnCount
@@ -890,11 +890,11 @@ Module GridCalculator
                             ' even though the encoding is created with True. Values are written
                             ' unquoted, so a cell containing the delimiter comes back as extra
                             ' fields and can hit the limit at which LoadGrid stops.
-                            info = New System.Text.UTF8Encoding(True).GetBytes(My.Forms.E().hL().Item(j, i).Value & UiStrings.Z())
+                            info = New System.Text.UTF8Encoding(True).GetBytes(My.Forms.E().hL.Item(j, i).Value & UiStrings.Z())
                             fs.Write(info, 0, info.Length)
                         Else
                             Dim info As Byte()
-                            info = New System.Text.UTF8Encoding(True).GetBytes(My.Forms.E().hL().Item(j, i).Value & UiStrings.aA())
+                            info = New System.Text.UTF8Encoding(True).GetBytes(My.Forms.E().hL.Item(j, i).Value & UiStrings.aA())
                             fs.Write(info, 0, info.Length)
                         End If
                     Next
@@ -917,26 +917,26 @@ Module GridCalculator
         Dim stringpath As String
         Dim inig, inj As Integer
 
-        If My.Forms.E().cy().Checked = False Then
-            stringpath = My.Forms.E().DB().Item(5, 0).Value
+        If My.Forms.E().cy.Checked = False Then
+            stringpath = My.Forms.E().DB.Item(5, 0).Value
             stringpath = Replace(stringpath, UiStrings.gZ(), UiStrings.z(), 1)
-            stringpath = My.Forms.E().DB().Item(4, 0).Value & UiStrings.gz() & stringpath & UiStrings.ok()
+            stringpath = My.Forms.E().DB.Item(4, 0).Value & UiStrings.gz() & stringpath & UiStrings.ok()
             If System.IO.File.Exists(stringpath) = True Then
-                My.Forms.E().Xw().Enabled = True
-                My.Forms.E().XX().Enabled = True
-                My.Forms.E().Ij().Visible = True
-                My.Forms.E().hL().Columns.Clear()
-                My.Forms.E().hL().Rows.Clear()
-                My.Forms.E().hL().Columns.Add(UiStrings.gK(), 0)
-                My.Forms.E().hL().Columns(0).Width = 160
+                My.Forms.E().Xw.Enabled = True
+                My.Forms.E().XX.Enabled = True
+                My.Forms.E().Ij.Visible = True
+                My.Forms.E().hL.Columns.Clear()
+                My.Forms.E().hL.Rows.Clear()
+                My.Forms.E().hL.Columns.Add(UiStrings.gK(), 0)
+                My.Forms.E().hL.Columns(0).Width = 160
                 For i As Integer = 0 To 58
-                    My.Forms.E().hL().Rows.Add()
+                    My.Forms.E().hL.Rows.Add()
                 Next
                 ' The count j is the index of the first of the first 11 EH() columns whose row 0
                 ' reads Bn(); if none matches, j stays 0 and no stage columns are added. This uses
                 ' the current EH() values, not the saved file.
                 For ii As Integer = 1 To 11
-                    If CStr(My.Forms.E().EH().Item(ii - 1, 0).Value) = UiStrings.Bn() Then
+                    If CStr(My.Forms.E().EH.Item(ii - 1, 0).Value) = UiStrings.Bn() Then
                         j = ii - 1
                         Exit For
                     End If
@@ -944,8 +944,8 @@ Module GridCalculator
                 varto = 5
                 CompressorSolver.FluidIndex = j
                 For col As Integer = 1 To j
-                    My.Forms.E().hL().Columns.Add(UiStrings.oL() & CStr(col), CStr(col))
-                    My.Forms.E().hL().Columns(col).Width = 62
+                    My.Forms.E().hL.Columns.Add(UiStrings.oL() & CStr(col), CStr(col))
+                    My.Forms.E().hL.Columns(col).Width = 62
                 Next
 
                 ' Line n of the file fills row n and field k fills column k, mirroring SaveGrid's
@@ -972,7 +972,7 @@ Module GridCalculator
                                 ' file saved with more stage columns than EH() now marks stops on
                                 ' its first line.
                                 If inj > j Then Exit Sub
-                                My.Forms.E().hL().Item(inj, inig).Value = currentField
+                                My.Forms.E().hL.Item(inj, inig).Value = currentField
                             Next
                         Catch varstr As Microsoft.VisualBasic.FileIO.MalformedLineException
                             MsgBox(UiStrings.aX() & varstr.Message & UiStrings.ax())
@@ -986,12 +986,12 @@ Module GridCalculator
 
                 ' y1 and x1 are tmphgh and tmcrcb as ComputeRows wrote them to column 1 rows 1 and
                 ' 2.
-                y1 = My.Forms.E().hL().Item(1, 1).Value
-                x1 = My.Forms.E().hL().Item(1, 2).Value
+                y1 = My.Forms.E().hL.Item(1, 1).Value
+                x1 = My.Forms.E().hL.Item(1, 2).Value
 
                 Dim uzF(100) As Double
                 For blg As Integer = 1 To j
-                    uzF(blg) = My.Forms.E().EH().Item(blg - 1, 0).Value
+                    uzF(blg) = My.Forms.E().EH.Item(blg - 1, 0).Value
                     maxpres = Math.Max(uzF(blg), maxpres)
                 Next
                 ' Same bucket rule as in ComputeRows.
@@ -1008,11 +1008,11 @@ Module GridCalculator
                 ' Averages rows 12 and 13 of the loaded text converted to Double; with j = 0 the
                 ' divisions are by zero.
                 For p As Integer = 1 To j
-                    CompressorSolver.ShaftPower = CompressorSolver.ShaftPower + My.Forms.E().hL().Item(p, 2 + tm3till8).Value
+                    CompressorSolver.ShaftPower = CompressorSolver.ShaftPower + My.Forms.E().hL.Item(p, 2 + tm3till8).Value
                 Next
                 CompressorSolver.ShaftPower = CompressorSolver.ShaftPower / j
                 For p As Integer = 1 To j
-                    CompressorSolver.IsentropicEfficiency = CompressorSolver.IsentropicEfficiency + My.Forms.E().hL().Item(p, 3 + tm3till8).Value
+                    CompressorSolver.IsentropicEfficiency = CompressorSolver.IsentropicEfficiency + My.Forms.E().hL.Item(p, 3 + tm3till8).Value
                 Next
                 CompressorSolver.IsentropicEfficiency = CompressorSolver.IsentropicEfficiency / j
                 varriestring1(5) = CompressorSolver.ShaftPower

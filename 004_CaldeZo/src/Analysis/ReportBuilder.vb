@@ -22,7 +22,7 @@ Namespace Analysis
             Dim Cf(20) As Double
             Dim rowIndex As Integer
             Dim isAlarm As Boolean
-            My.Forms.ReportForm.ReportGrid.Rows.Clear()
+            My.Forms.ReportForm.ResultsGrid.Rows.Clear()
             ' ModeBox text is compared as a number. Non-numeric text fails the conversion.
             If My.Forms.MainForm.ModeBox.Text = 1 Then
                 ' M moves the per-point rows below the summary block. Mode 1 fills summary rows
@@ -59,71 +59,71 @@ Namespace Analysis
                 L(21) = UiStrings.ComponentName21
 
                 ' This is set before the rows are added so the new rows take the height.
-                My.Forms.ReportForm.ReportGrid.RowTemplate.Height = 14
+                My.Forms.ReportForm.ResultsGrid.RowTemplate.Height = 14
                 ' 52+M rows give indices 0 to 51+M. The last composition row is 30+21+M = 51+M.
                 ' Example: M = 2 gives 54 rows, the last one at index 53.
                 For K = 1 To 52 + M
-                    My.Forms.ReportForm.ReportGrid.Rows.Add()
+                    My.Forms.ReportForm.ResultsGrid.Rows.Add()
                 Next
 
                 For K = 0 To 51 + M
-                    My.Forms.ReportForm.ReportGrid(0, K).Style.BackColor = Color.LightGray
+                    My.Forms.ReportForm.ResultsGrid(0, K).Style.BackColor = Color.LightGray
                 Next
 
-                My.Forms.ReportForm.ReportGrid(0, 0).Value = UiStrings.OptionCaption
-                My.Forms.ReportForm.ReportGrid(0, 1).Value = UiStrings.ModeCaption
-                My.Forms.ReportForm.ReportGrid(0, 2).Value = UiStrings.CountCaption
+                My.Forms.ReportForm.ResultsGrid(0, 0).Value = UiStrings.OptionCaption
+                My.Forms.ReportForm.ResultsGrid(0, 1).Value = UiStrings.ModeCaption
+                My.Forms.ReportForm.ResultsGrid(0, 2).Value = UiStrings.CountCaption
                 If My.Forms.MainForm.ModeBox.Text = 1 Then
-                    My.Forms.ReportForm.ReportGrid(0, 4).Value = UiStrings.MaxValueCaption
+                    My.Forms.ReportForm.ResultsGrid(0, 4).Value = UiStrings.MaxValueCaption
                 Else
-                    My.Forms.ReportForm.ReportGrid(0, 4).Value = UiStrings.MaxValueCaption
-                    My.Forms.ReportForm.ReportGrid(0, 5).Value = UiStrings.RatedValueCaption
-                    My.Forms.ReportForm.ReportGrid(0, 6).Value = UiStrings.UpperLimitCaption
-                    My.Forms.ReportForm.ReportGrid(0, 7).Value = UiStrings.LimitCaption
-                    My.Forms.ReportForm.ReportGrid(0, 8).Value = UiStrings.MinValueCaption
-                    My.Forms.ReportForm.ReportGrid(0, 9).Value = UiStrings.RangeCaption
+                    My.Forms.ReportForm.ResultsGrid(0, 4).Value = UiStrings.MaxValueCaption
+                    My.Forms.ReportForm.ResultsGrid(0, 5).Value = UiStrings.RatedValueCaption
+                    My.Forms.ReportForm.ResultsGrid(0, 6).Value = UiStrings.UpperLimitCaption
+                    My.Forms.ReportForm.ResultsGrid(0, 7).Value = UiStrings.LimitCaption
+                    My.Forms.ReportForm.ResultsGrid(0, 8).Value = UiStrings.MinValueCaption
+                    My.Forms.ReportForm.ResultsGrid(0, 9).Value = UiStrings.RangeCaption
                 End If
-                My.Forms.ReportForm.ReportGrid(0, 3 + M).Value = UiStrings.EmptyText
-                My.Forms.ReportForm.ReportGrid(0, 6 + M).Value = UiStrings.EmptyText
-                My.Forms.ReportForm.ReportGrid(0, 4 + M).Value = UiStrings.PointCaption
-                My.Forms.ReportForm.ReportGrid(0, 5 + M).Value = UiStrings.TypeCaption
-                My.Forms.ReportForm.ReportGrid(0, 7 + M).Value = UiStrings.NormalFlowCaption
-                My.Forms.ReportForm.ReportGrid(0, 7 + M).ToolTipText = UiStrings.NormalFlowTip
+                My.Forms.ReportForm.ResultsGrid(0, 3 + M).Value = UiStrings.EmptyText
+                My.Forms.ReportForm.ResultsGrid(0, 6 + M).Value = UiStrings.EmptyText
+                My.Forms.ReportForm.ResultsGrid(0, 4 + M).Value = UiStrings.PointCaption
+                My.Forms.ReportForm.ResultsGrid(0, 5 + M).Value = UiStrings.TypeCaption
+                My.Forms.ReportForm.ResultsGrid(0, 7 + M).Value = UiStrings.NormalFlowCaption
+                My.Forms.ReportForm.ResultsGrid(0, 7 + M).ToolTipText = UiStrings.NormalFlowTip
                 If My.Forms.MainForm.UnitBox.Text = UiStrings.UnitOption Then
-                    My.Forms.ReportForm.ReportGrid(0, 8 + M).Value = UiStrings.FlowCaption
+                    My.Forms.ReportForm.ResultsGrid(0, 8 + M).Value = UiStrings.FlowCaption
                 Else
-                    My.Forms.ReportForm.ReportGrid(0, 8 + M).Value = UiStrings.NetFlowCaption
+                    My.Forms.ReportForm.ResultsGrid(0, 8 + M).Value = UiStrings.NetFlowCaption
                 End If
-                My.Forms.ReportForm.ReportGrid(0, 9 + M).Value = UiStrings.InletCaption
-                My.Forms.ReportForm.ReportGrid(0, 10 + M).Value = UiStrings.PressureCaption
-                My.Forms.ReportForm.ReportGrid(0, 11 + M).Value = UiStrings.TemperatureCaption
-                My.Forms.ReportForm.ReportGrid(0, 12 + M).Value = UiStrings.CondensateCaption
-                My.Forms.ReportForm.ReportGrid(0, 13 + M).Value = UiStrings.MeasuredValueCaption
-                My.Forms.ReportForm.ReportGrid(0, 14 + M).Value = UiStrings.HeatCapacityCaption
-                My.Forms.ReportForm.ReportGrid(0, 15 + M).Value = UiStrings.HeatCapacityVCaption
-                My.Forms.ReportForm.ReportGrid(0, 16 + M).Value = UiStrings.CompressibilityCaption
-                My.Forms.ReportForm.ReportGrid(0, 17 + M).Value = UiStrings.ExtraValueCaption
-                My.Forms.ReportForm.ReportGrid(0, 18 + M).Value = UiStrings.OutletCaption
-                My.Forms.ReportForm.ReportGrid(0, 19 + M).Value = UiStrings.PressureCaption
-                My.Forms.ReportForm.ReportGrid(0, 20 + M).Value = UiStrings.TemperatureCaption
-                My.Forms.ReportForm.ReportGrid(0, 21 + M).Value = UiStrings.HeatCapacityCaption
-                My.Forms.ReportForm.ReportGrid(0, 22 + M).Value = UiStrings.HeatCapacityVCaption
-                My.Forms.ReportForm.ReportGrid(0, 23 + M).Value = UiStrings.CompressibilityCaption
-                My.Forms.ReportForm.ReportGrid(0, 24 + M).Value = UiStrings.BaseValueCaption
-                My.Forms.ReportForm.ReportGrid(0, 25 + M).Value = UiStrings.CorrectedValueCaption
-                My.Forms.ReportForm.ReportGrid(0, 26 + M).Value = UiStrings.LoadCaption
-                My.Forms.ReportForm.ReportGrid(0, 27 + M).Value = UiStrings.SecondValueCaption
-                My.Forms.ReportForm.ReportGrid(0, 28 + M).Value = UiStrings.ThirdValueCaption
-                My.Forms.ReportForm.ReportGrid(0, 29 + M).Value = UiStrings.EmptyText
-                My.Forms.ReportForm.ReportGrid(0, 30 + M).Value = UiStrings.CompositionCaption
+                My.Forms.ReportForm.ResultsGrid(0, 9 + M).Value = UiStrings.InletCaption
+                My.Forms.ReportForm.ResultsGrid(0, 10 + M).Value = UiStrings.PressureCaption
+                My.Forms.ReportForm.ResultsGrid(0, 11 + M).Value = UiStrings.TemperatureCaption
+                My.Forms.ReportForm.ResultsGrid(0, 12 + M).Value = UiStrings.CondensateCaption
+                My.Forms.ReportForm.ResultsGrid(0, 13 + M).Value = UiStrings.MeasuredValueCaption
+                My.Forms.ReportForm.ResultsGrid(0, 14 + M).Value = UiStrings.HeatCapacityCaption
+                My.Forms.ReportForm.ResultsGrid(0, 15 + M).Value = UiStrings.HeatCapacityVCaption
+                My.Forms.ReportForm.ResultsGrid(0, 16 + M).Value = UiStrings.CompressibilityCaption
+                My.Forms.ReportForm.ResultsGrid(0, 17 + M).Value = UiStrings.ExtraValueCaption
+                My.Forms.ReportForm.ResultsGrid(0, 18 + M).Value = UiStrings.OutletCaption
+                My.Forms.ReportForm.ResultsGrid(0, 19 + M).Value = UiStrings.PressureCaption
+                My.Forms.ReportForm.ResultsGrid(0, 20 + M).Value = UiStrings.TemperatureCaption
+                My.Forms.ReportForm.ResultsGrid(0, 21 + M).Value = UiStrings.HeatCapacityCaption
+                My.Forms.ReportForm.ResultsGrid(0, 22 + M).Value = UiStrings.HeatCapacityVCaption
+                My.Forms.ReportForm.ResultsGrid(0, 23 + M).Value = UiStrings.CompressibilityCaption
+                My.Forms.ReportForm.ResultsGrid(0, 24 + M).Value = UiStrings.BaseValueCaption
+                My.Forms.ReportForm.ResultsGrid(0, 25 + M).Value = UiStrings.CorrectedValueCaption
+                My.Forms.ReportForm.ResultsGrid(0, 26 + M).Value = UiStrings.LoadCaption
+                My.Forms.ReportForm.ResultsGrid(0, 27 + M).Value = UiStrings.SecondValueCaption
+                My.Forms.ReportForm.ResultsGrid(0, 28 + M).Value = UiStrings.ThirdValueCaption
+                My.Forms.ReportForm.ResultsGrid(0, 29 + M).Value = UiStrings.EmptyText
+                My.Forms.ReportForm.ResultsGrid(0, 30 + M).Value = UiStrings.CompositionCaption
 
                 ' Composition names go in rows 31+M to 51+M. The same rows later get S(K) × 100
                 ' for each point.
                 For K = 1 To 21
-                    My.Forms.ReportForm.ReportGrid(0, 30 + K + M).Value = L(K)
+                    My.Forms.ReportForm.ResultsGrid(0, 30 + K + M).Value = L(K)
                 Next
                 For K = 1 To 11
-                    If CStr(My.Forms.MainForm.SettingsGrid(K - 1, 0).Value) = UiStrings.DefaultMarker Then rowIndex = K - 1 : Exit For
+                    If CStr(My.Forms.MainForm.DataGridView3(K - 1, 0).Value) = UiStrings.DefaultMarker Then rowIndex = K - 1 : Exit For
                 Next
 
                 R = My.Forms.MainForm.PointGrid.Rows.Count
@@ -149,10 +149,10 @@ Namespace Analysis
                 ' C is the rated value plus 5 %. Example: v = 100 gives C = 105.
                 C = v * (1 + 5 / 100)
                 For col As Integer = 1 To R
-                    My.Forms.ReportForm.ReportGrid.Columns.Add(UiStrings.ColumnNamePrefix & col, UiStrings.ColumnHeaderPrefix & col)
+                    My.Forms.ReportForm.ResultsGrid.Columns.Add(UiStrings.ColumnNamePrefix & col, UiStrings.ColumnHeaderPrefix & col)
                     ' SettingsGrid(22, 1) holds the highest node key, so K-1 covers keys 0 up to
                     ' that value.
-                    For K = 1 To My.Forms.MainForm.SettingsGrid(22, 1).Value + 1
+                    For K = 1 To My.Forms.MainForm.DataGridView3(22, 1).Value + 1
                         ' Node key K-1 and ComponentGrid row K-1 must describe the same item. A
                         ' point is matched by comparing the node text with the point name in
                         ' PointGrid column 0. If no node matches, X, Y, T, Z and S keep the
@@ -166,39 +166,39 @@ Namespace Analysis
                             Y = My.Forms.MainForm.ComponentGrid.Item(4, K - 1).Value
                             X = 1
                             If My.Forms.MainForm.ComponentGrid.Item(13, K - 1).Value = 1 Then
-                                My.Forms.ReportForm.ReportGrid.Columns(col).DefaultCellStyle.BackColor = Color.Red
-                                My.Forms.ReportForm.ReportGrid.Columns(col).ToolTipText = UiStrings.FaultTip
+                                My.Forms.ReportForm.ResultsGrid.Columns(col).DefaultCellStyle.BackColor = Color.Red
+                                My.Forms.ReportForm.ResultsGrid.Columns(col).ToolTipText = UiStrings.FaultTip
                             End If
                             If My.Forms.MainForm.ComponentGrid.Item(13, K - 1).Value = 7 Then
-                                My.Forms.ReportForm.ReportGrid.Columns(col).DefaultCellStyle.BackColor = Color.Yellow
-                                My.Forms.ReportForm.ReportGrid.Columns(col).ToolTipText = UiStrings.WarningTip
+                                My.Forms.ReportForm.ResultsGrid.Columns(col).DefaultCellStyle.BackColor = Color.Yellow
+                                My.Forms.ReportForm.ResultsGrid.Columns(col).ToolTipText = UiStrings.WarningTip
                             End If
                             If My.Forms.MainForm.ComponentGrid.Item(13, K - 1).Value = 3 Then
-                                My.Forms.ReportForm.ReportGrid.Columns(col).DefaultCellStyle.BackColor = Color.Orange
-                                My.Forms.ReportForm.ReportGrid.Columns(col).ToolTipText = UiStrings.ServiceTip
+                                My.Forms.ReportForm.ResultsGrid.Columns(col).DefaultCellStyle.BackColor = Color.Orange
+                                My.Forms.ReportForm.ResultsGrid.Columns(col).ToolTipText = UiStrings.ServiceTip
                             End If
                             If My.Forms.MainForm.ComponentGrid.Item(13, K - 1).Value = 2 Then
                                 ' Status 2 shows flow minus Y, and also minus ComponentGrid column
                                 ' 5 when the unit option is off. Example: flow 120 and Y 100 give
                                 ' 20. With column 5 at 5 and the option off, it gives 15.
-                                My.Forms.ReportForm.ReportGrid(col, 6 + M).Style.BackColor = Color.White
-                                My.Forms.ReportForm.ReportGrid(col, 6 + M).Style.ForeColor = Color.Black
+                                My.Forms.ReportForm.ResultsGrid(col, 6 + M).Style.BackColor = Color.White
+                                My.Forms.ReportForm.ResultsGrid(col, 6 + M).Style.ForeColor = Color.Black
                                 If My.Forms.MainForm.UnitBox.Text = UiStrings.UnitOption Then
-                                    My.Forms.ReportForm.ReportGrid(col, 6 + M).Value = Format(My.Forms.MainForm.PointGrid.Item(5, col - 1).Value * X - Y, UiStrings.NumberFormat) + UiStrings.DeviationSuffix
+                                    My.Forms.ReportForm.ResultsGrid(col, 6 + M).Value = Format(My.Forms.MainForm.PointGrid.Item(5, col - 1).Value * X - Y, UiStrings.NumberFormat) + UiStrings.DeviationSuffix
                                 Else
-                                    My.Forms.ReportForm.ReportGrid(col, 6 + M).Value = Format(My.Forms.MainForm.PointGrid.Item(5, col - 1).Value * X - Y - CDbl(My.Forms.MainForm.ComponentGrid.Item(5, K - 1).Value), UiStrings.NumberFormat) + UiStrings.DeviationSuffix
+                                    My.Forms.ReportForm.ResultsGrid(col, 6 + M).Value = Format(My.Forms.MainForm.PointGrid.Item(5, col - 1).Value * X - Y - CDbl(My.Forms.MainForm.ComponentGrid.Item(5, K - 1).Value), UiStrings.NumberFormat) + UiStrings.DeviationSuffix
                                 End If
                             End If
                             If My.Forms.MainForm.ComponentGrid.Item(13, K - 1).Value = 3 Then
-                                My.Forms.ReportForm.ReportGrid(col, 6 + M).Style.BackColor = Color.White
-                                My.Forms.ReportForm.ReportGrid(col, 6 + M).Style.ForeColor = Color.Black
-                                My.Forms.ReportForm.ReportGrid(col, 6 + M).Value = UiStrings.ServiceTip
+                                My.Forms.ReportForm.ResultsGrid(col, 6 + M).Style.BackColor = Color.White
+                                My.Forms.ReportForm.ResultsGrid(col, 6 + M).Style.ForeColor = Color.Black
+                                My.Forms.ReportForm.ResultsGrid(col, 6 + M).Value = UiStrings.ServiceTip
                             End If
                             ' Status 0 resets the flow cell's style only. Its value is written
                             ' further down.
                             If My.Forms.MainForm.ComponentGrid.Item(13, K - 1).Value = 0 Then
-                                My.Forms.ReportForm.ReportGrid(col, 8 + M).Style.BackColor = Color.White
-                                My.Forms.ReportForm.ReportGrid(col, 8 + M).ToolTipText = UiStrings.EmptyText
+                                My.Forms.ReportForm.ResultsGrid(col, 8 + M).Style.BackColor = Color.White
+                                My.Forms.ReportForm.ResultsGrid(col, 8 + M).ToolTipText = UiStrings.EmptyText
                             End If
                             For idx As Integer = 1 To 21
                                 ' S(1..21) come from ComponentGrid columns 15 to 35, so S(18) is
@@ -207,56 +207,56 @@ Namespace Analysis
                             Next
                         End If
                     Next
-                    My.Forms.ReportForm.ReportGrid.Columns(col).Visible = True
+                    My.Forms.ReportForm.ResultsGrid.Columns(col).Visible = True
                     ' The summary cells in column 1 depend only on values fixed before this loop.
                     ' Each point pass writes them again with the same content.
                     If My.Forms.MainForm.OptionCheck.Checked = False Then
-                        My.Forms.ReportForm.ReportGrid(1, 0).Value = UiStrings.EmptyText
+                        My.Forms.ReportForm.ResultsGrid(1, 0).Value = UiStrings.EmptyText
                     Else
-                        My.Forms.ReportForm.ReportGrid(1, 0).Value = UiStrings.OptionOnText
+                        My.Forms.ReportForm.ResultsGrid(1, 0).Value = UiStrings.OptionOnText
                     End If
 
-                    If My.Forms.MainForm.ModeBox.Text = 1 Then My.Forms.ReportForm.ReportGrid(1, 1).Value = UiStrings.ModeText1
-                    If My.Forms.MainForm.ModeBox.Text = 2 Then My.Forms.ReportForm.ReportGrid(1, 1).Value = UiStrings.ModeText2
-                    If My.Forms.MainForm.ModeBox.Text = 3 Then My.Forms.ReportForm.ReportGrid(1, 1).Value = UiStrings.ModeText3
-                    If My.Forms.MainForm.ModeBox.Text = 4 Then My.Forms.ReportForm.ReportGrid(1, 1).Value = UiStrings.ModeText4
-                    My.Forms.ReportForm.ReportGrid(1, 2).Value = 1
+                    If My.Forms.MainForm.ModeBox.Text = 1 Then My.Forms.ReportForm.ResultsGrid(1, 1).Value = UiStrings.ModeText1
+                    If My.Forms.MainForm.ModeBox.Text = 2 Then My.Forms.ReportForm.ResultsGrid(1, 1).Value = UiStrings.ModeText2
+                    If My.Forms.MainForm.ModeBox.Text = 3 Then My.Forms.ReportForm.ResultsGrid(1, 1).Value = UiStrings.ModeText3
+                    If My.Forms.MainForm.ModeBox.Text = 4 Then My.Forms.ReportForm.ResultsGrid(1, 1).Value = UiStrings.ModeText4
+                    My.Forms.ReportForm.ResultsGrid(1, 2).Value = 1
 
                     If My.Forms.MainForm.ModeBox.Text = 1 Then
-                        My.Forms.ReportForm.ReportGrid(1, 4).Value = B
+                        My.Forms.ReportForm.ResultsGrid(1, 4).Value = B
                     End If
                     If My.Forms.MainForm.ModeBox.Text <> 1 Then
-                        My.Forms.ReportForm.ReportGrid(1, 4).Value = B
-                        My.Forms.ReportForm.ReportGrid(1, 5).Value = Format(v, UiStrings.NumberFormat)
+                        My.Forms.ReportForm.ResultsGrid(1, 4).Value = B
+                        My.Forms.ReportForm.ResultsGrid(1, 5).Value = Format(v, UiStrings.NumberFormat)
 
                         If B > v Then
-                            My.Forms.ReportForm.ReportGrid(1, 4).Style.BackColor = Color.Red
-                            My.Forms.ReportForm.ReportGrid(1, 4).ToolTipText = UiStrings.OverRatedTip
+                            My.Forms.ReportForm.ResultsGrid(1, 4).Style.BackColor = Color.Red
+                            My.Forms.ReportForm.ResultsGrid(1, 4).ToolTipText = UiStrings.OverRatedTip
                         End If
 
                         ' With v = 100, the limit row shows 105 and the upper limit 110.25, which
                         ' is C × 1.05. Mode 3 replaces the upper limit with C × 1.1 = 115.5.
-                        My.Forms.ReportForm.ReportGrid(1, 6).Value = Format(C * 1.05, UiStrings.NumberFormat)
-                        My.Forms.ReportForm.ReportGrid(1, 7).Value = Format(C, UiStrings.NumberFormat)
-                        My.Forms.ReportForm.ReportGrid(1, 8).Value = Format(O, UiStrings.NumberFormat)
+                        My.Forms.ReportForm.ResultsGrid(1, 6).Value = Format(C * 1.05, UiStrings.NumberFormat)
+                        My.Forms.ReportForm.ResultsGrid(1, 7).Value = Format(C, UiStrings.NumberFormat)
+                        My.Forms.ReportForm.ResultsGrid(1, 8).Value = Format(O, UiStrings.NumberFormat)
                         ' The range runs from the smallest point to C, both as a percentage of v.
                         ' With O = 40 and v = 100 it runs from 40 to 105. The upper end is always
                         ' 105. If v is 0, the Double division gives NaN or infinity instead of
                         ' throwing.
-                        My.Forms.ReportForm.ReportGrid(1, 9).Value = Format(O / v * 100, UiStrings.PercentFormat) + UiStrings.RangeSeparator + Format(C / v * 100, UiStrings.PercentFormat) + UiStrings.PercentSuffix
+                        My.Forms.ReportForm.ResultsGrid(1, 9).Value = Format(O / v * 100, UiStrings.PercentFormat) + UiStrings.RangeSeparator + Format(C / v * 100, UiStrings.PercentFormat) + UiStrings.PercentSuffix
                     End If
 
-                    If My.Forms.MainForm.ModeBox.Text = 3 Then My.Forms.ReportForm.ReportGrid(1, 6).Value = Format(C * 1.1, UiStrings.NumberFormat)
-                    My.Forms.ReportForm.ReportGrid(col, 4 + M).Value = My.Forms.MainForm.PointGrid.Item(0, col - 1).Value
-                    My.Forms.ReportForm.ReportGrid(col, 5 + M).Value = UiStrings.TypePrefix & CaldeZo.Drag_Drop.C_PS
-                    My.Forms.ReportForm.ReportGrid(col, 7 + M).Value = UiStrings.EmptyText
-                    My.Forms.ReportForm.ReportGrid(col, 8 + M).Value = Format(My.Forms.MainForm.PointGrid.Item(5, col - 1).Value * X, UiStrings.NumberFormat)
-                    My.Forms.ReportForm.ReportGrid(col, 9 + M).Value = UiStrings.EmptyText
-                    My.Forms.ReportForm.ReportGrid(col, 9 + M).Style.Font = New Font(UiStrings.GridFontName, 7, FontStyle.Bold)
+                    If My.Forms.MainForm.ModeBox.Text = 3 Then My.Forms.ReportForm.ResultsGrid(1, 6).Value = Format(C * 1.1, UiStrings.NumberFormat)
+                    My.Forms.ReportForm.ResultsGrid(col, 4 + M).Value = My.Forms.MainForm.PointGrid.Item(0, col - 1).Value
+                    My.Forms.ReportForm.ResultsGrid(col, 5 + M).Value = UiStrings.TypePrefix & CaldeZo.Drag_Drop.C_PS
+                    My.Forms.ReportForm.ResultsGrid(col, 7 + M).Value = UiStrings.EmptyText
+                    My.Forms.ReportForm.ResultsGrid(col, 8 + M).Value = Format(My.Forms.MainForm.PointGrid.Item(5, col - 1).Value * X, UiStrings.NumberFormat)
+                    My.Forms.ReportForm.ResultsGrid(col, 9 + M).Value = UiStrings.EmptyText
+                    My.Forms.ReportForm.ResultsGrid(col, 9 + M).Style.Font = New Font(UiStrings.GridFontName, 7, FontStyle.Bold)
                     G = My.Forms.MainForm.PointGrid.Item(2, col - 1).Value
                     I = My.Forms.MainForm.PointGrid.Item(3, col - 1).Value
-                    My.Forms.ReportForm.ReportGrid(col, 10 + M).Value = G
-                    My.Forms.ReportForm.ReportGrid(col, 11 + M).Value = I
+                    My.Forms.ReportForm.ResultsGrid(col, 10 + M).Value = G
+                    My.Forms.ReportForm.ResultsGrid(col, 11 + M).Value = I
 
                     Call CompressorSolver.SubAuto(G, I, S(1))
 
@@ -270,9 +270,9 @@ Namespace Analysis
                     Call CompressorSolver.Capvotpx(G, I, J, S(1))
                     Call CompressorSolver.Zotpx(G, I, D, S(1))
 
-                    My.Forms.ReportForm.ReportGrid(col, 12 + M).Value = UiStrings.EmptyText
-                    My.Forms.ReportForm.ReportGrid(col, 13 + M).Value = My.Forms.MainForm.PointGrid.Item(4, col - 1).Value
-                    Q = My.Forms.ReportForm.ReportGrid(col, 13 + M).Value
+                    My.Forms.ReportForm.ResultsGrid(col, 12 + M).Value = UiStrings.EmptyText
+                    My.Forms.ReportForm.ResultsGrid(col, 13 + M).Value = My.Forms.MainForm.PointGrid.Item(4, col - 1).Value
+                    Q = My.Forms.ReportForm.ResultsGrid(col, 13 + M).Value
 
                     ' This is a fixed state for Dotpx. The E it returns divides the flow for row
                     ' 7+M, so this call must come before that row is written.
@@ -282,39 +282,39 @@ Namespace Analysis
                     Call CompressorSolver.SubAuto(Pa, F, S(1))
                     Call CompressorSolver.Dotpx(Pa, F, E, S(1))
 
-                    My.Forms.ReportForm.ReportGrid(col, 7 + M).Value = Format(My.Forms.MainForm.PointGrid.Item(5, col - 1).Value * X / E, UiStrings.NumberFormat)
-                    My.Forms.ReportForm.ReportGrid(col, 14 + M).Value = Format(H, UiStrings.PropertyFormat)
-                    My.Forms.ReportForm.ReportGrid(col, 15 + M).Value = Format(J, UiStrings.PropertyFormat)
-                    My.Forms.ReportForm.ReportGrid(col, 16 + M).Value = Format(D, UiStrings.FractionFormat)
-                    My.Forms.ReportForm.ReportGrid(col, 17 + M).Value = Format(My.Forms.MainForm.PointGrid.Item(6, col - 1).Value * X, UiStrings.PercentFormat)
-                    My.Forms.ReportForm.ReportGrid(col, 18 + M).Value = UiStrings.EmptyText
+                    My.Forms.ReportForm.ResultsGrid(col, 7 + M).Value = Format(My.Forms.MainForm.PointGrid.Item(5, col - 1).Value * X / E, UiStrings.NumberFormat)
+                    My.Forms.ReportForm.ResultsGrid(col, 14 + M).Value = Format(H, UiStrings.PropertyFormat)
+                    My.Forms.ReportForm.ResultsGrid(col, 15 + M).Value = Format(J, UiStrings.PropertyFormat)
+                    My.Forms.ReportForm.ResultsGrid(col, 16 + M).Value = Format(D, UiStrings.FractionFormat)
+                    My.Forms.ReportForm.ResultsGrid(col, 17 + M).Value = Format(My.Forms.MainForm.PointGrid.Item(6, col - 1).Value * X, UiStrings.PercentFormat)
+                    My.Forms.ReportForm.ResultsGrid(col, 18 + M).Value = UiStrings.EmptyText
 
                     N = My.Forms.MainForm.PointGrid.Item(7, col - 1).Value
                     P2 = My.Forms.MainForm.PointGrid.Item(8, col - 1).Value
 
-                    My.Forms.ReportForm.ReportGrid(col, 19 + M).Value = N
-                    My.Forms.ReportForm.ReportGrid(col, 20 + M).Value = P2
+                    My.Forms.ReportForm.ResultsGrid(col, 19 + M).Value = N
+                    My.Forms.ReportForm.ResultsGrid(col, 20 + M).Value = P2
                     Call CompressorSolver.SubAuto(N, P2, S(1))
 
                     Call CompressorSolver.Captotpx(N, P2, A, S(1))
                     Call CompressorSolver.Capvotpx(N, P2, AB, S(1))
                     Call CompressorSolver.Zotpx(N, P2, W, S(1))
 
-                    My.Forms.ReportForm.ReportGrid(col, 21 + M).Value = Format(A, UiStrings.PropertyFormat)
-                    My.Forms.ReportForm.ReportGrid(col, 22 + M).Value = Format(AB, UiStrings.PropertyFormat)
-                    My.Forms.ReportForm.ReportGrid(col, 23 + M).Value = Format(W, UiStrings.FractionFormat)
+                    My.Forms.ReportForm.ResultsGrid(col, 21 + M).Value = Format(A, UiStrings.PropertyFormat)
+                    My.Forms.ReportForm.ResultsGrid(col, 22 + M).Value = Format(AB, UiStrings.PropertyFormat)
+                    My.Forms.ReportForm.ResultsGrid(col, 23 + M).Value = Format(W, UiStrings.FractionFormat)
                     AL = My.Forms.MainForm.PointGrid.Item(12, col - 1).Value
-                    My.Forms.ReportForm.ReportGrid(col, 24 + M).Value = Format(AL, UiStrings.NumberFormat)
+                    My.Forms.ReportForm.ResultsGrid(col, 24 + M).Value = Format(AL, UiStrings.NumberFormat)
                     ' Corrected value = base (PointGrid column 12) + peak (column 1) × factor /
                     ' 10000. Example: base 50, peak 200, factor 25 give 50 + 0.5 = 50.5.
                     Y = CDbl(My.Forms.MainForm.PointGrid.Item(12, col - 1).Value) + CDbl(My.Forms.MainForm.PointGrid.Item(1, col - 1).Value) * CDbl(My.Forms.MainForm.FactorBox.Text) / 10000
 
-                    My.Forms.ReportForm.ReportGrid(col, 25 + M).Value = Format(Y, UiStrings.NumberFormat)
-                    My.Forms.ReportForm.ReportGrid(col, 26 + M).Value = My.Forms.MainForm.PointGrid.Item(1, col - 1).Value
-                    My.Forms.ReportForm.ReportGrid(col, 27 + M).Value = My.Forms.MainForm.PointGrid.Item(10, col - 1).Value
-                    My.Forms.ReportForm.ReportGrid(col, 28 + M).Value = My.Forms.MainForm.PointGrid.Item(11, col - 1).Value * 1
+                    My.Forms.ReportForm.ResultsGrid(col, 25 + M).Value = Format(Y, UiStrings.NumberFormat)
+                    My.Forms.ReportForm.ResultsGrid(col, 26 + M).Value = My.Forms.MainForm.PointGrid.Item(1, col - 1).Value
+                    My.Forms.ReportForm.ResultsGrid(col, 27 + M).Value = My.Forms.MainForm.PointGrid.Item(10, col - 1).Value
+                    My.Forms.ReportForm.ResultsGrid(col, 28 + M).Value = My.Forms.MainForm.PointGrid.Item(11, col - 1).Value * 1
                     For K = 1 To 21
-                        My.Forms.ReportForm.ReportGrid(col, 30 + K + M).Value = Format(S(K) * 100, UiStrings.FractionFormat)
+                        My.Forms.ReportForm.ResultsGrid(col, 30 + K + M).Value = Format(S(K) * 100, UiStrings.FractionFormat)
                     Next
 
                     Cf(1) = 1167.0521452767
@@ -346,15 +346,15 @@ Namespace Analysis
                     ' ends as the number with the first branch's tooltip. A negative result leaves
                     ' the blank set earlier in row 12+M.
                     If Pp3 >= 100 Then
-                        My.Forms.ReportForm.ReportGrid(col, 12 + M).Value = UiStrings.CondensateHighText
-                        My.Forms.ReportForm.ReportGrid(col, 12 + M).ToolTipText = Format(Pp3, UiStrings.PercentFormat) + UiStrings.PercentUnit
+                        My.Forms.ReportForm.ResultsGrid(col, 12 + M).Value = UiStrings.CondensateHighText
+                        My.Forms.ReportForm.ResultsGrid(col, 12 + M).ToolTipText = Format(Pp3, UiStrings.PercentFormat) + UiStrings.PercentUnit
                     End If
                     If Pp3 = 0 Then
-                        My.Forms.ReportForm.ReportGrid(col, 12 + M).Value = UiStrings.NoCondensateText
-                        My.Forms.ReportForm.ReportGrid(col, 12 + M).ToolTipText = Format(Pp3, UiStrings.PercentFormat)
+                        My.Forms.ReportForm.ResultsGrid(col, 12 + M).Value = UiStrings.NoCondensateText
+                        My.Forms.ReportForm.ResultsGrid(col, 12 + M).ToolTipText = Format(Pp3, UiStrings.PercentFormat)
                     End If
                     If Pp3 <= 100 And Pp3 > 0 Then
-                        My.Forms.ReportForm.ReportGrid(col, 12 + M).Value = Format(Pp3, UiStrings.PercentFormat)
+                        My.Forms.ReportForm.ResultsGrid(col, 12 + M).Value = Format(Pp3, UiStrings.PercentFormat)
                     End If
                 Next
 
@@ -363,19 +363,19 @@ Namespace Analysis
 ' here. The status text goes into row 6+M, that cell turns red and the column colour is cleared.
 ' For status 3 this replaces the text written earlier.
 nnn:
-                For idx As Integer = 0 To My.Forms.ReportForm.ReportGrid.Columns.Count - 1
-                    If My.Forms.ReportForm.ReportGrid.Columns(idx).DefaultCellStyle.BackColor = Color.Yellow Or My.Forms.ReportForm.ReportGrid.Columns(idx).DefaultCellStyle.BackColor = Color.Red Or My.Forms.ReportForm.ReportGrid.Columns(idx).DefaultCellStyle.BackColor = Color.Orange Then
-                        If My.Forms.ReportForm.ReportGrid.Columns(idx).DefaultCellStyle.BackColor = Color.Red Then My.Forms.ReportForm.ReportGrid(idx, 6 + M).Value = UiStrings.FaultText
-                        If My.Forms.ReportForm.ReportGrid.Columns(idx).DefaultCellStyle.BackColor = Color.Yellow Then My.Forms.ReportForm.ReportGrid(idx, 6 + M).Value = UiStrings.WarningText
-                        If My.Forms.ReportForm.ReportGrid.Columns(idx).DefaultCellStyle.BackColor = Color.Orange Then My.Forms.ReportForm.ReportGrid(idx, 6 + M).Value = UiStrings.ServiceText
-                        My.Forms.ReportForm.ReportGrid.Columns(idx).DefaultCellStyle.BackColor = Color.White
-                        My.Forms.ReportForm.ReportGrid(idx, 6 + M).Style.BackColor = Color.Red
+                For idx As Integer = 0 To My.Forms.ReportForm.ResultsGrid.Columns.Count - 1
+                    If My.Forms.ReportForm.ResultsGrid.Columns(idx).DefaultCellStyle.BackColor = Color.Yellow Or My.Forms.ReportForm.ResultsGrid.Columns(idx).DefaultCellStyle.BackColor = Color.Red Or My.Forms.ReportForm.ResultsGrid.Columns(idx).DefaultCellStyle.BackColor = Color.Orange Then
+                        If My.Forms.ReportForm.ResultsGrid.Columns(idx).DefaultCellStyle.BackColor = Color.Red Then My.Forms.ReportForm.ResultsGrid(idx, 6 + M).Value = UiStrings.FaultText
+                        If My.Forms.ReportForm.ResultsGrid.Columns(idx).DefaultCellStyle.BackColor = Color.Yellow Then My.Forms.ReportForm.ResultsGrid(idx, 6 + M).Value = UiStrings.WarningText
+                        If My.Forms.ReportForm.ResultsGrid.Columns(idx).DefaultCellStyle.BackColor = Color.Orange Then My.Forms.ReportForm.ResultsGrid(idx, 6 + M).Value = UiStrings.ServiceText
+                        My.Forms.ReportForm.ResultsGrid.Columns(idx).DefaultCellStyle.BackColor = Color.White
+                        My.Forms.ReportForm.ResultsGrid(idx, 6 + M).Style.BackColor = Color.Red
                         GoTo nnn
                     End If
                 Next
 
                 For row As Integer = 1 To My.Forms.MainForm.PointGrid.Rows.Count
-                    For K = 1 To My.Forms.MainForm.SettingsGrid(22, 1).Value + 1
+                    For K = 1 To My.Forms.MainForm.DataGridView3(22, 1).Value + 1
                         If My.Forms.MainForm.ProjectTree.Nodes(UiStrings.PointsNodeKey).Nodes(CStr(K - 1)).Text = CStr(My.Forms.MainForm.PointGrid.Item(0, row - 1).Value) Then
                             isAlarm = My.Forms.MainForm.ComponentGrid.Item(13, K - 1).Value = 1 Or My.Forms.MainForm.ComponentGrid.Item(13, K - 1).Value = 7
                         End If

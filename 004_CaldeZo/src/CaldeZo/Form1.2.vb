@@ -311,19 +311,19 @@ Partial Public Class Form1
         If e.Button = MouseButtons.Right Then
             IP_CONTROL.Enabled = True
             Dim rowIndex As Integer
-            For rowIndex = 0 To CInt(Grid02(22, 1).Value)
+            For rowIndex = 0 To CInt(DataGridView3(22, 1).Value)
                 If TrendGrid(11, rowIndex).Value = AppText.UiStrings.IpSectionKey() Then
                     IP_CONTROL.Enabled = False
                 End If
             Next
             DP_CONTROL.Enabled = True
-            For rowIndex = 0 To CInt(Grid02(22, 1).Value)
+            For rowIndex = 0 To CInt(DataGridView3(22, 1).Value)
                 If TrendGrid(11, rowIndex).Value = AppText.UiStrings.DpSectionKey() Then
                     DP_CONTROL.Enabled = False
                 End If
             Next
             FL_CONTROL.Enabled = True
-            For rowIndex = 0 To CInt(Grid02(22, 1).Value)
+            For rowIndex = 0 To CInt(DataGridView3(22, 1).Value)
                 If TrendGrid(11, rowIndex).Value = AppText.UiStrings.FlSectionKey() Then
                     FL_CONTROL.Enabled = False
                 End If
@@ -417,14 +417,14 @@ Partial Public Class Form1
     End Sub
 
     Private Sub MoveTabToFront(ByVal sender As Object, ByVal e As EventArgs)
-        Me.TabControl.SelectedIndex = 9
+        Me.Tab.SelectedIndex = 9
         TabControl3.TabPages.Remove(TabPage23)
         TabControl3.TabPages.Remove(TabPage25)
         TabControl3.TabPages.Insert(0, TabPage23)
     End Sub
 
     Private Sub SelectTabEleven(ByVal sender As Object, ByVal e As EventArgs)
-        Me.TabControl.SelectedIndex = 11
+        Me.Tab.SelectedIndex = 11
     End Sub
 
     Private Sub ToggleInputReadOnly(ByVal sender As Object, ByVal e As EventArgs)
@@ -499,7 +499,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ClickSecondaryAndDetailButton(ByVal sender As Object, ByVal e As EventArgs)
-        EmotorVfdToolStripMenuItem.PerformClick()
+        EmVariableSpeedMenuItem.PerformClick()
         If DetailButton.Visible Then
             DetailButton.PerformClick()
         End If

@@ -195,12 +195,12 @@ Partial Public Class Form1
     Private Sub ApplyTreeNodeTextToCells(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' New rows are turned off during the loop, so the new-row placeholder cannot be written to
         ' and turned into a real row. A null SelectedNode throws before the setting is restored.
-        TrendDataGridView19.AllowUserToAddRows = False
-        For Each cell As Object In TrendDataGridView19.SelectedCells
+        DataGridView19.AllowUserToAddRows = False
+        For Each cell As Object In DataGridView19.SelectedCells
             ' This sets the cell property named by UiStrings.Sm() through late binding.
             CallByName(cell, UiStrings.Sm(), CallType.Let, TreeView1.SelectedNode.Text)
         Next
-        TrendDataGridView19.AllowUserToAddRows = True
+        DataGridView19.AllowUserToAddRows = True
     End Sub
 
     Private Sub OnRefreshClick2(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -224,31 +224,31 @@ Partial Public Class Form1
     End Sub
 
     Private Sub CopyGridWithHeaders(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        TrendDataGridView19.AllowUserToAddRows = False
+        DataGridView19.AllowUserToAddRows = False
         ' Headers and the new-row placeholder are hidden only for the copy, so neither ends up on
         ' the clipboard. Both settings are restored after the Try, even when the copy fails.
-        TrendDataGridView19.ColumnHeadersVisible = False
+        DataGridView19.ColumnHeadersVisible = False
         Try
             ' With nothing selected, GetClipboardContent returns Nothing and SetDataObject throws.
             ' The Catch swallows this.
-            Clipboard.SetDataObject(TrendDataGridView19.GetClipboardContent())
+            Clipboard.SetDataObject(DataGridView19.GetClipboardContent())
         Catch ex As Exception
 
         End Try
-        TrendDataGridView19.ColumnHeadersVisible = True
-        TrendDataGridView19.AllowUserToAddRows = True
+        DataGridView19.ColumnHeadersVisible = True
+        DataGridView19.AllowUserToAddRows = True
     End Sub
 
     Private Sub CopyGridAndFillSelected(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            Clipboard.SetDataObject(TrendDataGridView19.GetClipboardContent())
+            Clipboard.SetDataObject(DataGridView19.GetClipboardContent())
         Catch ex As Exception
 
         End Try
 
         ' The copy must come first, or the clipboard would receive the overwritten values. The
         ' cells are overwritten even when the copy failed.
-        For Each cell As Object In TrendDataGridView19.SelectedCells
+        For Each cell As Object In DataGridView19.SelectedCells
             CallByName(cell, UiStrings.Sm(), CallType.Let, UiStrings.z())
         Next
     End Sub
@@ -332,13 +332,13 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ClearSelectedCellValues(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        For Each cell As Object In TrendDataGridView19.SelectedCells
+        For Each cell As Object In DataGridView19.SelectedCells
             CallByName(cell, UiStrings.Sm(), CallType.Let, UiStrings.z())
         Next
     End Sub
 
     Private Sub ClearGridRows2(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        TrendDataGridView19.Rows.Clear()
+        DataGridView19.Rows.Clear()
     End Sub
 
     Private Sub ShowAndPlotScatter(sender As Object, e As EventArgs)
@@ -356,7 +356,7 @@ Partial Public Class Form1
         My.Forms.Scatter.plot_scatter(0)
     End Sub
     Private Sub OnChartMouseMoveFu(sender As Object, e As MouseEventArgs)
-        If ShowCursorMenuItem.Checked = True Then
+        If SHOWCURSORToolStripMenuItem.Checked = True Then
             Dim pt As Point
 
             pt = New Point(e.X, e.Y)
@@ -434,8 +434,8 @@ Partial Public Class Form1
     Private Sub HideExtraColumns(sender As Object, e As EventArgs)
 
         ' Columns 0–8 always stay visible. With fewer than ten columns, the loop does nothing.
-        For j As Integer = 9 To TrendDataGridView19.Columns.Count - 1
-            TrendDataGridView19.Columns(j).Visible = False
+        For j As Integer = 9 To DataGridView19.Columns.Count - 1
+            DataGridView19.Columns(j).Visible = False
         Next
         ' The two menu items swap, so only the opposite action is offered.
         SHOWALLDATAToolStripMenuItem.Visible = True
@@ -446,8 +446,8 @@ Partial Public Class Form1
 
     Private Sub ShowExtraColumns(sender As Object, e As EventArgs)
 
-        For j As Integer = 9 To TrendDataGridView19.Columns.Count - 1
-            TrendDataGridView19.Columns(j).Visible = True
+        For j As Integer = 9 To DataGridView19.Columns.Count - 1
+            DataGridView19.Columns(j).Visible = True
         Next
         SHOWALLDATAToolStripMenuItem.Visible = False
         LOGDATAONLYToolStripMenuItem.Visible = True

@@ -283,7 +283,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub SyncCheckedState(ByVal sender As Object, ByVal e As EventArgs)
-        RestoreFlowCheckBox.Checked = RestoreFlowMenuItem.Checked
+        CheckBox25RestoreFlow.Checked = RESTOREFLOWToolStripMenuItem.Checked
     End Sub
     Private Sub RunExternalAction(ByVal sender As Object, ByVal e As EventArgs)
         Analysis.AppActions.Run()
@@ -433,7 +433,7 @@ Partial Public Class Form1
                 For column = 1 To 11
                     ' Looks at no more than 11 cells of Grid02's first row. valueCount is the
                     ' number of values before the end marker and stays 0 if no marker is found.
-                    If CStr(Grid02(column - 1, 0).Value) = AppText.UiStrings.ListEndMarker() Then
+                    If CStr(DataGridView3(column - 1, 0).Value) = AppText.UiStrings.ListEndMarker() Then
                         valueCount = column - 1
                         Exit For
                     End If
@@ -443,7 +443,7 @@ Partial Public Class Form1
                 Dim averageValue, correctionFactor As Double
                 Dim values(100) As Double
                 For i = 1 To valueCount
-                    values(i) = Grid02(i - 1, 0).Value
+                    values(i) = DataGridView3(i - 1, 0).Value
                     averageValue += values(i)
                 Next
                 ' With valueCount 0 this is 0/0, which gives NaN for Double rather than an

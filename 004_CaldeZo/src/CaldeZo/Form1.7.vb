@@ -19,7 +19,7 @@ Partial Public Class Form1
 
         If CompressorSolver.IsCalculationRunning Then
             AppActions.set_d = New DateTime(2000, 1, 1, 0, 0, 0)
-            TrendDataGridView19.Rows.Clear()
+            DataGridView19.Rows.Clear()
         End If
         If Drag_Drop.N_PS > 1 Then
             FormWorkflow.get_data_modbus_all()
@@ -91,7 +91,7 @@ Partial Public Class Form1
         Button42.Enabled = True
     End Sub
     Private Sub ClearRows()
-        TrendDataGridView19.Rows.Clear()
+        DataGridView19.Rows.Clear()
     End Sub
     Private Sub ShowTrendWindow()
 
@@ -166,7 +166,7 @@ Partial Public Class Form1
             StatusTextBox.Text = CStr(AppActions.set_d)
             TextBox324.Text = CStr(AppActions.set_d)
         End If
-        If TrendDataGridView19.Rows.Count = 1 Then
+        If DataGridView19.Rows.Count = 1 Then
             StatusTextBox.Text = CStr(AppActions.set_d.AddSeconds(_startOffset.TotalSeconds))
             TextBox324.Text = CStr(AppActions.set_d.AddSeconds(_startOffset.TotalSeconds))
         End If
@@ -331,7 +331,7 @@ Partial Public Class Form1
 
     Private Sub OnToolbarButtonClick(sender As Object, e As EventArgs)
         If ValueBox.Text <> "RECORDING" Or Drag_Drop.N_PS = 1 Then
-            ThermoDesignSectionMenuItem.PerformClick()
+            THERMODESIGNSECTIONToolStripMenuItem.PerformClick()
         End If
     End Sub
     Private Sub OnGridButtonClick(sender As Object, e As EventArgs)
@@ -347,7 +347,7 @@ Partial Public Class Form1
 
     Private Sub ResetTabsLayout()
 
-        TabControl.SelectedIndex = 7
+        Tab.SelectedIndex = 7
         TabControl2.SelectedIndex = 1
         ActionRunner.settimedata()
         ActionRunner.startdaequip()
@@ -384,19 +384,19 @@ Partial Public Class Form1
             CompressorSolver.ExportCount = 1
         End If
         FormWorkflow.SaveTrendData()
-        TabControl.SelectedIndex = 12
+        Tab.SelectedIndex = 12
         ComboPrUnit.SelectedIndex = 0
         ComboTUnit.SelectedIndex = 0
         ComboFLUnit.SelectedIndex = 0
         ComboBox37.SelectedIndex = 0
 
         If CheckBoxShowData.Checked Then
-            For i = 9 To TrendDataGridView19.Columns.Count - 1
-                TrendDataGridView19.Columns(i).Visible = True
+            For i = 9 To DataGridView19.Columns.Count - 1
+                DataGridView19.Columns(i).Visible = True
             Next
         Else
-            For i = 9 To TrendDataGridView19.Columns.Count - 1
-                TrendDataGridView19.Columns(i).Visible = False
+            For i = 9 To DataGridView19.Columns.Count - 1
+                DataGridView19.Columns(i).Visible = False
             Next
         End If
 
@@ -435,7 +435,7 @@ Partial Public Class Form1
         CompressorSolver.IsCalculationRunning = True
         ClearButton.Enabled = True
         TOOLitem_refresh_clear_all.Enabled = True
-        Me.TrendDataGridView19.Rows.Clear()
+        Me.DataGridView19.Rows.Clear()
 
         AppActions.set_d = New DateTime(2000, 1, 1, 0, 0, 0)
 
@@ -454,7 +454,7 @@ Partial Public Class Form1
         End If
         If CompressorSolver.PlotCount = 1 Then
             AppActions.set_d = New DateTime(2000, 1, 1, 0, 0, 0)
-            Me.TrendDataGridView19.Rows.Clear()
+            Me.DataGridView19.Rows.Clear()
 
             CompressorSolver.PlotCount = 0
         End If
@@ -511,7 +511,7 @@ Partial Public Class Form1
         If ModeCheckBox.Checked Then
             Form18.ModeComboBox.SelectedIndex = 1
         End If
-        If TabControl.SelectedIndex = 3 Then
+        If Tab.SelectedIndex = 3 Then
             Label37.Text = 0
             ModeRefresher.loadfieldfilter()
         End If

@@ -342,7 +342,7 @@ Partial Public Class Form1
         If SwitchThemeColorToolStripMenuItem.Checked Then
             My.Forms.SettingsForm.ThemeComboBox.SelectedIndex = 1
         End If
-        If TabControl.SelectedIndex = 3 Then
+        If Tab.SelectedIndex = 3 Then
             Label37.Text = 0
             Analysis.ModeRefresher.DrawChart()
         End If
@@ -496,7 +496,7 @@ Partial Public Class Form1
         Analysis.FormWorkflow.SaveTrendData()
     End Sub
     Private Sub SwitchToPanelEight(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        TabControl.SelectedIndex = 8
+        Tab.SelectedIndex = 8
     End Sub
     Private Sub OnPlaceholderEventD(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
@@ -508,10 +508,10 @@ Partial Public Class Form1
     End Sub
     Private Sub SwitchToPanelSeven(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        TabControl.SelectedIndex = 7
+        Tab.SelectedIndex = 7
     End Sub
     Private Sub SwitchToPanelNine(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        TabControl.SelectedIndex = 9
+        Tab.SelectedIndex = 9
     End Sub
 
     Private Sub OnPlaceholderEventF(ByVal sender As System.Object, ByVal e As System.EventArgs)

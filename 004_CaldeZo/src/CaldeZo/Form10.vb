@@ -2,7 +2,7 @@ Namespace CaldeZo
 Public Class Form10
 
     Private Sub Form10_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        If Form1.GetLabel141.Text = "" Then
+        If Form1.Label141.Text = "" Then
             Text = ""
         Else
             Text = ""
@@ -24,7 +24,7 @@ Public Class Form10
         Dim col As Integer = 0
         ' startRow is 1-based, so continuation pages skip the first 6 or 11 rows, set by the main
         ' window's grid cell (2,0).
-        If CStr(Form1.GetDataGridView2(2, 0).Value) = "" Then
+        If CStr(Form1.DataGridView2(2, 0).Value) = "" Then
             startRow = 7
         Else
             startRow = 12
@@ -47,9 +47,9 @@ Public Class Form10
         titleFormat.LineAlignment = StringAlignment.Near
         titleFormat.Trimming = StringTrimming.EllipsisCharacter
         e.Graphics.DrawString(line, New Font("", 10, FontStyle.Bold), Brushes.Black, e.MarginBounds.Left, 40)
-        line = "" & Form1.GetDataGridView2(1, 0).Value & "" & Form1.GetDataGridView2(0, 0).Value & ""
+        line = "" & Form1.DataGridView2(1, 0).Value & "" & Form1.DataGridView2(0, 0).Value & ""
         e.Graphics.DrawString(line, New Font("", 7, FontStyle.Regular), Brushes.Black, e.MarginBounds.Left, 60)
-        line = "" & Form1.GetComboBox38.Text & ""
+        line = "" & Form1.ComboBox38.Text & ""
         ' Footer y values are fixed positions in hundredths of an inch, not relative to
         ' MarginBounds.
         e.Graphics.DrawString(line, New Font("", 6, FontStyle.Regular), Brushes.Black, e.MarginBounds.Left, 1050)

@@ -19,39 +19,39 @@ Partial Public Class Form33
 
     Public Sub plot_scanonly(Optional lastscan As Integer = 0)
 
-        Me.Text = AppText.UiStrings.TitlePrefix & CInt(TXTCYCLE.Text) & AppText.UiStrings.TitleSeparator & CStr(Analysis.MyServices.Forms.E.DB.Item(1, 0).Value)
+        Me.Text = AppText.UiStrings.TitlePrefix & CInt(TXTCYCLE.Text) & AppText.UiStrings.TitleSeparator & CStr(Analysis.MyServices.Forms.E.DataGridView2.Item(1, 0).Value)
         ' The title is set before the empty check, so it updates even when no reading is shown.
         ' CInt needs TXTCYCLE to hold a whole number.
-        If Analysis.MyServices.Forms.E.NS.Rows.Count() = 1 Then Exit Sub
+        If Analysis.MyServices.Forms.E.DataGridView19.Rows.Count() = 1 Then Exit Sub
 
         LBLTOTALSHOTS.Visible = False
 
         ' The last grid row is never read (last index is Count - 2), so a grid with one row has no
         ' reading to show.
-        Dim i As Integer = Analysis.MyServices.Forms.E.NS.Rows.Count - 2
+        Dim i As Integer = Analysis.MyServices.Forms.E.DataGridView19.Rows.Count - 2
 
         ' A nonzero lastscan selects the final N_PS rows before that last row. For example, Count
         ' 10 and N_PS 3 gives rows 6 to 8. N_PS must not exceed Count - 1.
         If lastscan <> 0 Then
-            lastscan = Analysis.MyServices.Forms.E.NS.Rows.Count - Drag_Drop.N_PS - 1
+            lastscan = Analysis.MyServices.Forms.E.DataGridView19.Rows.Count - Drag_Drop.N_PS - 1
             i = lastscan + (Drag_Drop.N_PS - 1)
         End If
 
         ' Each pass overwrites the same boxes, so row i is what stays on screen.
         For j As Integer = lastscan To i
 
-            Me.TXTSCAN.Text = Analysis.MyServices.Forms.E.NS.Item(1, j).Value
+            Me.TXTSCAN.Text = Analysis.MyServices.Forms.E.DataGridView19.Item(1, j).Value
 
-            TXTDATE.Text = Analysis.MyServices.Forms.E.os.Text
+            TXTDATE.Text = Analysis.MyServices.Forms.E.statusTextBox.Text
 
             Dim sscale As String = AppText.UiStrings.BlankText
             Dim iscale As Integer
 
             ' Only indexes 0 to 3 set a divisor. For example, 7200 s in hours is 7200 / 3600 = 2.
-            If Analysis.MyServices.Forms.E.qm.SelectedIndex = 0 Then iscale = 1 : sscale = AppText.UiStrings.SecondsLabel
-            If Analysis.MyServices.Forms.E.qm.SelectedIndex = 1 Then iscale = 60 : sscale = AppText.UiStrings.MinutesLabel
-            If Analysis.MyServices.Forms.E.qm.SelectedIndex = 2 Then iscale = 60 * 60 : sscale = AppText.UiStrings.HoursLabel
-            If Analysis.MyServices.Forms.E.qm.SelectedIndex = 3 Then iscale = 60 * 60 * 24 : sscale = AppText.UiStrings.DaysLabel
+            If Analysis.MyServices.Forms.E.TimeUnitCombo.SelectedIndex = 0 Then iscale = 1 : sscale = AppText.UiStrings.SecondsLabel
+            If Analysis.MyServices.Forms.E.TimeUnitCombo.SelectedIndex = 1 Then iscale = 60 : sscale = AppText.UiStrings.MinutesLabel
+            If Analysis.MyServices.Forms.E.TimeUnitCombo.SelectedIndex = 2 Then iscale = 60 * 60 : sscale = AppText.UiStrings.HoursLabel
+            If Analysis.MyServices.Forms.E.TimeUnitCombo.SelectedIndex = 3 Then iscale = 60 * 60 * 24 : sscale = AppText.UiStrings.DaysLabel
 
             TXTTIME.Text = Format(CDbl(Me.TXTSCAN.Text) / iscale, AppText.UiStrings.DecimalFormat)
             TXTWITHLETTER.Text = sscale
@@ -64,16 +64,16 @@ Partial Public Class Form33
                 TXTCOMMENT.Text = date1.AddSeconds(scanSpan.TotalSeconds)
             End If
 
-            TXTGLYCOL.Text = Analysis.MyServices.Forms.E.NS.Item(22, j).Value
+            TXTGLYCOL.Text = Analysis.MyServices.Forms.E.DataGridView19.Item(22, j).Value
             TXTGLYCOL.ForeColor = Color.Blue
 
             TXTCYCLENO.Text = TXTCYCLE.Text
-            TXTLEVELEN.Text = Format(CDbl(Analysis.MyServices.Forms.E.NS.Item(7, j).Value), AppText.UiStrings.LevelFormat)
-            TXTTEMPEN.Text = Format(CDbl(Analysis.MyServices.Forms.E.NS.Item(2, j).Value), AppText.UiStrings.TemperatureFormat)
-            TXTPH1.Text = Format(CDbl(Analysis.MyServices.Forms.E.NS.Item(3, j).Value), AppText.UiStrings.DecimalFormat)
-            TXTTEM2.Text = Format(CDbl(Analysis.MyServices.Forms.E.NS.Item(4, j).Value), AppText.UiStrings.TemperatureFormat)
-            TXTTEM1.Text = Format(CDbl(Analysis.MyServices.Forms.E.NS.Item(5, j).Value), AppText.UiStrings.DecimalFormat)
-            TXTSENSOUT.Text = Format(CDbl(Analysis.MyServices.Forms.E.NS.Item(6, j).Value), AppText.UiStrings.SensorFormat)
+            TXTLEVELEN.Text = Format(CDbl(Analysis.MyServices.Forms.E.DataGridView19.Item(7, j).Value), AppText.UiStrings.LevelFormat)
+            TXTTEMPEN.Text = Format(CDbl(Analysis.MyServices.Forms.E.DataGridView19.Item(2, j).Value), AppText.UiStrings.TemperatureFormat)
+            TXTPH1.Text = Format(CDbl(Analysis.MyServices.Forms.E.DataGridView19.Item(3, j).Value), AppText.UiStrings.DecimalFormat)
+            TXTTEM2.Text = Format(CDbl(Analysis.MyServices.Forms.E.DataGridView19.Item(4, j).Value), AppText.UiStrings.TemperatureFormat)
+            TXTTEM1.Text = Format(CDbl(Analysis.MyServices.Forms.E.DataGridView19.Item(5, j).Value), AppText.UiStrings.DecimalFormat)
+            TXTSENSOUT.Text = Format(CDbl(Analysis.MyServices.Forms.E.DataGridView19.Item(6, j).Value), AppText.UiStrings.SensorFormat)
 
             ' nc, nb and na each need a selected item.
             TXTSHIFT.Text = Analysis.MyServices.Forms.E.nc.SelectedItem.ToString

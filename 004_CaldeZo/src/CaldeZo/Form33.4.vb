@@ -7,17 +7,17 @@ Namespace CaldeZo
             lastscan = 0
 
             _inputNames(0) = AppText.UiStrings.InputName0
-            _inputNames(1) = Analysis.MyServices.Forms.MainForm.InputCombo1.SelectedItem.ToString
-            _inputNames(2) = Analysis.MyServices.Forms.MainForm.InputCombo1.SelectedItem.ToString
-            _inputNames(3) = Analysis.MyServices.Forms.MainForm.InputCombo3.SelectedItem.ToString
-            _inputNames(4) = Analysis.MyServices.Forms.MainForm.InputCombo3.SelectedItem.ToString
+            _inputNames(1) = Analysis.MyServices.Forms.MainForm.ComboBox10.SelectedItem.ToString
+            _inputNames(2) = Analysis.MyServices.Forms.MainForm.ComboBox10.SelectedItem.ToString
+            _inputNames(3) = Analysis.MyServices.Forms.MainForm.ComboBox9.SelectedItem.ToString
+            _inputNames(4) = Analysis.MyServices.Forms.MainForm.ComboBox9.SelectedItem.ToString
             _inputNames(5) = AppText.UiStrings.DefaultInputName
             _inputNames(6) = AppText.UiStrings.DefaultInputName
             _inputNames(7) = AppText.UiStrings.DefaultInputName
             _inputNames(8) = AppText.UiStrings.DefaultInputName
             _inputNames(9) = AppText.UiStrings.DefaultInputName
             _inputNames(10) = AppText.UiStrings.DefaultInputName
-            _inputNames(11) = Analysis.MyServices.Forms.MainForm.InputCombo11.SelectedItem.ToString
+            _inputNames(11) = Analysis.MyServices.Forms.MainForm.ComboBox8.SelectedItem.ToString
             _inputNames(12) = AppText.UiStrings.InputName12
             _inputNames(13) = AppText.UiStrings.DefaultInputName
             _inputNames(14) = AppText.UiStrings.EmptyText
@@ -100,9 +100,9 @@ Namespace CaldeZo
             Dim t_ratio As Integer
 
             'size of the plot series
-            Dim x_vals(Analysis.MyServices.Forms.MainForm.ScanGrid.Rows.Count) As Double
-            Dim y_vals(Analysis.MyServices.Forms.MainForm.ScanGrid.Rows.Count) As Double
-            Dim scan_vals(Analysis.MyServices.Forms.MainForm.ScanGrid.Rows.Count) As Double
+            Dim x_vals(Analysis.MyServices.Forms.MainForm.DataGridView19.Rows.Count) As Double
+            Dim y_vals(Analysis.MyServices.Forms.MainForm.DataGridView19.Rows.Count) As Double
+            Dim scan_vals(Analysis.MyServices.Forms.MainForm.DataGridView19.Rows.Count) As Double
 
             ' t_ratio divides the seconds in ScanGrid column 1. For example, 5400 s in minutes is
             ' 90. TimeUnitCombo must have an index from 0 to 3, otherwise t_ratio stays 0.
@@ -148,7 +148,7 @@ Namespace CaldeZo
                 If i = 0 Then
                     If Analysis.MyServices.Forms.MainForm.TrendCheck0.Checked = True Then
 
-                        plot_color = Analysis.MyServices.Forms.MainForm.ColorCombo0.SelectedValue
+                        plot_color = Analysis.MyServices.Forms.MainForm.comboxToutColor.SelectedValue
                         ' CDbl throws on text that is not numeric, which stops the whole plot.
                         pic_max = CDbl(Analysis.MyServices.Forms.MainForm.MaxText0.Text)
                         pic_min = CDbl(Analysis.MyServices.Forms.MainForm.MinText0.Text)
@@ -165,7 +165,7 @@ Namespace CaldeZo
                 If i = 1 Then
                     If Analysis.MyServices.Forms.MainForm.TrendCheck1.Checked = True Then
 
-                        plot_color = Analysis.MyServices.Forms.MainForm.ColorCombo1.SelectedValue
+                        plot_color = Analysis.MyServices.Forms.MainForm.ComboBox59.SelectedValue
                         pic_max = CDbl(Analysis.MyServices.Forms.MainForm.MaxText1.Text)
                         pic_min = CDbl(Analysis.MyServices.Forms.MainForm.MinText1.Text)
 
@@ -183,7 +183,7 @@ Namespace CaldeZo
                 If i = 2 Then
                     If Analysis.MyServices.Forms.MainForm.TrendCheck2.Checked = True Then
 
-                        plot_color = Analysis.MyServices.Forms.MainForm.ColorCombo2.SelectedValue
+                        plot_color = Analysis.MyServices.Forms.MainForm.ComboBox58.SelectedValue
                         pic_max = CDbl(Analysis.MyServices.Forms.MainForm.MaxText2.Text)
                         pic_min = CDbl(Analysis.MyServices.Forms.MainForm.MinText2.Text)
 
@@ -199,7 +199,7 @@ Namespace CaldeZo
                 If i = 3 Then
                     If Analysis.MyServices.Forms.MainForm.TrendCheck3.Checked = True Then
 
-                        plot_color = Analysis.MyServices.Forms.MainForm.ColorCombo3.SelectedValue
+                        plot_color = Analysis.MyServices.Forms.MainForm.ComboBox48.SelectedValue
                         pic_max = CDbl(Analysis.MyServices.Forms.MainForm.MaxText3.Text)
                         pic_min = CDbl(Analysis.MyServices.Forms.MainForm.MinText3.Text)
 
@@ -215,7 +215,7 @@ Namespace CaldeZo
                 If i = 4 Then
                     If Analysis.MyServices.Forms.MainForm.TrendCheck4.Checked = True Then
 
-                        plot_color = Analysis.MyServices.Forms.MainForm.ColorCombo4.SelectedValue
+                        plot_color = Analysis.MyServices.Forms.MainForm.ComboBox47.SelectedValue
                         pic_max = CDbl(Analysis.MyServices.Forms.MainForm.MaxText4.Text)
                         pic_min = CDbl(Analysis.MyServices.Forms.MainForm.MinText4.Text)
 
@@ -231,7 +231,7 @@ Namespace CaldeZo
                 If i = 5 Then
                     If Analysis.MyServices.Forms.MainForm.TrendCheck5.Checked = True Then
 
-                        plot_color = Analysis.MyServices.Forms.MainForm.ColorCombo5.SelectedValue
+                        plot_color = Analysis.MyServices.Forms.MainForm.ComboBox46.SelectedValue
 
                     Else
                         If TrendChart.Series.IsUniqueName(_labelNames(i)) = False Then
@@ -249,7 +249,7 @@ Namespace CaldeZo
                 If i = 6 Then
                     If Analysis.MyServices.Forms.MainForm.TrendCheck6.Checked = True Then
 
-                        plot_color = Analysis.MyServices.Forms.MainForm.ColorCombo6.SelectedValue
+                        plot_color = Analysis.MyServices.Forms.MainForm.ComboBox32.SelectedValue
 
                     Else
                         If TrendChart.Series.IsUniqueName(_labelNames(i)) = False Then
@@ -264,7 +264,7 @@ Namespace CaldeZo
                 If i = 7 Then
                     If Analysis.MyServices.Forms.MainForm.TrendCheck7.Checked = True Then
 
-                        plot_color = Analysis.MyServices.Forms.MainForm.ColorCombo7.SelectedValue
+                        plot_color = Analysis.MyServices.Forms.MainForm.itemComboBox.SelectedValue
 
                     Else
                         If TrendChart.Series.IsUniqueName(_labelNames(i)) = False Then
@@ -279,7 +279,7 @@ Namespace CaldeZo
                 If i = 8 Then
                     If Analysis.MyServices.Forms.MainForm.TrendCheck8.Checked = True Then
 
-                        plot_color = Analysis.MyServices.Forms.MainForm.ColorCombo8.SelectedValue
+                        plot_color = Analysis.MyServices.Forms.MainForm.ComboBox39.SelectedValue
 
                     Else
                         If TrendChart.Series.IsUniqueName(_labelNames(i)) = False Then
@@ -294,7 +294,7 @@ Namespace CaldeZo
                 If i = 9 Then
                     If Analysis.MyServices.Forms.MainForm.TrendCheck9.Checked = True Then
 
-                        plot_color = Analysis.MyServices.Forms.MainForm.ColorCombo9.SelectedValue
+                        plot_color = Analysis.MyServices.Forms.MainForm.ComboBox36.SelectedValue
 
                     Else
                         If TrendChart.Series.IsUniqueName(_labelNames(i)) = False Then
@@ -309,7 +309,7 @@ Namespace CaldeZo
                 If i = 10 Then
                     If Analysis.MyServices.Forms.MainForm.TrendCheck10.Checked = True Then
 
-                        plot_color = Analysis.MyServices.Forms.MainForm.ColorCombo10.SelectedValue
+                        plot_color = Analysis.MyServices.Forms.MainForm.ComboBox45.SelectedValue
 
                     Else
                         If TrendChart.Series.IsUniqueName(_labelNames(i)) = False Then
@@ -324,7 +324,7 @@ Namespace CaldeZo
                 If i = 11 Then
                     If Analysis.MyServices.Forms.MainForm.TrendCheck11.Checked = True Then
 
-                        plot_color = Analysis.MyServices.Forms.MainForm.ColorCombo11.SelectedValue
+                        plot_color = Analysis.MyServices.Forms.MainForm.ComboBox43.SelectedValue
                         pic_max = CDbl(Analysis.MyServices.Forms.MainForm.MaxText11.Text)
                         pic_min = CDbl(Analysis.MyServices.Forms.MainForm.MinText11.Text)
 
@@ -340,7 +340,7 @@ Namespace CaldeZo
                 If i = 12 Then
                     If Analysis.MyServices.Forms.MainForm.TrendCheck12.Checked = True Then
 
-                        plot_color = Analysis.MyServices.Forms.MainForm.ColorCombo12.SelectedValue
+                        plot_color = Analysis.MyServices.Forms.MainForm.ComboBox42.SelectedValue
                         pic_max = CDbl(Analysis.MyServices.Forms.MainForm.MaxText12.Text)
                         pic_min = CDbl(Analysis.MyServices.Forms.MainForm.MinText12.Text)
 
@@ -356,7 +356,7 @@ Namespace CaldeZo
                 If i = 13 Then
                     If Analysis.MyServices.Forms.MainForm.TrendCheck13.Checked = True Then
 
-                        plot_color = Analysis.MyServices.Forms.MainForm.ColorCombo13.SelectedValue
+                        plot_color = Analysis.MyServices.Forms.MainForm.ComboBox41.SelectedValue
                         pic_max = CDbl(Analysis.MyServices.Forms.MainForm.MaxText13.Text)
                         pic_min = CDbl(Analysis.MyServices.Forms.MainForm.MinText13.Text)
 
@@ -372,7 +372,7 @@ Namespace CaldeZo
                 If i = 14 Then
                     If Analysis.MyServices.Forms.MainForm.TrendCheck14.Checked = True Then
 
-                        plot_color = Analysis.MyServices.Forms.MainForm.ColorCombo14.SelectedValue
+                        plot_color = Analysis.MyServices.Forms.MainForm.ComboBox40.SelectedValue
                         pic_max = CDbl(Analysis.MyServices.Forms.MainForm.MaxText14.Text)
                         pic_min = CDbl(Analysis.MyServices.Forms.MainForm.MinText14.Text)
 
@@ -388,7 +388,7 @@ Namespace CaldeZo
                 If i = 15 Then
                     If Analysis.MyServices.Forms.MainForm.TrendCheck15.Checked = True Then
 
-                        plot_color = Analysis.MyServices.Forms.MainForm.ColorCombo15.SelectedValue
+                        plot_color = Analysis.MyServices.Forms.MainForm.ComboBox44.SelectedValue
                         pic_max = CDbl(Analysis.MyServices.Forms.MainForm.MaxText15.Text)
                         pic_min = CDbl(Analysis.MyServices.Forms.MainForm.MinText15.Text)
 
@@ -402,11 +402,11 @@ Namespace CaldeZo
                 End If
 
                 'delete all lines related to a different symbol
-                If _firstVisibleIndex <> CInt(SymbolTextBox.Text) Then
+                If _firstVisibleIndex <> CInt(NumericUpDown15.Text) Then
 
-                    ' A symbol change is recorded once and resets _sampleIndex to 1. SymbolTextBox
+                    ' A symbol change is recorded once and resets _sampleIndex to 1. NumericUpDown15
                     ' must hold integer text.
-                    _firstVisibleIndex = CInt(SymbolTextBox.Text) : _sampleIndex = 1
+                    _firstVisibleIndex = CInt(NumericUpDown15.Text) : _sampleIndex = 1
                     If TrendChart.Series.IsUniqueName(_labelNames(i)) = False Then
                         TrendChart.Series(_labelNames(i)).Points.Clear()
                     End If
@@ -421,12 +421,12 @@ Namespace CaldeZo
 
                 ' A grid with only one row ends the loop for all remaining trends, not only this
                 ' one, and nothing further is plotted.
-                If Analysis.MyServices.Forms.MainForm.ScanGrid.Rows.Count = 1 Then Exit For
+                If Analysis.MyServices.Forms.MainForm.DataGridView19.Rows.Count = 1 Then Exit For
                 'Range of valid index in a 0-based array
-                Dim upper As Integer = Analysis.MyServices.Forms.MainForm.ScanGrid.Rows.Count - 1
+                Dim upper As Integer = Analysis.MyServices.Forms.MainForm.DataGridView19.Rows.Count - 1
 
                 If lastscan <> 0 Then
-                    lastscan = Analysis.MyServices.Forms.MainForm.ScanGrid.Rows.Count - 3
+                    lastscan = Analysis.MyServices.Forms.MainForm.DataGridView19.Rows.Count - 3
                     'sets number of points to get into the graph
                     upper = lastscan + (Drag_Drop.N_PS - 1)
                 End If
@@ -439,8 +439,8 @@ Namespace CaldeZo
 
                     ' Only rows whose column 29 matches the selected symbol and whose column 22 is
                     ' not the excluded tag are used.
-                    If Analysis.MyServices.Forms.MainForm.ScanGrid.Item(29, r).Value <> CInt(SymbolTextBox.Text) Then Continue For
-                    If Analysis.MyServices.Forms.MainForm.ScanGrid.Item(22, r).Value = AppText.UiStrings.ExcludedRowTag Then Continue For
+                    If Analysis.MyServices.Forms.MainForm.DataGridView19.Item(29, r).Value <> CInt(NumericUpDown15.Text) Then Continue For
+                    If Analysis.MyServices.Forms.MainForm.DataGridView19.Item(22, r).Value = AppText.UiStrings.ExcludedRowTag Then Continue For
 
                     ' rows_cant is the last filled index. It stays at -1 when no row matches, and
                     ' then the tables below are empty.
@@ -451,7 +451,7 @@ Namespace CaldeZo
                     ' and 10. An empty cell leaves the value that was already in _primaryValues,
                     ' which may have been set for another symbol.
                     For j = 0 To Analysis.MyServices.Forms.MainForm.GasGrid.Rows.Count - 1
-                        If Analysis.MyServices.Forms.MainForm.ScanGrid.Item(29, r).Value = Analysis.MyServices.Forms.MainForm.GasGrid.Item(0, j).Value Then
+                        If Analysis.MyServices.Forms.MainForm.DataGridView19.Item(29, r).Value = Analysis.MyServices.Forms.MainForm.GasGrid.Item(0, j).Value Then
 
                             If Analysis.MyServices.Forms.MainForm.GasGrid.Item(7, j).Value <> AppText.UiStrings.EmptyText Then
                                 _primaryValues(5) = Analysis.MyServices.Forms.MainForm.GasGrid.Item(7, j).Value
@@ -478,9 +478,9 @@ Namespace CaldeZo
 
                     ' x is the elapsed time in the chosen unit, and y is read from the column
                     ' mapped for this trend.
-                    x_vals(rows_cant) = CDbl(Analysis.MyServices.Forms.MainForm.ScanGrid.Item(1, r).Value) / t_ratio
-                    y_vals(rows_cant) = Analysis.MyServices.Forms.MainForm.ScanGrid.Item(outScanCol(i), r).Value 'this column relates to the chosen trend in the form...
-                    scan_vals(rows_cant) = CInt(Analysis.MyServices.Forms.MainForm.ScanGrid.Item(0, r).Value)
+                    x_vals(rows_cant) = CDbl(Analysis.MyServices.Forms.MainForm.DataGridView19.Item(1, r).Value) / t_ratio
+                    y_vals(rows_cant) = Analysis.MyServices.Forms.MainForm.DataGridView19.Item(outScanCol(i), r).Value 'this column relates to the chosen trend in the form...
+                    scan_vals(rows_cant) = CInt(Analysis.MyServices.Forms.MainForm.DataGridView19.Item(0, r).Value)
 
 30:
                 Next r
@@ -544,7 +544,7 @@ Namespace CaldeZo
                 DT.Columns.Add(AppText.UiStrings.ValueColumnName)
                 'fill the datatable in (x,y) components to later sort it
                 If lastscan <> 0 Then
-                    lastscan = Analysis.MyServices.Forms.MainForm.ScanGrid.Rows.Count - 3
+                    lastscan = Analysis.MyServices.Forms.MainForm.DataGridView19.Rows.Count - 3
                     upper = lastscan + (Drag_Drop.N_PS - 1)
                 End If
 

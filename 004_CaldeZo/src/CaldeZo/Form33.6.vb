@@ -87,7 +87,7 @@ Partial Public Class Form33
     End Sub
 
     ''' <summary>
-    ''' Builds per-series tooltips for ResultChart1 indexes 0 to 15. _labelNames, _inputNames,
+    ''' Builds per-series tooltips for TrendChart indexes 0 to 15. _labelNames, _inputNames,
     ''' _notes and _indexValues must already hold at least 16 entries, or the writes below throw.
     ''' </summary>
     Private Sub UpdateTrendTooltips(sender As Object, e As MouseEventArgs)
@@ -96,9 +96,9 @@ Partial Public Class Form33
         Dim ValueX(20) As String
         Dim mouseClickPos As New System.Drawing.Point(e.X, e.Y)
 
-        ResultChart1.ChartAreas(0).CursorX.Interval = 0
-        ResultChart1.ChartAreas(0).CursorX.LineColor = Drawing.Color.Gold
-        ResultChart1.ChartAreas(0).CursorX.SetCursorPixelPosition(mouseClickPos, True)  'display the line at mouse pos
+        TrendChart.ChartAreas(0).CursorX.Interval = 0
+        TrendChart.ChartAreas(0).CursorX.LineColor = Drawing.Color.Gold
+        TrendChart.ChartAreas(0).CursorX.SetCursorPixelPosition(mouseClickPos, True)  'display the line at mouse pos
 
         ' Fixed +1/-1 values for series 5 to 10, shown in their tooltips as text.
         _indexValues(5) = 1
@@ -192,30 +192,30 @@ Partial Public Class Form33
         ' to 3 gives 1, 60, 3600 or 86400, so 2.5 at index 1 becomes 150. Any other index leaves
         ' TT0 at 0, and every hovered X becomes 0.
         Dim TT0 As Integer
-        If Form65.DateTimePicker10.SelectedIndex = 0 Then TT0 = 1
-        If Form65.DateTimePicker10.SelectedIndex = 1 Then TT0 = 60
-        If Form65.DateTimePicker10.SelectedIndex = 2 Then TT0 = 3600
-        If Form65.DateTimePicker10.SelectedIndex = 3 Then TT0 = 86400
+        If Form65.TimeUnitCombo.SelectedIndex = 0 Then TT0 = 1
+        If Form65.TimeUnitCombo.SelectedIndex = 1 Then TT0 = 60
+        If Form65.TimeUnitCombo.SelectedIndex = 2 Then TT0 = 3600
+        If Form65.TimeUnitCombo.SelectedIndex = 3 Then TT0 = 86400
 
         Dim ToolTip_jg As New System.Windows.Forms.ToolTip
         Try
-            Dim mouseCoords1 As HitTestResult = ResultChart1.HitTest(e.X, e.Y)
+            Dim mouseCoords1 As HitTestResult = TrendChart.HitTest(e.X, e.Y)
             If mouseCoords1.PointIndex > -1 Then
                 If mouseCoords1.ChartArea IsNot Nothing Then
                     For r As Integer = 0 To 15
                         ' Note tooltips are only set for indexes 5, 6, 7, 9 and 10.
-                        If Not ResultChart1.Series.IsUniqueName(_notes(r)) And r > 4 And r < 11 And r <> 8 Then ResultChart1.Series(_notes(r)).ToolTip = _notes(r) & AppText.UiStrings.NoteSeparator() & _inputNames(r)
-                        If Not ResultChart1.Series.IsUniqueName(_labelNames(r)) Then
+                        If Not TrendChart.Series.IsUniqueName(_notes(r)) And r > 4 And r < 11 And r <> 8 Then TrendChart.Series(_notes(r)).ToolTip = _notes(r) & AppText.UiStrings.NoteSeparator() & _inputNames(r)
+                        If Not TrendChart.Series.IsUniqueName(_labelNames(r)) Then
 
                             ' Series 5 to 10 show their fixed scale value. The other series look
                             ' up the hovered value in the grid.
                             If (r > 4 And r < 11) Then
                                 ' Replace turns the integer into text and removes only the first
                                 ' occurrence of ScaleFindText.
-                                ResultChart1.Series(_labelNames(r)).ToolTip = _labelNames(r) & AppText.UiStrings.LabelScalePrefix() & Replace(_indexValues(r), AppText.UiStrings.ScaleFindText(), AppText.UiStrings.BlankText(), 1) & AppText.UiStrings.LabelUnitSeparator() & _inputNames(r) & AppText.UiStrings.TimeUnitSeparator() & Form65.DateTimePicker10.SelectedItem.ToString
+                                TrendChart.Series(_labelNames(r)).ToolTip = _labelNames(r) & AppText.UiStrings.LabelScalePrefix() & Replace(_indexValues(r), AppText.UiStrings.ScaleFindText(), AppText.UiStrings.BlankText(), 1) & AppText.UiStrings.LabelUnitSeparator() & _inputNames(r) & AppText.UiStrings.TimeUnitSeparator() & Form65.TimeUnitCombo.SelectedItem.ToString
 
                                 'control cursor value on legend
-                                Dim mouseCoords53 As HitTestResult = ResultChart1.HitTest(e.X, e.Y)
+                                Dim mouseCoords53 As HitTestResult = TrendChart.HitTest(e.X, e.Y)
                                 Dim Name_True As String = Nothing
                                 Name_True = mouseCoords53.Series.Name
                                 ' When CheckBox66 is on, the legend list selects the hovered
@@ -227,7 +227,7 @@ Partial Public Class Form33
                                 End If
 
                             Else
-                                Dim mouseCoords52 As HitTestResult = ResultChart1.HitTest(e.X, e.Y)
+                                Dim mouseCoords52 As HitTestResult = TrendChart.HitTest(e.X, e.Y)
 
                                 Dim name_trend_hov As String = Nothing
                                 Dim ValueX1 As Double
@@ -240,17 +240,17 @@ Partial Public Class Form33
                                 Dim ValueY As Double
                                 ' Scans every row without stopping, so the last matching row wins.
                                 ' If no row matches, ValueY stays 0.
-                                For RowX As Integer = 0 To Form65.TrendGridView.Rows.Count - 1
+                                For RowX As Integer = 0 To Form65.DataGridView19.Rows.Count - 1
 
-                                    If CStr(Form65.TrendGridView.Item(29, RowX).Value) <> AppText.UiStrings.BlankText() Then
+                                    If CStr(Form65.DataGridView19.Item(29, RowX).Value) <> AppText.UiStrings.BlankText() Then
                                         ' Only rows whose column 29 equals the selected scatter
                                         ' index are considered.
-                                        If CDbl(CStr(Form65.TrendGridView.Item(29, RowX).Value)) = CInt(NumericUpDown15.Text) Then
+                                        If CDbl(CStr(Form65.DataGridView19.Item(29, RowX).Value)) = CInt(NumericUpDown15.Text) Then
                                             ' X values are compared after formatting both sides
                                             ' with ValueFormatC, so values equal at that precision
                                             ' count as a match.
-                                            If Format(CDbl(Form65.TrendGridView.Item(1, RowX).Value), AppText.UiStrings.ValueFormatC()) = Format(ValueX1, AppText.UiStrings.ValueFormatC()) Then
-                                                ValueY = CDbl(Form65.TrendGridView.Item(Column_Scale(r), RowX).Value)
+                                            If Format(CDbl(Form65.DataGridView19.Item(1, RowX).Value), AppText.UiStrings.ValueFormatC()) = Format(ValueX1, AppText.UiStrings.ValueFormatC()) Then
+                                                ValueY = CDbl(Form65.DataGridView19.Item(Column_Scale(r), RowX).Value)
                                                 ' Series 13 is multiplied by 100 before display, so
                                                 ' 0.25 shows as 25.
                                                 If r = 13 Then ValueY = ValueY * 100
@@ -259,7 +259,7 @@ Partial Public Class Form33
                                     End If
 
                                 Next
-                                ResultChart1.Series(_labelNames(r)).ToolTip = _labelNames(r) & AppText.UiStrings.ValuePrefix() & Format(ValueY, ValueX(r)) & AppText.UiStrings.ValueUnitSeparator() & _inputNames(r) & AppText.UiStrings.TimeUnitSeparator() & Form65.DateTimePicker10.SelectedItem.ToString
+                                TrendChart.Series(_labelNames(r)).ToolTip = _labelNames(r) & AppText.UiStrings.ValuePrefix() & Format(ValueY, ValueX(r)) & AppText.UiStrings.ValueUnitSeparator() & _inputNames(r) & AppText.UiStrings.TimeUnitSeparator() & Form65.TimeUnitCombo.SelectedItem.ToString
 
                                 'control cursor value on legend
                                 If CheckBox66.Checked = True Then
@@ -366,8 +366,8 @@ Partial Public Class Form33
     Private Sub PauseTrendAndDisable(sender As Object, e As EventArgs)
 
         Form65.pause_trend()
-        Button16.Enabled = False
-        Form65.PAuseToolStripMenuItem.Enabled = False
+        TSBT_PAUSE_SCAN.Enabled = False
+        Form65.pauseButton.Enabled = False
 
     End Sub
 
@@ -380,10 +380,10 @@ Partial Public Class Form33
 
             Case MsgBoxResult.Ok
                 Form65.STOP_trend()
-                ToolStripMenuItem7.Enabled = False
-                Button16.Enabled = False
-                Form65.PAuseToolStripMenuItem.Enabled = False
-                Form65.STOPToolStripMenuItem.Enabled = False
+                TSBT_STOP_SCAN.Enabled = False
+                TSBT_PAUSE_SCAN.Enabled = False
+                Form65.pauseButton.Enabled = False
+                Form65.RunButton.Enabled = False
                 ' Set only after the stop call and the control changes have run.
                 CompressorSolver.AutoSave = True
 
@@ -402,18 +402,18 @@ Partial Public Class Form33
 
         If CompressorSolver.PlotCount = 1 Then
             AppActions.Delta_Time = #1/1/2000#
-            Form65.TrendGridView.Rows.Clear()
+            Form65.DataGridView19.Rows.Clear()
             CompressorSolver.PlotCount = 0
         End If
         ' The connection is opened before start_trend, which runs after it.
         Form65.connectModbus()
         Form65.start_trend()
-        ToolStripMenuItem39.Enabled = False
-        Form65.ToolStripMenuItem40.Enabled = False
-        Button16.Enabled = True
-        ToolStripMenuItem7.Enabled = True
-        Form65.PAuseToolStripMenuItem.Enabled = True
-        Form65.STOPToolStripMenuItem.Enabled = True
+        ChartToolStripMenuItem.Enabled = False
+        Form65.ClearButton.Enabled = False
+        TSBT_PAUSE_SCAN.Enabled = True
+        TSBT_STOP_SCAN.Enabled = True
+        Form65.pauseButton.Enabled = True
+        Form65.RunButton.Enabled = True
 
     End Sub
 
