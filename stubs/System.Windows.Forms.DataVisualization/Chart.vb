@@ -52,8 +52,9 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
 
-        ''' <summary>What lies under the pixel (x, y) of the chart: the nearest point within reach
-        ''' of the mouse, else the plot or the area, else nothing.</summary>
+        ''' <summary>What lies under the pixel (x, y) of the chart: a point within reach of the
+        ''' mouse (of the series drawn last, the one on top, and there the nearest), else the plot or
+        ''' the area, else nothing.</summary>
         Public Function HitTest(ByVal x As Integer, ByVal y As Integer) As HitTestResult
             UpdateLayout()
             Dim result As New HitTestResult()
@@ -62,41 +63,53 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                 If Not area.AreaRect.Contains(pt) AndAlso Not area.PlotRect.Contains(pt) Then Continue For
                 result.ChartArea = area
                 If area.PlotRect.Contains(pt) Then result.ChartElementType = ChartElementType.PlottingArea
-                Dim best As Double = Double.MaxValue
-                For Each s As Series In Series
+                For k As Integer = Series.Count - 1 To 0 Step -1
+                    Dim s As Series = Series(k)
                     If AreaOf(s) IsNot area Then Continue For
-                    Dim reach As Double = Math.Max(4, s.MarkerSize / 2 + 2)
-                    Dim isLine As Boolean = IsLineType(s.ChartType)
-                    Dim previous As PointF, hasPrevious As Boolean
-                    For i As Integer = 0 To s.Points.Count - 1
-                        Dim p As PointF
-                        Dim d As Double = Double.MaxValue
-                        Dim index As Integer = i
-                        If s.ChartType = SeriesChartType.Column Then
-                            If ColumnRect(area, s, s.Points(i)).Contains(pt) Then d = 0
-                        ElseIf PixelOf(area, s, s.Points(i), p) Then
-                            d = Distance(pt, p)
-                            If d > reach Then d = Double.MaxValue
-                            If d = Double.MaxValue AndAlso isLine AndAlso hasPrevious AndAlso SegmentDistance(pt, previous, p) <= s.BorderWidth / 2 + 3 Then
-                                d = SegmentDistance(pt, previous, p)
-                                If Distance(pt, previous) < Distance(pt, p) Then index = i - 1
-                            End If
-                            previous = p
-                            hasPrevious = True
-                        Else
-                            hasPrevious = False
-                        End If
-                        If d < best Then
-                            best = d
-                            result.Series = s
-                            result.PointIndex = index
-                            result.ChartElementType = ChartElementType.DataPoint
-                        End If
-                    Next
+                    Dim index As Integer = NearestPoint(area, s, pt)
+                    If index >= 0 Then
+                        result.Series = s
+                        result.PointIndex = index
+                        result.ChartElementType = ChartElementType.DataPoint
+                        Return result
+                    End If
                 Next
                 Return result
             Next
             Return result
+        End Function
+
+        ''' <summary>The index of the series' point nearest to pt within reach (its column, its
+        ''' marker, or for a line the nearer end of a segment passing by), or -1.</summary>
+        Private Function NearestPoint(ByVal area As ChartArea, ByVal s As Series, ByVal pt As PointF) As Integer
+            Dim reach As Double = Math.Max(4, s.MarkerSize / 2 + 2)
+            Dim lineReach As Double = If(IsLineType(s.ChartType), s.BorderWidth / 2 + 3, -1)
+            Dim best As Double = Double.MaxValue, bestIndex As Integer = -1
+            Dim previous As PointF, hasPrevious As Boolean
+            For i As Integer = 0 To s.Points.Count - 1
+                Dim p As PointF
+                Dim d As Double = Double.MaxValue
+                Dim index As Integer = i
+                If s.ChartType = SeriesChartType.Column Then
+                    If ColumnRect(area, s, s.Points(i)).Contains(pt) Then d = 0
+                ElseIf PixelOf(area, s, s.Points(i), p) Then
+                    d = Distance(pt, p)
+                    If d > reach Then d = Double.MaxValue
+                    If d = Double.MaxValue AndAlso hasPrevious AndAlso SegmentDistance(pt, previous, p) <= lineReach Then
+                        d = SegmentDistance(pt, previous, p)
+                        If Distance(pt, previous) < Distance(pt, p) Then index = i - 1
+                    End If
+                    previous = p
+                    hasPrevious = True
+                Else
+                    hasPrevious = False
+                End If
+                If d < best Then
+                    best = d
+                    bestIndex = index
+                End If
+            Next
+            Return bestIndex
         End Function
 
         ''' <summary>Writes the chart as an image of its size.</summary>
@@ -251,13 +264,13 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                 axis.Used = False
                 axis.IsTime = False
             Next
+            Dim spacing As Double = ColumnSpacing(area)
             For Each s As Series In Series
                 If AreaOf(s) IsNot area Then Continue For
                 Dim xAxis As Axis = XAxisOf(area, s), yAxis As Axis = YAxisOf(area, s)
                 xAxis.Used = True
                 yAxis.Used = True
                 If s.XValueType = ChartValueType.Time Then xAxis.IsTime = True
-                Dim spacing As Double = ColumnSpacing(area)
                 For Each p As DataPoint In s.Points
                     If s.ChartType = SeriesChartType.Column Then
                         xAxis.Include(p.XValue - spacing / 2)
@@ -273,8 +286,10 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             area.AxisY.Resolve(Nothing)
             area.AxisX2.Resolve(area.AxisX)
             area.AxisY2.Resolve(area.AxisY)
+            ' Auto shows an axis that a series uses, and a primary axis whose secondary one is unused.
             For Each axis As Axis In area.Axes()
-                axis.Shown = axis.Enabled = AxisEnabled.True OrElse (axis.Enabled = AxisEnabled.Auto AndAlso (Not axis.IsSecondary OrElse axis.Used))
+                Dim partner As Axis = area.Axes()((Array.IndexOf(area.Axes(), axis) + 2) Mod 4)
+                axis.Shown = axis.Enabled = AxisEnabled.True OrElse (axis.Enabled = AxisEnabled.Auto AndAlso (axis.Used OrElse (Not axis.IsSecondary AndAlso Not partner.Used)))
             Next
         End Sub
 
@@ -286,6 +301,12 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             If area.AxisY2.Shown Then right += AxisRoom(g, area.AxisY2)
             If area.AxisX.Shown Then bottom += AxisRoom(g, area.AxisX)
             If area.AxisX2.Shown Then top += AxisRoom(g, area.AxisX2)
+            ' Room for half of the first and last labels of a horizontal axis.
+            For Each axis As Axis In {area.AxisX, area.AxisX2}
+                If Not axis.Shown Then Continue For
+                left = Math.Max(left, LabelWidth(g, axis) / 2 + 2)
+                right = Math.Max(right, LabelWidth(g, axis) / 2 + 2)
+            Next
             Return New RectangleF(a.X + left, a.Y + top, Math.Max(1, a.Width - left - right), Math.Max(1, a.Height - top - bottom))
         End Function
 

@@ -222,8 +222,8 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Else
                 lo = If(Double.IsNaN(_minimum), If(hasData, DataMin, 0), _minimum)
                 hi = If(Double.IsNaN(_maximum), If(hasData, DataMax, 1), _maximum)
-                If Double.IsNaN(_minimum) AndAlso IsStartedFromZero AndAlso lo > 0 Then lo = 0
-                If Double.IsNaN(_maximum) AndAlso IsStartedFromZero AndAlso hi < 0 Then hi = 0
+                If Double.IsNaN(_minimum) AndAlso IsStartedFromZero AndAlso Not IsTime AndAlso lo > 0 Then lo = 0
+                If Double.IsNaN(_maximum) AndAlso IsStartedFromZero AndAlso Not IsTime AndAlso hi < 0 Then hi = 0
                 If hi <= lo Then
                     If Double.IsNaN(_maximum) Then
                         hi = lo + If(lo = 0, 1, Math.Abs(lo) / 10)
@@ -231,7 +231,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                         lo = hi - If(hi = 0, 1, Math.Abs(hi) / 10)
                     End If
                 End If
-                stp = If(_interval > 0, _interval, NiceStep(hi - lo))
+                stp = If(_interval > 0, _interval, If(IsTime, TimeStep(hi - lo), NiceStep(hi - lo)))
                 If Double.IsNaN(_minimum) OrElse RoundValues Then lo = Math.Floor(lo / stp + 0.000000001) * stp
                 If Double.IsNaN(_maximum) OrElse RoundValues Then hi = Math.Ceiling(hi / stp - 0.000000001) * stp
                 If hi <= lo Then hi = lo + stp
@@ -257,6 +257,15 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Dim magnitude As Double = Math.Pow(10, Math.Floor(Math.Log10(raw)))
             Dim f As Double = raw / magnitude
             Return If(f <= 1, 1, If(f <= 2, 2, If(f <= 5, 5, 10))) * magnitude
+        End Function
+
+        ''' <summary>A step of whole seconds, minutes, hours or days (in days) that cuts a time
+        ''' range into at most 6 parts.</summary>
+        Friend Shared Function TimeStep(ByVal range As Double) As Double
+            For Each seconds As Double In {1, 2, 5, 10, 15, 30, 60, 120, 300, 600, 900, 1800, 3600, 7200, 10800, 21600, 43200, 86400}
+                If range * 86400 / seconds <= 6 Then Return seconds / 86400
+            Next
+            Return NiceStep(range)
         End Function
 
         ''' <summary>The values, in the axis' scaled units, at multiples of a step from the start of
