@@ -405,8 +405,11 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Dim baseValue As Double = Math.Max(yAxis.Unscale(yAxis.ViewMin), Math.Min(yAxis.Unscale(yAxis.ViewMax), 0))
             Dim y0 As Double = yAxis.ToPixel(baseValue), y1 As Double = yAxis.ToPixel(p.YValues(0))
             If Double.IsNaN(left) OrElse Double.IsNaN(y0) OrElse Double.IsNaN(y1) OrElse Double.IsInfinity(y1) Then Return RectangleF.Empty
+            ' GDI+ cannot draw at coordinates far outside the image.
+            Dim right As Double = Math.Min(100000.0, left + w)
+            left = Math.Max(-100000.0, left)
             y1 = Math.Max(-100000.0, Math.Min(100000.0, y1))
-            Return New RectangleF(CSng(left), CSng(Math.Min(y0, y1)), CSng(w), CSng(Math.Abs(y1 - y0)))
+            Return New RectangleF(CSng(left), CSng(Math.Min(y0, y1)), CSng(Math.Max(0, right - left)), CSng(Math.Abs(y1 - y0)))
         End Function
 
         Private Shared Function Distance(ByVal a As PointF, ByVal b As PointF) As Double
@@ -772,6 +775,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             End If
             Using textBrush As New SolidBrush(legend.ForeColor)
                 For Each row As LegendRow In LegendRows(legend, withSeries)
+                    If y + lineHeight > b.Bottom + 1 Then Exit For
                     Dim symbol As New RectangleF(b.X + 4, y + 2, 20, lineHeight - 4)
                     If row.Series IsNot Nothing Then
                         Dim color As Color = SeriesColor(row.Series)

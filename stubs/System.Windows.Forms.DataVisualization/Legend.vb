@@ -81,7 +81,14 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     ''' PrintPaint draws the chart into a rectangle of any Graphics.</summary>
     Public Class PrintingManager
         Private ReadOnly _chart As Chart
-        Public ReadOnly Property PrintDocument As New PrintDocument()
+        Private _document As PrintDocument
+
+        Public ReadOnly Property PrintDocument As PrintDocument
+            Get
+                If _document Is Nothing Then _document = New PrintDocument()
+                Return _document
+            End Get
+        End Property
 
         Friend Sub New(ByVal chart As Chart)
             _chart = chart
