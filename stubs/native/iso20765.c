@@ -8,26 +8,10 @@
    The polytropic path (h3pt, hpolt2_sd, revh3pt) follows T2/T1 = (P2/P1)^(R/(cp*eta)), with the
    polytropic head eta*cp*(T2 - T1). An ideal gas is one stable vapour phase wherever p, T and the
    composition are positive: stab_step1 answers vapour fraction 1 there (0 where the state cannot
-   be computed), advtpd phase 0 (no liquid), and Z = 1, dZ/dp = 0, Joule-Thomson 0 everywhere. */
-#include <math.h>
-#include "gas.h"
-
-#define T0 298.15
-#define P0 0.101325
-
-typedef struct { double x[NCOMP], r, cp; int ok; } mix;
-
-/* r and cp in kJ/(kg K). ok is 0 when the composition sums to 0. */
-static mix mixture(const double *xi)
-{
-    mix m;
-    m.ok = gas_fractions(xi, m.x) != 0.0;
-    m.r = m.ok ? RGAS / gas_molar_mass(m.x) : 0.0;
-    m.cp = gas_cp_r(m.x) * m.r;
-    return m;
-}
-
-static double enthalpy(const mix *m, double t) { return m->cp * (t - T0); }
+   be computed), advtpd phase 0 (no liquid), and Z = 1, dZ/dp = 0, Joule-Thomson 0 everywhere.
+   The mixture model and dotpx, zotpx, hotpx, capvotpx, captotpx sit in ideal_gas.h, shared with
+   MAIN_ENTRY (main_entry.c). */
+#include "ideal_gas.h"
 
 static double entropy(const mix *m, double p, double t)
 {
@@ -36,8 +20,6 @@ static double entropy(const mix *m, double p, double t)
         if (m->x[i] > 0.0) s -= m->r * m->x[i] * log(m->x[i]);
     return s;
 }
-
-static double gamma_(const mix *m) { return m->cp / (m->cp - m->r); }
 
 /* mol: molar mass in kg/kmol; xit: the composition's sum. */
 void molx(double *mol, double *xit, double *XI)
@@ -57,25 +39,6 @@ void advtpd(double *p, double *t, int *ph, double *XI) { *ph = 0; }
 
 void dzofpt(double *p, double *t, double *fdl, double *XI) { *fdl = 0.0; }
 
-void dotpx(double *p, double *t, double *dens, double *XI)
-{
-    mix m = mixture(XI);
-    *dens = *p * 1000.0 / (m.r * *t);
-}
-
-void zotpx(double *p, double *t, double *compr, double *XI)
-{
-    mix m = mixture(XI);
-    double rho = *p * 1000.0 / (m.r * *t);
-    *compr = *p * 1000.0 / (rho * m.r * *t);
-}
-
-void hotpx(double *p, double *t, double *entha, double *XI)
-{
-    mix m = mixture(XI);
-    *entha = enthalpy(&m, *t);
-}
-
 void sotpx(double *p, double *t, double *entro, double *XI)
 {
     mix m = mixture(XI);
@@ -94,20 +57,6 @@ void wotpx(double *p, double *t, double *sound, double *XI)
 {
     mix m = mixture(XI);
     *sound = sqrt(gamma_(&m) * m.r * 1000.0 * *t);
-}
-
-/* Isentropic volume exponent -(v/p)(dp/dv)s. */
-void capvotpx(double *p, double *t, double *isencoefv, double *XI)
-{
-    mix m = mixture(XI);
-    *isencoefv = gamma_(&m);
-}
-
-/* Isentropic temperature exponent 1/(1 - (p/T)(dT/dp)s), with (p/T)(dT/dp)s = R/cp. */
-void captotpx(double *p, double *t, double *isencoeft, double *XI)
-{
-    mix m = mixture(XI);
-    *isencoeft = 1.0 / (1.0 - m.r / m.cp);
 }
 
 /* (dT/dp)h = (T(dv/dT)p - v)/cp, which is 0 for pv = RT. */
