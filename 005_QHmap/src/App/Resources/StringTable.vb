@@ -22,11 +22,11 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function aI() As String
-            Return NameOf(aI)
+            Return "G"
         End Function
 
         Public Shared Function aJ() As String
-            Return NameOf(aJ)
+            Return "G"
         End Function
 
         Public Shared Function al() As String
@@ -78,7 +78,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function aX() As String
-            Return NameOf(aX)
+            Return "Microsoft Sans Serif"
         End Function
 
         Public Shared Function aZ() As String
@@ -126,11 +126,11 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function Blank() As String
-            Return NameOf(Blank)
+            Return ""
         End Function
 
         Public Shared Function BlankText() As String
-            Return NameOf(BlankText)
+            Return ""
         End Function
 
         Public Shared Function bM() As String
@@ -142,7 +142,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function BP() As String
-            Return NameOf(BP)
+            Return "0"
         End Function
 
         Public Shared Function Bq() As String
@@ -570,7 +570,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function CachedText442() As String
-            Return NameOf(CachedText442)
+            Return "*"
         End Function
 
         Public Shared Function CachedText445() As String
@@ -578,11 +578,11 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function CachedText446() As String
-            Return NameOf(CachedText446)
+            Return IO.Path.DirectorySeparatorChar
         End Function
 
         Public Shared Function CachedText447() As String
-            Return NameOf(CachedText447)
+            Return ".log"
         End Function
 
         Public Shared Function CachedText448() As String
@@ -606,7 +606,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function CachedText470() As String
-            Return NameOf(CachedText470)
+            Return "0.00"
         End Function
 
         Public Shared Function CachedText472() As String
@@ -630,7 +630,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function CachedText487() As String
-            Return NameOf(CachedText487)
+            Return "*" & CachedText447()
         End Function
 
         Public Shared Function CachedText488() As String
@@ -638,7 +638,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function CachedText489() As String
-            Return NameOf(CachedText489)
+            Return "yyyyMMdd"
         End Function
 
         Public Shared Function CachedText490() As String
@@ -702,11 +702,11 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function CachedText505() As String
-            Return NameOf(CachedText505)
+            Return ".dat"
         End Function
 
         Public Shared Function CachedText506() As String
-            Return NameOf(CachedText506)
+            Return ".lst"
         End Function
 
         Public Shared Function CachedText507() As String
@@ -714,7 +714,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function CachedText508() As String
-            Return NameOf(CachedText508)
+            Return ","
         End Function
 
         Public Shared Function CachedText509() As String
@@ -726,7 +726,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function CachedText519() As String
-            Return NameOf(CachedText519)
+            Return "Data Source=localhost;Initial Catalog=QHmap;Integrated Security=True"
         End Function
 
         Public Shared Function CachedText520() As String
@@ -738,7 +738,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function CachedText522() As String
-            Return NameOf(CachedText522)
+            Return IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "version.txt")
         End Function
 
         Public Shared Function CachedText523() As String
@@ -942,27 +942,27 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function CachedText573() As String
-            Return NameOf(CachedText573)
+            Return "G"
         End Function
 
         Public Shared Function CachedText574() As String
-            Return NameOf(CachedText574)
+            Return "G"
         End Function
 
         Public Shared Function CachedText575() As String
-            Return NameOf(CachedText575)
+            Return "G"
         End Function
 
         Public Shared Function CachedText576() As String
-            Return NameOf(CachedText576)
+            Return "G"
         End Function
 
         Public Shared Function CachedText577() As String
-            Return NameOf(CachedText577)
+            Return "G"
         End Function
 
         Public Shared Function CachedText578() As String
-            Return NameOf(CachedText578)
+            Return "G"
         End Function
 
         Public Shared Function CachedText579() As String
@@ -970,11 +970,11 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function CachedText580() As String
-            Return NameOf(CachedText580)
+            Return "G"
         End Function
 
         Public Shared Function CachedText581() As String
-            Return NameOf(CachedText581)
+            Return "G"
         End Function
 
         Public Shared Function CachedText582() As String
@@ -986,7 +986,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function CachedText584() As String
-            Return NameOf(CachedText584)
+            Return "G"
         End Function
 
         Public Shared Function CachedText585() As String
@@ -994,11 +994,11 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function CachedText586() As String
-            Return NameOf(CachedText586)
+            Return NameOf(CachedText586) & "|*" & CachedText587()
         End Function
 
         Public Shared Function CachedText587() As String
-            Return NameOf(CachedText587)
+            Return ".txt"
         End Function
 
         Public Shared Function CachedText588() As String
@@ -1026,7 +1026,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function CachedText594() As String
-            Return NameOf(CachedText594)
+            Return "HKEY_CURRENT_USER\Software\QHmap"
         End Function
 
         Public Shared Function CachedText595() As String
@@ -1034,7 +1034,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function CachedText596() As String
-            Return NameOf(CachedText596)
+            Return "Substring"
         End Function
 
         Public Shared Function CachedText597() As String
@@ -1066,39 +1066,39 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function CachedText604() As String
-            Return NameOf(CachedText604)
+            Return vbTab
         End Function
 
         Public Shared Function CachedText605() As String
-            Return NameOf(CachedText605)
+            Return "Value"
         End Function
 
         Public Shared Function CachedText606() As String
-            Return NameOf(CachedText606)
+            Return "1"
         End Function
 
         Public Shared Function CachedText607() As String
-            Return NameOf(CachedText607)
+            Return "2"
         End Function
 
         Public Shared Function CachedText608() As String
-            Return NameOf(CachedText608)
+            Return "3"
         End Function
 
         Public Shared Function CachedText609() As String
-            Return NameOf(CachedText609)
+            Return "7"
         End Function
 
         Public Shared Function CachedText610() As String
-            Return NameOf(CachedText610)
+            Return "8"
         End Function
 
         Public Shared Function CachedText611() As String
-            Return NameOf(CachedText611)
+            Return "9"
         End Function
 
         Public Shared Function CachedText612() As String
-            Return NameOf(CachedText612)
+            Return "10"
         End Function
 
         Public Shared Function CachedText613() As String
@@ -1110,7 +1110,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function CachedText615() As String
-            Return NameOf(CachedText615)
+            Return "http://localhost/QHmap/version.txt"
         End Function
 
         Public Shared Function CachedText616() As String
@@ -1122,7 +1122,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function CachedText618() As String
-            Return NameOf(CachedText618)
+            Return "http://localhost/QHmap/"
         End Function
 
         Public Shared Function CachedText619() As String
@@ -1146,7 +1146,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function CachedText624() As String
-            Return NameOf(CachedText624)
+            Return "Microsoft Sans Serif"
         End Function
 
         Public Shared Function CachedText625() As String
@@ -1154,15 +1154,15 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function CachedText626() As String
-            Return NameOf(CachedText626)
+            Return "G"
         End Function
 
         Public Shared Function CachedText627() As String
-            Return NameOf(CachedText627)
+            Return "G"
         End Function
 
         Public Shared Function CachedText628() As String
-            Return NameOf(CachedText628)
+            Return "G"
         End Function
 
         Public Shared Function CachedText629() As String
@@ -1206,7 +1206,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function CachedText639() As String
-            Return NameOf(CachedText639)
+            Return NameOf(CachedText639) & "|*" & CachedText447()
         End Function
 
         Public Shared Function CachedText640() As String
@@ -1350,7 +1350,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function CachedTextReplacement() As String
-            Return NameOf(CachedTextReplacement)
+            Return ""
         End Function
 
         Public Shared Function CancelButtonText() As String
@@ -1370,7 +1370,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function ChartFontName() As String
-            Return NameOf(ChartFontName)
+            Return "Microsoft Sans Serif"
         End Function
 
         Public Shared Function CheckBox1Name() As String
@@ -1382,7 +1382,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function CO() As String
-            Return NameOf(CO)
+            Return "G"
         End Function
 
         Public Shared Function ContourProgressBarName() As String
@@ -1394,7 +1394,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function CostSummaryFormat() As String
-            Return NameOf(CostSummaryFormat)
+            Return "G"
         End Function
 
         Public Shared Function cp() As String
@@ -1410,7 +1410,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function Cs() As String
-            Return NameOf(Cs)
+            Return "0.00"
         End Function
 
         Public Shared Function cX() As String
@@ -1438,7 +1438,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function DefaultAdjustValue() As String
-            Return NameOf(DefaultAdjustValue)
+            Return "1"
         End Function
 
         Public Shared Function DefaultFontName() As String
@@ -1446,11 +1446,11 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function DefaultText() As String
-            Return NameOf(DefaultText)
+            Return ""
         End Function
 
         Public Shared Function DemoMaskText() As String
-            Return NameOf(DemoMaskText)
+            Return "0"
         End Function
 
         Public Shared Function DF() As String
@@ -1470,7 +1470,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function DisclaimerFilePath() As String
-            Return NameOf(DisclaimerFilePath)
+            Return IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "disclaimer.txt")
         End Function
 
         Public Shared Function DisclaimerFontName() As String
@@ -1506,11 +1506,11 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function EfficiencyFormat() As String
-            Return NameOf(EfficiencyFormat)
+            Return "G"
         End Function
 
         Public Shared Function EmptyText() As String
-            Return NameOf(EmptyText)
+            Return ""
         End Function
 
         Public Shared Function F() As String
@@ -1518,7 +1518,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function FieldDelimiter() As String
-            Return NameOf(FieldDelimiter)
+            Return ","
         End Function
 
         Public Shared Function FirstActivationName() As String
@@ -1534,19 +1534,19 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function FlowCoefFormat() As String
-            Return NameOf(FlowCoefFormat)
+            Return "G"
         End Function
 
         Public Shared Function FrameSizeText4() As String
-            Return NameOf(FrameSizeText4)
+            Return "4"
         End Function
 
         Public Shared Function FrameSizeText5() As String
-            Return NameOf(FrameSizeText5)
+            Return "5"
         End Function
 
         Public Shared Function FrameSizeText6() As String
-            Return NameOf(FrameSizeText6)
+            Return "6"
         End Function
 
         Public Shared Function G() As String
@@ -1566,11 +1566,11 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString8() As String
-            Return NameOf(GetString8)
+            Return CachedText583() & "1"
         End Function
 
         Public Shared Function GetString9() As String
-            Return NameOf(GetString9)
+            Return CachedText583() & "2"
         End Function
 
         Public Shared Function GetString10() As String
@@ -1578,7 +1578,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString12() As String
-            Return NameOf(GetString12)
+            Return CachedText583() & "3"
         End Function
 
         Public Shared Function GetString14() As String
@@ -1586,7 +1586,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString17() As String
-            Return NameOf(GetString17)
+            Return CachedText583() & "5"
         End Function
 
         Public Shared Function GetString19() As String
@@ -1646,7 +1646,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString137() As String
-            Return NameOf(GetString137)
+            Return CachedText583() & "4"
         End Function
 
         Public Shared Function GetString138() As String
@@ -1670,7 +1670,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString156() As String
-            Return NameOf(GetString156)
+            Return CachedText583() & "13"
         End Function
 
         Public Shared Function GetString157() As String
@@ -1682,7 +1682,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString162() As String
-            Return NameOf(GetString162)
+            Return CachedText583() & "8"
         End Function
 
         Public Shared Function GetString163() As String
@@ -1690,11 +1690,11 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString165() As String
-            Return NameOf(GetString165)
+            Return CachedText583() & "12"
         End Function
 
         Public Shared Function GetString167() As String
-            Return NameOf(GetString167)
+            Return CachedText583() & "14"
         End Function
 
         Public Shared Function GetString168() As String
@@ -1702,15 +1702,15 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString172() As String
-            Return NameOf(GetString172)
+            Return CachedText583() & "7"
         End Function
 
         Public Shared Function GetString174() As String
-            Return NameOf(GetString174)
+            Return CachedText583() & "10"
         End Function
 
         Public Shared Function GetString176() As String
-            Return NameOf(GetString176)
+            Return CachedText583() & "11"
         End Function
 
         Public Shared Function GetString177() As String
@@ -1722,11 +1722,11 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString191() As String
-            Return NameOf(GetString191)
+            Return CachedText583() & "6"
         End Function
 
         Public Shared Function GetString197() As String
-            Return NameOf(GetString197)
+            Return CachedText583() & "9"
         End Function
 
         Public Shared Function GetString198() As String
@@ -1770,31 +1770,31 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString287() As String
-            Return NameOf(GetString287)
+            Return CachedText583() & "32"
         End Function
 
         Public Shared Function GetString291() As String
-            Return NameOf(GetString291)
+            Return CachedText583() & "23"
         End Function
 
         Public Shared Function GetString292() As String
-            Return NameOf(GetString292)
+            Return CachedText583() & "24"
         End Function
 
         Public Shared Function GetString293() As String
-            Return NameOf(GetString293)
+            Return CachedText583() & "25"
         End Function
 
         Public Shared Function GetString294() As String
-            Return NameOf(GetString294)
+            Return CachedText583() & "26"
         End Function
 
         Public Shared Function GetString295() As String
-            Return NameOf(GetString295)
+            Return CachedText583() & "27"
         End Function
 
         Public Shared Function GetString297() As String
-            Return NameOf(GetString297)
+            Return CachedText583() & "28"
         End Function
 
         Public Shared Function GetString309() As String
@@ -1802,43 +1802,43 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString316() As String
-            Return NameOf(GetString316)
+            Return CachedText583() & "31"
         End Function
 
         Public Shared Function GetString318() As String
-            Return NameOf(GetString318)
+            Return CachedText583() & "30"
         End Function
 
         Public Shared Function GetString321() As String
-            Return NameOf(GetString321)
+            Return CachedText583() & "21"
         End Function
 
         Public Shared Function GetString322() As String
-            Return NameOf(GetString322)
+            Return CachedText583() & "22"
         End Function
 
         Public Shared Function GetString327() As String
-            Return NameOf(GetString327)
+            Return CachedText583() & "15"
         End Function
 
         Public Shared Function GetString328() As String
-            Return NameOf(GetString328)
+            Return CachedText583() & "16"
         End Function
 
         Public Shared Function GetString329() As String
-            Return NameOf(GetString329)
+            Return CachedText583() & "17"
         End Function
 
         Public Shared Function GetString330() As String
-            Return NameOf(GetString330)
+            Return CachedText583() & "18"
         End Function
 
         Public Shared Function GetString331() As String
-            Return NameOf(GetString331)
+            Return CachedText583() & "19"
         End Function
 
         Public Shared Function GetString332() As String
-            Return NameOf(GetString332)
+            Return CachedText583() & "20"
         End Function
 
         Public Shared Function GetString805() As String
@@ -1854,23 +1854,23 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString901() As String
-            Return NameOf(GetString901)
+            Return "0.85,0.88,0.91,0.94,0.96,0.98,0.99,1,0.995"
         End Function
 
         Public Shared Function GetString903() As String
-            Return NameOf(GetString903)
+            Return "0.3,0.4,0.5,0.6,0.7,0.8,0.9,1,1.05"
         End Function
 
         Public Shared Function GetString905() As String
-            Return NameOf(GetString905)
+            Return "0.7,0.8,0.9,1,1.1,1.2,1.3"
         End Function
 
         Public Shared Function GetString907() As String
-            Return NameOf(GetString907)
+            Return "0.9,0.95,0.99,1,0.98,0.93,0.85"
         End Function
 
         Public Shared Function GetString909() As String
-            Return NameOf(GetString909)
+            Return "1.1,1.08,1.05,1,0.93,0.84,0.72"
         End Function
 
         Public Shared Function GetString912() As String
@@ -1878,51 +1878,51 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString974() As String
-            Return NameOf(GetString974)
+            Return "80"
         End Function
 
         Public Shared Function GetString1223() As String
-            Return NameOf(GetString1223)
+            Return CachedText583() & "50"
         End Function
 
         Public Shared Function GetString1255() As String
-            Return NameOf(GetString1255)
+            Return CachedText583() & "29"
         End Function
 
         Public Shared Function GetString1256() As String
-            Return NameOf(GetString1256)
+            Return CachedText583() & "33"
         End Function
 
         Public Shared Function GetString1257() As String
-            Return NameOf(GetString1257)
+            Return CachedText583() & "34"
         End Function
 
         Public Shared Function GetString1258() As String
-            Return NameOf(GetString1258)
+            Return CachedText583() & "35"
         End Function
 
         Public Shared Function GetString1259() As String
-            Return NameOf(GetString1259)
+            Return CachedText583() & "36"
         End Function
 
         Public Shared Function GetString1260() As String
-            Return NameOf(GetString1260)
+            Return CachedText583() & "37"
         End Function
 
         Public Shared Function GetString1261() As String
-            Return NameOf(GetString1261)
+            Return CachedText583() & "38"
         End Function
 
         Public Shared Function GetString1262() As String
-            Return NameOf(GetString1262)
+            Return CachedText583() & "39"
         End Function
 
         Public Shared Function GetString1263() As String
-            Return NameOf(GetString1263)
+            Return CachedText583() & "40"
         End Function
 
         Public Shared Function GetString1264() As String
-            Return NameOf(GetString1264)
+            Return CachedText583() & "41"
         End Function
 
         Public Shared Function GetString1265() As String
@@ -1954,35 +1954,35 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString1274() As String
-            Return NameOf(GetString1274)
+            Return CachedText583() & "47"
         End Function
 
         Public Shared Function GetString1279() As String
-            Return NameOf(GetString1279)
+            Return CachedText583() & "46"
         End Function
 
         Public Shared Function GetString1282() As String
-            Return NameOf(GetString1282)
+            Return CachedText583() & "45"
         End Function
 
         Public Shared Function GetString1286() As String
-            Return NameOf(GetString1286)
+            Return CachedText583() & "48"
         End Function
 
         Public Shared Function GetString1290() As String
-            Return NameOf(GetString1290)
+            Return CachedText583() & "49"
         End Function
 
         Public Shared Function GetString1298() As String
-            Return NameOf(GetString1298)
+            Return CachedText583() & "43"
         End Function
 
         Public Shared Function GetString1300() As String
-            Return NameOf(GetString1300)
+            Return CachedText583() & "42"
         End Function
 
         Public Shared Function GetString1301() As String
-            Return NameOf(GetString1301)
+            Return CachedText583() & "44"
         End Function
 
         Public Shared Function GetString1376() As String
@@ -2102,51 +2102,51 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString1588() As String
-            Return NameOf(GetString1588)
+            Return GetString907()
         End Function
 
         Public Shared Function GetString1589() As String
-            Return NameOf(GetString1589)
+            Return GetString901()
         End Function
 
         Public Shared Function GetString1590() As String
-            Return NameOf(GetString1590)
+            Return GetString909()
         End Function
 
         Public Shared Function GetString1591() As String
-            Return NameOf(GetString1591)
+            Return GetString905()
         End Function
 
         Public Shared Function GetString1592() As String
-            Return NameOf(GetString1592)
+            Return GetString901()
         End Function
 
         Public Shared Function GetString1593() As String
-            Return NameOf(GetString1593)
+            Return GetString907()
         End Function
 
         Public Shared Function GetString1594() As String
-            Return NameOf(GetString1594)
+            Return GetString909()
         End Function
 
         Public Shared Function GetString1595() As String
-            Return NameOf(GetString1595)
+            Return GetString905()
         End Function
 
         Public Shared Function GetString1596() As String
-            Return NameOf(GetString1596)
+            Return GetString901()
         End Function
 
         Public Shared Function GetString1597() As String
-            Return NameOf(GetString1597)
+            Return GetString907()
         End Function
 
         Public Shared Function GetString1598() As String
-            Return NameOf(GetString1598)
+            Return GetString909()
         End Function
 
         Public Shared Function GetString1599() As String
-            Return NameOf(GetString1599)
+            Return GetString905()
         End Function
 
         Public Shared Function GetString1600() As String
@@ -2558,7 +2558,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString1702() As String
-            Return NameOf(GetString1702)
+            Return "G"
         End Function
 
         Public Shared Function GetString1703() As String
@@ -2566,11 +2566,11 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString1704() As String
-            Return NameOf(GetString1704)
+            Return NameOf(GetString1704) & "|*.*"
         End Function
 
         Public Shared Function GetString1705() As String
-            Return NameOf(GetString1705)
+            Return "true"
         End Function
 
         Public Shared Function GetString1706() As String
@@ -2670,7 +2670,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString1730() As String
-            Return NameOf(GetString1730)
+            Return "G"
         End Function
 
         Public Shared Function GetString1731() As String
@@ -2810,7 +2810,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString1765() As String
-            Return NameOf(GetString1765)
+            Return "G"
         End Function
 
         Public Shared Function GetString1766() As String
@@ -2866,7 +2866,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString1779() As String
-            Return NameOf(GetString1779)
+            Return "/"
         End Function
 
         Public Shared Function GetString1782() As String
@@ -2902,31 +2902,31 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString1810() As String
-            Return NameOf(GetString1810)
+            Return GetString1833() & "70"
         End Function
 
         Public Shared Function GetString1811() As String
-            Return NameOf(GetString1811)
+            Return GetString1833() & "80"
         End Function
 
         Public Shared Function GetString1812() As String
-            Return NameOf(GetString1812)
+            Return GetString1833() & "90"
         End Function
 
         Public Shared Function GetString1813() As String
-            Return NameOf(GetString1813)
+            Return GetString1833() & "60"
         End Function
 
         Public Shared Function GetString1814() As String
-            Return NameOf(GetString1814)
+            Return GetString1833() & "50"
         End Function
 
         Public Shared Function GetString1815() As String
-            Return NameOf(GetString1815)
+            Return GetString1833() & "40"
         End Function
 
         Public Shared Function GetString1816() As String
-            Return NameOf(GetString1816)
+            Return GetString1833() & "30"
         End Function
 
         Public Shared Function GetString1817() As String
@@ -3082,11 +3082,11 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString1895() As String
-            Return NameOf(GetString1895)
+            Return CachedText583() & "65"
         End Function
 
         Public Shared Function GetString1896() As String
-            Return NameOf(GetString1896)
+            Return CachedText583() & "56"
         End Function
 
         Public Shared Function GetString1897() As String
@@ -3102,7 +3102,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString1900() As String
-            Return NameOf(GetString1900)
+            Return CachedText583() & "57"
         End Function
 
         Public Shared Function GetString1901() As String
@@ -3110,7 +3110,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString1902() As String
-            Return NameOf(GetString1902)
+            Return CachedText583() & "66"
         End Function
 
         Public Shared Function GetString1903() As String
@@ -3118,7 +3118,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString1904() As String
-            Return NameOf(GetString1904)
+            Return CachedText583() & "58"
         End Function
 
         Public Shared Function GetString1905() As String
@@ -3134,7 +3134,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString1908() As String
-            Return NameOf(GetString1908)
+            Return CachedText583() & "59"
         End Function
 
         Public Shared Function GetString1909() As String
@@ -3150,15 +3150,15 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString1912() As String
-            Return NameOf(GetString1912)
+            Return CachedText583() & "60"
         End Function
 
         Public Shared Function GetString1913() As String
-            Return NameOf(GetString1913)
+            Return CachedText583() & "67"
         End Function
 
         Public Shared Function GetString1914() As String
-            Return NameOf(GetString1914)
+            Return CachedText583() & "61"
         End Function
 
         Public Shared Function GetString1915() As String
@@ -3166,15 +3166,15 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString1916() As String
-            Return NameOf(GetString1916)
+            Return CachedText583() & "62"
         End Function
 
         Public Shared Function GetString1917() As String
-            Return NameOf(GetString1917)
+            Return CachedText583() & "68"
         End Function
 
         Public Shared Function GetString1918() As String
-            Return NameOf(GetString1918)
+            Return CachedText583() & "63"
         End Function
 
         Public Shared Function GetString1919() As String
@@ -3182,15 +3182,15 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString1920() As String
-            Return NameOf(GetString1920)
+            Return CachedText583() & "55"
         End Function
 
         Public Shared Function GetString1921() As String
-            Return NameOf(GetString1921)
+            Return CachedText583() & "69"
         End Function
 
         Public Shared Function GetString1922() As String
-            Return NameOf(GetString1922)
+            Return CachedText583() & "54"
         End Function
 
         Public Shared Function GetString1923() As String
@@ -3198,15 +3198,15 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString1924() As String
-            Return NameOf(GetString1924)
+            Return CachedText583() & "53"
         End Function
 
         Public Shared Function GetString1925() As String
-            Return NameOf(GetString1925)
+            Return CachedText583() & "70"
         End Function
 
         Public Shared Function GetString1926() As String
-            Return NameOf(GetString1926)
+            Return CachedText583() & "52"
         End Function
 
         Public Shared Function GetString1927() As String
@@ -3214,7 +3214,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString1928() As String
-            Return NameOf(GetString1928)
+            Return CachedText583() & "51"
         End Function
 
         Public Shared Function GetString1929() As String
@@ -3222,7 +3222,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString1930() As String
-            Return NameOf(GetString1930)
+            Return CachedText583() & "72"
         End Function
 
         Public Shared Function GetString1931() As String
@@ -3230,15 +3230,15 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString1932() As String
-            Return NameOf(GetString1932)
+            Return CachedText583() & "73"
         End Function
 
         Public Shared Function GetString1933() As String
-            Return NameOf(GetString1933)
+            Return CachedText583() & "64"
         End Function
 
         Public Shared Function GetString1934() As String
-            Return NameOf(GetString1934)
+            Return CachedText583() & "71"
         End Function
 
         Public Shared Function GetString1935() As String
@@ -3258,7 +3258,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString1939() As String
-            Return NameOf(GetString1939)
+            Return IO.Path.DirectorySeparatorChar & "materials.csv"
         End Function
 
         Public Shared Function GetString1940() As String
@@ -3286,7 +3286,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function HeadCoefFormat() As String
-            Return NameOf(HeadCoefFormat)
+            Return "G"
         End Function
 
         Public Shared Function i() As String
@@ -3309,8 +3309,16 @@ Namespace Global.App.Resources
             Return NameOf(Label2Name)
         End Function
 
+        Public Shared Function LicenseCheckValue() As String
+            Return NameOf(LicenseCheckValue)
+        End Function
+
+        Public Shared Function LicenseKeyFile() As String
+            Return NameOf(LicenseKeyFile)
+        End Function
+
         Public Shared Function LineBreakText() As String
-            Return NameOf(LineBreakText)
+            Return vbCrLf
         End Function
 
         Public Shared Function MalformedLinePrefix() As String
@@ -3322,7 +3330,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function MissingValueText() As String
-            Return NameOf(MissingValueText)
+            Return ""
         End Function
 
         Public Shared Function NotAvailableText() As String
@@ -3330,7 +3338,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function NumberFormat() As String
-            Return NameOf(NumberFormat)
+            Return "G"
         End Function
 
         Public Shared Function OkButtonText() As String
@@ -3338,7 +3346,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function p() As String
-            Return NameOf(p)
+            Return ""
         End Function
 
         Public Shared Function ProgressBar1Name() As String
@@ -3346,15 +3354,15 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function Q() As String
-            Return NameOf(Q)
+            Return ","
         End Function
 
         Public Shared Function RatioFormat() As String
-            Return NameOf(RatioFormat)
+            Return "G"
         End Function
 
         Public Shared Function ResultFormat() As String
-            Return NameOf(ResultFormat)
+            Return "G"
         End Function
 
         Public Shared Function RichTextBox1Name() As String
@@ -3362,11 +3370,11 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function RowSeparator() As String
-            Return NameOf(RowSeparator)
+            Return vbCrLf
         End Function
 
         Public Shared Function RowTerminator() As String
-            Return NameOf(RowTerminator)
+            Return vbCrLf
         End Function
 
         Public Shared Function SecondLabelText() As String
@@ -3386,23 +3394,23 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function UnityText() As String
-            Return NameOf(UnityText)
+            Return DefaultAdjustValue()
         End Function
 
         Public Shared Function UnsupportedDecimalSeparator() As String
-            Return NameOf(UnsupportedDecimalSeparator)
+            Return ","
         End Function
 
         Public Shared Function X() As String
-            Return NameOf(X)
+            Return vbLf
         End Function
 
         Public Shared Function XAxisFormat() As String
-            Return NameOf(XAxisFormat)
+            Return "G"
         End Function
 
         Public Shared Function YAxisFormat() As String
-            Return NameOf(YAxisFormat)
+            Return "G"
         End Function
 
     End Class
