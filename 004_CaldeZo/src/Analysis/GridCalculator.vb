@@ -868,11 +868,11 @@ Module GridCalculator
             Dim columnCount As Integer
             Dim rowCount As Integer
             Dim stringpath As String
-            Dim stringpath2 As String = My.Forms.E().DB.Item(5, 0).Value
+            Dim stringpath2 As String = My.Forms.E().DataGridView2.Item(5, 0).Value
             ' The fourth argument of Replace is the start position, not a count, so every
             ' occurrence of gZ() in the name is replaced.
             stringpath2 = Replace(stringpath2, UiStrings.gZ(), UiStrings.z(), 1)
-            stringpath = My.Forms.E().DB.Item(4, 0).Value & UiStrings.gz() & stringpath2 & UiStrings.ok()
+            stringpath = My.Forms.E().DataGridView2.Item(4, 0).Value & UiStrings.gz() & stringpath2 & UiStrings.ok()
             If System.IO.File.Exists(stringpath) = True Then
                 System.IO.File.Delete(stringpath)
             End If
@@ -918,9 +918,9 @@ Module GridCalculator
         Dim inig, inj As Integer
 
         If My.Forms.E().cy.Checked = False Then
-            stringpath = My.Forms.E().DB.Item(5, 0).Value
+            stringpath = My.Forms.E().DataGridView2.Item(5, 0).Value
             stringpath = Replace(stringpath, UiStrings.gZ(), UiStrings.z(), 1)
-            stringpath = My.Forms.E().DB.Item(4, 0).Value & UiStrings.gz() & stringpath & UiStrings.ok()
+            stringpath = My.Forms.E().DataGridView2.Item(4, 0).Value & UiStrings.gz() & stringpath & UiStrings.ok()
             If System.IO.File.Exists(stringpath) = True Then
                 My.Forms.E().Xw.Enabled = True
                 My.Forms.E().XX.Enabled = True

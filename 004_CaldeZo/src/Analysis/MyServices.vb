@@ -26,6 +26,30 @@ Namespace Analysis
                 End Get
             End Property
 
+            Friend Shared ReadOnly Property RowsWindow As CaldeZo.RowsWindow
+                Get
+                    Return My.Forms.RowsWindow
+                End Get
+            End Property
+
+            Friend Shared ReadOnly Property QueryWindow As CaldeZo.QueryWindow
+                Get
+                    Return My.Forms.QueryWindow
+                End Get
+            End Property
+
+            Friend Shared ReadOnly Property InfoWindow As CaldeZo.InfoWindow
+                Get
+                    Return My.Forms.InfoWindow
+                End Get
+            End Property
+
+            Friend Shared ReadOnly Property MonitorWindow As CaldeZo.MonitorWindow
+                Get
+                    Return My.Forms.MonitorWindow
+                End Get
+            End Property
+
         End Class
 
     End Class

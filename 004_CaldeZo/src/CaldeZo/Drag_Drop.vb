@@ -693,7 +693,7 @@ Public Module Drag_Drop
                         Form1.lblNP2.Text = Format(0, Dictionary.Language.Instance.LoadDictionary(6))
                     End If
 
-                    If Not (CDbl(Form1.Pi_nominal_target.Text) = 0) Or Form1.N_CONFIGURATION(13, Form1.TreeView_Scheme.SelectedNode.Name).Value = 2 Then
+                    If Not (CDbl(Form1.Pi_nominal_target.Text) = 0) Or Form1.N_CONFIGURATION(13, CInt(Form1.TreeView_Scheme.SelectedNode.Name)).Value = 2 Then
 
                         ' Example: column 5 = 12, Pi_nominal_target = 3 and delta_pi = 0.5 give
                         ' 8.5.

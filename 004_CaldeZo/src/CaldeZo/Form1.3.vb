@@ -523,12 +523,12 @@ Partial Public Class Form1
         CalculationModule.LoadHistoryRow()
     End Sub
     Private Sub ShowReportWithText(ByVal xa As Object, ByVal xb As System.EventArgs)
-        ReportForm.ReportTextBox.Text = ReportSourceTextBox.Text
-        ReportForm.Show()
+        Form7.RichTextBox1.Text = ReportSourceTextBox.Text
+        Form7.Show()
         ' Switching TopMost on and then off brings the report to the front without keeping it
         ' above other windows.
-        ReportForm.TopMost = True
-        ReportForm.TopMost = False
+        Form7.TopMost = True
+        Form7.TopMost = False
     End Sub
     Private Sub SyncModeWithLnCheck(ByVal xa As Object, ByVal xb As System.EventArgs)
         If ThirdLevelCheckBox.Checked = True Then CompressorSolver.PrecisionLevel = 3

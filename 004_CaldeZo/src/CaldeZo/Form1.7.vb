@@ -506,10 +506,10 @@ Partial Public Class Form1
 
     Private Sub OnModeChanged(sender As Object, e As EventArgs)
         If Not ModeCheckBox.Checked Then
-            Form18.ModeComboBox.SelectedIndex = 0
+            Form18.ThemeComboBox.SelectedIndex = 0
         End If
         If ModeCheckBox.Checked Then
-            Form18.ModeComboBox.SelectedIndex = 1
+            Form18.ThemeComboBox.SelectedIndex = 1
         End If
         If Tab.SelectedIndex = 3 Then
             Label37.Text = 0

@@ -19,7 +19,7 @@ Partial Class Form1
     Friend WithEvents AlarmEventGrid As DataGridView
     Friend WithEvents AlarmEventMenu As ToolStripMenuItem
     Friend WithEvents AlarmEventScaleMenu As ToolStripMenuItem
-    Friend WithEvents ams_inh As TextBox
+    Friend WithEvents ams_inh As ContextMenuStrip
     Friend WithEvents AudioAlertMenu As ToolStripMenuItem
     Friend WithEvents AutoDetectMenu As ToolStripMenuItem
     Friend WithEvents AutoRefreshCheckBox As CheckBox
@@ -100,7 +100,7 @@ Partial Class Form1
     Friend WithEvents ConfigureOptionsMenu As ToolStripMenuItem
     Friend WithEvents ConfirmCheckBox As CheckBox
     Friend WithEvents ConnectionStatusLabel As Label
-    Friend WithEvents ContextMenuStrip_HMI As TextBox
+    Friend WithEvents ContextMenuStrip_HMI As ContextMenuStrip
     Friend WithEvents ContinueButton As Button
     Friend WithEvents CopyFlagTextBox As TextBox
     Friend WithEvents COrdin As TextBox
@@ -516,6 +516,11 @@ Partial Class Form1
     ''' <summary>Called by FormWorkflow.CreateProject ("set initial project-component count");
     ''' nothing establishes which count it sets, so it does nothing (README: incomplete).</summary>
     Friend Sub initial_comp()
+    End Sub
+
+    ''' <summary>Thread target started while the update downloads (Form1.7.vb:728); nothing
+    ''' establishes what it shows, so it does nothing (README: incomplete).</summary>
+    Private Sub RunResultsWorkflow()
     End Sub
 
 End Class

@@ -401,7 +401,7 @@ Partial Public Class Form33
     Private Sub StartTrendMonitoring(sender As Object, e As EventArgs)
 
         If CompressorSolver.PlotCount = 1 Then
-            AppActions.Delta_Time = #1/1/2000#
+            AppActions.set_d = #1/1/2000#
             Form65.DataGridView19.Rows.Clear()
             CompressorSolver.PlotCount = 0
         End If

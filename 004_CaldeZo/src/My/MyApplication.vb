@@ -68,8 +68,7 @@ Namespace My
 End Namespace
 
 ''' <summary>
-''' The bare names under which the code reaches the forms (MainForm, Form65, NewProjectForm,
-''' ReportForm): each is the form the evidence names, through My.Forms.
+''' The bare names under which the code reaches the forms (MainForm, Form65, Form18, NewProjectForm): each is the form the evidence names, through My.Forms.
 ''' </summary>
 <Global.Microsoft.VisualBasic.HideModuleName()>
 Friend Module FormNames
@@ -83,6 +82,13 @@ Friend Module FormNames
     Friend ReadOnly Property Form65 As CaldeZo.Form1
         Get
             Return My.Forms.Form1
+        End Get
+    End Property
+
+    ''' <summary>Form18.ModeComboBox is the settings dialog's ThemeComboBox (job 5, Form1.7.vb:509).</summary>
+    Friend ReadOnly Property Form18 As CaldeZo.Form16
+        Get
+            Return My.Forms.Form16
         End Get
     End Property
 

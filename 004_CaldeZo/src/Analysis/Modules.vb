@@ -1,0 +1,233 @@
+' Modules (classes with shared members, so that no short member name captures a caller's loop
+' variable) that the code calls and that no part holds. Each carries the members its callers use.
+' Where the callers, names and comments establish what a member does it does that; where nothing
+' does, the member is left empty and the README lists it as incomplete.
+Imports System.Threading
+
+Namespace Analysis
+
+    ''' <summary>Recording clock of the live acquisition (Form1.7 start_trend, Form33).</summary>
+    Public NotInheritable Class AppActions
+        ''' <summary>Start time of the recording; 1 Jan 2000 means "not started" (Form1.7.vb:21, :45).</summary>
+        Public Shared set_d As Date = New DateTime(2000, 1, 1, 0, 0, 0)
+        ''' <summary>set_d as text, kept to restore it on a restart of the trend (Form1.7.vb:47-49).</summary>
+        Public Shared settime As String = ""
+        ''' <summary>Seconds since set_d, written by the trend tick (Form1.7.vb:164).</summary>
+        Public Shared elapsedSeconds As Double
+
+        ''' <summary>Reads one scan of the Modbus registers into the trend grid: the register map and
+        ''' the device protocol are not in the files (README: incomplete).</summary>
+        Public Shared Sub ReadScanData()
+        End Sub
+
+        ''' <summary>Called by Form1.RunExternalAction; nothing establishes what it runs (incomplete).</summary>
+        Public Shared Sub Run()
+        End Sub
+    End Class
+
+    ''' <summary>Commands of the menus; nothing in the files establishes what they run (incomplete).</summary>
+    Public NotInheritable Class ActionRunner
+        Public Shared Sub RunMainCommand()
+        End Sub
+        Public Shared Sub RunToolCommand()
+        End Sub
+        Public Shared Sub RunProcess()
+        End Sub
+        Public Shared Sub RunFollowUpCommand()
+        End Sub
+        Public Shared Sub RunFileCommand()
+        End Sub
+        Public Shared Sub ResetData()
+        End Sub
+        Public Shared Sub RefreshData()
+        End Sub
+        Public Shared Sub clear_database_offline()
+        End Sub
+        Public Shared Sub settimedata()
+        End Sub
+        Public Shared Sub startdaequip()
+        End Sub
+        Public Shared Sub stopdaequip()
+        End Sub
+
+        ''' <summary>Exit after ExitAndCleanUp deleted the temporary files (Form1.2.vb:614).</summary>
+        Public Shared Sub ExitAfterCleanup()
+            System.Windows.Forms.Application.Exit()
+        End Sub
+
+        ''' <summary>Exit that keeps the temporary files (Form1.2.vb, the other branch).</summary>
+        Public Shared Sub ExitKeepingFiles()
+            System.Windows.Forms.Application.Exit()
+        End Sub
+    End Class
+
+    ''' <summary>Calibration of the section data; the calibration itself is not in the files (incomplete).</summary>
+    Public NotInheritable Class Calibrator
+        Public Shared Sub LoadCalibration()
+        End Sub
+        Public Shared Sub RunCalibration()
+        End Sub
+        Public Shared Sub UNDO()
+        End Sub
+        Public Shared Sub UpdateCalibration()
+        End Sub
+        Public Shared Sub StopCalibration()
+        End Sub
+        Public Shared Sub Save_WSys_RPNT()
+        End Sub
+    End Class
+
+    ''' <summary>Scatter/trend data preparation (Form1.4, Form1.7); not in the files (incomplete).</summary>
+    Public NotInheritable Class Processor
+        Public Shared Sub A(ByVal mode As Integer)
+        End Sub
+        Public Shared Sub DEF(ByVal mode As Integer)
+        End Sub
+        Public Shared Sub UpdateScatter(ByVal mode As Integer)
+        End Sub
+        Public Shared Sub UpdateTrend(ByVal mode As Integer)
+        End Sub
+    End Class
+
+    ''' <summary>Redraw of the map chart for the current mode (Form1.vb:338 / Form1.7.vb:507, twins).</summary>
+    Public NotInheritable Class ModeRefresher
+        Public Shared Sub DrawChart()
+        End Sub
+        Public Shared Sub loadfieldfilter()
+            DrawChart()
+        End Sub
+    End Class
+
+    ''' <summary>Loads the selected scheme (Form1.vb:449, CalculationModule.vb:757); not in the files (incomplete).</summary>
+    Public NotInheritable Class SchemeLoader
+        Public Shared Sub LoadScheme()
+        End Sub
+        Public Shared Sub Variable_Checked()
+        End Sub
+    End Class
+
+    ''' <summary>Project tree registration (FormWorkflow.2.vb:23-25); not in the files (incomplete).</summary>
+    Public NotInheritable Class NodeBuilder
+        Public Shared Sub Process_TV_Location()
+        End Sub
+        Public Shared Sub Readback_Project_File_Update()
+        End Sub
+        Public Shared Sub Title_Registration()
+        End Sub
+    End Class
+
+    ''' <summary>Case value read by CalculationModule as the current case's name.</summary>
+    Public NotInheritable Class medie_rand
+        Public Shared VERZD As String = ""
+    End Class
+
+    ''' <summary>Images of the StopScan dialog: blank placeholders (the art is not in the files).</summary>
+    Public NotInheritable Class ImageResources
+        Public Shared Function Stop_Scan_icon1() As System.Drawing.Image
+            Return New System.Drawing.Bitmap(16, 16)
+        End Function
+        Public Shared Function Stop_Scan_icon2() As System.Drawing.Image
+            Return New System.Drawing.Bitmap(16, 16)
+        End Function
+    End Class
+
+    Partial Module FormWorkflow
+        ''' <summary>Flags that the section files are deleted on the next switch (Drag_Drop.vb:17, :169).</summary>
+        Public file_delete_when_switching As Integer
+
+        ' Members FormWorkflow's callers use and the files do not hold; nothing establishes what
+        ' they do (README: incomplete).
+        Public Sub Data_Aquisition_Process()
+        End Sub
+        Public Sub LoadDefaultSelection()
+        End Sub
+        Public Sub LoadInputData()
+        End Sub
+        Public Sub ResetCells()
+        End Sub
+        Public Sub SetCaseState(ByRef state As Integer)
+        End Sub
+        Public Sub SwitchSection(ByVal section As Integer)
+        End Sub
+        Public Sub UpdateCalculation()
+        End Sub
+        Public Sub UpdateCaseView()
+        End Sub
+        Public Sub UpdateDisplay()
+        End Sub
+        Public Sub UpdateSelectedCase()
+        End Sub
+        Public Sub chart_map()
+        End Sub
+        Public Sub get_data_modbus_all()
+        End Sub
+        Public Sub load_csv_modbus()
+        End Sub
+        Public Sub Auto_Save_On()
+        End Sub
+        Public Sub Start_Auto_Save()
+        End Sub
+        Public Sub Create_System_Data_File()
+        End Sub
+    End Module
+
+End Namespace
+
+Namespace CaldeZo
+
+    ''' <summary>Case tree upkeep (CaseTreeOperations, FormWorkflow); not in the files (incomplete).</summary>
+    Public NotInheritable Class Utilities_ProcessTV
+        ''' <summary>1 while a batch of case-tree changes runs (CaseTreeOperations.vb:70-73).</summary>
+        Public Shared CASE_TREE_MODIFICATION As Integer
+        Public Shared Sub Section_color_switch()
+        End Sub
+        Public Shared Sub Update_DGD()
+        End Sub
+        Public Shared Sub Update_DOP()
+        End Sub
+        Public Shared Sub show_console()
+        End Sub
+    End Class
+
+    ''' <summary>Copies a shipped document to a target folder (Form1.8.vb:163-172) before it is opened.</summary>
+    Public NotInheritable Class FileDeployer
+        Public Shared Sub Extract(ByVal source As String, ByVal targetPath As String, ByVal fileName As String, ByVal overwrite As Boolean)
+            System.IO.Directory.CreateDirectory(targetPath)
+            System.IO.File.Copy(source, System.IO.Path.Combine(targetPath, fileName), overwrite)
+        End Sub
+    End Class
+
+    Partial Module Drag_Drop
+        ' Called by lock_conf/unlock_conf when the stage count changes; building and clearing
+        ' the process sections is not in the files (README: incomplete).
+        Public Sub generate_process_section()
+        End Sub
+        Public Sub reset_process_section()
+        End Sub
+    End Module
+
+    ''' <summary>Reloads case n (Form1.7.vb:779); not in the files (incomplete).</summary>
+    Public NotInheritable Class CaseLoader
+        Public Shared Sub Reload(ByVal n As Integer)
+        End Sub
+    End Class
+
+    ''' <summary>Desktop layout after a configuration change (Drag_Drop.vb:268); not in the files (incomplete).</summary>
+    Public NotInheritable Class LayoutMode
+        Public Shared Sub SetDesktop()
+        End Sub
+    End Class
+
+    ''' <summary>
+    ''' Runs the historian analytics window on the thread Form1.OpenHistorianAnalytics starts. The
+    ''' window is built once for the suite in 005; 004 does not reference it yet (README).
+    ''' </summary>
+    Public Class ColorPropertyCache
+        Public Shared ThreadStart2 As ThreadStart
+        Public Shared ReadOnly Property Instance As New ColorPropertyCache()
+
+        Public Sub RunAnalyticsWorkflow()
+        End Sub
+    End Class
+
+End Namespace
