@@ -41,15 +41,43 @@ Partial Public Class Form1
         HostTabs(TabPage32, TabControl6)
         TabControl4.TabPages.AddRange({TabPage21, TabPage27, TabPage28, TabPage29})
         HostTabs(TabPage36, TabControl4)
+        DefinitionTabs.TabPages.AddRange({DefinitionPage})
         ' Each page holds its partial's controls in a scrolling flow.
         PutOnPage(TabPage0, Label54, TextBox35, Label55, Label56, TextBox36, Label59, TextBox37, Label60, TextBox38,
             Label16, Label13, TextBox32, Label51, TextBox34, Label1, TextBox33, GroupBox6, Label2, Label3, TextBox8,
             GroupBox16, DataGridView3, ComboBox1, Label26, Label94, Label38, TextBox9, GroupBox2, Label50, Label49,
-            Label48, Label47, Label46, Label45, Label44, Label43, Label42, Label41, Label40, Label39)
+            Label48, Label47, Label46, Label45, Label44, Label43, Label42, Label41, Label40, Label39, AlarmEventGrid,
+            CalibrationLabel, CalibrationPanel, CaseStatusTextBox, CloseLabel, CopyFlagTextBox,
+            DefinitionSectionCombo, DefinitionTabs, DeleteProjectLabel, DeviationGrid, EntryGrid, GroupDataGrid,
+            GroupUnitsGrid, InputSetupGrid, LinkCrosshairsCheck, ModeIndicatorBox, NewProjectLabel, NumberLabel,
+            PageCountBox, PreliminaryCheck, PreliminaryMenuA, PreliminaryMenuB, PreliminaryMenuC, ProjectNameLabel,
+            ProjectTypeBox, ReadingGrid, SaveProjectLabel, SectionBox, SectionNavigator, SelectedPointBox,
+            SessionLabel, StatusPanel, ViewModeBox)
         PutOnPage(TabPage1, TextBox60, Label22, Label20, GroupBox1, Label74, TextBox5, Label73, TextBox40, Label61,
             TextBox43, Label83, Label82, TextBox45, Label87, GroupBox8, GroupBox13, ComboBox4, TextBox46, Label123,
             TextBox47, Label122, Label121, GroupBox14, ComboBox29, GroupBox15, Label69, Label93, Label95,
-            ShapeContainer, ShapeContainer43, ShapeContainer53)
+            ShapeContainer, ShapeContainer43, ShapeContainer53, ACT_eng_prs_eth, Ad_G_LCT_meca_eth, Add_HMI,
+            Add_HMI_OK, Add_IP_CODE, Ajout_Eng_prs, Ajout_Eng_prs_Eth, Ajout_Eng_prs_Eth_INLINE, Ajout_Eng_prs_Inline,
+            Ajout_PLI_eth, Ajout_PLI_Inline, Bia, Call_alert, CC_BOX, ch_r_change, CodeTextBox, comboxlblP3, delta_pi,
+            DetailButton, Detection_DC, DigitTextBox1, DigitTextBox2, DigitTextBox3, DigitTextBox4, DigitTextBox5,
+            DigitTextBox6, dtg_Config, Edit_PL, eng_prs_eth, EP_nominal_target, EP_target, Euresistance, expbutton2,
+            ExpTextBox20, ExpTextBox21, ExpTextBox22, Fin_spd_mod, ftr_bb, HMI_is_CC, HMI_is_GB, HMI_is_GW,
+            IHM_Eng_cpf, IHM_Eng_cpf_INLINE, ip_Camera, is_G_AJOUT_PLI, is_G_NF, is_Group_B, lbl_N_PS, lblNP1, lblNP2,
+            lblNP12, lblNP1b, lblP1, lblP2, lblP11, lblP12, lblP13b, lblVP1, lblVP11, lblVP12, lblVP1b, LCT_meca_eth,
+            ln_ble_mce_pres, LSW_table, ltbx_feet_inches_total, Minimu_Inlin, Move_down_FF, Move_up_FF,
+            N_CONFIGURATION, Panel_HMI, Pi_nominal_target, PL_INLINE, PLI_ETH_Universal_Inline_NDM, Po_target,
+            RpntGrid, S_PARAM_BB, scheme_search, Select_VORM_target, ShellInputTextBox1, ShellInputTextBox2,
+            ShellInputTextBox3, ShellInputTextBox4, ShellInputTextBox5, ShellInputTextBox6, ShellInputTextBox7,
+            ShellInputTextBox8, ShellInputTextBox9, ShellInputTextBox10, ShellInputTextBox11, ShellInputTextBox12,
+            ShellInputTextBox13, ShellInputTextBox14, ShellInputTextBox15, ShellInputTextBox16, ShellInputTextBox17,
+            ShellInputTextBox18, ShellInputTextBox19, ShellInputTextBox20, ShellInputTextBox21, Speed_CTRL,
+            SummaryPartTextBox3, SummaryPartTextBox4, SummaryPartTextBox5, SummaryPartTextBox6, SummaryTextBox, T_DOL,
+            TankDiameterTextBox, TankHeightTextBox, TankVolumeTextBox, tblpnlcombo1, TextBox61, TextBox137,
+            TextBox138, TextBox139, TextBox140, TextBox141, TextBox142, TextBox143, TextBox144, TextBox145,
+            TextBox146, TextBox147, TextBox148, TextBox149, TextBox150, TextBox151, TextBox152, TextBox153,
+            TextBox154, TextBox155, Type_ETH, Up_Bia, Up_down_FF, Up_eng_prs, Up_eng_prs_eth, Up_eng_prs_table,
+            Up_LCT_meca_eth, Up_ln_ble_mce_pres, Up_PL_INLINE, Up_PLI, Up_PLI_eth, Up_PLI_INLINE,
+            VP_EP_nominal_target, VP_EP_target, VP_nominal_target)
         PutOnPage(TabPage2, CheckBox4, Label90, Label98, Label97, Label96, GroupBox18, Label57, Label64, ComboBox34,
             GroupBox3, Label110, Label105, Label104, Label103, Label102, Label101, Label100, Label85, Label81,
             Label80, Label79, Label111, CheckBox5, CheckBox6, Label99, Button8, Button7, Button6, Button5, Button9,
@@ -58,31 +86,48 @@ Partial Public Class Form1
             Label186, TextBox70, TextBox78, TextBox77, TextBox76, TextBox75, TextBox74, TextBox73, TextBox79,
             CheckBox8, GroupBox10, TextBox109, TextBox110, TextBox111, TextBox112, Label206, Label207, Label208,
             Label209, Label211, Label205, Label203, TextBox92, TextBox91, TextBox89, TextBox87, Label202, Label199,
-            Label200)
+            Label200, AdvancedInputGroupBox, AutoRefreshCheckBox, BasicInputGroupBox, CompareCasesCheckBox,
+            ContinueButton, ExtraOptionsCheckBox, ExtraOptionsPanel1, ExtraOptionsPanel2, FirstUnitLabel,
+            FluidCheckBox, InletHeaderLabel, InletLineLabel2, InletLineLabel3, InputModeComboBox,
+            LinkedRefreshCheckBox, ModeComboBox, OutletHeaderLabel, OutletLineLabel2, OutletLineLabel3,
+            PressureRatioTextBox, ReportSourceTextBox, SecondUnitLabel, SourceModeComboBox, ThirdLevelCheckBox,
+            UnitSystemCheckBox)
         PutOnPage(TabPage3, Label21, Label15, Label76, Label62, Label119, Label114, Label128, Label120, Label113,
             Label112, Label70, Label68, DataGridView9, DataGridView10, RichTextBox1, Chart1, ComboBox30, Label172,
             ComboBox3, Label173, Label174, Label175, TextBox62, TextBox63, TextBox64, TextBox65, TextBox66, TextBox67,
             TextBox68, TextBox69, TextBox59, Label181, Label180, Label178, Label179, Label170, Label171, Label176,
-            Label177, Label168, Label169, Label167, Label166, Label165)
+            Label177, Label168, Label169, Label167, Label166, Label165, ChartScatter, XX)
         PutOnPage(TabPage4, CheckBox1, GroupBox7, Label131, TextBox48, TextBox42, TextBox41, TextBox39, Label129,
             Label130, TextBox31, TextBox7, Label77, CheckBox2, GroupBox9, Label136, Label135, Label134, CheckBox3,
             Button16, Label137, GroupBox5, ComboBox2, CheckBox7, Label107, Label106, TextBox51, CheckBox9, CheckBox10,
             TextBox52, Label108, DataGridView2, Label152, Label201, Label197, Button4, TextBox56, Label78, Label194,
             TextBox85, Label195, Label196, CheckBox12, Label198, TextBox95, Label204, TextBox98, Label210, TextBox100,
-            TextBox107)
-        PutOnPage(TabPage5, TitleLabel, TrendGrid, SummaryGrid)
+            TextBox107, cb2, cbPT, cbQL, CC3, CC4, CC5, Chart3, CM5, Comb1, Combo10, COrdin, CP5, CQ5, Dg, DStat, el,
+            Grila_alfa, GrilaT, LB1, LB2, LB4, LC5, LD2, LDM1, LF2, LF1a, LF1b, LF1c, LF1d, LH1b, LM1, LP2, LQ1, LQ2,
+            LQ3, LQ1a, LR1, LR2, LR3, LR4, LR5, TA1, TA2, TA4, TB1, TB2, TE1, TE2, TE3, TK2, TP1, UA, US)
+        PutOnPage(TabPage5, TitleLabel, TrendGrid, SummaryGrid, cx, cy, DataGridView55, DataGridView56,
+            DataGridView57, EH, hL, Ij, nb, nc, Qb, TextBox10, Xw)
         PutOnPage(TabPage35, Label147, Label146, ComboBox33, Label153, Label86, DataGridView8, DataGridView7,
             Label163, TextBox6, Label162, Label84, Label145, Label144, Label143, Label142, Label161, Label160,
             Label37, Label25, Label159, Label58, Label158, Label91, Label141, Label140, Label139, Label138, Label133,
             Label132, Label157, Label19, Label497, Label459, Label456, Label453, Label451, Label336, Label281,
             Label229, Label228, Label227, Label226, Label225, Label224, Label223, Label222, CheckBox41, TextBox323,
-            TextBox322, Button51, Button52, ShapeContainer6)
+            TextBox322, Button51, Button52, ShapeContainer6, AutoStartCheckBox, BackupPathTextBox, BackupTextBox,
+            ChannelGroup, ConfirmCheckBox, DelayTextBox, EnableCheckBox, EnableLogCheckBox, HeightTextBox,
+            IntervalTextBox, LanguageComboBox, ModeLabel, ModeTextBox, na, OffsetTextBox, PathTextBox, PortTextBox,
+            ProfileComboBox, ProxyPortTextBox, ProxyTextBox, RetryTextBox, SelectAllCheckBox, ServerTextBox,
+            ShowAdvancedCheckBox, ShowHiddenCheckBox, ThresholdTextBox, TimeoutTextBox, TitleTextBox,
+            UseProxyCheckBox, UserTextBox, VerboseCheckBox, WidthTextBox)
         PutOnPage(TabPage14, TextBox189, Label353, TextBox188, Label352, TextBox187, Label351, TextBox186, Label350,
             TextBox185, Label349, TextBox184, TextBox183, Label355, GroupBox25, TextBox197, Label359, TextBox196,
             Label358, TextBox192, TextBox199, TextBox200, TextBox191, Label364, Label363, Label362, Label361,
             Label360, Label369, Label368, Label23, Label370, Label381, Label380, Label289, Label294, Label309,
             Label371, Label372, Label373, Label374, Label375, Label376, Label377, Label378, Label379, Label411,
-            Label412, Label413, Label414, Label415, Label402, Label403, Label404)
+            Label412, Label413, Label414, Label415, Label402, Label403, Label404, AverageBox, Bin1Box, Bin2Box,
+            Bin3Box, Bin4Box, Bin5Box, Bin6Box, Bin7Box, Bin8Box, Bin9Box, Bin10Box, Bin11Box, Bin12Box, Bin13Box,
+            Bin14Box, Bin15Box, Bin16Box, Bin17Box, Bin18Box, Bin19Box, Bin20Box, Bin21Box, CalibrationBox,
+            ChannelBox, FirstSampleBox, InfoBox1, InfoBox2, MaximumBox, ModeGrid, OverviewGrid, PercentCheck,
+            ResultGrid2, RmsBox, SamplesBox, SetupGrid2, SpareBox, StatBox, StationBox, SumBox)
         PutOnPage(TabPage15, Label405, Label406, Label407, Label408, Label409, Label389, Label390, Label391, Label392,
             Label393, Label394, Label395, Label396, Label397, Label398, Label399, Panel4, Panel5, PictureBox5,
             PictureBox4, PictureBox3, PictureBox2, Label384, Label382, Label385, TextBox194, TextBox193, Label366,
@@ -102,10 +147,14 @@ Partial Public Class Form1
             CheckBox32, ComboBox43, CheckBox33, ComboBox36, CheckBoxEta, ComboBox39, CheckBoxPower, ComboBox32,
             CheckBoxSpeed, DataGridView25, CheckBoxShowData, GRPBOXUNITS, Label485, ComboBoxModbusProtocol, Label340,
             Label331, TextBox106, GroupBox36, GroupBox23, Label491, ComboBoxformat, Button46, TextBox182, Button47,
-            Button48, TextBoxGas, dataGroupBox)
+            Button48, TextBoxGas, dataGroupBox, ButtonPanel, Column8Toggle, Column9Toggle, ComboBox18, ComboBox19,
+            ComboBox20, ComboBox21, ComboBox22, ComboBox23, ComboBox24, ComboBox25, ComboBox26, ConnectionStatusLabel,
+            ModeCheckBox, OpcTagButton, ShowTabCheckBox, TimeoutBox, TOOLitem_refresh_clear_all, TXTmaxdata)
         PutOnPage(mapTabPage, itemComboBox, optionCheckBox, pauseButton, statusTextBox, infoLabel, firstRadioButton,
             secondRadioButton, activeCheckBox, autoCheckBox, repeatCheckBox, mapGroupBox)
-        PutOnPage(reportTabPage, reportGroupBox, reportOptionsGroupBox, CheckBox42, Button54, SolvedLabel)
+        PutOnPage(reportTabPage, reportGroupBox, reportOptionsGroupBox, CheckBox42, Button54, SolvedLabel,
+            ComponentGrid, DataStateBox, FactorBox, LimitBox, MaxValueBox, ModeBox, OptionCheck, PointGrid,
+            RatedValueBox, UnitBox)
         PutOnPage(TabPage17, TextBox294, TextBox297, Label283, CheckBox17, CheckBox29, TextBox298, Label291,
             TextBox299, Label293, Button29, Button28, GroupBox35, GroupBox26, GroupBox37, Label318)
         PutOnPage(TabPage30, TableLayoutPanel1, Panel3, GroupBox21, GroupBox47, TableLayoutPanel2, GroupBox46,
@@ -149,6 +198,12 @@ Partial Public Class Form1
             Label240, Label238, TextBox102, TextBox99, TextBox96, TextBox94, TextBox93, Label324, Label335, Button36,
             Button37, Button34, Button35, Button30, Button18, Button38, Label316, Label315, Label314, Label313,
             Label246, Label317, Label248, DataGridView19, Button43, CheckBox25RestoreFlow)
+        PutOnPage(TabPage28, ComboBox8, ComboBox9, ComboBox10, GasGrid, MaxText0, MaxText1, MaxText2, MaxText3,
+            MaxText4, MaxText11, MaxText12, MaxText13, MaxText14, MaxText15, MinText0, MinText1, MinText2, MinText3,
+            MinText4, MinText11, MinText12, MinText13, MinText14, MinText15, NumericUpDown1, PAuseToolStripMenuItem1,
+            TimeUnitCombo, TrendCheck0, TrendCheck1, TrendCheck2, TrendCheck3, TrendCheck4, TrendCheck5, TrendCheck6,
+            TrendCheck7, TrendCheck8, TrendCheck9, TrendCheck10, TrendCheck11, TrendCheck12, TrendCheck13,
+            TrendCheck14, TrendCheck15)
         PutOnPage(TabPage29, TrendGroup, OptionGroup, DataGrid, GridLabel, SourceCombo, SecondGrid)
         ' Boxes whose controls the code enables or shows together, and radio button groups.
         PutInBox(GroupBox36, Label330, TextBox105, Label332, TextBox116)
@@ -161,10 +216,29 @@ Partial Public Class Form1
         PutInBox(limitGroupBox, limitLabel, limitTextBox, nameTextBox)
         PutInBox(mapGroupBox, mapTextBox, mapLabelTextBox)
         PutInBox(dataGroupBox, mainGroupBox, limitGroupBox)
+        PutInBox(ButtonPanel, ToolButton1, ToolButton2, ToolButton3, ToolButton4, ToolButton5, ToolButton6,
+            ToolButton7, ToolButton8, ToolButton9, ToolButton10)
+        PutInBox(StatusPanel, PanelButton1, PanelButton2, PanelButton3, PanelButton4, PanelButton5, PanelButton6,
+            PanelButton7)
+        PutInBox(Panel_HMI, V_PFD, V_Radar, V_Radar_HSI, V_NDM)
         ' Menus, the tool strip and the context menus.
-        AddItems(MenuStrip1, FileToolStripMenuItem, ConfigureToolStripMenuItem, ProcessToolStripMenuItem,
-            MechanicalSelectionToolStripMenuItem, viewMenuItem, ResultsToolStripMenuItem, SettingsToolStripMenuItem,
-            UtilityToolStripMenuItem, HelpToolStripMenuItem)
+        AddItems(MenuStrip1, FileToolStripMenuItem, ProjectMenu, SaveMenu, EditMenu, ConfigureToolStripMenuItem,
+            ProcessToolStripMenuItem, MechanicalSelectionToolStripMenuItem, viewMenuItem, ResultsToolStripMenuItem,
+            SettingsToolStripMenuItem, ConfigureMenu, ToolsMenu, UtilityToolStripMenuItem, HelpToolStripMenuItem)
+        AddItems(ProjectMenu, LoadProjectMenu, SaveAsMenu, BackupMenu, ActionHeaderMenu, ExcelReportMenu,
+            GenerateExcelMenu, GenerateMobileExcelMenu, PositionToExcelMenu, PositionTotalMenu)
+        AddItems(ExcelReportMenu, ExcelReportPreviewMenu, ExcelReportExportMenu)
+        AddItems(EditMenu, DefineDescriptionMenu, EditDescriptionMenu, DeviationVariableMenu, NewNumberMenu,
+            DuplicateSectionMenu, RemoveSectionMenu, RemoveSectionEventsMenu, SectionDeviationsMenu,
+            NextDeviationMenu, PreviousDeviationMenu, DeleteDeviationMenu, DuplicateDeviationMenu, PasteDeviationMenu,
+            UndoDeviationMenu, BookmarkTopMenu, AutoDetectMenu)
+        AddItems(ConfigureMenu, ConfigureOptionsMenu, DefinitionSettingMenu, BoundariesMenu, BoundarySpacingMenu,
+            HorizontalSliceMenu, InputBoxMenu, DetectNominalMenu, DetectPenMenu, NominalCalibrationMenu,
+            NominalSpacingMenu, InkCalibrationMenu, PenColorMenu, PenWidthMenu)
+        AddItems(ToolsMenu, ToolsSubMenu, IncrementMenu, NetworkingMenu, BluetoothMenu, TabletSetupMenu, ShortcutMenu,
+            ShortcutListMenu)
+        AddItems(ToolsSubMenu, AlarmEventMenu, AlarmEventScaleMenu, AudioAlertMenu, AutoReportMenu, TrendSizeMenu,
+            RescaleMenu, PagingMenu)
         AddItems(FileToolStripMenuItem, NewToolStripMenuItem, OpenToolStripMenuItem, SaveToolStripMenuItem,
             SaveAsToolStripMenuItem, ToolStripSeparator1, exportMenuItem, ToolStripSeparator2, ExitToolStripMenuItem)
         AddItems(ConfigureToolStripMenuItem, DriverMenuItem1, DrivenMenuItem, Separator18, DriverParametersMenuItem,
@@ -187,7 +261,8 @@ Partial Public Class Form1
         AddItems(trendMenuItem, modbusParametersMenuItem, MODBUSPARAMETERSToolStripMenuItem, SCANToolStripMenuItem,
             ToolStripSeparator21, SCANToolStripMenuItem1, PREDICTToolStripMenuItem, RESTOREFLOWToolStripMenuItem)
         AddItems(ResultsToolStripMenuItem, PerformanceSummaryToolStripMenuItem, PerformanceMapToolStripMenuItem)
-        AddItems(SettingsToolStripMenuItem, BasicMenuItem, ExtendedMenuItem, Separator45)
+        AddItems(SettingsToolStripMenuItem, BasicMenuItem, ExtendedMenuItem, Separator45, ModeItem1, ModeItem2,
+            ModeItem3, ModeItem4, ModeItem5, ModeItem6)
         AddItems(UtilityToolStripMenuItem, ImpellerStressAnalysisToolStripMenuItem, QHmapMenuItem,
             HeadCalculationGERG2008ToolStripMenuItem, FlowOrificeMeteringToolStripMenuItem,
             SulfideStressCrackingRiskToolStripMenuItem, BoilerFeedWaterInjectionToolStripMenuItem,
@@ -219,7 +294,8 @@ Partial Public Class Form1
             ToolStripSeparator6, CheckAllCasesToolStripMenuItem)
         AddItems(ContextMenuStrip4, RefreshToolStripMenuItem, TabulationToolStripMenuItem, ToolStripSeparator5,
             PrintPreviewToolStripMenuItem, PrintToolStripMenuItem, ToolStripSeparator10, SHOWCURSORToolStripMenuItem,
-            ToolStripSeparator25, FanLawItem, ToolStripSeparator26)
+            ToolStripSeparator25, FanLawItem, ToolStripSeparator26, LegendHideToolStripMenuItem,
+            ScatterChartOnlyToolStripMenuItem)
         AddItems(ContextMenuStrip5, SwitchThemeColorToolStripMenuItem, ToolStripSeparator11,
             ProcessDataSheetToolStripMenuItem, PrintOverallQHMapToolStripMenuItem, ExportToHYSYSToolStripMenuItem)
         AddItems(ContextMenuStrip6, PrintRotorToolStripMenuItem, PrintLayoutToolStripMenuItem, ToolStripSeparator12,
@@ -248,6 +324,14 @@ Partial Public Class Form1
         DataGridView18.ContextMenuStrip = GAS_TO_MODEL
         DataGrid.ContextMenuStrip = GAStoModel
         resultGrid.ContextMenuStrip = ContextMenuStrip8
+        DigitTextBox1.ContextMenuStrip = Driver
+        DigitTextBox2.ContextMenuStrip = Coupling
+        DigitTextBox3.ContextMenuStrip = Driven1
+        DigitTextBox4.ContextMenuStrip = Driven2
+        DigitTextBox5.ContextMenuStrip = Driven3
+        DigitTextBox6.ContextMenuStrip = Driven4
+        SummaryTextBox.ContextMenuStrip = Control_Element
+        Panel_HMI.ContextMenuStrip = ContextMenuStrip_HMI
         ' Combo items in the counts the index logic relies on; ComboBox1 also holds the export mode
         ' text that ProcessSchemeData compares its text with.
         AddNumbers(ComboBox30, 13)
@@ -263,9 +347,25 @@ Partial Public Class Form1
         AddNumbers(ComboFLUnit, 9)
         AddNumbers(ComboPrUnit, 1)
         AddNumbers(ComboTUnit, 1)
+        AddNumbers(ModeComboBox, 3)
+        AddNumbers(InputModeComboBox, 2)
+        AddNumbers(SourceModeComboBox, 3)
+        AddNumbers(TimeUnitCombo, 4)
+        AddNumbers(ComboBox8, 1)
+        AddNumbers(ComboBox9, 1)
+        AddNumbers(ComboBox10, 1)
+        AddNumbers(tblpnlcombo1, 2)
+        AddNumbers(Combo10, 4)
+        AddNumbers(comboxlblP3, 4)
+        AddNumbers(DefinitionSectionCombo, 2)
+        AddNumbers(LanguageComboBox, 2)
+        AddNumbers(ProfileComboBox, 2)
+        AddNumbers(na, 1)
+        AddNumbers(nb, 1)
+        AddNumbers(nc, 1)
         ComboBox1.Items.Add(AppText.UiStrings.ExportModeText())
         ' Grid columns: the declared ones, then unnamed ones up to the highest index the code reads.
-        AddColumns(DataGridView2, 8, Column21, Column22, Column23, Column24, Column25, Column60, Column66, Column61,
+        AddColumns(DataGridView2, 9, Column21, Column22, Column23, Column24, Column25, Column60, Column66, Column61,
             Column62)
         DataGridView2.AllowUserToAddRows = False
         DataGridView2.Rows.Add(1)
@@ -331,19 +431,66 @@ Partial Public Class Form1
             ColumnTwentyOne, ColumnTwentyTwo, ColumnTwentyThree, ColumnTwentyFour, ColumnTwentyFive, ColumnTwentySix,
             ColumnTwentySeven, ColumnTwentyEight, ColumnTwentyNine, ColumnThirty, ColumnThirtyOne, ColumnThirtyTwo,
             ColumnThirtyThree, ColumnThirtyFour, ColumnThirtyFive, ColumnThirtySix, ColumnThirtySeven)
-        AddColumns(resultGrid, 27, processSection, Column138, DataGridViewTextBoxColumn103,
+        AddColumns(resultGrid, 36, processSection, Column138, DataGridViewTextBoxColumn103,
             DataGridViewTextBoxColumn104, DataGridViewTextBoxColumn91, Column136, DataGridViewTextBoxColumn125,
             DataGridViewTextBoxColumn127, DataGridViewTextBoxColumn128, DataGridViewTextBoxColumn129, Mw,
             DataGridViewTextBoxColumn130, DataGridViewTextBoxColumn131, DataGridViewTextBoxColumn132,
             DataGridViewTextBoxColumn133, DataGridViewTextBoxColumn134, DataGridViewTextBoxColumn135,
             DataGridViewTextBoxColumn136, DataGridViewTextBoxColumn137, Ps, Column106, Column108)
         resultGrid.AllowUserToAddRows = False
+        AddColumns(ComponentGrid, 36)
+        AddColumns(DataGridView55, 36)
+        AddColumns(DataGridView56, 9)
+        DataGridView56.AllowUserToAddRows = False
+        DataGridView56.Rows.Add(1)
+        AddColumns(DataGridView57, 36)
+        AddColumns(DeviationGrid, 12)
+        AddColumns(Dg, 36)
+        Dg.AllowUserToAddRows = False
+        Dg.Rows.Add(1)
+        AddColumns(DStat, 15)
+        AddColumns(dtg_Config, 3)
+        dtg_Config.AllowUserToAddRows = False
+        dtg_Config.Rows.Add(1)
+        AddColumns(EH, 11)
+        EH.AllowUserToAddRows = False
+        EH.Rows.Add(1)
+        AddColumns(el, 13)
+        AddColumns(GasGrid, 27)
+        AddColumns(Grila_alfa, 2)
+        AddColumns(GrilaT, 11)
+        AddColumns(GroupDataGrid, 36)
+        AddColumns(GroupUnitsGrid, 36)
+        AddColumns(hL, 2)
+        hL.AllowUserToAddRows = False
+        hL.Rows.Add(59)
+        AddColumns(InputSetupGrid, 1)
+        InputSetupGrid.AllowUserToAddRows = False
+        InputSetupGrid.Rows.Add(2)
+        AddColumns(ModeGrid, 9)
+        ModeGrid.AllowUserToAddRows = False
+        ModeGrid.Rows.Add(1)
+        AddColumns(OverviewGrid, 36)
+        AddColumns(ResultGrid2, 36)
+        AddColumns(PointGrid, 13)
+        AddColumns(RpntGrid, 23)
+        AddColumns(scheme_search, 13)
+        AddColumns(N_CONFIGURATION, 14)
+        AddColumns(SetupGrid2, 24)
+        SetupGrid2.AllowUserToAddRows = False
+        SetupGrid2.Rows.Add(2)
         ' Tree roots looked up by key: the scheme tree's root with scheme "1", the case tree's roots.
         TreeView2.Nodes.Add(AppText.UiStrings.RootNodeKey(), AppText.UiStrings.RootNodeKey()).Nodes.Add("1", "1")
-        TreeView1.Nodes.Add(AppText.UiStrings.CasesNodeKey(), AppText.UiStrings.CasesNodeKey())
+        TreeView1.Nodes.Add(AppText.UiStrings.CasesNodeKey(), AppText.UiStrings.CasesNodeKey()).Nodes.Add("1", "1")
+        ProjectTree.Nodes.Add(AppText.UiStrings.ProjectRootKey(), AppText.UiStrings.ProjectRootKey()).Nodes.Add("1", "1")
+        ProjectTree.Nodes.Add(AppText.UiStrings.PointsNodeKey(), AppText.UiStrings.PointsNodeKey())
+        VariableTree.Nodes.Add(AppText.UiStrings.VariableRootKey(), AppText.UiStrings.VariableRootKey())
+        GroupTree.Nodes.Add(AppText.UiStrings.GroupsNodeKey(), AppText.UiStrings.GroupsNodeKey())
         TreeView1.Nodes.Add(AppText.UiStrings.TreeNodeKey(), AppText.UiStrings.TreeNodeKey()).Nodes.Add(AppText.UiStrings.DefaultEntryText(), AppText.UiStrings.DefaultEntryText())
         ' Charts: the code adds its series, but reads ChartAreas(0).
         Chart1.ChartAreas.Add(New ChartArea())
+        Chart3.ChartAreas.Add(New ChartArea())
+        ChartScatter.ChartAreas.Add(New ChartArea())
         ' Shapes are drawn by the container that holds them.
         AddShapes(ShapeContainer, LineShape110, LineShape211, LineShape311, RectangleShape1, LineShape410,
             LineShape56, LineShape63, LineShape73, LineShape83, LineShape93, LineShape105, LineShape115, LineShape125,
@@ -418,7 +565,7 @@ Partial Public Class Form1
             LineShape260, LineShape259, LineShape258, LineShape257, LineShape256, LineShape255, LineShape262)
         ' The form: menu and tool strip on top, the trees on the left, the tabs filling the rest.
         Dim trees As New FlowLayoutPanel With {.Dock = DockStyle.Left, .Width = 230, .AutoScroll = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False}
-        trees.Controls.AddRange({TreeView1, TreeView2, TreeView3})
+        trees.Controls.AddRange({TreeView1, TreeView2, TreeView3, ProjectTree, VariableTree, GroupTree, TreeView_Scheme})
         Tab.Dock = DockStyle.Fill
         Controls.AddRange({Tab, trees, ToolStrip1, MenuStrip1})
         MainMenuStrip = MenuStrip1
@@ -446,7 +593,7 @@ Partial Public Class Form1
             If TypeOf item Is ButtonBase OrElse TypeOf item Is ToolStripItem OrElse TypeOf item Is TabPage OrElse TypeOf item Is GroupBox Then item.Text = name
             If TypeOf item Is DataGridView Then item.Size = New Size(640, 220)
             If TypeOf item Is Chart Then item.Size = New Size(720, 400)
-            If TypeOf item Is TabControl Then item.Dock = DockStyle.Fill
+            If TypeOf item Is TabControl Then item.Size = New Size(700, 300)
             If TypeOf item Is TreeView Then item.Size = New Size(220, 230)
             If TypeOf item Is ShapeContainer OrElse TypeOf item Is Panel OrElse TypeOf item Is GroupBox OrElse TypeOf item Is RichTextBox Then item.Size = New Size(240, 120)
             GetType(Form1).GetProperty(name, flags).SetValue(Me, item, Nothing)
