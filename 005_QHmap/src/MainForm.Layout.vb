@@ -221,23 +221,23 @@ Partial Class MainForm
             Table(Q1Txt, Rho1Txt, Z1Txt, WS1Txt, Cv1Txt, CP1Txt, Ratio1CpCvText, JTCoef1Txt, Kt1Txt, Kv1Txt, Gibbs1Txt, Helm1Txt, Entrop1Txt, Enth1Txt, Intern1Txt, CalcEnth1hpTxt),
             Table(Q2Txt, Rho2Txt, Z2Txt, WS2Txt, Cv2Txt, CP2Txt, Ratio2CpCvText, JTCoef2Txt, Kt2Txt, Kv2Txt, Gibbs2Txt, Helm2Txt, Entrop2Txt, Enth2Txt, Intern2Txt, CalcEnth2hpTxt),
             Table(CalcDeltaHtxt, CalcDeltaHhpTxt, CalcEtapTxt, CalcEtaisTxt, CalcHpolTxt, CalcHisTxt, CalcPowerTxt, New Control() {Label54, CalcToutTxt},
-                  New Control() {Label61, CaclMassFlowTxt}, New Control() {Label55, CalcNormFlowTxt}, NaceChk, New Control() {Label52, Nothing},
+                  New Control() {Label61, CaclMassFlowTxt}, New Control() {Label55, CalcNormFlowTxt}, NaceChk, New Control() {Label52},
                   New Control() {Label79, CalcRelHumText}, New Control() {Label80, SweetServText}, New Control() {Label81, NacDomainText}))
         Dim mapSettings As FlowLayoutPanel = Flow(
-            Table(Design1Cbox, SelectDesign1ChkBox, AjustFlow100Dsn1Txt, AjustHead100Dsn1Txt, FlowShiftDsn1Txt, HeadShiftDsn1Txt),
-            Table(Design2Cbox, SelectDesign2ChkBox, AjustFlow100Dsn2Txt, AjustHead100Dsn2Txt, FlowShiftDsn2Txt, HeadShiftDsn2Txt),
-            Table(Design3Cbox, SelectDesign3ChkBox, AjustFlow100Dsn3Txt, AjustHead100Dsn3Txt, FlowShiftDsn3Txt, HeadShiftDsn3Txt),
+            Table(Across(Design1Cbox, Design2Cbox, Design3Cbox), Across(SelectDesign1ChkBox, SelectDesign2ChkBox, SelectDesign3ChkBox),
+                  Across(AjustFlow100Dsn1Txt, AjustFlow100Dsn2Txt, AjustFlow100Dsn3Txt), Across(AjustHead100Dsn1Txt, AjustHead100Dsn2Txt, AjustHead100Dsn3Txt),
+                  Across(FlowShiftDsn1Txt, FlowShiftDsn2Txt, FlowShiftDsn3Txt), Across(HeadShiftDsn1Txt, HeadShiftDsn2Txt, HeadShiftDsn3Txt)),
             Table(ControlLineCbox, MatchSpeedCbox, MinSpeedCbox, ComboBox11, QHmapBtn),
-            Table(AdjustUpBtn, AdjustDownBtn, AdjustLeftBtn, AdjustRightBtn, AdjustCenterBtn),
-            Table(caseBoxes))
+            Table(New Control() {Nothing, AdjustUpBtn}, New Control() {AdjustLeftBtn, AdjustCenterBtn, AdjustRightBtn}, New Control() {Nothing, AdjustDownBtn}),
+            Table(New Object() {caseBoxes}))
         mapSettings.Dock = DockStyle.Top
         mapSettings.AutoSize = True
         Dim map As New Panel With {.Dock = DockStyle.Fill}
         map.Controls.Add(Chart1)
         map.Controls.Add(mapSettings)
         Dim page0 As New TableLayoutPanel With {.Dock = DockStyle.Fill, .ColumnCount = 2}
-        page0.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 45))
-        page0.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 55))
+        page0.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 40))
+        page0.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 60))
         page0.RowStyles.Add(New RowStyle(SizeType.Percent, 100))
         page0.Controls.Add(inputs, 0, 0)
         page0.Controls.Add(map, 1, 0)
@@ -246,28 +246,30 @@ Partial Class MainForm
         ' Tab 1: the operating-case grid.
         TabPage2.Controls.Add(DataGridView1)
 
-        ' Tab 2: stage and frame sizing of the three designs.
+        ' Tab 2: stage and frame sizing, one column per design.
         TabPage3.Controls.Add(Flow(
-            Table(InitDsn1Button, CaseDsn1Txt, Q1Dsn1Txt, Q2Dsn1Txt, HpDsn1Txt, EtapDsn1Txt, rpmDsn1Txt, D2Dsn1Txt, NimpDsn1Txt, U2Dsn1Txt, FiDsn1Txt, TauDsn1Txt, RecEtapDsn1Txt, FrameDsn1Lbl),
-            Table(InitDsn2Btn, CaseDsn2Txt, Q1Dsn2Txt, Q2Dsn2Txt, HpDsn2Txt, EtapDsn2Txt, rpmDsn2Txt, D2Dsn2Txt, NimpDsn2Txt, U2Dsn2Txt, FiDsn2Txt, TauDsn2Txt, RecEtapDsn2Txt, FrameDsn2Lbl),
-            Table(InitDsn3Button, CaseDsn3Txt, Q1Dsn3Text, Q2Dsn3Txt, HpDsn3Text, EtapDsn3Text, RpmDsn3Text, D2Dsn3Txt, NimpDsn3Txt, U2Dsn3Text, FiDsn3Text, TauDsn3Text, RecEtapDsn3Txt, FrameDsn3Lbl),
+            Table(Across(InitDsn1Button, InitDsn2Btn, InitDsn3Button), Across(CaseDsn1Txt, CaseDsn2Txt, CaseDsn3Txt), Across(Q1Dsn1Txt, Q1Dsn2Txt, Q1Dsn3Text),
+                  Across(Q2Dsn1Txt, Q2Dsn2Txt, Q2Dsn3Txt), Across(HpDsn1Txt, HpDsn2Txt, HpDsn3Text), Across(EtapDsn1Txt, EtapDsn2Txt, EtapDsn3Text),
+                  Across(rpmDsn1Txt, rpmDsn2Txt, RpmDsn3Text), Across(D2Dsn1Txt, D2Dsn2Txt, D2Dsn3Txt), Across(NimpDsn1Txt, NimpDsn2Txt, NimpDsn3Txt),
+                  Across(U2Dsn1Txt, U2Dsn2Txt, U2Dsn3Text), Across(FiDsn1Txt, FiDsn2Txt, FiDsn3Text), Across(TauDsn1Txt, TauDsn2Txt, TauDsn3Text),
+                  Across(RecEtapDsn1Txt, RecEtapDsn2Txt, RecEtapDsn3Txt), Across(FrameDsn1Lbl, FrameDsn2Lbl, FrameDsn3Lbl)),
             Table(InitAllBtn, IterateSpeedBtn, IterateDiamBtn, UpdateEffChkBox, CheckListBtn, SettingsChkBox, New Control() {Label102, NLowerTxt}, New Control() {Label103, NUpperTxt},
-                  New Control() {Label113, D2LowerTxt}, New Control() {Label114, D2UpperTxt}, New Control() {Label111, EffOffset}, New Control() {Label115, Nothing}, New Control() {Label116, Nothing})))
+                  New Control() {Label113, D2LowerTxt}, New Control() {Label114, D2UpperTxt}, New Control() {Label111, EffOffset}, New Control() {Label115}, New Control() {Label116})))
 
         ' Tab 3: map settings: the ten efficiency bands (colour, lower and upper limit), the grid and
         ' overlay settings, the curve arrays and the antisurge-valve data.
-        Dim bands As New List(Of Object)
         Dim colours As ComboBox() = {ComboBox1, ComboBox2, ComboBox3, ComboBox4, ComboBox5, ComboBox6, ComboBox7, ComboBox8, ComboBox9, ComboBox10}
         Dim limits As TextBox() = {TextBox22, TextBox23, TextBox24, TextBox25, TextBox26, TextBox27, TextBox28, TextBox29, TextBox30, TextBox31, TextBox32, TextBox33, TextBox34, TextBox35, TextBox36, TextBox37, TextBox38, TextBox39, TextBox40, TextBox41}
+        Dim bands(9) As Object
         For n As Integer = 0 To 9
             limits(2 * n).Text = CStr(50 + 5 * n)
             limits(2 * n + 1).Text = CStr(55 + 5 * n)
-            bands.AddRange({colours(n), limits(2 * n), limits(2 * n + 1)})
+            bands(n) = Across(colours(n), limits(2 * n), limits(2 * n + 1))
         Next
         For Each box In {HeadVsFlowArrayTextBox, FlowValuesArrayText, EffVsFlowArrayTxt, EffVsSpeedArrayTxt, SpeedValuesArrayTxt, AsvConfTxt, FmdConfTxt}
             box.Width = 400
         Next
-        TabPage4.Controls.Add(Flow(Table(bands.ToArray()),
+        TabPage4.Controls.Add(Flow(Table(bands),
             Table(ComboBox12, TextBox42, TextBox43, TextBox44, TextBox45, TextBox46, TextBox47, TextBox48, TextBox49, TextBox50, CheckBox1),
             Table(HeadVsFlowArrayTextBox, FlowValuesArrayText, EffVsFlowArrayTxt, EffVsSpeedArrayTxt, SpeedValuesArrayTxt, AsvConfTxt)))
 
@@ -353,24 +355,34 @@ Partial Class MainForm
     End Function
 
     ''' <summary>
-    ''' A two-column table, one row per item: a box gets a caption with its name; a pair
-    ''' {caption, box} is placed as given (a caption label shows its box's name); buttons and check
-    ''' boxes stand alone.
+    ''' A table, one row per item. A box gets a caption with its name; buttons and check boxes stand
+    ''' alone; a row of cells is placed as given, and a caption label in its first cell shows the
+    ''' name of the box after it (or its own).
     ''' </summary>
     Private Shared Function Table(ParamArray items() As Object) As TableLayoutPanel
-        Dim grid As New TableLayoutPanel With {.ColumnCount = 2, .AutoSize = True}
+        Dim grid As New TableLayoutPanel With {.AutoSize = True}
         For row As Integer = 0 To items.Length - 1
-            Dim pair As Control() = TryCast(items(row), Control())
-            Dim box As Control = If(pair Is Nothing, DirectCast(items(row), Control), pair(1))
-            Dim caption As Control = If(pair IsNot Nothing, pair(0), If(TypeOf box Is ButtonBase, Nothing, New Label()))
-            If TypeOf caption Is Label Then
-                caption.Text = If(box Is Nothing, caption.Name, box.Name)
-                DirectCast(caption, Label).AutoSize = True
+            Dim cells As Control() = TryCast(items(row), Control())
+            If cells Is Nothing Then
+                Dim box As Control = DirectCast(items(row), Control)
+                cells = If(TypeOf box Is ButtonBase, New Control() {Nothing, box}, New Control() {New Label(), box})
             End If
-            If caption IsNot Nothing Then grid.Controls.Add(caption, 0, row)
-            If box IsNot Nothing Then grid.Controls.Add(box, 1, row)
+            If TypeOf cells(0) Is Label AndAlso cells(0).Text = "" Then
+                cells(0).Text = If(cells.Length > 1, cells(1).Name, cells(0).Name)
+            End If
+            grid.ColumnCount = Math.Max(grid.ColumnCount, cells.Length)
+            For col As Integer = 0 To cells.Length - 1
+                If cells(col) Is Nothing Then Continue For
+                If TypeOf cells(col) Is Label OrElse TypeOf cells(col) Is ButtonBase Then cells(col).AutoSize = True
+                grid.Controls.Add(cells(col), col, row)
+            Next
         Next
         Return grid
+    End Function
+
+    ''' <summary>A row of boxes behind a caption showing the first one's name.</summary>
+    Private Shared Function Across(ParamArray boxes() As Control) As Control()
+        Return New Control() {New Label()}.Concat(boxes).ToArray()
     End Function
 
 End Class
