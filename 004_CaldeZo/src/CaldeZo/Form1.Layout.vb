@@ -25,12 +25,13 @@ Partial Public Class Form1
         SuspendLayout()
 
         ' Main tabs: the code selects Tab pages 0-12 by index; the pages that host an inner tab
-        ' control follow those index uses (9: TabControl3, 7: TabControl2, 12: the trend grid).
+        ' control follow those index uses (3: Chart1, 7: the trend grid, 9: TabControl3, 12: TabControl2 with the
+        ' Modbus register table on its page 3, as ShowDataView selects them).
         Tab.TabPages.AddRange({TabPage0, TabPage1, TabPage2, TabPage3, TabPage4, TabPage5, TabPage35, TabPage10,
             TabPage11, TabPage12, TabPage13, TabPage32, TabPage36})
         TabControl2.TabPages.AddRange({TabPage14, TabPage15, TabPage16, dataTabPage, mapTabPage, reportTabPage,
             TabPage17})
-        HostTabs(TabPage10, TabControl2)
+        HostTabs(TabPage36, TabControl2)
         TabControl1.TabPages.AddRange({TabPage30, TabPage31})
         HostTabs(TabPage11, TabControl1)
         TabControl3.TabPages.AddRange({TabPage23, TabPage24, TabPage25, TabPage26})
@@ -39,8 +40,8 @@ Partial Public Class Form1
         HostTabs(TabPage13, TabControl5)
         TabControl6.TabPages.AddRange({TabPage33, TabPage34})
         HostTabs(TabPage32, TabControl6)
-        TabControl4.TabPages.AddRange({TabPage21, TabPage27, TabPage28, TabPage29})
-        HostTabs(TabPage36, TabControl4)
+        TabControl4.TabPages.AddRange({TabPage27, TabPage21, TabPage28, TabPage29})
+        HostTabs(TabPage10, TabControl4)
         DefinitionTabs.TabPages.AddRange({DefinitionPage})
         ' Each page holds its partial's controls in a scrolling flow.
         PutOnPage(TabPage0, Label54, TextBox35, Label55, Label56, TextBox36, Label59, TextBox37, Label60, TextBox38,
@@ -192,12 +193,12 @@ Partial Public Class Form1
             Label219, TextBox317, Label221, TextBox115, Label220, ComboBox37, TableLayoutPanel20, TableLayoutPanel21,
             Button41)
         PutOnPage(TabPage34, ComboBox38, Button42, TextBox321, TextBox320, TextBox319, TextBox318, Panel15)
-        PutOnPage(TabPage21, DataGridView18, ShapeContainer1, ShapeContainer2, ShapeContainer4, TextBox324, Label498,
-            Button53, TextBox326, Label505, TextBox325)
         PutOnPage(TabPage27, Label502, Label503, Label334, Label333, Label245, Label244, Label243, Label242, Label241,
             Label240, Label238, TextBox102, TextBox99, TextBox96, TextBox94, TextBox93, Label324, Label335, Button36,
             Button37, Button34, Button35, Button30, Button18, Button38, Label316, Label315, Label314, Label313,
             Label246, Label317, Label248, DataGridView19, Button43, CheckBox25RestoreFlow)
+        PutOnPage(TabPage21, DataGridView18, ShapeContainer1, ShapeContainer2, ShapeContainer4, TextBox324, Label498,
+            Button53, TextBox326, Label505, TextBox325)
         PutOnPage(TabPage28, ComboBox8, ComboBox9, ComboBox10, GasGrid, MaxText0, MaxText1, MaxText2, MaxText3,
             MaxText4, MaxText11, MaxText12, MaxText13, MaxText14, MaxText15, MinText0, MinText1, MinText2, MinText3,
             MinText4, MinText11, MinText12, MinText13, MinText14, MinText15, NumericUpDown1, PAuseToolStripMenuItem1,
@@ -449,6 +450,7 @@ Partial Public Class Form1
         Dg.AllowUserToAddRows = False
         Dg.Rows.Add(1)
         AddColumns(DStat, 15)
+        DStat.AllowUserToAddRows = False
         AddColumns(dtg_Config, 3)
         dtg_Config.AllowUserToAddRows = False
         dtg_Config.Rows.Add(1)
@@ -456,9 +458,13 @@ Partial Public Class Form1
         EH.AllowUserToAddRows = False
         EH.Rows.Add(1)
         AddColumns(el, 13)
+        el.AllowUserToAddRows = False
         AddColumns(GasGrid, 27)
+        GasGrid.AllowUserToAddRows = False
         AddColumns(Grila_alfa, 2)
+        Grila_alfa.AllowUserToAddRows = False
         AddColumns(GrilaT, 11)
+        GrilaT.AllowUserToAddRows = False
         AddColumns(GroupDataGrid, 36)
         AddColumns(GroupUnitsGrid, 36)
         AddColumns(hL, 2)
@@ -471,10 +477,15 @@ Partial Public Class Form1
         ModeGrid.AllowUserToAddRows = False
         ModeGrid.Rows.Add(1)
         AddColumns(OverviewGrid, 36)
+        OverviewGrid.AllowUserToAddRows = False
         AddColumns(ResultGrid2, 36)
+        ResultGrid2.AllowUserToAddRows = False
         AddColumns(PointGrid, 13)
+        PointGrid.AllowUserToAddRows = False
         AddColumns(RpntGrid, 23)
+        RpntGrid.AllowUserToAddRows = False
         AddColumns(scheme_search, 13)
+        scheme_search.AllowUserToAddRows = False
         AddColumns(N_CONFIGURATION, 14)
         AddColumns(SetupGrid2, 24)
         SetupGrid2.AllowUserToAddRows = False
@@ -569,6 +580,8 @@ Partial Public Class Form1
         Tab.Dock = DockStyle.Fill
         Controls.AddRange({Tab, trees, ToolStrip1, MenuStrip1})
         MainMenuStrip = MenuStrip1
+        MenuStrip1.LayoutStyle = ToolStripLayoutStyle.Flow
+        ToolStrip1.LayoutStyle = ToolStripLayoutStyle.Flow
         ClientSize = New Size(1074, 771)
         ResumeLayout(False)
         PerformLayout()
