@@ -232,6 +232,7 @@ Partial Class MainForm
             Table(New Object() {caseBoxes}))
         mapSettings.Dock = DockStyle.Top
         mapSettings.AutoSize = True
+        mapSettings.AutoScroll = False
         Dim map As New Panel With {.Dock = DockStyle.Fill}
         map.Controls.Add(Chart1)
         map.Controls.Add(mapSettings)
