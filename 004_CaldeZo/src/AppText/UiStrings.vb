@@ -6,7 +6,7 @@ Namespace Global.AppText
     Public NotInheritable Class UiStrings
 
         Public Shared Function aA() As String
-            Return NameOf(aA)
+            Return ","
         End Function
 
         Public Shared Function ActiveCaseText() As String
@@ -29,24 +29,16 @@ Namespace Global.AppText
             Return NameOf(AmountTextBoxName)
         End Function
 
-        Public Shared Function AnalyticsReportTrend() As String
-            Return NameOf(AnalyticsReportTrend)
-        End Function
-
         Public Shared Function aq() As String
             Return NameOf(aq)
         End Function
 
         Public Shared Function AuxFileName() As String
-            Return NameOf(AuxFileName)
+            Return IO.Path.DirectorySeparatorChar & "aux.dat"
         End Function
 
         Public Shared Function av() As String
             Return NameOf(av)
-        End Function
-
-        Public Shared Function aw() As String
-            Return NameOf(aw)
         End Function
 
         Public Shared Function awi() As String
@@ -78,7 +70,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function AxisLabelFormat() As String
-            Return NameOf(AxisLabelFormat)
+            Return "G"
         End Function
 
         Public Shared Function AxisNameDefault() As String
@@ -106,11 +98,11 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function BitmapFormatName() As String
-            Return NameOf(BitmapFormatName)
+            Return "Bitmap"
         End Function
 
         Public Shared Function Bj() As String
-            Return NameOf(Bj)
+            Return "TextBox"
         End Function
 
         Public Shared Function bl() As String
@@ -118,7 +110,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function BlankText() As String
-            Return NameOf(BlankText)
+            Return ""
         End Function
 
         Public Shared Function bM() As String
@@ -138,7 +130,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function Bq() As String
-            Return NameOf(Bq)
+            Return "G"
         End Function
 
         Public Shared Function bS() As String
@@ -205,12 +197,8 @@ Namespace Global.AppText
             Return NameOf(CategoryLabelText)
         End Function
 
-        Public Shared Function ChangingModeSessionGetsCleared() As String
-            Return NameOf(ChangingModeSessionGetsCleared)
-        End Function
-
         Public Shared Function ChartFontName() As String
-            Return NameOf(ChartFontName)
+            Return System.Drawing.SystemFonts.DefaultFont.FontFamily.Name
         End Function
 
         Public Shared Function ChartNotePrefix() As String
@@ -229,24 +217,20 @@ Namespace Global.AppText
             Return NameOf(CloseText)
         End Function
 
-        Public Shared Function ClosingText() As String
-            Return NameOf(ClosingText)
-        End Function
-
         Public Shared Function CodeTextBoxName() As String
             Return NameOf(CodeTextBoxName)
         End Function
 
         Public Shared Function Column1Format() As String
-            Return NameOf(Column1Format)
+            Return "G"
         End Function
 
         Public Shared Function Column2Format() As String
-            Return NameOf(Column2Format)
+            Return "G"
         End Function
 
         Public Shared Function Column3Format() As String
-            Return NameOf(Column3Format)
+            Return "G"
         End Function
 
         Public Shared Function Column1HeaderA() As String
@@ -429,10 +413,6 @@ Namespace Global.AppText
             Return NameOf(ConnectedText)
         End Function
 
-        Public Shared Function ContinueClearSession() As String
-            Return NameOf(ContinueClearSession)
-        End Function
-
         Public Shared Function ContinueMessage() As String
             Return NameOf(ContinueMessage)
         End Function
@@ -462,19 +442,11 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function DataFileName() As String
-            Return NameOf(DataFileName)
-        End Function
-
-        Public Shared Function DataSetExtension() As String
-            Return NameOf(DataSetExtension)
-        End Function
-
-        Public Shared Function DataWillGetPrinted() As String
-            Return NameOf(DataWillGetPrinted)
+            Return IO.Path.DirectorySeparatorChar & "data.dat"
         End Function
 
         Public Shared Function DateFormat() As String
-            Return NameOf(DateFormat)
+            Return "MM/dd/yyyy HH:mm:ss"
         End Function
 
         Public Shared Function DateLabelName() As String
@@ -489,10 +461,6 @@ Namespace Global.AppText
             Return NameOf(DateTextBoxName)
         End Function
 
-        Public Shared Function DatExtension() As String
-            Return NameOf(DatExtension)
-        End Function
-
         Public Shared Function DaysAxisTitle() As String
             Return NameOf(DaysAxisTitle)
         End Function
@@ -502,7 +470,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function DecimalFormat() As String
-            Return NameOf(DecimalFormat)
+            Return "G"
         End Function
 
         Public Shared Function DefaultChannel() As String
@@ -514,7 +482,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function DefaultEntryText() As String
-            Return NameOf(DefaultEntryText)
+            Return "0"
         End Function
 
         Public Shared Function DefaultFontName() As String
@@ -534,11 +502,11 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function DefaultOptionText() As String
-            Return NameOf(DefaultOptionText)
+            Return "0"
         End Function
 
         Public Shared Function Delimiter() As String
-            Return NameOf(Delimiter)
+            Return ","
         End Function
 
         Public Shared Function DescriptionLabelName() As String
@@ -551,10 +519,6 @@ Namespace Global.AppText
 
         Public Shared Function DescriptionTextBoxName() As String
             Return NameOf(DescriptionTextBoxName)
-        End Function
-
-        Public Shared Function DeviationMinimum() As String
-            Return NameOf(DeviationMinimum)
         End Function
 
         Public Shared Function DeviationSuffix() As String
@@ -574,7 +538,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function DocumentMarkerFilePath() As String
-            Return NameOf(DocumentMarkerFilePath)
+            Return "document.marker"
         End Function
 
         Public Shared Function DocumentSource() As String
@@ -594,19 +558,15 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function EmptyMarker() As String
-            Return NameOf(EmptyMarker)
+            Return ""
         End Function
 
         Public Shared Function EmptyText() As String
-            Return NameOf(EmptyText)
+            Return ""
         End Function
 
         Public Shared Function EmptyValue() As String
             Return NameOf(EmptyValue)
-        End Function
-
-        Public Shared Function EndLogDataText() As String
-            Return NameOf(EndLogDataText)
         End Function
 
         Public Shared Function EndMarkerText() As String
@@ -642,11 +602,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function FieldDelimiter() As String
-            Return NameOf(FieldDelimiter)
-        End Function
-
-        Public Shared Function FieldSeparator() As String
-            Return NameOf(FieldSeparator)
+            Return ","
         End Function
 
         Public Shared Function FileExtension() As String
@@ -678,7 +634,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function FitFileDelimiter() As String
-            Return NameOf(FitFileDelimiter)
+            Return ","
         End Function
 
         Public Shared Function FitFileErrorMessage() As String
@@ -686,7 +642,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function FitFilePath() As String
-            Return NameOf(FitFilePath)
+            Return "fit.csv"
         End Function
 
         Public Shared Function FlowCaption() As String
@@ -754,7 +710,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function FractionFormat() As String
-            Return NameOf(FractionFormat)
+            Return "G"
         End Function
 
         Public Shared Function FromPreviousStagePrefix() As String
@@ -762,7 +718,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function gA() As String
-            Return NameOf(gA)
+            Return System.Drawing.SystemFonts.DefaultFont.FontFamily.Name
         End Function
 
         Public Shared Function gK() As String
@@ -842,7 +798,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function GridFontName() As String
-            Return NameOf(GridFontName)
+            Return System.Drawing.SystemFonts.DefaultFont.FontFamily.Name
         End Function
 
         Public Shared Function GroupBox1Name() As String
@@ -862,11 +818,11 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function gY() As String
-            Return NameOf(gY)
+            Return "G"
         End Function
 
         Public Shared Function gZ() As String
-            Return NameOf(gZ)
+            Return "_"
         End Function
 
         Public Shared Function HeaderLabelName() As String
@@ -1030,7 +986,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function LabelPrefix() As String
-            Return NameOf(LabelPrefix)
+            Return "Label"
         End Function
 
         Public Shared Function LabelScalePrefix() As String
@@ -1058,19 +1014,11 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function LevelFormat() As String
-            Return NameOf(LevelFormat)
+            Return "G"
         End Function
 
         Public Shared Function LimitCaption() As String
             Return NameOf(LimitCaption)
-        End Function
-
-        Public Shared Function LineBreak() As String
-            Return NameOf(LineBreak)
-        End Function
-
-        Public Shared Function LineEnd() As String
-            Return NameOf(LineEnd)
         End Function
 
         Public Shared Function LinkText() As String
@@ -1086,7 +1034,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function LocalVersionFilePath() As String
-            Return NameOf(LocalVersionFilePath)
+            Return "version.txt"
         End Function
 
         Public Shared Function LogDisabledText() As String
@@ -1095,10 +1043,6 @@ Namespace Global.AppText
 
         Public Shared Function LogEnabledText() As String
             Return NameOf(LogEnabledText)
-        End Function
-
-        Public Shared Function LogExtension() As String
-            Return NameOf(LogExtension)
         End Function
 
         Public Shared Function LT() As String
@@ -1121,20 +1065,8 @@ Namespace Global.AppText
             Return NameOf(MalformedLineSuffix)
         End Function
 
-        Public Shared Function MaximumLabel() As String
-            Return NameOf(MaximumLabel)
-        End Function
-
         Public Shared Function MaxValueCaption() As String
             Return NameOf(MaxValueCaption)
-        End Function
-
-        Public Shared Function MeanMaximum() As String
-            Return NameOf(MeanMaximum)
-        End Function
-
-        Public Shared Function MeanMinimum() As String
-            Return NameOf(MeanMinimum)
         End Function
 
         Public Shared Function MeasuredValueCaption() As String
@@ -1153,22 +1085,6 @@ Namespace Global.AppText
             Return NameOf(MessageTitle)
         End Function
 
-        Public Shared Function mf() As String
-            Return NameOf(mf)
-        End Function
-
-        Public Shared Function mh() As String
-            Return NameOf(mh)
-        End Function
-
-        Public Shared Function mI() As String
-            Return NameOf(mI)
-        End Function
-
-        Public Shared Function MinimumLabel() As String
-            Return NameOf(MinimumLabel)
-        End Function
-
         Public Shared Function MinutesAxisTitle() As String
             Return NameOf(MinutesAxisTitle)
         End Function
@@ -1183,14 +1099,6 @@ Namespace Global.AppText
 
         Public Shared Function MissingNameMessage() As String
             Return NameOf(MissingNameMessage)
-        End Function
-
-        Public Shared Function mJ() As String
-            Return NameOf(mJ)
-        End Function
-
-        Public Shared Function mK() As String
-            Return NameOf(mK)
         End Function
 
         Public Shared Function ModeCaption() As String
@@ -1213,72 +1121,12 @@ Namespace Global.AppText
             Return NameOf(ModeText4)
         End Function
 
-        Public Shared Function mR() As String
-            Return NameOf(mR)
-        End Function
-
-        Public Shared Function ms() As String
-            Return NameOf(ms)
-        End Function
-
-        Public Shared Function mT() As String
-            Return NameOf(mT)
-        End Function
-
-        Public Shared Function mU() As String
-            Return NameOf(mU)
-        End Function
-
-        Public Shared Function mV() As String
-            Return NameOf(mV)
-        End Function
-
-        Public Shared Function MW() As String
-            Return NameOf(MW)
-        End Function
-
-        Public Shared Function mX() As String
-            Return NameOf(mX)
-        End Function
-
-        Public Shared Function [my]() As String
-            Return NameOf([my])
-        End Function
-
-        Public Shared Function mZ() As String
-            Return NameOf(mZ)
-        End Function
-
         Public Shared Function n() As String
             Return NameOf(n)
         End Function
 
-        Public Shared Function NA() As String
-            Return NameOf(NA)
-        End Function
-
-        Public Shared Function NB() As String
-            Return NameOf(NB)
-        End Function
-
-        Public Shared Function NC() As String
-            Return NameOf(NC)
-        End Function
-
-        Public Shared Function ND() As String
-            Return NameOf(ND)
-        End Function
-
-        Public Shared Function NE() As String
-            Return NameOf(NE)
-        End Function
-
         Public Shared Function NetFlowCaption() As String
             Return NameOf(NetFlowCaption)
-        End Function
-
-        Public Shared Function NewLine() As String
-            Return NameOf(NewLine)
         End Function
 
         Public Shared Function NewSpeedPrompt() As String
@@ -1289,32 +1137,12 @@ Namespace Global.AppText
             Return NameOf(NewSpeedTitle)
         End Function
 
-        Public Shared Function NF() As String
-            Return NameOf(NF)
-        End Function
-
-        Public Shared Function NG() As String
-            Return NameOf(NG)
-        End Function
-
-        Public Shared Function NH() As String
-            Return NameOf(NH)
-        End Function
-
         Public Shared Function NoActiveCaseMessage() As String
             Return NameOf(NoActiveCaseMessage)
         End Function
 
         Public Shared Function NoCondensateText() As String
             Return NameOf(NoCondensateText)
-        End Function
-
-        Public Shared Function NoLogMeasurementSelected() As String
-            Return NameOf(NoLogMeasurementSelected)
-        End Function
-
-        Public Shared Function NoPrefixSpecified() As String
-            Return NameOf(NoPrefixSpecified)
         End Function
 
         Public Shared Function NoProjectText() As String
@@ -1338,27 +1166,27 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function NoteName5() As String
-            Return NameOf(NoteName5)
+            Return SecondSeriesName5()
         End Function
 
         Public Shared Function NoteName6() As String
-            Return NameOf(NoteName6)
+            Return SecondSeriesName6()
         End Function
 
         Public Shared Function NoteName7() As String
-            Return NameOf(NoteName7)
+            Return SecondSeriesName7()
         End Function
 
         Public Shared Function NoteName8() As String
-            Return NameOf(NoteName8)
+            Return SecondSeriesName8()
         End Function
 
         Public Shared Function NoteName9() As String
-            Return NameOf(NoteName9)
+            Return SecondSeriesName9()
         End Function
 
         Public Shared Function NoteName10() As String
-            Return NameOf(NoteName10)
+            Return SecondSeriesName10()
         End Function
 
         Public Shared Function NoteSeparator() As String
@@ -1394,11 +1222,11 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function Nu() As String
-            Return NameOf(Nu)
+            Return "G"
         End Function
 
         Public Shared Function NumberFormat() As String
-            Return NameOf(NumberFormat)
+            Return "G"
         End Function
 
         Public Shared Function NW() As String
@@ -1406,7 +1234,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function nx() As String
-            Return NameOf(nx)
+            Return "G"
         End Function
 
         Public Shared Function o() As String
@@ -1537,10 +1365,6 @@ Namespace Global.AppText
             Return NameOf(OverRatedTip)
         End Function
 
-        Public Shared Function OverwriteSession() As String
-            Return NameOf(OverwriteSession)
-        End Function
-
         Public Shared Function OW() As String
             Return NameOf(OW)
         End Function
@@ -1562,7 +1386,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function PercentFormat() As String
-            Return NameOf(PercentFormat)
+            Return "G"
         End Function
 
         Public Shared Function PercentSuffix() As String
@@ -1586,7 +1410,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function PortNamePrefix() As String
-            Return NameOf(PortNamePrefix)
+            Return "/dev/ttyS"
         End Function
 
         Public Shared Function PressureCaption() As String
@@ -1595,10 +1419,6 @@ Namespace Global.AppText
 
         Public Shared Function PrimaryCaseName() As String
             Return NameOf(PrimaryCaseName)
-        End Function
-
-        Public Shared Function PrimaryHeader() As String
-            Return NameOf(PrimaryHeader)
         End Function
 
         Public Shared Function PriorityComboBoxName() As String
@@ -1682,7 +1502,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function PropertyFormat() As String
-            Return NameOf(PropertyFormat)
+            Return "G"
         End Function
 
         Public Shared Function RadioButton1Name() As String
@@ -1725,20 +1545,12 @@ Namespace Global.AppText
             Return NameOf(ReferenceTextBoxName)
         End Function
 
-        Public Shared Function ReportEnd() As String
-            Return NameOf(ReportEnd)
-        End Function
-
         Public Shared Function ReportExtension() As String
             Return NameOf(ReportExtension)
         End Function
 
         Public Shared Function ReportFontName() As String
-            Return NameOf(ReportFontName)
-        End Function
-
-        Public Shared Function ReportIntro() As String
-            Return NameOf(ReportIntro)
+            Return System.Drawing.SystemFonts.DefaultFont.FontFamily.Name
         End Function
 
         Public Shared Function ReportSuffix() As String
@@ -1762,7 +1574,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function rl() As String
-            Return NameOf(rl)
+            Return "yyyyMMddHHmmss"
         End Function
 
         Public Shared Function RootNodeKey() As String
@@ -1770,19 +1582,15 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function RootNodeText() As String
-            Return NameOf(RootNodeText)
+            Return "RECORDING"
         End Function
 
         Public Shared Function rq() As String
-            Return NameOf(rq)
+            Return "RECORDING"
         End Function
 
         Public Shared Function sA() As String
             Return NameOf(sA)
-        End Function
-
-        Public Shared Function SampleCountText() As String
-            Return NameOf(SampleCountText)
         End Function
 
         Public Shared Function SaveFilter() As String
@@ -1806,11 +1614,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function SchemeMarkerText() As String
-            Return NameOf(SchemeMarkerText)
-        End Function
-
-        Public Shared Function ScoreMinimum() As String
-            Return NameOf(ScoreMinimum)
+            Return "RECORDING"
         End Function
 
         Public Shared Function SearchLabelName() As String
@@ -1829,22 +1633,6 @@ Namespace Global.AppText
             Return NameOf(SecondaryCaseName)
         End Function
 
-        Public Shared Function SecondaryFirstLabel() As String
-            Return NameOf(SecondaryFirstLabel)
-        End Function
-
-        Public Shared Function SecondaryMaximumLabel() As String
-            Return NameOf(SecondaryMaximumLabel)
-        End Function
-
-        Public Shared Function SecondarySecondLabel() As String
-            Return NameOf(SecondarySecondLabel)
-        End Function
-
-        Public Shared Function SecondaryThirdLabel() As String
-            Return NameOf(SecondaryThirdLabel)
-        End Function
-
         Public Shared Function SecondCaseType() As String
             Return NameOf(SecondCaseType)
         End Function
@@ -1854,7 +1642,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function SecondOptionText() As String
-            Return NameOf(SecondOptionText)
+            Return "1"
         End Function
 
         Public Shared Function SecondsAxisTitle() As String
@@ -1902,7 +1690,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function SectionBoxPrefix() As String
-            Return NameOf(SectionBoxPrefix)
+            Return "TextBox"
         End Function
 
         Public Shared Function SectionDefinitionKey() As String
@@ -1910,19 +1698,19 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function SectionFileExtension() As String
-            Return NameOf(SectionFileExtension)
+            Return ".csv"
         End Function
 
         Public Shared Function SectionFilePart() As String
-            Return NameOf(SectionFilePart)
+            Return "_section"
         End Function
 
         Public Shared Function SectionLogFilePart() As String
-            Return NameOf(SectionLogFilePart)
+            Return IO.Path.DirectorySeparatorChar & "section.log"
         End Function
 
         Public Shared Function SectionPathPart() As String
-            Return NameOf(SectionPathPart)
+            Return IO.Path.DirectorySeparatorChar.ToString()
         End Function
 
         Public Shared Function SelectGroupTitle() As String
@@ -1930,75 +1718,71 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function SensorFormat() As String
-            Return NameOf(SensorFormat)
+            Return "G"
         End Function
 
         Public Shared Function SeriesLabel0() As String
-            Return NameOf(SeriesLabel0)
+            Return SeriesName0()
         End Function
 
         Public Shared Function SeriesLabel1() As String
-            Return NameOf(SeriesLabel1)
+            Return SeriesName1()
         End Function
 
         Public Shared Function SeriesLabel2() As String
-            Return NameOf(SeriesLabel2)
+            Return SeriesName2()
         End Function
 
         Public Shared Function SeriesLabel3() As String
-            Return NameOf(SeriesLabel3)
+            Return SeriesName3()
         End Function
 
         Public Shared Function SeriesLabel4() As String
-            Return NameOf(SeriesLabel4)
+            Return SeriesName4()
         End Function
 
         Public Shared Function SeriesLabel5() As String
-            Return NameOf(SeriesLabel5)
+            Return SeriesName5()
         End Function
 
         Public Shared Function SeriesLabel6() As String
-            Return NameOf(SeriesLabel6)
+            Return SeriesName6()
         End Function
 
         Public Shared Function SeriesLabel7() As String
-            Return NameOf(SeriesLabel7)
+            Return SeriesName7()
         End Function
 
         Public Shared Function SeriesLabel8() As String
-            Return NameOf(SeriesLabel8)
+            Return SeriesName8()
         End Function
 
         Public Shared Function SeriesLabel9() As String
-            Return NameOf(SeriesLabel9)
+            Return SeriesName9()
         End Function
 
         Public Shared Function SeriesLabel10() As String
-            Return NameOf(SeriesLabel10)
+            Return SeriesName10()
         End Function
 
         Public Shared Function SeriesLabel11() As String
-            Return NameOf(SeriesLabel11)
+            Return SeriesName11()
         End Function
 
         Public Shared Function SeriesLabel12() As String
-            Return NameOf(SeriesLabel12)
+            Return SeriesName12()
         End Function
 
         Public Shared Function SeriesLabel13() As String
-            Return NameOf(SeriesLabel13)
+            Return SeriesName13()
         End Function
 
         Public Shared Function SeriesLabel14() As String
-            Return NameOf(SeriesLabel14)
+            Return SeriesName14()
         End Function
 
         Public Shared Function SeriesLabel15() As String
-            Return NameOf(SeriesLabel15)
-        End Function
-
-        Public Shared Function SeriesName() As String
-            Return NameOf(SeriesName)
+            Return SeriesName15()
         End Function
 
         Public Shared Function SeriesName0() As String
@@ -2073,10 +1857,6 @@ Namespace Global.AppText
             Return NameOf(ServiceTip)
         End Function
 
-        Public Shared Function SessionAlreadyExistsChooseNewSession() As String
-            Return NameOf(SessionAlreadyExistsChooseNewSession)
-        End Function
-
         Public Shared Function SessionText() As String
             Return NameOf(SessionText)
         End Function
@@ -2090,23 +1870,15 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function Sm() As String
-            Return NameOf(Sm)
+            Return "Value"
         End Function
 
         Public Shared Function SortDescendingSuffix() As String
-            Return NameOf(SortDescendingSuffix)
+            Return " DESC"
         End Function
 
         Public Shared Function SortExpression() As String
-            Return NameOf(SortExpression)
-        End Function
-
-        Public Shared Function StartLogDataSuffix() As String
-            Return NameOf(StartLogDataSuffix)
-        End Function
-
-        Public Shared Function StartLogDataText() As String
-            Return NameOf(StartLogDataText)
+            Return TimeColumnName() & " ASC"
         End Function
 
         Public Shared Function StatusColon() As String
@@ -2190,11 +1962,11 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function Sv() As String
-            Return NameOf(Sv)
+            Return "_backup"
         End Function
 
         Public Shared Function SW() As String
-            Return NameOf(SW)
+            Return ".zip"
         End Function
 
         Public Shared Function SX() As String
@@ -2218,15 +1990,15 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function TemperatureFormat() As String
-            Return NameOf(TemperatureFormat)
+            Return "G"
         End Function
 
         Public Shared Function TempFileOne() As String
-            Return NameOf(TempFileOne)
+            Return IO.Path.DirectorySeparatorChar & "temp1.tmp"
         End Function
 
         Public Shared Function TempFileTwo() As String
-            Return NameOf(TempFileTwo)
+            Return IO.Path.DirectorySeparatorChar & "temp2.tmp"
         End Function
 
         Public Shared Function TextBox1Name() As String
@@ -2242,7 +2014,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function TextBoxPrefix() As String
-            Return NameOf(TextBoxPrefix)
+            Return "TextBox"
         End Function
 
         Public Shared Function ThirdLineText() As String
@@ -2250,7 +2022,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function ThirdOptionText() As String
-            Return NameOf(ThirdOptionText)
+            Return "2"
         End Function
 
         Public Shared Function ThirdValueCaption() As String
@@ -2291,26 +2063,6 @@ Namespace Global.AppText
 
         Public Shared Function ToNextStagePrefix() As String
             Return NameOf(ToNextStagePrefix)
-        End Function
-
-        Public Shared Function TrainingFontName() As String
-            Return NameOf(TrainingFontName)
-        End Function
-
-        Public Shared Function TrainingSetFormName() As String
-            Return NameOf(TrainingSetFormName)
-        End Function
-
-        Public Shared Function TrainingSetText() As String
-            Return NameOf(TrainingSetText)
-        End Function
-
-        Public Shared Function TrainingSetTitle() As String
-            Return NameOf(TrainingSetTitle)
-        End Function
-
-        Public Shared Function TrainingTextName() As String
-            Return NameOf(TrainingTextName)
         End Function
 
         Public Shared Function TreeNodeKey() As String
@@ -2365,12 +2117,8 @@ Namespace Global.AppText
             Return NameOf(UnitOption)
         End Function
 
-        Public Shared Function UnitSeparator() As String
-            Return NameOf(UnitSeparator)
-        End Function
-
         Public Shared Function UnsetValue() As String
-            Return NameOf(UnsetValue)
+            Return ""
         End Function
 
         Public Shared Function UpdateAvailablePrompt() As String
@@ -2414,23 +2162,23 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function ValueFormatA() As String
-            Return NameOf(ValueFormatA)
+            Return "G"
         End Function
 
         Public Shared Function ValueFormatB() As String
-            Return NameOf(ValueFormatB)
+            Return "G"
         End Function
 
         Public Shared Function ValueFormatC() As String
-            Return NameOf(ValueFormatC)
+            Return "G"
         End Function
 
         Public Shared Function ValueFormatD() As String
-            Return NameOf(ValueFormatD)
+            Return "G"
         End Function
 
         Public Shared Function ValueFormatE() As String
-            Return NameOf(ValueFormatE)
+            Return "G"
         End Function
 
         Public Shared Function ValueLabelName() As String
@@ -2439,10 +2187,6 @@ Namespace Global.AppText
 
         Public Shared Function ValueLabelText() As String
             Return NameOf(ValueLabelText)
-        End Function
-
-        Public Shared Function ValueMaximum() As String
-            Return NameOf(ValueMaximum)
         End Function
 
         Public Shared Function ValuePrefix() As String
@@ -2486,7 +2230,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function Y2LabelFormat() As String
-            Return NameOf(Y2LabelFormat)
+            Return "G"
         End Function
 
         Public Shared Function Y2TitlePrefix() As String
@@ -2502,7 +2246,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function z() As String
-            Return NameOf(z)
+            Return ""
         End Function
 
     End Class

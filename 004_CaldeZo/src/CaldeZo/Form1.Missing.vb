@@ -512,6 +512,39 @@ Partial Class Form1
     Friend WithEvents WidthTextBox As TextBox
     Friend WithEvents Xw As TextBox
     Friend WithEvents XX As TextBox
+    ' Found by name (prefix & number): text boxes 10-30 (percentages, FormWorkflow.vb:85,
+    ' TrendCalculator.vb:14, FormWorkflow.2.vb:216) and 156-158, labels 7-28 (FormWorkflow.vb:176-179).
+    Friend WithEvents TextBox11 As TextBox
+    Friend WithEvents TextBox12 As TextBox
+    Friend WithEvents TextBox13 As TextBox
+    Friend WithEvents TextBox14 As TextBox
+    Friend WithEvents TextBox15 As TextBox
+    Friend WithEvents TextBox16 As TextBox
+    Friend WithEvents TextBox17 As TextBox
+    Friend WithEvents TextBox18 As TextBox
+    Friend WithEvents TextBox19 As TextBox
+    Friend WithEvents TextBox20 As TextBox
+    Friend WithEvents TextBox21 As TextBox
+    Friend WithEvents TextBox22 As TextBox
+    Friend WithEvents TextBox23 As TextBox
+    Friend WithEvents TextBox24 As TextBox
+    Friend WithEvents TextBox25 As TextBox
+    Friend WithEvents TextBox26 As TextBox
+    Friend WithEvents TextBox27 As TextBox
+    Friend WithEvents TextBox28 As TextBox
+    Friend WithEvents TextBox29 As TextBox
+    Friend WithEvents TextBox30 As TextBox
+    Friend WithEvents TextBox156 As TextBox
+    Friend WithEvents TextBox157 As TextBox
+    Friend WithEvents TextBox158 As TextBox
+    Friend WithEvents Label7 As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents Label9 As Label
+    Friend WithEvents Label10 As Label
+    Friend WithEvents Label11 As Label
+    Friend WithEvents Label17 As Label
+    Friend WithEvents Label27 As Label
+    Friend WithEvents Label28 As Label
 
     ''' <summary>Called by FormWorkflow.CreateProject ("set initial project-component count");
     ''' nothing establishes which count it sets, so it does nothing (README: incomplete).</summary>
