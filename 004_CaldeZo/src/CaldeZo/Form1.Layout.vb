@@ -78,7 +78,10 @@ Partial Public Class Form1
             TextBox146, TextBox147, TextBox148, TextBox149, TextBox150, TextBox151, TextBox152, TextBox153,
             TextBox154, TextBox155, Type_ETH, Up_Bia, Up_down_FF, Up_eng_prs, Up_eng_prs_eth, Up_eng_prs_table,
             Up_LCT_meca_eth, Up_ln_ble_mce_pres, Up_PL_INLINE, Up_PLI, Up_PLI_eth, Up_PLI_INLINE,
-            VP_EP_nominal_target, VP_EP_target, VP_nominal_target)
+            VP_EP_nominal_target, VP_EP_target, VP_nominal_target, TextBox11, TextBox12, TextBox13, TextBox14,
+            TextBox15, TextBox16, TextBox17, TextBox18, TextBox19, TextBox20, TextBox21, TextBox22, TextBox23,
+            TextBox24, TextBox25, TextBox26, TextBox27, TextBox28, TextBox29, TextBox30, TextBox156, TextBox157,
+            TextBox158, Label7, Label8, Label9, Label10, Label11, Label17, Label27, Label28)
         PutOnPage(TabPage2, CheckBox4, Label90, Label98, Label97, Label96, GroupBox18, Label57, Label64, ComboBox34,
             GroupBox3, Label110, Label105, Label104, Label103, Label102, Label101, Label100, Label85, Label81,
             Label80, Label79, Label111, CheckBox5, CheckBox6, Label99, Button8, Button7, Button6, Button5, Button9,
@@ -580,8 +583,6 @@ Partial Public Class Form1
         Tab.Dock = DockStyle.Fill
         Controls.AddRange({Tab, trees, ToolStrip1, MenuStrip1})
         MainMenuStrip = MenuStrip1
-        MenuStrip1.LayoutStyle = ToolStripLayoutStyle.Flow
-        ToolStrip1.LayoutStyle = ToolStripLayoutStyle.Flow
         ClientSize = New Size(1074, 771)
         ResumeLayout(False)
         PerformLayout()
@@ -604,6 +605,7 @@ Partial Public Class Form1
             Dim name As String = via.PropertyName
             If t.GetProperty("Name", GetType(String)) IsNot Nothing Then item.Name = name
             If TypeOf item Is ButtonBase OrElse TypeOf item Is ToolStripItem OrElse TypeOf item Is TabPage OrElse TypeOf item Is GroupBox Then item.Text = name
+            If TypeOf item Is ToolStripItem Then item.Text = System.Text.RegularExpressions.Regex.Replace(name, "(ToolStripMenuItem|MenuItem|Menu)$|^ToolStripButton", "")
             If TypeOf item Is DataGridView Then item.Size = New Size(640, 220)
             If TypeOf item Is Chart Then item.Size = New Size(720, 400)
             If TypeOf item Is TabControl Then item.Size = New Size(700, 300)
