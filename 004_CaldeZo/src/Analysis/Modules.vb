@@ -220,13 +220,14 @@ Namespace CaldeZo
 
     ''' <summary>
     ''' Runs the historian analytics window on the thread Form1.OpenHistorianAnalytics starts. The
-    ''' window is built once for the suite in 005; 004 does not reference it yet (README).
+    ''' window is built once for the suite, in 005 (QHmap.HistorianAnalytics).
     ''' </summary>
     Public Class ColorPropertyCache
         Public Shared ThreadStart2 As ThreadStart
         Public Shared ReadOnly Property Instance As New ColorPropertyCache()
 
         Public Sub RunAnalyticsWorkflow()
+            System.Windows.Forms.Application.Run(New QHmap.HistorianAnalytics())
         End Sub
     End Class
 
