@@ -45,4 +45,20 @@ Public Class MainFormTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub DateCheck_RefusesARegistryLicenceWithoutItsCheckValue()
+        Dim key = App.Resources.StringTable.CachedText594()
+        Dim subKey = key.Substring(key.IndexOf("\"c) + 1)
+        Try
+            Assert.False(LicenseDateParser.IsDateValid())
+            ' Unlimited days and any start date, but no check value beside it.
+            My.Computer.Registry.SetValue(key, App.Resources.StringTable.CachedText595(), "999" & ImpellerStress.LicenseGuard.EncodeDate(Now))
+            Assert.False(LicenseDateParser.IsDateValid())
+            My.Computer.Registry.SetValue(key, App.Resources.StringTable.LicenseCheckValue(), "0000")
+            Assert.False(LicenseDateParser.IsDateValid())
+        Finally
+            My.Computer.Registry.CurrentUser.DeleteSubKeyTree(subKey, False)
+        End Try
+    End Sub
+
 End Class
