@@ -1638,7 +1638,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function GetString134() As String
-            Return NameOf(GetString134)
+            Return "0"
         End Function
 
         Public Shared Function GetString135() As String
