@@ -88,14 +88,14 @@ Public Module Drag_Drop
         RESTORE_SPEED_CTR()
     End Sub
     Public Sub select_pfd()
-        Form1.Add_HMI.TabPages.Insert(0, Form1.TabPage4)
+        Form1.Add_HMI.TabPages.Insert(0, Form1.Add_HMI_TabPage4)
     End Sub
     Public Sub reset_pfd()
-        Form1.Add_HMI.TabPages.Remove(Form1.TabPage4)
-        Form1.Add_HMI.TabPages.Remove(Form1.TabPage6)
-        Form1.Add_HMI.TabPages.Remove(Form1.TabPage2)
-        Form1.Add_HMI.TabPages.Remove(Form1.TabPage3)
-        Form1.Add_HMI.TabPages.Remove(Form1.TabPage1)
+        Form1.Add_HMI.TabPages.Remove(Form1.Add_HMI_TabPage4)
+        Form1.Add_HMI.TabPages.Remove(Form1.Add_HMI_TabPage6)
+        Form1.Add_HMI.TabPages.Remove(Form1.Add_HMI_TabPage2)
+        Form1.Add_HMI.TabPages.Remove(Form1.Add_HMI_TabPage3)
+        Form1.Add_HMI.TabPages.Remove(Form1.Add_HMI_TabPage1)
     End Sub
     Public Sub lock_conf()
         Form1.S_PARAM_BB.Visible = False

@@ -545,6 +545,13 @@ Partial Class Form1
     Friend WithEvents Label17 As Label
     Friend WithEvents Label27 As Label
     Friend WithEvents Label28 As Label
+    ' The pages of the configurator's Add_HMI tab control (Drag_Drop.reset_pfd/select_pfd); Drag_Drop
+    ' called them TabPage1-4 and 6, names that the main tab control's pages hold.
+    Friend WithEvents Add_HMI_TabPage1 As TabPage
+    Friend WithEvents Add_HMI_TabPage2 As TabPage
+    Friend WithEvents Add_HMI_TabPage3 As TabPage
+    Friend WithEvents Add_HMI_TabPage4 As TabPage
+    Friend WithEvents Add_HMI_TabPage6 As TabPage
 
     ''' <summary>Called by FormWorkflow.CreateProject ("set initial project-component count");
     ''' nothing establishes which count it sets, so it does nothing (README: incomplete).</summary>
