@@ -110,7 +110,7 @@ Partial Class MainForm
         ToolStripSeparator1 = New ToolStripSeparator : Separator7 = New ToolStripSeparator
         Separator6 = New ToolStripSeparator : ToolStripSeparator3 = New ToolStripSeparator
         ToolStripSeparator5 = New ToolStripSeparator : Separator8 = New ToolStripSeparator
-        ToolStripSeparator9 = New ToolStripSeparator : ToolStripSeparator10 = New ToolStripSeparator
+        ToolStripSeparator9 = New ToolStripSeparator : ToolStripSeparator11 = New ToolStripSeparator
         ToolStripSeparator2 = New ToolStripSeparator
         MenuStrip1 = New MenuStrip
         ContextMenuStrip1 = New ContextMenuStrip(_components) : ContextMenuCopyGv = New ContextMenuStrip(_components)
@@ -177,7 +177,7 @@ Partial Class MainForm
         MenuItem2.DropDownItems.AddRange({StressCalcMenuItem, Separator6, CrackedGasBFWInjectionRateCalcToolStripMenuItem, PerformancePredictorToolStripMenuItem, SscRiskAnalysisMenuItem})
         UpdateToolStripMenuItem.DropDownItems.AddRange({AboutToolStripMenuItem1, RegisterToolStripMenuItem1, UpdateToolStripMenuItem1, UpdateOnlineToolStripMenuItem})
         MenuStrip1.Items.AddRange({FileToolStripMenuItem, OptionsToolStripMenuItem, MenuItem2, UpdateToolStripMenuItem})
-        ContextMenuStrip1.Items.AddRange({ZoomMenuItem, EditMasterCurveMenuItem, CursorXyMenuItem, ToolStripSeparator3, ProjectInformationMenuItem, NewMenuItem, RefreshMapMenuItem, ToolStripSeparator5, ShowEfficiencyMenuItem, Separator8, ShowContourColorsToolStripMenuItem, ToolStripSeparator9, ShowIsoPowerMenuItem, ShowIsoTemperaturesMenuItem, ToolStripSeparator10, AntisurgeValveCvToolStripMenuItem})
+        ContextMenuStrip1.Items.AddRange({ZoomMenuItem, EditMasterCurveMenuItem, CursorXyMenuItem, ToolStripSeparator3, ProjectInformationMenuItem, NewMenuItem, RefreshMapMenuItem, ToolStripSeparator5, ShowEfficiencyMenuItem, Separator8, ShowContourColorsToolStripMenuItem, ToolStripSeparator9, ShowIsoPowerMenuItem, ShowIsoTemperaturesMenuItem, ToolStripSeparator11, AntisurgeValveCvToolStripMenuItem})
         ContextMenuCopyGv.Items.AddRange({CopyMenuItem, CutMenuItem, PasteMenuItem, ToolStripSeparator2, DeleteMenuItem})
         ' The handlers read Checked after a click, so these items tick themselves.
         For Each item In {EfficiencySpecifiedToolStripMenuItem, StabilityTestBetaToolStripMenuItem, PropertiesOnlyToolStripMenuItem, SubdivisionMethodOutletTemperatureToolStripMenuItem, ZoomMenuItem, CursorXyMenuItem, ShowEfficiencyMenuItem, ShowContourColorsToolStripMenuItem, ShowIsoPowerMenuItem, ShowIsoTemperaturesMenuItem, AntisurgeValveCvToolStripMenuItem}
