@@ -1,5 +1,8 @@
 Imports Xunit
 
+' The forms are Windows Forms objects of one UI: the tests run one after another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class StartTests
 
     ''' <summary>Opens the main form as the program does: My.Forms' Form1, shown, so Load runs.</summary>
