@@ -11,7 +11,7 @@ Namespace Global.Dictionary
 
         Public Function LoadDictionary(n As Integer) As String
             Select Case n
-                Case 4, 5, 6 : Return "0.00"
+                Case 4, 5, 6 : Return "G"
                 Case 51 : Return "1113"
                 Case 52 : Return "113"
                 Case 59 : Return "13"
