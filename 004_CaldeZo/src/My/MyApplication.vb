@@ -13,7 +13,7 @@ Namespace My
     Partial Friend Module MyProject
         Partial Friend NotInheritable Class MyForms
 
-            ''' <summary>The main form (My.Forms.MainForm, My.Forms.E, FormRegistry.TrendForm).</summary>
+            ''' <summary>The main form (My.Forms.MainForm, My.Forms.E).</summary>
             Public ReadOnly Property MainForm As Global.CaldeZo.Form1
                 Get
                     Return Form1
@@ -21,12 +21,6 @@ Namespace My
             End Property
 
             Public ReadOnly Property E As Global.CaldeZo.Form1
-                Get
-                    Return Form1
-                End Get
-            End Property
-
-            Public ReadOnly Property TrendForm As Global.CaldeZo.Form1
                 Get
                     Return Form1
                 End Get
@@ -56,19 +50,14 @@ Namespace My
                 End Get
             End Property
 
-            Public ReadOnly Property NewProjectForm As Global.CaldeZo.Form4
-                Get
-                    Return Form4
-                End Get
-            End Property
-
         End Class
     End Module
 
 End Namespace
 
 ''' <summary>
-''' The bare names under which the code reaches the forms (MainForm, Form65, Form18, NewProjectForm): each is the form the evidence names, through My.Forms.
+''' The bare names under which the code reaches the forms (MainForm, Form65, Form18,
+''' NewProjectForm): each is the form the evidence names, through My.Forms.
 ''' </summary>
 <Global.Microsoft.VisualBasic.HideModuleName()>
 Friend Module FormNames
