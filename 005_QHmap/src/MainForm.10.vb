@@ -13,9 +13,9 @@ Partial Public Class MainForm
     Private Sub InitializeComboBoxes()
         'combo box Color
         With GetComboBox1()
-            ' The list holds the static Color properties as PropertyInfo objects, not Color
-            ' values, so the DrawItem handler must read each item as a PropertyInfo.
-            .DataSource = (GetType(Color).GetProperties.Where(Function(p) (p.PropertyType.Equals(GetType(Color)))).[Select](Function(x) DirectCast(x, Object)).ToList())
+            ' The list holds the values of the static Color properties, which the DrawItem
+            ' handler and the map's band colours read as Color.
+            .DataSource = (GetType(Color).GetProperties.Where(Function(p) (p.PropertyType.Equals(GetType(Color)))).[Select](Function(x) x.GetValue(Nothing)).ToList())
         End With
 
         GetComboBox1().MaxDropDownItems = 10
@@ -30,7 +30,7 @@ Partial Public Class MainForm
 
         'combo box Color
         With GetComboBox2()
-            .DataSource = (GetType(Color).GetProperties.Where(Function(p) (p.PropertyType.Equals(GetType(Color)))).[Select](Function(x) DirectCast(x, Object)).ToList())
+            .DataSource = (GetType(Color).GetProperties.Where(Function(p) (p.PropertyType.Equals(GetType(Color)))).[Select](Function(x) x.GetValue(Nothing)).ToList())
         End With
 
         GetComboBox2().MaxDropDownItems = 10
@@ -41,7 +41,7 @@ Partial Public Class MainForm
 
         'combo box Color
         With GetComboBox3()
-            .DataSource = (GetType(Color).GetProperties.Where(Function(p) (p.PropertyType.Equals(GetType(Color)))).[Select](Function(x) DirectCast(x, Object)).ToList())
+            .DataSource = (GetType(Color).GetProperties.Where(Function(p) (p.PropertyType.Equals(GetType(Color)))).[Select](Function(x) x.GetValue(Nothing)).ToList())
         End With
 
         GetComboBox3().MaxDropDownItems = 10
@@ -52,7 +52,7 @@ Partial Public Class MainForm
 
         'combo box Color
         With GetComboBox4()
-            .DataSource = (GetType(Color).GetProperties.Where(Function(p) (p.PropertyType.Equals(GetType(Color)))).[Select](Function(x) DirectCast(x, Object)).ToList())
+            .DataSource = (GetType(Color).GetProperties.Where(Function(p) (p.PropertyType.Equals(GetType(Color)))).[Select](Function(x) x.GetValue(Nothing)).ToList())
         End With
 
         GetComboBox4().MaxDropDownItems = 10
@@ -63,7 +63,7 @@ Partial Public Class MainForm
 
         'combo box Color
         With GetComboBox5()
-            .DataSource = (GetType(Color).GetProperties.Where(Function(p) (p.PropertyType.Equals(GetType(Color)))).[Select](Function(x) DirectCast(x, Object)).ToList())
+            .DataSource = (GetType(Color).GetProperties.Where(Function(p) (p.PropertyType.Equals(GetType(Color)))).[Select](Function(x) x.GetValue(Nothing)).ToList())
         End With
 
         GetComboBox5().MaxDropDownItems = 10
@@ -74,7 +74,7 @@ Partial Public Class MainForm
 
         'combo box Color
         With GetComboBox6()
-            .DataSource = (GetType(Color).GetProperties.Where(Function(p) (p.PropertyType.Equals(GetType(Color)))).[Select](Function(x) DirectCast(x, Object)).ToList())
+            .DataSource = (GetType(Color).GetProperties.Where(Function(p) (p.PropertyType.Equals(GetType(Color)))).[Select](Function(x) x.GetValue(Nothing)).ToList())
         End With
 
         GetComboBox6().MaxDropDownItems = 10
@@ -85,7 +85,7 @@ Partial Public Class MainForm
 
         'combo box Color
         With GetComboBox7()
-            .DataSource = (GetType(Color).GetProperties.Where(Function(p) (p.PropertyType.Equals(GetType(Color)))).[Select](Function(x) DirectCast(x, Object)).ToList())
+            .DataSource = (GetType(Color).GetProperties.Where(Function(p) (p.PropertyType.Equals(GetType(Color)))).[Select](Function(x) x.GetValue(Nothing)).ToList())
         End With
 
         GetComboBox7().MaxDropDownItems = 10
@@ -96,7 +96,7 @@ Partial Public Class MainForm
 
         'combo box Color
         With GetComboBox8()
-            .DataSource = (GetType(Color).GetProperties.Where(Function(p) (p.PropertyType.Equals(GetType(Color)))).[Select](Function(x) DirectCast(x, Object)).ToList())
+            .DataSource = (GetType(Color).GetProperties.Where(Function(p) (p.PropertyType.Equals(GetType(Color)))).[Select](Function(x) x.GetValue(Nothing)).ToList())
         End With
 
         GetComboBox8().MaxDropDownItems = 10
@@ -107,7 +107,7 @@ Partial Public Class MainForm
 
         'combo box Color
         With GetComboBox9()
-            .DataSource = (GetType(Color).GetProperties.Where(Function(p) (p.PropertyType.Equals(GetType(Color)))).[Select](Function(x) DirectCast(x, Object)).ToList())
+            .DataSource = (GetType(Color).GetProperties.Where(Function(p) (p.PropertyType.Equals(GetType(Color)))).[Select](Function(x) x.GetValue(Nothing)).ToList())
         End With
 
         GetComboBox9().MaxDropDownItems = 10
@@ -118,7 +118,7 @@ Partial Public Class MainForm
 
         'combo box Color
         With GetComboBox10()
-            .DataSource = (GetType(Color).GetProperties.Where(Function(p) (p.PropertyType.Equals(GetType(Color)))).[Select](Function(x) DirectCast(x, Object)).ToList())
+            .DataSource = (GetType(Color).GetProperties.Where(Function(p) (p.PropertyType.Equals(GetType(Color)))).[Select](Function(x) x.GetValue(Nothing)).ToList())
         End With
 
         GetComboBox10().MaxDropDownItems = 10
@@ -136,7 +136,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnOptionOneChecked(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnOptionOneChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowIsoPowerMenuItem.Click
         ' Iso-power, iso-temperatures and contour colours are exclusive. The chart is rebuilt only
         ' when this option is switched on; unchecking it redraws nothing.
         If GetShowIsoPowerMenuItem().Checked = True Then
@@ -155,7 +155,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnOptionTwoChecked(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnOptionTwoChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowIsoTemperaturesMenuItem.Click
         If GetShowIsoTemperaturesMenuItem().Checked = True Then
             GetShowContourColorsToolStripMenuItem().Checked = False
             GetShowIsoPowerMenuItem().Checked = False
@@ -171,7 +171,7 @@ Partial Public Class MainForm
     ''' click handler also covers clicks on a node that is already selected, which raise no
     ''' selection event.
     ''' </summary>
-    Private Sub TreeViewNodeSelected(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs)
+    Private Sub TreeViewNodeSelected(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
 
         If e.Node.Name = StringTable.CachedText641() Or e.Node.Name = StringTable.CachedText642() Then
             GetTabControl1().SelectedIndex = 0
@@ -236,7 +236,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnGridKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub OnGridKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles MyBase.KeyDown
         If GetTabControl1().SelectedIndex = 1 Then
             ' Paste errors are swallowed, so a failed paste gives no message.
             If e.KeyCode = Keys.V AndAlso e.Control = True Then
@@ -250,9 +250,9 @@ Partial Public Class MainForm
                     ' The Try wraps the whole loop, so the first cell that throws stops the
                     ' clearing of the remaining selected cells.
                     For Each i In GetDataGridView1().SelectedCells
-                        ' This is a late-bound set of the property named by CachedText607 on each
+                        ' This is a late-bound set of the property named by CachedText605 on each
                         ' selected cell.
-                        CallByName(i, StringTable.CachedText607(), CallType.Let, StringTable.Blank())
+                        CallByName(i, StringTable.CachedText605(), CallType.Let, StringTable.Blank())
                     Next
                 Catch ex As Exception
                 End Try
@@ -261,7 +261,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub TreeNodeMouseClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs)
+    Private Sub TreeNodeMouseClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles TreeView1.NodeMouseClick
 
         If e.Node.Name = StringTable.CachedText641() Or e.Node.Name = StringTable.CachedText642() Then
             GetTabControl1().SelectedIndex = 0
@@ -331,7 +331,7 @@ Partial Public Class MainForm
     ''' restored. On any other tab only the current case is calculated, and only that path redraws
     ''' the chart.
     ''' </summary>
-    Private Sub OnCalculateClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnCalculateClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateCalcBtn.Click
         Dim PrevSelectedIndex As Integer = GetOperatingCaseCbox().SelectedIndex
         If GetTabControl1().SelectedIndex = 1 Then
 
@@ -391,7 +391,7 @@ Partial Public Class MainForm
 #Region "Datagridview"
 
 
-    Private Sub OnGridCellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub OnGridCellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellValueChanged
 
         ' Only edits to row 0 or the header row refresh the names. Row 0, columns 1 to 10, holds
         ' the case names. A blank name falls back to the default combo item text, shown in dark
@@ -454,7 +454,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnGridCellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+    Private Sub OnGridCellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
 
 
     End Sub
@@ -465,13 +465,13 @@ Partial Public Class MainForm
 #Region "Power"
 
 
-    Sub TxtPower_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Sub TxtPower_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtPower.TextChanged
 
         Calculate_Cost()
 
     End Sub
 
-    Sub ddlDriver_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Sub ddlDriver_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DdlDriver.SelectedIndexChanged
 
         ' Both type lists and Label01 are hidden first. Only driver index 0 shows the ST type list
         ' again, reset to its first entry; the EM list stays hidden.
@@ -490,43 +490,43 @@ Partial Public Class MainForm
 
     End Sub
 
-    Sub ddlLoad_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Sub ddlLoad_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DdlLoad.SelectedIndexChanged
 
         Calculate_Cost()
 
     End Sub
 
-    Sub ddlEMtype_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Sub ddlEMtype_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DdlEmType.SelectedIndexChanged
 
         Calculate_Cost()
 
     End Sub
 
-    Sub ddlSTtype_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Sub ddlSTtype_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DdlStType.SelectedIndexChanged
 
         Calculate_Cost()
 
     End Sub
 
-    Sub ddlCoupling_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Sub ddlCoupling_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DdlCoupling.SelectedIndexChanged
 
         Calculate_Cost()
 
     End Sub
 
-    Sub TxtInflation_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Sub TxtInflation_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtInflation.TextChanged
 
         Calculate_Cost()
 
     End Sub
 
-    Sub TxtExtra_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Sub TxtExtra_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtExtra.TextChanged
 
         Calculate_Cost()
 
     End Sub
 
-    Sub TxtInstFact_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Sub TxtInstFact_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtInstFact.TextChanged
 
         Calculate_Cost()
 
@@ -566,7 +566,7 @@ Partial Public Class MainForm
                     Capex += 0.378 * MtoI ^ 0.81 * dia
                 End If
 
-                If GetDdlStType().SelectedIndex = 1 Then
+                If GetDdlStType().SelectedIndex = 2 Then
                     Capex += 1.1 * MtoI ^ 0.81 * dia
                 End If
             End If

@@ -43,7 +43,7 @@ Partial Public Class MainForm
 
     End Function
 
-    Private Sub ResetOnToggle(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ResetOnToggle(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AntisurgeValveCvToolStripMenuItem.Click
         If Me.GetAntisurgeValveCvToolStripMenuItem().Checked Then
             ' Both options are cleared before the rebuild so the chart is drawn without them.
             ' Unchecking the item leaves the chart as it is.
@@ -53,7 +53,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ApplyPresetSize(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ApplyPresetSize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox12.SelectedIndexChanged
         ' Any index outside 0 to 2, including -1 when nothing is selected, leaves both boxes
         ' unchanged.
         If Me.GetComboBox12().SelectedIndex = 0 Then

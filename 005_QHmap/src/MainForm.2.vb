@@ -253,7 +253,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnTabPageChanged(sender As Object, e As EventArgs)
+    Private Sub OnTabPageChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
         Dim tabIndex As Integer = GetTabControl1.SelectedIndex
         Dim currentTab As TabPage = GetTabControl1.SelectedTab
         If tabIndex = 1 Then

@@ -305,7 +305,7 @@ ende:
     ''' Rescales the 21 composition fields so they total 100. For example, 30 and 10 become 75 and
     ''' 25.
     ''' </summary>
-    Private Sub NormalizeFractions(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NormalizeFractions(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NormalizeGasCompBtn.Click
         Dim numbb As Integer
         Dim C1(21) As Double
         Dim BW As Double = 0.0
@@ -363,13 +363,13 @@ ende:
             CalcTotGasPercentTxt.Text = SUM1
         End If
     End Sub
-    Private Sub OnModeCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnModeCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EfficiencySpecifiedChkBox.CheckedChanged
         EfficiencySpecifiedToolStripMenuItem.Checked = EfficiencySpecifiedChkBox.Checked
         EtapTxt.Enabled = EfficiencySpecifiedChkBox.Checked
         T2Txt.Enabled = Not (EfficiencySpecifiedChkBox.Checked)
         SubdivMethSpecifiedCheckBox.Enabled = EfficiencySpecifiedChkBox.Checked
     End Sub
-    Private Sub OnSourceCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSourceCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PropOnlySpecifiedChkBox.CheckedChanged
         PropertiesOnlyToolStripMenuItem.Checked = PropOnlySpecifiedChkBox.Checked
         P2Txt.Enabled = Not PropOnlySpecifiedChkBox.Checked
         T2Txt.Enabled = Not PropOnlySpecifiedChkBox.Checked
@@ -398,7 +398,7 @@ ende:
             ContextMenuStrip1.Enabled = True
         End If
     End Sub
-    Private Sub UpdateTemperatureVisibility(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateTemperatureVisibility(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FlowUnitCbox.SelectedIndexChanged
         If CalcMWTxt.Text <> StringTable.p() And FlowTxt.Text <> StringTable.p() Then
             ' Normal flow is shown only for flow unit index 0. Any other unit hides it without
             ' updating it.
@@ -422,11 +422,11 @@ ende:
             End If
         End If
     End Sub
-    Private Sub OnRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputDVBtn.Click
         SaveFieldsToRow()
     End Sub
     '   All-Result display and screen -----------------------------------------------
-    Private Sub OnSelectedRowChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSelectedRowChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OperatingCaseCbox.SelectedIndexChanged
         ' Column N + 1 belongs to operating case N, and row 0 of that column holds the case name.
         ' A blank name falls back to the combo text.
         If DataGridView1.Rows.Count <> 0 And OperatingCaseCbox.Items.Count > 0 Then

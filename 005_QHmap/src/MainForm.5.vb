@@ -608,12 +608,13 @@ Partial Public Class MainForm
                     Catch ex As Exception
                     End Try
 
-                    ' read the dataset from the file
-                    Using parser As New FileIO.TextFieldParser(GetOpenFileDialog1().FileName)
+                    ' read the dataset from the file, going on from the reader past the header lines
+                    ' (the parser skips blank lines, so counting them again would shift the grid)
+                    Using parser As New FileIO.TextFieldParser(m_Reader)
                         parser.TextFieldType = FileIO.FieldType.Delimited
                         parser.SetDelimiters(StringTable.FieldDelimiter())
                         parser.HasFieldsEnclosedInQuotes = True
-                        lineIndex = -1
+                        lineIndex = headerLines - 1
                         While Not parser.EndOfData
                             lineIndex = lineIndex + 1
                             colIndex = -1
@@ -691,7 +692,7 @@ Partial Public Class MainForm
     End Sub
     '''''''''''''''''''''''''''''''''''''LoadSettings sub routine ends'''''''''''''''''''''''''''''''''''''
 
-    Private Sub UpdateMeasureCheck(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UpdateMeasureCheck(ByVal sender As Object, ByVal e As EventArgs) Handles FlowUnitCbox.SelectionChangeCommitted
         ' Flow unit indexes of 7 and above force the orifice check on; lower indexes clear it.
         If GetFlowUnitCbox().SelectedIndex >= 7 Then
             GetOrificeMethSpecifiedChkBox().Checked = True
@@ -700,25 +701,25 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OnRecalculateClicked(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnRecalculateClicked(ByVal sender As Object, ByVal e As EventArgs) Handles QHmapBtn.Click
         ChartBuilder.BuildChart()
     End Sub
 
-    Private Sub ResetOptionChecks(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ResetOptionChecks(ByVal sender As Object, ByVal e As EventArgs) Handles MatchSpeedCbox.SelectedIndexChanged
         GetShowContourColorsToolStripMenuItem().Checked = False
         GetShowIsoPowerMenuItem().Checked = False
         GetShowIsoTemperaturesMenuItem().Checked = False
         ChartBuilder.BuildChart()
     End Sub
 
-    Private Sub ClearOptionChecks(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ClearOptionChecks(ByVal sender As Object, ByVal e As EventArgs) Handles ControlLineCbox.SelectedIndexChanged, ComboBox11.SelectedIndexChanged
         GetShowContourColorsToolStripMenuItem().Checked = False
         GetShowIsoPowerMenuItem().Checked = False
         GetShowIsoTemperaturesMenuItem().Checked = False
         ChartBuilder.BuildChart()
     End Sub
 
-    Private Sub UpdateControlsForPercent(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UpdateControlsForPercent(ByVal sender As Object, ByVal e As EventArgs) Handles MinSpeedCbox.SelectedIndexChanged
         ' The box text must be numeric. All four overlay items are unchecked in either branch, so
         ' none stays checked while disabled.
         If CDbl(GetMinSpeedCbox().Text) = 100 Then
@@ -739,11 +740,11 @@ Partial Public Class MainForm
         ChartBuilder.BuildChart()
     End Sub
 
-    Private Sub OnRedrawClicked(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnRedrawClicked(ByVal sender As Object, ByVal e As EventArgs) Handles RefreshMapMenuItem.Click
         ChartBuilder.BuildChart()
     End Sub
 
-    Private Sub HandleChartModeChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub HandleChartModeChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Design1Cbox.SelectedIndexChanged
 
         GetShowContourColorsToolStripMenuItem().Checked = False
         GetShowIsoPowerMenuItem().Checked = False

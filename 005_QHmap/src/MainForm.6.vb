@@ -5,7 +5,7 @@ Imports App.Resources
 Partial Public Class MainForm
     Inherits Form
 
-    Private Sub OnChartSelectionChanged(sender As Object, e As EventArgs)
+    Private Sub OnChartSelectionChanged(sender As Object, e As EventArgs) Handles Design2Cbox.SelectedIndexChanged
         ' Overlays are switched off before the chart is rebuilt for the new selection.
         ShowContourColorsToolStripMenuItem.Checked = False
         ShowIsoPowerMenuItem.Checked = False
@@ -32,7 +32,7 @@ Partial Public Class MainForm
         Call ChartBuilder.BuildChart()
 
     End Sub
-    Private Sub OnSecondChartSelectionChanged(sender As Object, e As EventArgs)
+    Private Sub OnSecondChartSelectionChanged(sender As Object, e As EventArgs) Handles Design3Cbox.SelectedIndexChanged
         ShowContourColorsToolStripMenuItem.Checked = False
         ShowIsoPowerMenuItem.Checked = False
         ShowIsoTemperaturesMenuItem.Checked = False
@@ -53,7 +53,7 @@ Partial Public Class MainForm
         Call ChartBuilder.BuildChart()
 
     End Sub
-    Private Sub IncrementValues(sender As Object, e As EventArgs)
+    Private Sub IncrementValues(sender As Object, e As EventArgs) Handles AdjustUpBtn.Click
         ' Text + 0.01 converts the text to a number under late binding, so an empty or non-numeric
         ' box throws. The sum is written back as text in the current culture, and only ticked
         ' designs move.
@@ -66,7 +66,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub DecrementValues(sender As Object, e As EventArgs)
+    Private Sub DecrementValues(sender As Object, e As EventArgs) Handles AdjustDownBtn.Click
         If SelectDesign1ChkBox.Checked Then AjustHead100Dsn1Txt.Text = AjustHead100Dsn1Txt.Text - 0.01
         If SelectDesign2ChkBox.Checked Then AjustHead100Dsn2Txt.Text = AjustHead100Dsn2Txt.Text - 0.01
         If SelectDesign3ChkBox.Checked Then AjustHead100Dsn3Txt.Text = AjustHead100Dsn3Txt.Text - 0.01
@@ -75,7 +75,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub DecrementAlternateValues(sender As Object, e As EventArgs)
+    Private Sub DecrementAlternateValues(sender As Object, e As EventArgs) Handles AdjustLeftBtn.Click
 
         ' Same 0.01 step as the head buttons, applied to the flow adjustment of each ticked
         ' design.
@@ -86,7 +86,7 @@ Partial Public Class MainForm
         Call ChartBuilder.BuildChart()
     End Sub
 
-    Private Sub IncrementAlternateValues(sender As Object, e As EventArgs)
+    Private Sub IncrementAlternateValues(sender As Object, e As EventArgs) Handles AdjustRightBtn.Click
 
         If SelectDesign1ChkBox.Checked Then AjustFlow100Dsn1Txt.Text = AjustFlow100Dsn1Txt.Text + 0.01
         If SelectDesign2ChkBox.Checked Then AjustFlow100Dsn2Txt.Text = AjustFlow100Dsn2Txt.Text + 0.01
@@ -95,7 +95,7 @@ Partial Public Class MainForm
         Call ChartBuilder.BuildChart()
     End Sub
 
-    Private Sub ResetValues(sender As Object, e As EventArgs)
+    Private Sub ResetValues(sender As Object, e As EventArgs) Handles AdjustCenterBtn.Click
         If SelectDesign1ChkBox.Checked Then
             ' Flow and head are both reset for each ticked design; unticked designs keep their
             ' adjustments.
@@ -114,7 +114,7 @@ Partial Public Class MainForm
         Call ChartBuilder.BuildChart()
     End Sub
 
-    Private Sub SelectModeOne(sender As Object, e As EventArgs)
+    Private Sub SelectModeOne(sender As Object, e As EventArgs) Handles SelectDesign1ChkBox.CheckedChanged
         ' InitialStep is nonzero only while ApplyModeSelection is setting the check boxes.
         If InitialStep = 0 Then
             Dim ix As Integer
@@ -123,7 +123,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SelectModeTwo(sender As Object, e As EventArgs)
+    Private Sub SelectModeTwo(sender As Object, e As EventArgs) Handles SelectDesign2ChkBox.CheckedChanged
         If InitialStep = 0 Then
             Dim ix As Integer
             ix = 2
@@ -131,7 +131,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SelectModeThree(sender As Object, e As EventArgs)
+    Private Sub SelectModeThree(sender As Object, e As EventArgs) Handles SelectDesign3ChkBox.CheckedChanged
         If InitialStep = 0 Then
             Dim ix As Integer
             ix = 3
@@ -174,9 +174,9 @@ Partial Public Class MainForm
         End If
 
     End Sub
-    Private Sub OnChartPaint(sender As Object, e As PaintEventArgs)
+    Private Sub OnChartPaint(sender As Object, e As PaintEventArgs) Handles Chart1.Paint
     End Sub
-    Private Sub CheckDemoLicense(sender As Object, e As EventArgs)
+    Private Sub CheckDemoLicense(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem1.Click
         MsgBox(StringTable.CachedText592() & File.ReadAllText(StringTable.CachedText522()), MsgBoxStyle.OkOnly, Nothing)
         ' A demo_version equal to CachedText520 gets this extra message and skips the
         ' remaining-days report below.
@@ -215,7 +215,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub ConfirmSaveAndNew(sender As Object, e As EventArgs)
+    Private Sub ConfirmSaveAndNew(sender As Object, e As EventArgs) Handles OpenToolStripMenuItem.Click
         ' With the input box still at DefaultText, settings are loaded without a prompt.
         If InpFileTxt.Text <> StringTable.DefaultText() Then
 
@@ -247,21 +247,21 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub StartNewSession(sender As Object, e As EventArgs)
+    Private Sub StartNewSession(sender As Object, e As EventArgs) Handles SaveAsToolStripMenuItem.Click
         Call SaveData()
     End Sub
 
 
-    Private Sub CloseForm(sender As Object, e As EventArgs)
+    Private Sub CloseForm(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
         Me.Close()
     End Sub
 
 
-    Private Sub SaveDocument(sender As Object, e As EventArgs)
+    Private Sub SaveDocument(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem.Click
         Call SaveSettings()
     End Sub
 
-    Private Sub ToggleAutoScaleOptions(sender As Object, e As EventArgs)
+    Private Sub ToggleAutoScaleOptions(sender As Object, e As EventArgs) Handles PropertiesOnlyToolStripMenuItem.Click
         ' The check box mirrors the menu item; when it is checked, the efficiency option and the
         ' chart actions are turned off.
         Me.PropOnlySpecifiedChkBox.Checked = Me.PropertiesOnlyToolStripMenuItem.Checked
@@ -282,30 +282,30 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SyncDisplayOption(sender As Object, e As EventArgs)
+    Private Sub SyncDisplayOption(sender As Object, e As EventArgs) Handles SubdivisionMethodOutletTemperatureToolStripMenuItem.Click
         SubdivMethSpecifiedCheckBox.Checked = SubdivisionMethodOutletTemperatureToolStripMenuItem.Checked
     End Sub
 
-    Private Sub SyncGridOption(sender As Object, e As EventArgs)
+    Private Sub SyncGridOption(sender As Object, e As EventArgs) Handles StabilityTestBetaToolStripMenuItem.Click
         StabTestSpecifiedChkBox.Checked = StabilityTestBetaToolStripMenuItem.Checked
     End Sub
 
-    Private Sub SyncPrimaryOption(sender As Object, e As EventArgs)
+    Private Sub SyncPrimaryOption(sender As Object, e As EventArgs) Handles EfficiencySpecifiedToolStripMenuItem.Click
         EfficiencySpecifiedChkBox.Checked = EfficiencySpecifiedToolStripMenuItem.Checked
     End Sub
 
-    Private Sub SetTooltipDelay(sender As Object, e As MouseEventArgs)
+    Private Sub SetTooltipDelay(sender As Object, e As MouseEventArgs) Handles Chart1.MouseDown
         ToolTip1.AutomaticDelay = 500
     End Sub
 
-    Private Sub ResetTooltipDelay(sender As Object, e As MouseEventArgs)
+    Private Sub ResetTooltipDelay(sender As Object, e As MouseEventArgs) Handles Chart1.MouseUp
         ToolTip1.AutomaticDelay = 500
     End Sub
 
     Private Sub OnEmptyHandler(sender As Object, e As EventArgs)
     End Sub
 
-    Private Sub ShowChartCursorTooltip(sender As Object, e As MouseEventArgs)
+    Private Sub ShowChartCursorTooltip(sender As Object, e As MouseEventArgs) Handles Chart1.MouseMove
         ' Runs only while MaxAttempts is zero or more and the cursor menu item is ticked.
         If MaxAttempts >= 0 AndAlso CursorXyMenuItem.Checked Then
             Dim MP As New Point(e.X, e.Y)
@@ -335,7 +335,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub CopyGridToClipboard(sender As Object, e As EventArgs)
+    Private Sub CopyGridToClipboard(sender As Object, e As EventArgs) Handles CopyMenuItem.Click
         Try
             ' Failures, including an empty selection, are swallowed and leave the clipboard as it
             ' was.
@@ -395,7 +395,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OnPasteRequested(sender As Object, e As EventArgs)
+    Private Sub OnPasteRequested(sender As Object, e As EventArgs) Handles PasteMenuItem.Click
 
         ' Any failure in the paste is swallowed, keeping whatever cells were already written.
         Try
@@ -405,7 +405,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub CopySelectedCells(sender As Object, e As EventArgs)
+    Private Sub CopySelectedCells(sender As Object, e As EventArgs) Handles CutMenuItem.Click
         Try
             Clipboard.SetDataObject(DataGridView1.GetClipboardContent)
 
@@ -422,13 +422,13 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub SyncSecondaryOption(sender As Object, e As EventArgs)
+    Private Sub SyncSecondaryOption(sender As Object, e As EventArgs) Handles StabTestSpecifiedChkBox.CheckedChanged
         ' Together with SyncGridOption this keeps the menu item and the check box in step in both
         ' directions.
         StabilityTestBetaToolStripMenuItem.Checked = StabTestSpecifiedChkBox.Checked
     End Sub
 
-    Private Sub SyncAltDisplayOption(sender As Object, e As EventArgs)
+    Private Sub SyncAltDisplayOption(sender As Object, e As EventArgs) Handles SubdivMethSpecifiedCheckBox.CheckedChanged
         SubdivisionMethodOutletTemperatureToolStripMenuItem.Checked = SubdivMethSpecifiedCheckBox.Checked
     End Sub
 
@@ -436,7 +436,7 @@ Partial Public Class MainForm
         My.Forms.EditDataForm.Show()
     End Sub
 
-    Private Sub ToggleCursorSelection(sender As Object, e As EventArgs)
+    Private Sub ToggleCursorSelection(sender As Object, e As EventArgs) Handles ZoomMenuItem.Click
         ' The zoom menu item turns mouse range selection on or off on both axes together.
         Chart1.ChartAreas(0).CursorX.IsUserSelectionEnabled = ZoomMenuItem.Checked
         Chart1.ChartAreas(0).CursorY.IsUserSelectionEnabled = ZoomMenuItem.Checked
@@ -454,7 +454,7 @@ Partial Public Class MainForm
     ''' Works like ConfirmSaveAndNew but leaves the rebuilt form without loading settings. When the
     ''' input box is at DefaultText it rebuilds without asking.
     ''' </summary>
-    Private Sub ConfirmSaveAndClear(sender As Object, e As EventArgs)
+    Private Sub ConfirmSaveAndClear(sender As Object, e As EventArgs) Handles NewMenuItem.Click
         If InpFileTxt.Text <> StringTable.DefaultText() Then
 
             Select Case MsgBox(StringTable.CachedText525(), MsgBoxStyle.YesNoCancel, StringTable.CachedText601())
@@ -482,12 +482,12 @@ Partial Public Class MainForm
 
         End If
     End Sub
-    Private Sub RunStartupTask(sender As Object, e As EventArgs)
+    Private Sub RunStartupTask(sender As Object, e As EventArgs) Handles MyBase.Shown
         ChartBuilder.BuildChart()
     End Sub
 
 
-    Private Sub ShowHiddenControls(sender As Object, e As EventArgs)
+    Private Sub ShowHiddenControls(sender As Object, e As EventArgs) Handles SscRiskAnalysisMenuItem.Click
         Label52.Visible = True
         Label79.Visible = True
         Label80.Visible = True
@@ -499,13 +499,13 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub ClearSelectedCells(sender As Object, e As EventArgs)
+    Private Sub ClearSelectedCells(sender As Object, e As EventArgs) Handles DeleteMenuItem.Click
         For Each cell In DataGridView1.SelectedCells
             CallByName(cell, StringTable.CachedText605(), CallType.Let, StringTable.DefaultText())
         Next
     End Sub
 
-    Private Sub ShowCellControls(sender As Object, e As EventArgs)
+    Private Sub ShowCellControls(sender As Object, e As EventArgs) Handles DataGridView1.CellClick
         CopyMenuItem.Visible = True
         PasteMenuItem.Visible = True
 
@@ -518,7 +518,7 @@ Partial Public Class MainForm
 
         End If
     End Sub
-    Private Sub SelectColumnOnClick(sender As Object, e As DataGridViewCellMouseEventArgs)
+    Private Sub SelectColumnOnClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DataGridView1.ColumnHeaderMouseClick
         Dim i As Integer = e.Button
         DataGridView1.ClearSelection()
 

@@ -580,7 +580,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnSpeedButtonClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnSpeedButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles IterateSpeedBtn.Click
 
 
         UpdateSelectionLabels()
@@ -596,7 +596,7 @@ Partial Public Class MainForm
         End If
 
     End Sub
-    Private Sub OnDiameterButtonClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnDiameterButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles IterateDiamBtn.Click
 
 
         UpdateSelectionLabels()

@@ -136,7 +136,7 @@ Partial Public Class MainForm
     ''' The summary rows are refreshed once more after all three designs are calculated, so the last
     ''' refresh runs after CalculateStage has rewritten the design fields.
     ''' </summary>
-    Private Sub OnCalculateClick2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnCalculateClick2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InitAllBtn.Click
         Dim x = 1
         UpdateSummaryRow(x)
         x = 2
@@ -219,7 +219,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OnClearClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnClearClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RegisterToolStripMenuItem1.Click
         GlobalData.ComputerProcessing.Text = StringTable.DefaultText()
         RefreshLicenseState()
 
@@ -269,7 +269,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Only a download failure is caught here; reading the local file can still throw.
     ''' </summary>
-    Private Sub OnUpdateCheckGuarded(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnUpdateCheckGuarded(ByVal sender As Object, ByVal e As System.EventArgs) Handles UpdateToolStripMenuItem1.Click, UpdateOnlineToolStripMenuItem.Click
         Dim wClient As New Net.WebClient
         Dim webAnsw As String
 
@@ -296,7 +296,7 @@ Partial Public Class MainForm
     ''' Copying happens only when the box becomes checked; unchecking leaves the copied values in
     ''' place.
     ''' </summary>
-    Private Sub OnSameAsCheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnSameAsCheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UpdateEffChkBox.CheckedChanged
         If GetUpdateEffChkBox.Checked = True Then
             EtapDsn1Txt.Text = GetRecEtapDsn1Txt.Text
             EtapDsn2Txt.Text = GetRecEtapDsn2Txt.Text
@@ -313,7 +313,7 @@ Partial Public Class MainForm
     ''' Emptied result fields get the placeholder back, because the guards and print formatting only
     ''' skip the placeholder text.
     ''' </summary>
-    Private Sub OnDefaultFieldsLeave(sender As Object, e As EventArgs)
+    Private Sub OnDefaultFieldsLeave(sender As Object, e As EventArgs) Handles rpmDsn1Txt.Leave, D2Dsn1Txt.Leave, NimpDsn1Txt.Leave, rpmDsn2Txt.Leave, D2Dsn2Txt.Leave, NimpDsn2Txt.Leave, D2Dsn3Txt.Leave, NimpDsn3Txt.Leave
         If rpmDsn1Txt.Text = StringTable.DefaultText() Then
             rpmDsn1Txt.Text = StringTable.CachedText588()
         End If
@@ -341,7 +341,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnFieldsLeave(sender As Object, e As EventArgs)
+    Private Sub OnFieldsLeave(sender As Object, e As EventArgs) Handles rpmDsn1Txt.Leave, D2Dsn1Txt.Leave, rpmDsn2Txt.Leave, D2Dsn2Txt.Leave, RpmDsn3Text.Leave, D2Dsn3Txt.Leave
         If FrameDsn1Lbl.Text = StringTable.DefaultText() Then
             FrameDsn1Lbl.Text = StringTable.CachedText588()
         End If
@@ -356,7 +356,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' A print failure is reported with a message and not rethrown.
     ''' </summary>
-    Private Sub OnPrintClick(sender As Object, e As EventArgs)
+    Private Sub OnPrintClick(sender As Object, e As EventArgs) Handles PrintMenuItem.Click
         GetPrintDialog.Document = GetPrintDocument
         If GetPrintDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
             GetPrintDocument.PrinterSettings = GetPrintDialog.PrinterSettings
@@ -376,7 +376,7 @@ Partial Public Class MainForm
     ''' top margin set in OnBeginPrint keeps the grid below it. Design lines go at 80, 95 and 110,
     ''' and a skipped design does not leave a gap.
     ''' </summary>
-    Private Sub OnPrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub OnPrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument.PrintPage
         Dim f As New StringFormat(StringFormatFlags.LineLimit)
         f.LineAlignment = StringAlignment.Center
         f.Trimming = StringTrimming.EllipsisCharacter
@@ -611,7 +611,7 @@ Partial Public Class MainForm
     ''' This resets the page state before each job; without it, a second print would start at the
     ''' row where the previous job stopped.
     ''' </summary>
-    Private Sub OnBeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub OnBeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument.BeginPrint
         ' The row at which to begin printing.
         ErrorCount = 0
 

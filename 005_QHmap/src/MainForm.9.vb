@@ -99,7 +99,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnPrintChartClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnPrintChartClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintMenuItem1.Click
         Print_Chart_Preview()
     End Sub
 
@@ -107,7 +107,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' One checkbox drives the visibility of all these labels and limit fields together.
     ''' </summary>
-    Private Sub OnShowSeriesCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnShowSeriesCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsChkBox.CheckedChanged
         Label103.Visible = SettingsChkBox.Checked
         Label102.Visible = SettingsChkBox.Checked
         Label111.Visible = SettingsChkBox.Checked
@@ -126,7 +126,7 @@ Partial Public Class MainForm
     ''' Acts only when the efficiency item is checked. It clears the antisurge item and rebuilds the
     ''' chart. Unchecking does not trigger a rebuild.
     ''' </summary>
-    Private Sub OnExclusiveOptionClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnExclusiveOptionClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowEfficiencyMenuItem.Click
         If (ShowEfficiencyMenuItem.Checked) Then
             AntisurgeValveCvToolStripMenuItem.Checked = False
 
@@ -137,7 +137,7 @@ Partial Public Class MainForm
     ''' Acts only when contour colours are checked. It clears the three overlays that share the plot
     ''' with it and then rebuilds once.
     ''' </summary>
-    Private Sub OnResetOptionsClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnResetOptionsClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowContourColorsToolStripMenuItem.Click
         If (ShowContourColorsToolStripMenuItem.Checked) Then
             ShowIsoPowerMenuItem.Checked = False
             ShowIsoTemperaturesMenuItem.Checked = False
@@ -151,7 +151,7 @@ Partial Public Class MainForm
     ''' The summary row for this preset is refreshed both before and after the stage is calculated.
     ''' ttt is set back to the preset number before each call, so every call gets the same value.
     ''' </summary>
-    Private Sub OnPresetOneClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnPresetOneClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InitDsn1Button.Click
         Dim ttt As Integer = 1
         UpdateSummaryRow(ttt)
         ttt = 1
@@ -160,7 +160,7 @@ Partial Public Class MainForm
 
         UpdateSummaryRow(ttt)
     End Sub
-    Private Sub OnPresetTwoClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnPresetTwoClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InitDsn2Btn.Click
         Dim ttt As Integer = 2
         UpdateSummaryRow(ttt)
         ttt = 2
@@ -168,7 +168,7 @@ Partial Public Class MainForm
         ttt = 2
         UpdateSummaryRow(ttt)
     End Sub
-    Private Sub OnPresetThreeClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnPresetThreeClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InitDsn3Button.Click
         Dim ttt As Integer = 3
         UpdateSummaryRow(ttt)
         ttt = 3
@@ -181,6 +181,18 @@ Partial Public Class MainForm
     End Sub
     Private Sub OnOpenSecondaryFormClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         FormFactory.GetSecondaryForm().Show()
+    End Sub
+    Private Sub OnEditMasterCurveClick(sender As Object, e As EventArgs) Handles EditMasterCurveMenuItem.Click
+        My.Forms.MasterCurve.Show()
+    End Sub
+    Private Sub OnProjectInformationClick(sender As Object, e As EventArgs) Handles ProjectInformationMenuItem.Click
+        My.Forms.ProjectInfo.Show()
+    End Sub
+    Private Sub OnStressCalcMenuClick(sender As Object, e As EventArgs) Handles StressCalcMenuItem.Click
+        My.Forms.StressAnalysis.Show()
+    End Sub
+    Private Sub OnInjectionRateCalcClick(sender As Object, e As EventArgs) Handles CrackedGasBFWInjectionRateCalcToolStripMenuItem.Click
+        My.Forms.DewPointForm.Show()
     End Sub
     ''' <summary>
     ''' Starts a new thread on each call. The ThreadStart is created once and kept in
@@ -204,7 +216,7 @@ Partial Public Class MainForm
         t.Start()   ' Kick off the thread.
 
     End Sub
-    Private Sub OnBrowseFileClick(sender As Object, e As EventArgs)
+    Private Sub OnBrowseFileClick(sender As Object, e As EventArgs) Handles PerformancePredictorToolStripMenuItem.Click
         OpenFileDialog1.FileName = StringTable.CachedText638()
 
         Dim openFileDialog As System.Windows.Forms.OpenFileDialog = New System.Windows.Forms.OpenFileDialog()
@@ -251,7 +263,7 @@ Partial Public Class MainForm
     ''' range, so nothing stays drawn, and then stops user interaction. Turning it on enables
     ''' interaction first and then places both lines at zero.
     ''' </summary>
-    Private Sub OnCursorToggleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnCursorToggleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CursorXyMenuItem.CheckedChanged
 
 
         If Not (CursorXyMenuItem.Checked) Then
@@ -292,7 +304,7 @@ Partial Public Class MainForm
     ''' Exactly one unit list is visible at a time. When the box is checked, the flow unit is reset
     ''' to its first entry before it is hidden, so a later uncheck shows that default.
     ''' </summary>
-    Private Sub OnSelectionModeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSelectionModeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OrificeMethSpecifiedChkBox.CheckedChanged
         If (OrificeMethSpecifiedChkBox.Checked) Then
             FlowUnitCbox.SelectedIndex = 0
         End If

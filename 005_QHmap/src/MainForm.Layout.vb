@@ -7,6 +7,7 @@ Imports System.Reflection
 Imports System.Runtime.CompilerServices
 Imports System.Windows.Forms.DataVisualization.Charting
 Imports App.Resources
+Imports App.Calculation
 
 Partial Class MainForm
 
@@ -149,7 +150,8 @@ Partial Class MainForm
         ' Combo items: the code selects and converts by index, and reads the numeric ones as numbers.
         Fill(PressureUnitCbox, 1, 9)
         Fill(TemperatureUnitCbox, 1, 3)
-        Fill(FlowUnitCbox, 1, 7)
+        ' Units 0 to 6 convert the flow; the last one is the orifice, which switches the orifice method on.
+        Fill(FlowUnitCbox, 1, 8)
         Fill(DpUnitCbox, 1, 11)
         Fill(OperatingCaseCbox, 1, 10)
         For Each designBox In {Design1Cbox, Design2Cbox, Design3Cbox}
@@ -176,6 +178,12 @@ Partial Class MainForm
         OptionsToolStripMenuItem.DropDownItems.AddRange({FlowMeteringCalculationsToolStripMenuItem, EfficiencySpecifiedToolStripMenuItem, StabilityTestBetaToolStripMenuItem, PropertiesOnlyToolStripMenuItem, SubdivisionMethodOutletTemperatureToolStripMenuItem})
         MenuItem2.DropDownItems.AddRange({StressCalcMenuItem, Separator6, CrackedGasBFWInjectionRateCalcToolStripMenuItem, PerformancePredictorToolStripMenuItem, SscRiskAnalysisMenuItem})
         UpdateToolStripMenuItem.DropDownItems.AddRange({AboutToolStripMenuItem1, RegisterToolStripMenuItem1, UpdateToolStripMenuItem1, UpdateOnlineToolStripMenuItem})
+        ' The openers that no declared item stands for: the SQL batch and the plain forms.
+        MenuItem2.DropDownItems.AddRange({New ToolStripMenuItem(NameOf(OnRunQueriesClick), Nothing, AddressOf OnRunQueriesClick),
+            New ToolStripMenuItem(NameOf(VariablesForm), Nothing, AddressOf ShowAdditionalWindow), New ToolStripMenuItem(NameOf(EditDataForm), Nothing, AddressOf ShowReportForm),
+            New ToolStripMenuItem(NameOf(GraphForm), Nothing, AddressOf ShowGraphForm), New ToolStripMenuItem(NameOf(FormFactory.GetFormA), Nothing, AddressOf OnOpenFormAClick),
+            New ToolStripMenuItem(NameOf(FormFactory.GetSecondaryForm), Nothing, AddressOf OnOpenSecondaryFormClick)})
+        UpdateToolStripMenuItem.DropDownItems.AddRange({New ToolStripMenuItem(NameOf(HelpForm), Nothing, AddressOf ShowHelpForm), New ToolStripMenuItem(NameOf(TripleForce), Nothing, AddressOf OnShowHelp)})
         MenuStrip1.Items.AddRange({FileToolStripMenuItem, OptionsToolStripMenuItem, MenuItem2, UpdateToolStripMenuItem})
         ContextMenuStrip1.Items.AddRange({ZoomMenuItem, EditMasterCurveMenuItem, CursorXyMenuItem, ToolStripSeparator3, ProjectInformationMenuItem, NewMenuItem, RefreshMapMenuItem, ToolStripSeparator5, ShowEfficiencyMenuItem, Separator8, ShowContourColorsToolStripMenuItem, ToolStripSeparator9, ShowIsoPowerMenuItem, ShowIsoTemperaturesMenuItem, ToolStripSeparator11, AntisurgeValveCvToolStripMenuItem})
         ContextMenuCopyGv.Items.AddRange({CopyMenuItem, CutMenuItem, PasteMenuItem, ToolStripSeparator2, DeleteMenuItem})
@@ -186,8 +194,7 @@ Partial Class MainForm
 
         ' Tree: node 0 and its child open tab 0, node 1 (tab 1) holds the ten cases, then tabs 2 to 4
         ' and the five detail forms.
-        TreeView1.Dock = DockStyle.Left
-        TreeView1.Width = 180
+        TreeView1.Dock = DockStyle.Fill
         TreeView1.Nodes.Add(StringTable.CachedText641(), StringTable.CachedText641()).Nodes.Add(StringTable.CachedText642(), StringTable.CachedText642())
         Dim cases As TreeNode = TreeView1.Nodes.Add(StringTable.CachedText643(), StringTable.CachedText643())
         For n As Integer = 1 To 10
@@ -216,7 +223,7 @@ Partial Class MainForm
         Dim inputs As FlowLayoutPanel = Flow(
             Table(OperatingCaseCbox, Label117, Label57, InpFileTxt, PrjRefTxt, PressureUnitCbox, TemperatureUnitCbox, New Control() {FlowUnitCbox, DpUnitCbox},
                   P1Txt, T1Txt, FlowTxt, P2Txt, T2Txt, EtapTxt, FmdConfTxt, EfficiencySpecifiedChkBox, StabTestSpecifiedChkBox, PropOnlySpecifiedChkBox,
-                  SubdivMethSpecifiedCheckBox, OrificeMethSpecifiedChkBox, UpdateCalcBtn, InputDVBtn),
+                  SubdivMethSpecifiedCheckBox, OrificeMethSpecifiedChkBox, InputDVBtn),
             Table(composition.Cast(Of Object).Concat({CalcTotGasPercentTxt, CalcMWTxt, NormalizeGasCompBtn}).ToArray()),
             Table(Q1Txt, Rho1Txt, Z1Txt, WS1Txt, Cv1Txt, CP1Txt, Ratio1CpCvText, JTCoef1Txt, Kt1Txt, Kv1Txt, Gibbs1Txt, Helm1Txt, Entrop1Txt, Enth1Txt, Intern1Txt, CalcEnth1hpTxt),
             Table(Q2Txt, Rho2Txt, Z2Txt, WS2Txt, Cv2Txt, CP2Txt, Ratio2CpCvText, JTCoef2Txt, Kt2Txt, Kv2Txt, Gibbs2Txt, Helm2Txt, Entrop2Txt, Enth2Txt, Intern2Txt, CalcEnth2hpTxt),
@@ -287,6 +294,7 @@ Partial Class MainForm
         EfficiencySpecifiedChkBox.Checked = True
         EfficiencySpecifiedToolStripMenuItem.Checked = True
         T2Txt.Enabled = False
+        T2Txt.Text = "0"
         SelectDesign1ChkBox.Checked = True
         For Each box In {AjustFlow100Dsn1Txt, AjustHead100Dsn1Txt, AjustFlow100Dsn2Txt, AjustHead100Dsn2Txt, AjustFlow100Dsn3Txt, AjustHead100Dsn3Txt}
             box.Text = StringTable.DefaultAdjustValue()
@@ -314,7 +322,12 @@ Partial Class MainForm
 
         ClientSize = New Size(1200, 800)
         Controls.Add(TabControl1)
-        Controls.Add(TreeView1)
+        ' The calculate button stays in view on every tab: on the grid tab it runs all cases.
+        Dim side As New Panel With {.Dock = DockStyle.Left, .Width = 180}
+        UpdateCalcBtn.Dock = DockStyle.Bottom
+        side.Controls.Add(TreeView1)
+        side.Controls.Add(UpdateCalcBtn)
+        Controls.Add(side)
         Controls.Add(MenuStrip1)
         MainMenuStrip = MenuStrip1
     End Sub

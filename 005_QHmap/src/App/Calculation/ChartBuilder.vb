@@ -405,11 +405,7 @@ Namespace Global.App.Calculation
                         ' repaint while this method holds the UI thread. The thread is not joined
                         ' or stopped here.
                         Dim dg_thread As New Thread(Sub()
-                                                        Application.Run(New Contour_Progress_Bar())
-                                                        Contour_Progress_Bar.Show()
-                                                        Contour_Progress_Bar.TopMost = True
-                                                        Contour_Progress_Bar.GetProgressTimer().Enabled = True
-                                                        Contour_Progress_Bar.GetProgressTimer().Start()
+                                                        Application.Run(New Contour_Progress_Bar() With {.TopMost = True})
                                                     End Sub)
                         dg_thread.Start()
                         ' One spline series per speed step and slot, named prefix & w & i_mm. i_mm
