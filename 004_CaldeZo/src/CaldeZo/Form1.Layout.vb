@@ -373,7 +373,7 @@ Partial Public Class Form1
             Column62)
         DataGridView2.AllowUserToAddRows = False
         DataGridView2.Rows.Add(1)
-        AddColumns(DataGridView3, 24, DataGridViewTextBoxColumn1, DataGridViewTextBoxColumn2)
+        AddColumns(DataGridView3, 36, DataGridViewTextBoxColumn1, DataGridViewTextBoxColumn2)
         DataGridView3.AllowUserToAddRows = False
         DataGridView3.Rows.Add(2)
         AddColumns(TrendGrid, 12, TextColumn01, TextColumn02, TextColumn03, TextColumn04, TextColumn05, TextColumn06,
@@ -448,7 +448,12 @@ Partial Public Class Form1
         DataGridView56.AllowUserToAddRows = False
         DataGridView56.Rows.Add(1)
         AddColumns(DataGridView57, 36)
-        AddColumns(DeviationGrid, 12)
+        AddColumns(DeviationGrid, 36)
+        DeviationGrid.AllowUserToAddRows = False
+        DeviationGrid.Rows.Add(1)
+        AddColumns(AlarmEventGrid, 24)
+        AlarmEventGrid.AllowUserToAddRows = False
+        AlarmEventGrid.Rows.Add(2)
         AddColumns(Dg, 36)
         Dg.AllowUserToAddRows = False
         Dg.Rows.Add(1)
@@ -473,7 +478,7 @@ Partial Public Class Form1
         AddColumns(hL, 2)
         hL.AllowUserToAddRows = False
         hL.Rows.Add(59)
-        AddColumns(InputSetupGrid, 1)
+        AddColumns(InputSetupGrid, 24)
         InputSetupGrid.AllowUserToAddRows = False
         InputSetupGrid.Rows.Add(2)
         AddColumns(ModeGrid, 9)
@@ -493,12 +498,12 @@ Partial Public Class Form1
         AddColumns(SetupGrid2, 24)
         SetupGrid2.AllowUserToAddRows = False
         SetupGrid2.Rows.Add(2)
-        ' Tree roots looked up by key: the scheme tree's root with scheme "1", the case tree's roots.
+        ' Tree roots looked up by key, with the first child where the code selects one before any is added.
         TreeView2.Nodes.Add(AppText.UiStrings.RootNodeKey(), AppText.UiStrings.RootNodeKey()).Nodes.Add("1", "1")
         TreeView1.Nodes.Add(AppText.UiStrings.CasesNodeKey(), AppText.UiStrings.CasesNodeKey()).Nodes.Add("1", "1")
         ProjectTree.Nodes.Add(AppText.UiStrings.ProjectRootKey(), AppText.UiStrings.ProjectRootKey()).Nodes.Add("1", "1")
         ProjectTree.Nodes.Add(AppText.UiStrings.PointsNodeKey(), AppText.UiStrings.PointsNodeKey())
-        VariableTree.Nodes.Add(AppText.UiStrings.VariableRootKey(), AppText.UiStrings.VariableRootKey())
+        VariableTree.Nodes.Add(AppText.UiStrings.VariableRootKey(), AppText.UiStrings.VariableRootKey()).Nodes.Add("1", "1")
         GroupTree.Nodes.Add(AppText.UiStrings.GroupsNodeKey(), AppText.UiStrings.GroupsNodeKey())
         TreeView1.Nodes.Add(AppText.UiStrings.TreeNodeKey(), AppText.UiStrings.TreeNodeKey()).Nodes.Add(AppText.UiStrings.DefaultEntryText(), AppText.UiStrings.DefaultEntryText())
         ' Charts: the code adds its series, but reads ChartAreas(0).
@@ -583,6 +588,28 @@ Partial Public Class Form1
         Tab.Dock = DockStyle.Fill
         Controls.AddRange({Tab, trees, ToolStrip1, MenuStrip1})
         MainMenuStrip = MenuStrip1
+        ' Text boxes that the code reads as numbers before anyone types (SaveTrendData runs first in
+        ' most jobs) start at 0; the timeout box starts at the text that means "no timeout".
+        For Each box As TextBox In {AverageBox, BackupPathTextBox, Bin1Box, Bin2Box, Bin3Box, Bin4Box, Bin5Box,
+            Bin6Box, Bin7Box, Bin8Box, Bin9Box, Bin10Box, Bin11Box, Bin12Box, Bin13Box, Bin14Box, Bin15Box, Bin16Box,
+            Bin17Box, Bin18Box, Bin19Box, Bin20Box, Bin21Box, CalibrationBox, CC3, CC4, CC5, CM5, CopyFlagTextBox,
+            CP5, CQ5, cx, delta_pi, EndBox, EP_nominal_target, EP_target, FactorBox, FirstSampleBox, LB1, LB2, LB4,
+            LC5, LD2, LF1a, LF2, LM1, LP2, LQ2, LQ3, MaximumBox, MaxText0, MaxText1, MaxText2, MaxText3, MaxText4,
+            MaxText11, MaxText12, MaxText13, MaxText14, MaxText15, MinText0, MinText1, MinText2, MinText3, MinText4,
+            MinText11, MinText12, MinText13, MinText14, MinText15, ModeBox, Pi_nominal_target, Po_target,
+            PressureRatioTextBox, ProjectTypeBox, Qb, RatedValueBox, RmsBox, SamplesBox, SelectedPointBox,
+            ShellInputTextBox1, ShellInputTextBox2, ShellInputTextBox3, ShellInputTextBox4, ShellInputTextBox5,
+            ShellInputTextBox6, ShellInputTextBox7, ShellInputTextBox8, ShellInputTextBox9, ShellInputTextBox10,
+            ShellInputTextBox11, ShellInputTextBox12, ShellInputTextBox13, ShellInputTextBox14, ShellInputTextBox15,
+            ShellInputTextBox16, ShellInputTextBox17, ShellInputTextBox18, ShellInputTextBox19, ShellInputTextBox20,
+            ShellInputTextBox21, SpareBox, StatBox, StationBox, SumBox, TextBox9, TextBox10, TextBox11, TextBox12,
+            TextBox13, TextBox14, TextBox15, TextBox16, TextBox17, TextBox18, TextBox19, TextBox20, TextBox21,
+            TextBox22, TextBox23, TextBox24, TextBox25, TextBox26, TextBox27, TextBox28, TextBox29, TextBox30,
+            TextBox51, TextBox56, TextBox85, TextBox87, TextBox114, TextBox196, TextBox197, TextBox306, US,
+            VP_EP_nominal_target, VP_EP_target, VP_nominal_target}
+            box.Text = "0"
+        Next
+        TimeoutBox.Text = AppText.UiStrings.NoValueText()
         ClientSize = New Size(1074, 771)
         ResumeLayout(False)
         PerformLayout()
