@@ -43,6 +43,8 @@ Partial Public Class Form1
         TabControl4.TabPages.AddRange({TabPage27, TabPage21, TabPage28, TabPage29})
         HostTabs(TabPage10, TabControl4)
         DefinitionTabs.TabPages.AddRange({DefinitionPage})
+        Add_HMI.TabPages.AddRange({Add_HMI_TabPage1, Add_HMI_TabPage2, Add_HMI_TabPage3, Add_HMI_TabPage4,
+            Add_HMI_TabPage6})
         ' Each page holds its partial's controls in a scrolling flow.
         PutOnPage(TabPage0, Label54, TextBox35, Label55, Label56, TextBox36, Label59, TextBox37, Label60, TextBox38,
             Label16, Label13, TextBox32, Label51, TextBox34, Label1, TextBox33, GroupBox6, Label2, Label3, TextBox8,
