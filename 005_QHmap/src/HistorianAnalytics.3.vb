@@ -9,7 +9,7 @@ Partial Public Class HistorianAnalytics
 
 
     Private Sub ChartMouseMove(ByVal sender As System.Object,
- ByVal e As System.Windows.Forms.MouseEventArgs)
+ ByVal e As System.Windows.Forms.MouseEventArgs) Handles Chart1.MouseMove
 
         Dim ht As HitTestResult = Chart1.HitTest(e.X, e.Y)
 
@@ -86,7 +86,7 @@ Partial Public Class HistorianAnalytics
     End Sub
 
     Private Sub CursorXSelectionChanged(ByVal sender As System.Object,
-     ByVal e As System.EventArgs)
+     ByVal e As System.EventArgs) Handles ZoomXToolStripMenuItem.CheckedChanged
 
 
         ' Drag-selection zoom on X follows the menu check each time the selection changes.
@@ -94,20 +94,20 @@ Partial Public Class HistorianAnalytics
     End Sub
 
     Private Sub CursorYSelectionChanged(ByVal sender As System.Object,
-     ByVal e As System.EventArgs)
+     ByVal e As System.EventArgs) Handles ZoomYToolStripMenuItem.CheckedChanged
         Chart1.ChartAreas(0).CursorY.IsUserSelectionEnabled = ZoomYToolStripMenuItem.Checked
 
     End Sub
 
     Private Sub ResetZoom(ByVal sender As System.Object,
-     ByVal e As System.EventArgs)
+     ByVal e As System.EventArgs) Handles ResetZoomToolStripMenuItem.Click
         ' ZoomReset(0) undoes all zoom levels, not just the last one.
         Chart1.ChartAreas(0).AxisX.ScaleView.ZoomReset(0)
         Chart1.ChartAreas(0).AxisY.ScaleView.ZoomReset(0)
     End Sub
 
     Private Sub ApplyAxisYRange(ByVal sender As System.Object,
-       ByVal e As System.EventArgs)
+       ByVal e As System.EventArgs) Handles TextField9.TextChanged, TextField10.TextChanged
 
         If OptionCheck1.Checked = False Then
             ' Limits are applied only if they do not form a range where the maximum is at or below
@@ -138,7 +138,7 @@ Partial Public Class HistorianAnalytics
     End Sub
 
     Private Sub ToggleAutoScale(ByVal sender As System.Object,
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) Handles OptionCheck1.CheckedChanged
 
 
         TextField10.Enabled = Not OptionCheck1.Checked
@@ -268,7 +268,7 @@ Partial Public Class HistorianAnalytics
     End Sub
 
     Private Sub OnRefreshClick(ByVal sender As System.Object,
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) Handles RefreshPlotToolStripMenuItem.Click
 
         reset()
 
@@ -279,7 +279,7 @@ Partial Public Class HistorianAnalytics
     End Sub
 
     Private Sub MoveSelectedToRight(ByVal sender As System.Object,
-    ByVal e As System.EventArgs)
+    ByVal e As System.EventArgs) Handles CommandButton2.Click
         Dim myobject As [Object]
 
         ' SelectedItems changes as items are removed, so it is copied to an array before the loop.
@@ -309,7 +309,7 @@ Partial Public Class HistorianAnalytics
     End Sub
 
     Private Sub MoveSelectedToLeft(ByVal sender As System.Object,
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) Handles CommandButton3.Click
 
         Dim myobject As [Object]
         For Each myobject In ItemList2.SelectedItems.Cast(Of Object)().ToArray()
@@ -330,7 +330,7 @@ Partial Public Class HistorianAnalytics
     End Sub
 
     Private Sub StartDragFromLeft(ByVal sender As Object,
-      ByVal e As System.Windows.Forms.MouseEventArgs)
+      ByVal e As System.Windows.Forms.MouseEventArgs) Handles ItemList1.MouseDown
 
         ' A drag starts only with Ctrl held and an item selected. Only the first selected item is
         ' dragged.
@@ -340,25 +340,25 @@ Partial Public Class HistorianAnalytics
     End Sub
 
     Private Sub StartDragFromRight(ByVal sender As Object,
-       ByVal e As System.Windows.Forms.MouseEventArgs)
+       ByVal e As System.Windows.Forms.MouseEventArgs) Handles ItemList2.MouseDown
         If My.Computer.Keyboard.CtrlKeyDown AndAlso ItemList2.SelectedIndex >= 0 Then
             ItemList2.DoDragDrop(ItemList2.Items(ItemList2.SelectedIndex).ToString, DragDropEffects.Copy Or DragDropEffects.Move)
         End If
     End Sub
 
     Private Sub AllowDropOnRight(ByVal sender As Object,
-       ByVal e As System.Windows.Forms.DragEventArgs)
+       ByVal e As System.Windows.Forms.DragEventArgs) Handles ItemList2.DragEnter
         e.Effect = DragDropEffects.All
 
     End Sub
 
     Private Sub AllowDropOnLeft(ByVal sender As Object,
-       ByVal e As System.Windows.Forms.DragEventArgs)
+       ByVal e As System.Windows.Forms.DragEventArgs) Handles ItemList1.DragEnter
         e.Effect = DragDropEffects.All
     End Sub
 
     Private Sub DropOnLeft(ByVal sender As Object,
-      ByVal e As System.Windows.Forms.DragEventArgs)
+      ByVal e As System.Windows.Forms.DragEventArgs) Handles ItemList2.DragDrop
 
         ' The dropped name is added to ItemList2 only if no exact match is already there, which
         ' prevents duplicates.
@@ -386,7 +386,7 @@ Partial Public Class HistorianAnalytics
         End If
     End Sub
 
-    Private Sub DropOnRight(sender As Object, e As DragEventArgs)
+    Private Sub DropOnRight(sender As Object, e As DragEventArgs) Handles ItemList1.DragDrop
         If ItemList1.FindStringExact(e.Data.GetData(DataFormats.Text).ToString) = -1 Then
 
             ItemList1.Items.Add(e.Data.GetData(DataFormats.Text).ToString)
@@ -413,7 +413,7 @@ Partial Public Class HistorianAnalytics
 
 
     Private Sub ReadSelectedSamplingData(ByVal sender As System.Object,
-     ByVal e As System.EventArgs)
+     ByVal e As System.EventArgs) Handles DisplayLogDataToolStripMenuItem.Click
 
         reset()
         Dim SampligID As Integer = 0
@@ -443,19 +443,19 @@ Partial Public Class HistorianAnalytics
     End Sub
 
     Private Sub OnPlotRequested(ByVal sender As System.Object,
-     ByVal e As System.EventArgs)
+     ByVal e As System.EventArgs) Handles SelectorCombo1.SelectedIndexChanged
 
         plot_chart()
 
 
     End Sub
     Private Sub OnChartRefresh(ByVal sender As System.Object,
-     ByVal e As System.EventArgs)
+     ByVal e As System.EventArgs) Handles AnnTemperatureMenuItem.CheckedChanged, MapPredictedTemperatureMenuItem.CheckedChanged
         plot_chart()
     End Sub
 
     Private Sub ExportReport(ByVal sender As System.Object,
-         ByVal e As System.EventArgs)
+         ByVal e As System.EventArgs) Handles ViewTrainingDatasetToolStripMenuItem.Click
 
         ' Both the start and the end of the range are required before anything is written.
         If InputTextBox4.Text = StringTable.EmptyText() Or InputTextBox5.Text = StringTable.EmptyText() Then

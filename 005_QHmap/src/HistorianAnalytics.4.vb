@@ -89,7 +89,7 @@ Partial Public Class HistorianAnalytics
     ''' Each array is filled by position in FillSecondaryStatistics. V_Ratio takes column 3, frf
     ''' takes column 5, and isfr takes column 11. G and R are zero-filled.
     ''' </summary>
-    Private Sub ShowStatistics(ByVal w As Object, ByVal e As EventArgs)
+    Private Sub ShowStatistics(ByVal w As Object, ByVal e As EventArgs) Handles ViewMinMaxRangesToolStripMenuItem.Click
         If InputTextBox4.Text = StringTable.BlankText Or InputTextBox5.Text = StringTable.BlankText Then
             MsgBox(StringTable.CachedText445)
             Exit Sub
@@ -182,13 +182,13 @@ Partial Public Class HistorianAnalytics
     ''' </summary>
     Public Function GetMinimum(ByRef vector As Array, ByRef dimension As Integer) As Double
         GetMinimum = FindMax(vector, dimension)
-        For i As Integer = 1 To dimension
+        For i As Integer = 0 To dimension
             If vector(i) < GetMinimum Then GetMinimum = vector(i)
         Next
     End Function
 #End Region
 #Region "time scale employment"
-    Private Sub OnMode2Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnMode2Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PinMenuItem.Click
 
         ' The clicked item's check state is saved before ResetSeriesChecks clears every item, then
         ' restored. Only this variable keeps its state, and all others end up unchecked.
@@ -201,7 +201,7 @@ Partial Public Class HistorianAnalytics
         plot_chart()
         RefreshSelectedData()
     End Sub
-    Private Sub OnMode4Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnMode4Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PoutMenuItem.Click
 
         Dim m_dt As Boolean = PoutMenuItem.Checked
         SelectedMethod = 4
@@ -212,7 +212,7 @@ Partial Public Class HistorianAnalytics
         plot_chart()
         RefreshSelectedData()
     End Sub
-    Private Sub OnMode3Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnMode3Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TinMenuItem.Click
 
         Dim m_dt As Boolean = TinMenuItem.Checked
         SelectedMethod = 3
@@ -223,7 +223,7 @@ Partial Public Class HistorianAnalytics
         plot_chart()
         RefreshSelectedData()
     End Sub
-    Private Sub OnMode5Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnMode5Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToutMenuItem.Click
 
         Dim m_dt As Boolean = ToutMenuItem.Checked
         SelectedMethod = 5
@@ -234,7 +234,7 @@ Partial Public Class HistorianAnalytics
         plot_chart()
         RefreshSelectedData()
     End Sub
-    Private Sub OnMode7Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnMode7Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeedMenuItem.Click
 
         Dim m_dt As Boolean = SpeedMenuItem.Checked
         SelectedMethod = 7
@@ -245,7 +245,7 @@ Partial Public Class HistorianAnalytics
         plot_chart()
         RefreshSelectedData()
     End Sub
-    Private Sub OnMode9Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnMode9Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PowerMenuItem.Click
 
         Dim m_dt As Boolean = PowerMenuItem.Checked
         SelectedMethod = 9
@@ -256,7 +256,7 @@ Partial Public Class HistorianAnalytics
         plot_chart()
         RefreshSelectedData()
     End Sub
-    Private Sub OnMode15Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnMode15Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MolWeightMenuItem.Click
 
         Dim m_dt As Boolean = MolWeightMenuItem.Checked
         SelectedMethod = 15
@@ -267,7 +267,7 @@ Partial Public Class HistorianAnalytics
         plot_chart()
         RefreshSelectedData()
     End Sub
-    Private Sub OnMode10Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnMode10Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EfficiencyMenuItem.Click
 
         Dim m_dt As Boolean = EfficiencyMenuItem.Checked
         SelectedMethod = 10
@@ -282,7 +282,7 @@ Partial Public Class HistorianAnalytics
         plot_chart()
         RefreshSelectedData()
     End Sub
-    Private Sub OnMode14Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnMode14Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VolumeFlowMenuItem.Click
 
         Dim m_dt As Boolean = VolumeFlowMenuItem.Checked
         SelectedMethod = 14
@@ -293,7 +293,7 @@ Partial Public Class HistorianAnalytics
         plot_chart()
         RefreshSelectedData()
     End Sub
-    Private Sub OnMode6Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnMode6Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OrificeDpMenuItem.Click
 
         Dim m_dt As Boolean = OrificeDpMenuItem.Checked
         SelectedMethod = 6
@@ -304,7 +304,7 @@ Partial Public Class HistorianAnalytics
         plot_chart()
         RefreshSelectedData()
     End Sub
-    Private Sub OnMode23Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnMode23Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MapPredictedPowerMenuItem.Click
 
         Dim m_dt As Boolean = MapPredictedPowerMenuItem.Checked
         SelectedMethod = 23
@@ -315,7 +315,7 @@ Partial Public Class HistorianAnalytics
         plot_chart()
         RefreshSelectedData()
     End Sub
-    Private Sub OnMode19Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnMode19Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MapPredictedEfficiencyMenuItem.Click
 
         Dim m_dt As Boolean = MapPredictedEfficiencyMenuItem.Checked
         ' This keeps the measured efficiency check alongside the predicted one, mirroring
@@ -330,7 +330,7 @@ Partial Public Class HistorianAnalytics
         plot_chart()
         RefreshSelectedData()
     End Sub
-    Private Sub OnMode25Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnMode25Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MapDeviationEfficiencyMenuItem.Click
 
         Dim m_dt As Boolean = MapDeviationEfficiencyMenuItem.Checked
         SelectedMethod = 25
@@ -341,7 +341,7 @@ Partial Public Class HistorianAnalytics
         plot_chart()
         RefreshSelectedData()
     End Sub
-    Private Sub OnMode27Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnMode27Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MapDeviationTemperatureMenuItem.Click
 
         Dim m_dt As Boolean = MapDeviationTemperatureMenuItem.Checked
         SelectedMethod = 27
@@ -388,7 +388,7 @@ Partial Public Class HistorianAnalytics
         EndToolStripMenuItem.Visible = False
         ToolStripSeparator5.Visible = False
     End Sub
-    Private Sub OnChartPaint(ByVal sender As Object, ByVal e As PaintEventArgs) Handles MyBase.Load
+    Private Sub OnChartPaint(ByVal sender As Object, ByVal e As PaintEventArgs)
 
 
     End Sub
@@ -398,7 +398,7 @@ Partial Public Class HistorianAnalytics
     ''' With nothing selected in ItemList2, viewing the training dataset and freezing the range stay
     ''' disabled.
     ''' </summary>
-    Private Sub OnClearSelectionClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnClearSelectionClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReloadToolStripMenuItem.Click
         Dim i As Integer
         For i = 0 To ItemList2.Items.Count - 1
             ItemList2.SetSelected(i, False)
@@ -406,17 +406,17 @@ Partial Public Class HistorianAnalytics
         ViewTrainingDatasetToolStripMenuItem.Enabled = False
         FreezeRangeToolStripMenuItem.Enabled = False
     End Sub
-    Private Sub OnSelectAllClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSelectAllClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewToolStripMenuItem1.Click
         Dim lb_temp As Integer
         For lb_temp = 0 To ItemList1.Items.Count - 1
             ItemList1.SetSelected(lb_temp, False)
             FreezeRangeToolStripMenuItem.Enabled = True
         Next
     End Sub
-    Private Sub OnPlaceholderClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnPlaceholderClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewToolStripMenuItem.Click
 
     End Sub
-    Private Sub OnReloadClick2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnReloadClick2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReloadFileListToolStripMenuItem.Click
         reset()
         ItemList2.Items.Clear()
         load_logfiles()
@@ -482,24 +482,24 @@ Partial Public Class HistorianAnalytics
 
     End Sub
 
-    Private Sub OnRefreshClick2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnRefreshClick2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemList2.SelectedIndexChanged
         RefreshSelectedData()
     End Sub
-    Private Sub OnAutoScaleCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnAutoScaleCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionCheck2.CheckedChanged
         ' The timer runs exactly while OptionCheck2 is checked.
         Timer2.Enabled = OptionCheck2.Checked
 
     End Sub
-    Private Sub OnSelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemList1.SelectedIndexChanged
         RefreshSelectedData()
     End Sub
-    Private Sub OnOpenAnalyticsClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnOpenAnalyticsClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewWindowMenuItem.Click
         Forms2.FormFactory.newForm.OpenHistorianAnalytics()
     End Sub
     Private Sub OnNoOpClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
-    Private Sub OnStartAnalysisClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnStartAnalysisClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrainNetworkToolStripMenuItem.Click
 
         If InputTextBox4.Text = StringTable.BlankText Or InputTextBox5.Text = StringTable.BlankText Then
             MsgBox(StringTable.CachedText445)
@@ -527,7 +527,7 @@ Partial Public Class HistorianAnalytics
         Dim j As Integer = 0
         RedrawChart(j)
     End Sub
-    Private Sub OnSettingsClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSettingsClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NetworkSettingsToolStripMenuItem.Click
         ' The fields change only when the dialog closes with OK. Cancel leaves the earlier values
         ' in use.
         If Forms2.FormFactory.inst_lining_selection.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -538,7 +538,7 @@ Partial Public Class HistorianAnalytics
         End If
     End Sub
 
-    Private Sub OnReadAnnotationsClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnReadAnnotationsClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadExistingNeuralNetworkConfigurationToolStripMenuItem.Click
         read_ann()
     End Sub
 #End Region

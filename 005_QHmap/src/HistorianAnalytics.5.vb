@@ -2,9 +2,8 @@ Partial Public Class HistorianAnalytics
     Inherits Form
 
     Public Function FindMax(ByRef vector As Array, ByRef dimension As Integer) As Double
-        ' Nothing sets a Double to 0, so all-negative input returns zero.
-        FindMax = Nothing
-        ' Index 0 is skipped.
+        ' The first element seeds the maximum, so all-negative input returns its largest value.
+        FindMax = vector(0)
         For i = 1 To dimension
             If vector(i) > FindMax Then
                 FindMax = vector(i)

@@ -570,7 +570,7 @@ Namespace Global.App.Resources
         End Function
 
         Public Shared Function CachedText442() As String
-            Return "*"
+            Return "ann_config_"
         End Function
 
         Public Shared Function CachedText445() As String
@@ -1425,6 +1425,10 @@ Namespace Global.App.Resources
             Return NameOf(D)
         End Function
 
+        Public Shared Function DaysText() As String
+            Return NameOf(DaysText)
+        End Function
+
         Public Shared Function DC() As String
             Return NameOf(DC)
         End Function
@@ -1451,6 +1455,14 @@ Namespace Global.App.Resources
 
         Public Shared Function DemoMaskText() As String
             Return "0"
+        End Function
+
+        Public Shared Function DeviationAxisTitle() As String
+            Return NameOf(DeviationAxisTitle)
+        End Function
+
+        Public Shared Function DeviationLabel() As String
+            Return NameOf(DeviationLabel)
         End Function
 
         Public Shared Function DF() As String
@@ -1511,6 +1523,14 @@ Namespace Global.App.Resources
 
         Public Shared Function EmptyText() As String
             Return ""
+        End Function
+
+        Public Shared Function EndItemText() As String
+            Return NameOf(EndItemText)
+        End Function
+
+        Public Shared Function EndPointLabel() As String
+            Return NameOf(EndPointLabel)
         End Function
 
         Public Shared Function F() As String
@@ -3289,6 +3309,10 @@ Namespace Global.App.Resources
             Return "G"
         End Function
 
+        Public Shared Function HoursText() As String
+            Return NameOf(HoursText)
+        End Function
+
         Public Shared Function i() As String
             Return NameOf(i)
         End Function
@@ -3329,6 +3353,10 @@ Namespace Global.App.Resources
             Return NameOf(MalformedLineSuffix)
         End Function
 
+        Public Shared Function MinutesText() As String
+            Return NameOf(MinutesText)
+        End Function
+
         Public Shared Function MissingValueText() As String
             Return ""
         End Function
@@ -3347,6 +3375,14 @@ Namespace Global.App.Resources
 
         Public Shared Function p() As String
             Return ""
+        End Function
+
+        Public Shared Function PredictionLabel() As String
+            Return NameOf(PredictionLabel)
+        End Function
+
+        Public Shared Function PredictionSeriesName() As String
+            Return NameOf(PredictionSeriesName)
         End Function
 
         Public Shared Function ProgressBar1Name() As String
@@ -3369,6 +3405,10 @@ Namespace Global.App.Resources
             Return NameOf(RichTextBox1Name)
         End Function
 
+        Public Shared Function RowNumberText() As String
+            Return NameOf(RowNumberText)
+        End Function
+
         Public Shared Function RowSeparator() As String
             Return vbCrLf
         End Function
@@ -3381,12 +3421,36 @@ Namespace Global.App.Resources
             Return NameOf(SecondLabelText)
         End Function
 
+        Public Shared Function SecondsText() As String
+            Return NameOf(SecondsText)
+        End Function
+
+        Public Shared Function StartItemText() As String
+            Return NameOf(StartItemText)
+        End Function
+
+        Public Shared Function StartPointLabel() As String
+            Return NameOf(StartPointLabel)
+        End Function
+
         Public Shared Function TextBox1Name() As String
             Return NameOf(TextBox1Name)
         End Function
 
         Public Shared Function TextBox2Name() As String
             Return NameOf(TextBox2Name)
+        End Function
+
+        Public Shared Function TimeAxisFormat() As String
+            Return "G"
+        End Function
+
+        Public Shared Function TimeAxisTitle() As String
+            Return NameOf(TimeAxisTitle)
+        End Function
+
+        Public Shared Function TimeSeriesName() As String
+            Return NameOf(TimeSeriesName)
         End Function
 
         Public Shared Function UnitSeparator() As String
@@ -3399,6 +3463,10 @@ Namespace Global.App.Resources
 
         Public Shared Function UnsupportedDecimalSeparator() As String
             Return ","
+        End Function
+
+        Public Shared Function ValueAxisFormat() As String
+            Return "G"
         End Function
 
         Public Shared Function X() As String
