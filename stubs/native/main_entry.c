@@ -1,8 +1,8 @@
 /* Stand-in for MAIN_ENTRY.dll, the native compressor engine that 004 (Analysis/CompressorSolver.vb)
    declares; the real engine cannot be had. Only the entries 004's code calls are here: eostype,
    molx, sub_auto, dotpx, zotpx, hotpx, captotpx, capvotpx (the last five from ideal_gas.h, the
-   same ideal-gas model as the ISO 20765 stand-in), p2t2head_sd_pc and adv_aero; the other
-   declared entries (fmd_delta, comphc, cspline, fet, train_ann, h3pt, nacezone, maindes,
+   same ideal-gas model as the ISO 20765 stand-in), p2t2head_sd_pc, adv_aero and comphc; the other
+   declared entries (fmd_delta, cspline, fet, train_ann, h3pt, nacezone, maindes,
    mainperf, mainrpmlist, trend, p2t2head, wotpx) are called nowhere in 004. All arguments
    are pointers (ByRef); XI is the first of 21 composition values, any scale.
    Units, from the callers: p MPa and T K, argument order (p, T) (ReportBuilder passes the normal
@@ -18,7 +18,7 @@
      path of efficiency ETA from (P1, T1) that takes the head HEAD: hpolt2_sd of the ISO stand-in
      solved the other way. N (3 in every call) is taken as the real engine's integration step
      count; the closed form needs none. A negative HEAD runs the path backwards.
-   - adv_aero: see its comment. */
+   - adv_aero, comphc: see their comments. */
 #include "ideal_gas.h"
 
 void eostype(int *EOS) { *EOS = 1; }
@@ -71,4 +71,35 @@ void adv_aero(double *HEAD, double *ANV, double *FO, double *PWR, double *VTH, d
     *ANV = 1.0 + *LEAK + *DISC;
     *PWR = *ANV * *HEAD;
     *AOR = *FO / cm2;
+}
+
+/* comphc: one case's line results (CalculationModule.UpdateResultsAndChart and RefreshChartPoints
+   call it with 24 doubles and a mode). Inputs, from how the callers fill the slots: D (1) the line
+   diameter and L (3) its length, m; Q (2) the flow at the normal state (P0, 273.15 K), m3/s;
+   T (4) taken as the gas temperature, K; P (6) the absolute pressure, MPa (the caller adds the
+   second pressure term to it); XI (24) the composition. RAD (5), B2 (12) and MODE (25) are not
+   needed by this model. Outputs, plain ideal gas at (P, T): VOLT (14) the line volume pi/4 D^2 L,
+   m3; QRES (17) the actual flow Q P0 T / (P 273.15), m3/s; BETA (10) its velocity QRES / area,
+   m/s; VACT (13) the share of the line volume that the actual flow fills per second; EKRES (16)
+   the pressure P; RHO (15) the density, kg/m3; QT (7) the mass flow and EY (8) the gas mass in
+   the line, kg. The others (B, PHI, R4-R9) come back 0. With no composition, a pressure or
+   temperature not above 0, or no line, everything comes back 0. */
+void comphc(double *D, double *Q, double *L, double *T, double *RAD, double *P, double *QT, double *EY,
+    double *B, double *BETA, double *PHI, double *B2, double *VACT, double *VOLT, double *RHO,
+    double *EKRES, double *QRES, double *R4, double *R5, double *R6, double *R7, double *R8,
+    double *R9, double *XI, int *MODE)
+{
+    mix m = mixture(XI);
+    double area = M_PI * *D * *D / 4.0;
+    double *out[] = { QT, EY, B, BETA, PHI, VACT, VOLT, RHO, EKRES, QRES, R4, R5, R6, R7, R8, R9 };
+    for (int i = 0; i < 16; i++) *out[i] = 0.0;
+    if (!m.ok || *P <= 0.0 || *T <= 0.0 || area <= 0.0 || *L <= 0.0) return;
+    *VOLT = area * *L;
+    *QRES = *Q * P0 * *T / (*P * 273.15);
+    *BETA = *QRES / area;
+    *VACT = *QRES / *VOLT;
+    *EKRES = *P;
+    *RHO = *P * 1000.0 / (m.r * *T);
+    *QT = *RHO * *QRES;
+    *EY = *RHO * *VOLT;
 }

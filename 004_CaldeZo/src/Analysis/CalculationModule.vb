@@ -210,7 +210,7 @@ Module CalculationModule
             End If
             ek_ = ek_ + PP
             b2 = 100
-            Call CompressorSolver.z_valori(diam, qpr, lenQ, qdalpha, rad, ek_, Qt, ey, b, beta, phi, b2, vact, volT, res1, ekRes, qRes, res4, res5, res6, res7, res8, res9, alfa(1), 1)
+            Call CompressorSolver.Comphc(diam, qpr, lenQ, qdalpha, rad, ek_, Qt, ey, b, beta, phi, b2, vact, volT, res1, ekRes, qRes, res4, res5, res6, res7, res8, res9, alfa(1), 1)
             ekRes = ekRes * fcoef
             qRes = qRes * fcoef
             ek_ = ek_ * fcoef
@@ -528,7 +528,7 @@ Module CalculationModule
             End If
             ek_ = ek_ + PP
             b2 = 100
-            Call CompressorSolver.z_valori(diam, qpr, lenQ, qdalpha, rad, ek_, Qt, ey, b, beta, phi, b2, vact, volT, res1, ekRes, qRes, res4, res5, res6, res7, res8, res9, alfa(1), 1)
+            Call CompressorSolver.Comphc(diam, qpr, lenQ, qdalpha, rad, ek_, Qt, ey, b, beta, phi, b2, vact, volT, res1, ekRes, qRes, res4, res5, res6, res7, res8, res9, alfa(1), 1)
             ekRes = ekRes * fcoef
             qRes = qRes * fcoef
             ek_ = ek_ * fcoef

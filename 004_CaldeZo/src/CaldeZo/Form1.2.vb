@@ -15,7 +15,7 @@ Partial Public Class Form1
 
     Public activeTextBox As TextBox
 
-    Private Sub UnlockConfigClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UnlockConfigClick(ByVal sender As Object, ByVal e As EventArgs) Handles Move_up_FF.Click
         Drag_Drop.unlock_conf()
 
         Dim checkBoxControl As CheckBox
@@ -24,46 +24,46 @@ Partial Public Class Form1
         connected = checkBoxControl.Checked
     End Sub
 
-    Private Sub LockConfigClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub LockConfigClick(ByVal sender As Object, ByVal e As EventArgs) Handles Move_down_FF.Click
         Drag_Drop.lock_conf()
     End Sub
 
-    Private Sub ResetConfigClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ResetConfigClick(ByVal sender As Object, ByVal e As EventArgs) Handles Up_down_FF.Click
         Drag_Drop.reset_conf()
     End Sub
 
-    Private Sub AddEmDolClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AddEmDolClick(ByVal sender As Object, ByVal e As EventArgs) Handles EMOTORDOLToolStripMenuItem.Click
         Drag_Drop.add_em_dol()
     End Sub
 
-    Private Sub AddEmVfdClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AddEmVfdClick(ByVal sender As Object, ByVal e As EventArgs) Handles EmVariableSpeedMenuItem.Click
         Drag_Drop.add_em_vfd()
     End Sub
 
-    Private Sub AddStClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AddStClick(ByVal sender As Object, ByVal e As EventArgs) Handles SteamTurbineMenuItem1.Click
         Drag_Drop.add_st()
     End Sub
 
-    Private Sub AddGtClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AddGtClick(ByVal sender As Object, ByVal e As EventArgs) Handles GasTurbineMenuItem3.Click
         Drag_Drop.add_gt()
     End Sub
 
-    Private Sub AddDcClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AddDcClick(ByVal sender As Object, ByVal e As EventArgs) Handles DIRECTCOUPLINGToolStripMenuItem.Click
         Drag_Drop.add_dc()
     End Sub
 
-    Private Sub AddGbClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AddGbClick(ByVal sender As Object, ByVal e As EventArgs) Handles GEARBOXToolStripMenuItem.Click
         Drag_Drop.add_gb()
     End Sub
 
-    Private Sub AddPipelinerClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AddPipelinerClick(ByVal sender As Object, ByVal e As EventArgs) Handles PipelineRunnerMenuItem.Click
         Drag_Drop.add_pipeliner()
     End Sub
 
-    Private Sub AddCc1InlineClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AddCc1InlineClick(ByVal sender As Object, ByVal e As EventArgs) Handles INLINEENDDRIVEToolStripMenuItem.Click
         Drag_Drop.add_cc1_inline()
     End Sub
-    Private Sub AddCc1InlineDtClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AddCc1InlineDtClick(ByVal sender As Object, ByVal e As EventArgs) Handles INLINEDRIVETHROUGHToolStripMenuItem.Click
         Drag_Drop.add_cc1_inline_dt()
     End Sub
 
@@ -73,21 +73,21 @@ Partial Public Class Form1
     Private Sub ClickNoActionTwo(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
 
-    Private Sub AddCc2InlineClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AddCc2InlineClick(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItem5.Click
         Drag_Drop.add_cc2_inline()
     End Sub
-    Private Sub AddCc2InlineDtClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AddCc2InlineDtClick(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItem3.Click
         Drag_Drop.add_cc2_inline_dt()
     End Sub
 
-    Private Sub AddCc3InlineClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AddCc3InlineClick(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItem9.Click
         Drag_Drop.add_cc3_inline()
     End Sub
-    Private Sub AddCc3InlineDtClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AddCc3InlineDtClick(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItem7.Click
         Drag_Drop.add_cc3_inline_dt()
     End Sub
 
-    Private Sub AddCc4InlineClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AddCc4InlineClick(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItem13.Click
         Drag_Drop.add_cc4_inline()
     End Sub
 
@@ -138,7 +138,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CalculateTrendResults(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub CalculateTrendResults(ByVal sender As Object, ByVal e As EventArgs) Handles TankHeightTextBox.Leave, TankDiameterTextBox.Leave, TankVolumeTextBox.Leave
         activeTextBox = sender
         Dim output_double As Double
         Dim tank_height As Double
@@ -250,7 +250,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub UpdateStatusOne(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UpdateStatusOne(ByVal sender As Object, ByVal e As EventArgs) Handles IP_CONTROL.Click
         Confirm_Control.Checked = False
         If (Me.IP_CONTROL.Checked = True) Then
             TextBox177.Text = 2
@@ -259,7 +259,7 @@ Partial Public Class Form1
         End If
 
     End Sub
-    Private Sub UpdateStatusTwo(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UpdateStatusTwo(ByVal sender As Object, ByVal e As EventArgs) Handles DP_CONTROL.Click
         Confirm_Control.Checked = False
         If (Me.DP_CONTROL.Checked = True) Then
             TextBox176.Text = 2
@@ -267,7 +267,7 @@ Partial Public Class Form1
             TextBox176.Text = 1
         End If
     End Sub
-    Private Sub UpdateStatusThree(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UpdateStatusThree(ByVal sender As Object, ByVal e As EventArgs) Handles FL_CONTROL.Click
         Confirm_Control.Checked = False
         If (Me.FL_CONTROL.Checked = True) Then
             TextBox175.Text = 2
@@ -276,15 +276,15 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub UpdateSummaryText(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UpdateSummaryText(ByVal sender As Object, ByVal e As EventArgs) Handles Confirm_Control.Click
         If (Me.Confirm_Control.Checked = True) Then
             SummaryTextBox.Text = TextBox119.Text & TextBox136.Text & SummaryPartTextBox3.Text & SummaryPartTextBox4.Text & SummaryPartTextBox5.Text & SummaryPartTextBox6.Text & TextBox177.Text & TextBox176.Text & TextBox175.Text
         End If
     End Sub
 
-    Private Sub SplitDigitsIntoFields(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SplitDigitsIntoFields(ByVal sender As Object, ByVal e As EventArgs) Handles CodeTextBox.TextChanged
         Dim digit1, digit2, digit3, digit4, digit5, digit6, digit7, digit8, digit9 As Integer
-        Dim code As Integer = Convert.ToInt32(CodeTextBox.Text)
+        Dim code As Long = If(CodeTextBox.Text = AppText.UiStrings.BlankText(), 0, Convert.ToInt64(CodeTextBox.Text))
         If Analysis.FormWorkflow.WorkflowState <> 2 AndAlso CodeTextBox.Text <> AppText.UiStrings.BlankText() AndAlso code >= 100000000 Then
             digit1 = CInt(Fix(code / 100000000))
             digit2 = CInt(Fix(code / 10000000 - digit1 * 10))
@@ -307,7 +307,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ShowContextMenuEnablement(ByVal sender As Object, ByVal e As MouseEventArgs)
+    Private Sub ShowContextMenuEnablement(ByVal sender As Object, ByVal e As MouseEventArgs) Handles SummaryTextBox.MouseDown
         If e.Button = MouseButtons.Right Then
             IP_CONTROL.Enabled = True
             Dim rowIndex As Integer
@@ -336,7 +336,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub DispatchFirstRowAction(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub DispatchFirstRowAction(ByVal sender As Object, ByVal e As EventArgs) Handles DigitTextBox1.TextChanged
 
         If (DigitTextBox1.Text = 1) Then
             Drag_Drop.add_em_dol()
@@ -356,7 +356,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub DispatchSecondRowAction(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub DispatchSecondRowAction(ByVal sender As Object, ByVal e As EventArgs) Handles DigitTextBox2.TextChanged
 
         If (DigitTextBox2.Text = 1) Then
             Drag_Drop.add_dc()
@@ -370,7 +370,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub DispatchThirdRowAction(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub DispatchThirdRowAction(ByVal sender As Object, ByVal e As EventArgs) Handles DigitTextBox3.TextChanged
         If (DigitTextBox3.Text = 1) Then
             Drag_Drop.add_cc1_inline_dt()
         End If
@@ -383,7 +383,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub DispatchFourthRowAction(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub DispatchFourthRowAction(ByVal sender As Object, ByVal e As EventArgs) Handles DigitTextBox4.TextChanged
         If (DigitTextBox4.Text = 1) Then
             Drag_Drop.add_cc2_inline_dt()
         End If
@@ -392,7 +392,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub DispatchFifthRowAction(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub DispatchFifthRowAction(ByVal sender As Object, ByVal e As EventArgs) Handles DigitTextBox5.TextChanged
         If (DigitTextBox5.Text = 1) Then
             Drag_Drop.add_cc3_inline_dt()
         End If
@@ -401,7 +401,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub DispatchSixthRowAction(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub DispatchSixthRowAction(ByVal sender As Object, ByVal e As EventArgs) Handles DigitTextBox6.TextChanged
         If (DigitTextBox6.Text = 3) Then
             Drag_Drop.add_cc4_inline()
         End If
@@ -427,7 +427,7 @@ Partial Public Class Form1
         Me.Tab.SelectedIndex = 11
     End Sub
 
-    Private Sub ToggleInputReadOnly(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToggleInputReadOnly(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox3.CheckedChanged
         If (Me.CheckBox3.Checked = True) Then
             TextBox137.ReadOnly = False
             TextBox138.ReadOnly = False
@@ -491,7 +491,7 @@ Partial Public Class Form1
     Private Sub ClickNoActionFour(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
 
-    Private Sub ClickPrimaryAndDetailButton(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ClickPrimaryAndDetailButton(ByVal sender As Object, ByVal e As EventArgs) Handles EmFixedSpeedMenuItem.Click
         EmotorDolToolStripMenuItem.PerformClick()
         If DetailButton.Visible Then
             DetailButton.PerformClick()
@@ -505,7 +505,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ClickTertiaryAndDetailButton(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ClickTertiaryAndDetailButton(ByVal sender As Object, ByVal e As EventArgs) Handles PipelineTypeMenuItem.Click
         PipelineRunnerMenuItem.PerformClick()
         If DetailButton.Visible Then
             DetailButton.PerformClick()
@@ -536,7 +536,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ClickQuaternaryAndDetailButton(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ClickQuaternaryAndDetailButton(ByVal sender As Object, ByVal e As EventArgs) Handles StraightThroughMenuItem.Click
         InlineEndDriveToolStripMenuItem.PerformClick()
         If DetailButton.Visible Then
             DetailButton.PerformClick()
@@ -573,7 +573,7 @@ Partial Public Class Form1
         n_col.Items.Add(AppText.UiStrings.ComboSecondItem())
     End Sub
 
-    Private Sub ShowReportWindow(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ShowReportWindow(ByVal sender As Object, ByVal e As EventArgs) Handles PerformanceSummaryToolStripMenuItem.Click
         My.Forms.ReportForm.Show()
     End Sub
 

@@ -9,7 +9,7 @@ Partial Public Class Form1
     ''' Appends a rescaled copy of one block after the last filled row, with column 0 set to the
     ''' entered speed. A block is a run of consecutive rows that share the same column 0 value.
     ''' </summary>
-    Private Sub RecalculateRowsFromSelection(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub RecalculateRowsFromSelection(ByVal xa As Object, ByVal xb As System.EventArgs) Handles AddSpeedLineToolStripMenuItem.Click
         TextBox262.Text = CStr(0)
         DataGridView20.Rows.Clear()
         Dim w As Double
@@ -163,7 +163,7 @@ Partial Public Class Form1
         y = ((A0(3) * A0(3) * (A1(1) - A1(2))) + (A0(2) * A0(2) * (A1(3) - A1(1))) + (A0(1) * A0(1) * (A1(2) - A1(3)))) / d
         z = ((A0(2) * A0(3) * (A0(2) - A0(3)) * A1(1)) + (A0(3) * A0(1) * (A0(3) - A0(1)) * A1(2)) + (A0(1) * A0(2) * (A0(1) - A0(2)) * A1(3))) / d
     End Sub
-    Private Sub ApplySelectedNodeText(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub ApplySelectedNodeText(ByVal xa As Object, ByVal xb As System.EventArgs) Handles ASSIGNToolStripMenuItem.Click
         TextBox262.Text = CStr(0)
         DataGridView20.Rows.Clear()
         ' Column 4 is unlocked only for the write below and locked again afterwards. Every
@@ -174,21 +174,21 @@ Partial Public Class Form1
         Next
         DataGridView21.Columns(4).ReadOnly = True
     End Sub
-    Private Sub UpdatePanelVisibility(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub UpdatePanelVisibility(ByVal xa As Object, ByVal xb As System.EventArgs) Handles CheckBox19.CheckedChanged
         If CheckBox19.Checked Then
             GroupBox29.Visible = True
         Else
             GroupBox29.Visible = False
         End If
     End Sub
-    Private Sub UpdateEnabledByText(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub UpdateEnabledByText(ByVal xa As Object, ByVal xb As System.EventArgs) Handles TextBox249.TextChanged
         If TextBox249.Text = UiStrings.DefaultOptionText() Then
             CheckBox20.Enabled = True
         Else
             CheckBox20.Enabled = False
         End If
     End Sub
-    Private Sub ResetTextByCheckbox(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub ResetTextByCheckbox(ByVal xa As Object, ByVal xb As System.EventArgs) Handles RadioButton1.CheckedChanged
         If RadioButton1.Checked Then
             TextBox249.Text = UiStrings.DefaultOptionText()
             ' Only the first choice clears TextBox254; the second choice leaves it as it is.
@@ -200,7 +200,7 @@ Partial Public Class Form1
     Private Sub RunCjkCommand(ByVal xa As Object, ByVal xb As System.EventArgs)
         ActionRunner.RunToolCommand()
     End Sub
-    Private Sub UpdateColumnHeadersByMode(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub UpdateColumnHeadersByMode(ByVal xa As Object, ByVal xb As System.EventArgs) Handles ComboBox49.SelectedIndexChanged
         ' Indices 0 and 2 enable the fan-law menu item, and indices 1 and 3 disable it. Any other
         ' index leaves it as it was.
         If ComboBox49.SelectedIndex = 1 Or ComboBox49.SelectedIndex = 3 Then FanLawItem.Enabled = False
@@ -263,7 +263,7 @@ Partial Public Class Form1
         ActionRunner.RunMainCommand()
         ActionRunner.RunFollowUpCommand()
     End Sub
-    Private Sub SetFirstModeFlag(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub SetFirstModeFlag(ByVal xa As Object, ByVal xb As System.EventArgs) Handles UnitSystemCheckBox.CheckedChanged
         TextBox262.Text = CStr(0)
         DataGridView20.Rows.Clear()
         If UnitSystemCheckBox.Checked Then
@@ -272,7 +272,7 @@ Partial Public Class Form1
             CompressorSolver.DefaultUnitSystem = 0
         End If
     End Sub
-    Private Sub SetSecondModeFlag(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub SetSecondModeFlag(ByVal xa As Object, ByVal xb As System.EventArgs) Handles FluidCheckBox.CheckedChanged
         TextBox262.Text = CStr(0)
         DataGridView20.Rows.Clear()
         If FluidCheckBox.Checked Then
@@ -281,7 +281,7 @@ Partial Public Class Form1
             CompressorSolver.DefaultFluidIndex = 0
         End If
     End Sub
-    Private Sub ApplySelectedSourceMode(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub ApplySelectedSourceMode(ByVal xa As Object, ByVal xb As System.EventArgs) Handles SourceModeComboBox.SelectedIndexChanged
         If SourceModeComboBox.SelectedIndex = 0 Then
             CompressorSolver.DecimalPlaces = CompressorSolver.SolverStatus
             CompressorSolver.GridLines = 1
@@ -312,7 +312,7 @@ Partial Public Class Form1
         End If
 
     End Sub
-    Private Sub ApplyInputModeSelection(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub ApplyInputModeSelection(ByVal xa As Object, ByVal xb As System.EventArgs) Handles InputModeComboBox.SelectedIndexChanged
         TextBox262.Text = CStr(0)
         DataGridView20.Rows.Clear()
         ' Mode 0 sets PrecisionLevel to 0, which matches none of the blocks below, so the
@@ -361,7 +361,7 @@ Partial Public Class Form1
     Private Sub TriggerNuButtonClick(ByVal xa As Object, ByVal xb As System.EventArgs)
         DATAHISTORIANToolStripMenuItem.PerformClick()
     End Sub
-    Private Sub CommitFirstNumericBox(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub CommitFirstNumericBox(ByVal xa As Object, ByVal xb As System.EventArgs) Handles TextBox196.Leave
         ' The sender is used only to check the text. The stored value is read again from
         ' GetTextBox196 with CDbl, so this handler should be attached to that box alone. On
         ' invalid text the box is reset, its first character is selected and focus returns to it.
@@ -375,7 +375,7 @@ Partial Public Class Form1
             activeTextBox.Focus()
         End If
     End Sub
-    Private Sub CommitSecondNumericBox(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub CommitSecondNumericBox(ByVal xa As Object, ByVal xb As System.EventArgs) Handles TextBox197.Leave
         activeTextBox = DirectCast(xa, TextBox)
         Dim readValue As Double
         If Double.TryParse(activeTextBox.Text, readValue) Then
@@ -386,7 +386,7 @@ Partial Public Class Form1
             activeTextBox.Focus()
         End If
     End Sub
-    Private Sub CommitThirdNumericBox(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub CommitThirdNumericBox(ByVal xa As Object, ByVal xb As System.EventArgs) Handles PressureRatioTextBox.Leave
         activeTextBox = DirectCast(xa, TextBox)
         Dim readValue As Double
         If Double.TryParse(activeTextBox.Text, readValue) Then
@@ -397,7 +397,7 @@ Partial Public Class Form1
             activeTextBox.Focus()
         End If
     End Sub
-    Private Sub CommitFourthNumericBox(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub CommitFourthNumericBox(ByVal xa As Object, ByVal xb As System.EventArgs) Handles TextBox306.Leave
         activeTextBox = DirectCast(xa, TextBox)
         Dim readValue As Double
         If Double.TryParse(activeTextBox.Text, readValue) Then
@@ -408,7 +408,7 @@ Partial Public Class Form1
             activeTextBox.Focus()
         End If
     End Sub
-    Private Sub SelectNextTreeNode(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub SelectNextTreeNode(ByVal xa As Object, ByVal xb As System.EventArgs) Handles allMenuItem.Click, CheckAllCasesToolStripMenuItem.Click
         ' Skipped when the value box shows the scheme marker and there is more than one stage.
         If Not (ValueBox.Text = UiStrings.SchemeMarkerText() And Drag_Drop.N_PS > 1) Then
             Dim Res As Integer
@@ -440,7 +440,7 @@ Partial Public Class Form1
     Private Sub RefreshNavigationState(ByVal xa As Object, ByVal xb As System.EventArgs)
         If ValueBox.Text <> UiStrings.SchemeMarkerText() Or Drag_Drop.N_PS = 1 Then ResetTabsLayout()
     End Sub
-    Private Sub ValidateListSelectionState(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub ValidateListSelectionState(ByVal xa As Object, ByVal xb As System.EventArgs) Handles selectedMenuItem.Click
         Dim w1, w2 As Integer
         Dim x As Integer = 0
         CompressorSolver.PanOffset = 0
@@ -505,13 +505,13 @@ Partial Public Class Form1
         End If
         If AutoRefreshCheckBox.Checked = True Then CalculationModule.RefreshChartPoints()
     End Sub
-    Private Sub SyncLdCheckWithLh(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub SyncLdCheckWithLh(ByVal xa As Object, ByVal xb As System.EventArgs) Handles AutoRefreshCheckBox.CheckedChanged
         If AutoRefreshCheckBox.Checked = True Then LinkedRefreshCheckBox.Checked = True
         If AutoRefreshCheckBox.Checked = False Then LinkedRefreshCheckBox.Checked = False
     End Sub
     Private Sub HandlePlaceholderEvent(ByVal xa As Object, ByVal xb As System.EventArgs)
     End Sub
-    Private Sub ShowSettingsDialog(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub ShowSettingsDialog(ByVal xa As Object, ByVal xb As System.EventArgs) Handles Button5.Click
         Dim result As System.Windows.Forms.DialogResult = Check_Date_Time_Original.ShowDialog()
         If result = System.Windows.Forms.DialogResult.OK Then
             CompressorSolver.LastCalculationTime = Check_Date_Time_Original.DateTimePicker1.Value
@@ -519,10 +519,10 @@ Partial Public Class Form1
         ' Any result other than Cancel adds a history row, but the time is stored only for OK.
         If result <> System.Windows.Forms.DialogResult.Cancel Then CalculationModule.AddHistoryRow()
     End Sub
-    Private Sub RunJCAction(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub RunJCAction(ByVal xa As Object, ByVal xb As System.EventArgs) Handles Comb1.SelectedIndexChanged
         CalculationModule.LoadHistoryRow()
     End Sub
-    Private Sub ShowReportWithText(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub ShowReportWithText(ByVal xa As Object, ByVal xb As System.EventArgs) Handles Button6.Click
         Form7.RichTextBox1.Text = ReportSourceTextBox.Text
         Form7.Show()
         ' Switching TopMost on and then off brings the report to the front without keeping it
@@ -530,7 +530,7 @@ Partial Public Class Form1
         Form7.TopMost = True
         Form7.TopMost = False
     End Sub
-    Private Sub SyncModeWithLnCheck(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub SyncModeWithLnCheck(ByVal xa As Object, ByVal xb As System.EventArgs) Handles ThirdLevelCheckBox.CheckedChanged
         If ThirdLevelCheckBox.Checked = True Then CompressorSolver.PrecisionLevel = 3
         If ThirdLevelCheckBox.Checked = False Then
             ' Unchecking lowers only level 3, to level 2. Level 4 is kept, and level 2 leaves the
@@ -552,7 +552,7 @@ Partial Public Class Form1
             TextBox246.Text = CStr(4)
         End If
     End Sub
-    Private Sub UpdateVisibilityByLoText(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub UpdateVisibilityByLoText(ByVal xa As Object, ByVal xb As System.EventArgs) Handles ModeTextBox.TextChanged
         If ModeTextBox.Text = UiStrings.ThirdOptionText() Then
             ModeItem1.Visible = False
             ModeItem2.Visible = False
@@ -581,7 +581,7 @@ Partial Public Class Form1
             ModeComboBox.SelectedIndex = 0
         End If
     End Sub
-    Private Sub SetLoTextFromCombo(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub SetLoTextFromCombo(ByVal xa As Object, ByVal xb As System.EventArgs) Handles ModeComboBox.SelectedIndexChanged
         ' PrecisionLevel is cleared to 0 on every mode change, before the index is examined.
         CompressorSolver.PrecisionLevel = 0
         If ModeComboBox.SelectedIndex = 0 Then
@@ -597,7 +597,7 @@ Partial Public Class Form1
             CheckBox28.Checked = False
         End If
     End Sub
-    Private Sub ToggleKrLrEnabled(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub ToggleKrLrEnabled(ByVal xa As Object, ByVal xb As System.EventArgs) Handles ExtraOptionsCheckBox.CheckedChanged
         If ExtraOptionsCheckBox.Checked = True Then
             ExtraOptionsPanel1.Enabled = True
             ExtraOptionsPanel2.Enabled = True
@@ -607,7 +607,7 @@ Partial Public Class Form1
             ExtraOptionsPanel2.Enabled = False
         End If
     End Sub
-    Private Sub ToggleLoGroupByLs(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub ToggleLoGroupByLs(ByVal xa As Object, ByVal xb As System.EventArgs) Handles CheckBox28.CheckedChanged
         If CheckBox28.Checked = True Then
             ModeComboBox.Enabled = True
             ModeItem1.Visible = True
@@ -681,10 +681,10 @@ Partial Public Class Form1
             Drag_Drop.Copy_Data_Process_Scheme()
         End If
     End Sub
-    Private Sub InvokeJEAction(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub InvokeJEAction(ByVal xa As Object, ByVal xb As System.EventArgs) Handles RunToolStripMenuItem.Click
         CalculationModule.RunCalculation()
     End Sub
-    Private Sub InvokeJDAction(ByVal xa As Object, ByVal xb As System.EventArgs)
+    Private Sub InvokeJDAction(ByVal xa As Object, ByVal xb As System.EventArgs) Handles parametersMenuItem.Click, ParametersToolStripMenuItem.Click
         CalculationModule.RunParameterSweep()
     End Sub
 End Class

@@ -504,7 +504,7 @@ Partial Public Class Form1
         Calibrator.RunCalibration()
     End Sub
 
-    Private Sub OnModeChanged(sender As Object, e As EventArgs)
+    Private Sub OnModeChanged(sender As Object, e As EventArgs) Handles ModeCheckBox.CheckedChanged
         If Not ModeCheckBox.Checked Then
             Form18.ThemeComboBox.SelectedIndex = 0
         End If
@@ -687,7 +687,7 @@ Partial Public Class Form1
         ComboBox26.Enabled = Not CheckBox10.Checked
     End Sub
 
-    Private Sub OnRestartClick(sender As Object, e As EventArgs)
+    Private Sub OnRestartClick(sender As Object, e As EventArgs) Handles TOOLitem_refresh_clear_all.Click
         If CompressorSolver.ActiveCase <> 1 Then
             MsgBox("", MsgBoxStyle.OkOnly)
             Return

@@ -327,7 +327,7 @@ Partial Public Class Form1
 
         chartImage.Dispose()
     End Sub
-    Private Sub OnExportRequested(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnExportRequested(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SwitchThemeColorToolStripMenuItem.Click
         Call Analysis.DarkThemeModule.ApplyDarkTheme()
     End Sub
 
@@ -335,7 +335,7 @@ Partial Public Class Form1
     ''' The menu check picks the theme index in SettingsForm: 0 when unchecked, 1 when checked. The
     ''' chart is redrawn only while tab 3 is selected.
     ''' </summary>
-    Private Sub OnModeChanged2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnModeChanged2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SwitchThemeColorToolStripMenuItem.CheckedChanged
         If Not SwitchThemeColorToolStripMenuItem.Checked Then
             My.Forms.SettingsForm.ThemeComboBox.SelectedIndex = 0
         End If
@@ -360,13 +360,13 @@ Partial Public Class Form1
 
         Analysis.DarkThemeModule.ApplyDarkTheme()
     End Sub
-    Private Sub OnLedgerRefresh(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnLedgerRefresh(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PerformanceSummaryToolStripMenuItem.Click
         Analysis.ReportBuilder.BuildReportGrid()
     End Sub
 
     Private Sub OnPlaceholderEventA(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
-    Private Sub ToggleDetailControls(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToggleDetailControls(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox8.CheckedChanged
         ' Both text boxes are compared as numbers. Empty or non-numeric text in either one raises
         ' a conversion error before any visibility change happens. When both are 0, they are
         ' seeded from TextBox132 and TextBox133.
@@ -427,7 +427,7 @@ Partial Public Class Form1
     Private Sub OnReloadRequested(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Analysis.FormWorkflow.SaveTrendData()
     End Sub
-    Private Sub OnProcessStart(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnProcessStart(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles processMenuItem.Click, ToolStripMenuItem1.Click
         ' Runs one scheme unless the root node text is shown while more than one scheme exists.
         ' That case is left to RunAllSchemeNodes. StepCode 1 marks a single run.
         If ValueBox.Text <> AppText.UiStrings.RootNodeText() Or Drag_Drop.N_PS = 1 Then
@@ -459,7 +459,7 @@ Partial Public Class Form1
     ''' Processes every scheme node in turn, from child key "1" up to N_PS, and then reselects the
     ''' node that was current before.
     ''' </summary>
-    Private Sub RunAllSchemeNodes(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RunAllSchemeNodes(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
         ' Mirror of OnProcessStart: with the root shown and several schemes, nothing runs.
         If ValueBox.Text = AppText.UiStrings.RootNodeText() And Drag_Drop.N_PS > 1 Then
             Exit Sub
