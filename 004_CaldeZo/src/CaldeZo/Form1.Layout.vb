@@ -638,7 +638,7 @@ Partial Public Class Form1
             If TypeOf item Is DataGridView Then item.Size = New Size(640, 220)
             If TypeOf item Is Chart Then item.Size = New Size(720, 400)
             If TypeOf item Is TabControl Then item.Size = New Size(700, 300)
-            If TypeOf item Is TreeView Then item.Size = New Size(220, 230)
+            If TypeOf item Is TreeView Then item.Size = New Size(205, 230)
             If TypeOf item Is ShapeContainer OrElse TypeOf item Is Panel OrElse TypeOf item Is GroupBox OrElse TypeOf item Is RichTextBox Then item.Size = New Size(240, 120)
             GetType(Form1).GetProperty(name, flags).SetValue(Me, item, Nothing)
         Next
