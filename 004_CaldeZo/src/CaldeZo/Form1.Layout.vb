@@ -370,14 +370,13 @@ Partial Public Class Form1
         AddNumbers(nb, 1)
         AddNumbers(nc, 1)
         ComboBox1.Items.Add(AppText.UiStrings.ExportModeText())
-        ' Grid columns: the declared ones, then unnamed ones up to the highest index the code reads.
+        ' Grid columns: the declared ones, then unnamed ones up to the highest index the code reads; grids
+        ' that the code fills row by row, counts or indexes by row get exactly the rows it reads first.
         AddColumns(DataGridView2, 9, Column21, Column22, Column23, Column24, Column25, Column60, Column66, Column61,
             Column62)
-        DataGridView2.AllowUserToAddRows = False
-        DataGridView2.Rows.Add(1)
+        FixRows(DataGridView2, 1)
         AddColumns(DataGridView3, 36, DataGridViewTextBoxColumn1, DataGridViewTextBoxColumn2)
-        DataGridView3.AllowUserToAddRows = False
-        DataGridView3.Rows.Add(2)
+        FixRows(DataGridView3, 2)
         AddColumns(TrendGrid, 12, TextColumn01, TextColumn02, TextColumn03, TextColumn04, TextColumn05, TextColumn06,
             TextColumn07, TextColumn08, TextColumn09, TextColumn10, TextColumn11, TextColumn12, TextColumn13,
             TextColumn14, TextColumn15, TextColumn16, TextColumn17, TextColumn18, TextColumn19, TextColumn20,
@@ -398,7 +397,7 @@ Partial Public Class Form1
         AddColumns(DataGridView9, 0, Column80)
         AddColumns(DataGridView10, 0, DataGridViewTextBoxColumn79)
         AddColumns(DataGridView16, 2, PARAMETERS)
-        DataGridView16.AllowUserToAddRows = False
+        FixRows(DataGridView16, 0)
         AddColumns(DataGridView17, 0, Column116, Column117, Column118, Column119, Column120, Column113, Column115,
             Column114)
         AddColumns(DataGridView24, 0, DataGridViewTextBoxColumn107, DataGridViewTextBoxColumn108,
@@ -421,7 +420,7 @@ Partial Public Class Form1
             Column102, Column103, Column104, Column112, Column121, Column122, Column123, Column124, Column193,
             Column194, Column195, Column196, Column197, Column198, Column201, Column202, Column203, Column204,
             Column205)
-        DataGridView25.AllowUserToAddRows = False
+        FixRows(DataGridView25, 0)
         AddColumns(DataGrid, 16, DataGridViewTextBoxColumn96, DataGridViewTextBoxColumn88,
             DataGridViewTextBoxColumn89, DataGridViewTextBoxColumn90, DataGridViewTextBoxColumn92,
             DataGridViewTextBoxColumn93, DataGridViewTextBoxColumn94, DataGridViewTextBoxColumn95, Column159,
@@ -430,7 +429,7 @@ Partial Public Class Form1
             DataGridViewTextBoxColumn102, DataGridViewTextBoxColumn105, DataGridViewTextBoxColumn106, Column141,
             Column143, Column168, Column148, Column149, Column162, Column144, Column153, Column169, Column170,
             Column171, Column163, Column164, Column165, Column166, Column167)
-        DataGrid.AllowUserToAddRows = False
+        FixRows(DataGrid, 0)
         AddColumns(SecondGrid, 38, ColumnOne, ColumnTwo, ColumnThree, ColumnFour, ColumnFive, ColumnSix, ColumnSeven,
             ColumnEight, ColumnNine, ColumnTen, ColumnEleven, ColumnTwelve, ColumnThirteen, ColumnFourteen,
             ColumnFifteen, ColumnSixteen, ColumnSeventeen, ColumnEighteen, ColumnNineteen, ColumnTwenty,
@@ -443,63 +442,53 @@ Partial Public Class Form1
             DataGridViewTextBoxColumn130, DataGridViewTextBoxColumn131, DataGridViewTextBoxColumn132,
             DataGridViewTextBoxColumn133, DataGridViewTextBoxColumn134, DataGridViewTextBoxColumn135,
             DataGridViewTextBoxColumn136, DataGridViewTextBoxColumn137, Ps, Column106, Column108)
-        resultGrid.AllowUserToAddRows = False
+        FixRows(resultGrid, 0)
         AddColumns(ComponentGrid, 36)
         AddColumns(DataGridView55, 36)
         AddColumns(DataGridView56, 9)
-        DataGridView56.AllowUserToAddRows = False
-        DataGridView56.Rows.Add(1)
+        FixRows(DataGridView56, 1)
         AddColumns(DataGridView57, 36)
         AddColumns(DeviationGrid, 36)
-        DeviationGrid.AllowUserToAddRows = False
-        DeviationGrid.Rows.Add(1)
+        FixRows(DeviationGrid, 1)
         AddColumns(AlarmEventGrid, 24)
-        AlarmEventGrid.AllowUserToAddRows = False
-        AlarmEventGrid.Rows.Add(2)
+        FixRows(AlarmEventGrid, 2)
         AddColumns(Dg, 36)
-        Dg.AllowUserToAddRows = False
-        Dg.Rows.Add(1)
+        FixRows(Dg, 1)
         AddColumns(DStat, 15)
-        DStat.AllowUserToAddRows = False
+        FixRows(DStat, 0)
         AddColumns(dtg_Config, 3)
-        dtg_Config.AllowUserToAddRows = False
-        dtg_Config.Rows.Add(1)
+        FixRows(dtg_Config, 1)
         AddColumns(EH, 11)
-        EH.AllowUserToAddRows = False
-        EH.Rows.Add(1)
+        FixRows(EH, 1)
         AddColumns(el, 13)
-        el.AllowUserToAddRows = False
+        FixRows(el, 0)
         AddColumns(GasGrid, 27)
-        GasGrid.AllowUserToAddRows = False
+        FixRows(GasGrid, 0)
         AddColumns(Grila_alfa, 2)
-        Grila_alfa.AllowUserToAddRows = False
+        FixRows(Grila_alfa, 0)
         AddColumns(GrilaT, 11)
-        GrilaT.AllowUserToAddRows = False
+        FixRows(GrilaT, 0)
         AddColumns(GroupDataGrid, 36)
         AddColumns(GroupUnitsGrid, 36)
         AddColumns(hL, 2)
-        hL.AllowUserToAddRows = False
-        hL.Rows.Add(59)
+        FixRows(hL, 59)
         AddColumns(InputSetupGrid, 24)
-        InputSetupGrid.AllowUserToAddRows = False
-        InputSetupGrid.Rows.Add(2)
+        FixRows(InputSetupGrid, 2)
         AddColumns(ModeGrid, 9)
-        ModeGrid.AllowUserToAddRows = False
-        ModeGrid.Rows.Add(1)
+        FixRows(ModeGrid, 1)
         AddColumns(OverviewGrid, 36)
-        OverviewGrid.AllowUserToAddRows = False
+        FixRows(OverviewGrid, 0)
         AddColumns(ResultGrid2, 36)
-        ResultGrid2.AllowUserToAddRows = False
+        FixRows(ResultGrid2, 0)
         AddColumns(PointGrid, 13)
-        PointGrid.AllowUserToAddRows = False
+        FixRows(PointGrid, 0)
         AddColumns(RpntGrid, 23)
-        RpntGrid.AllowUserToAddRows = False
+        FixRows(RpntGrid, 0)
         AddColumns(scheme_search, 13)
-        scheme_search.AllowUserToAddRows = False
+        FixRows(scheme_search, 0)
         AddColumns(N_CONFIGURATION, 14)
         AddColumns(SetupGrid2, 24)
-        SetupGrid2.AllowUserToAddRows = False
-        SetupGrid2.Rows.Add(2)
+        FixRows(SetupGrid2, 2)
         ' Tree roots looked up by key, with the first child where the code selects one before any is added.
         TreeView2.Nodes.Add(AppText.UiStrings.RootNodeKey(), AppText.UiStrings.RootNodeKey()).Nodes.Add("1", "1")
         TreeView1.Nodes.Add(AppText.UiStrings.CasesNodeKey(), AppText.UiStrings.CasesNodeKey()).Nodes.Add("1", "1")
@@ -687,6 +676,12 @@ Partial Public Class Form1
         For i As Integer = grid.Columns.Count To count - 1
             grid.Columns.Add(CStr(i), CStr(i))
         Next
+    End Sub
+
+    ''' <summary>Gives the grid exactly this many rows, with no blank row for the user to fill.</summary>
+    Private Shared Sub FixRows(grid As DataGridView, count As Integer)
+        grid.AllowUserToAddRows = False
+        If count > 0 Then grid.Rows.Add(count)
     End Sub
 
     ''' <summary>Puts the shapes in the container that draws them.</summary>
