@@ -24,4 +24,118 @@ Public Class DialogsTests
         f.Close()
     End Sub
 
+    ''' <summary>Clicks a button of a form that is not shown (PerformClick needs a visible button).</summary>
+    Private Shared Sub Click(b As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(b, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>A trend grid of two sections (column 29): scan (0), seconds (1), values, Hpol (26), QFlow (27).</summary>
+    Private Shared Function RecordedMainForm() As Form1
+        Dim f = Global.My.MyProject.Forms.Form1
+        Dim g = f.DataGridView19
+        g.Rows.Clear()
+        For r = 0 To 5
+            Dim i = g.Rows.Add()
+            g(0, i).Value = r \ 2 + 1
+            g(1, i).Value = 60 * (r \ 2)
+            For c = 2 To 7
+                g(c, i).Value = c + r
+            Next
+            g(22, i).Value = ""
+            g(26, i).Value = 1000 + r
+            g(27, i).Value = 10 + r
+            g(29, i).Value = r Mod 2 + 1
+        Next
+        For Each c In {f.ComboBox8, f.ComboBox9, f.ComboBox10, f.TimeUnitCombo}
+            c.SelectedIndex = 0
+        Next
+        Return f
+    End Function
+
+    ''' <summary>Form33 job: the scatter draws each section's head over flow and marks the selected
+    ''' section's latest point; an excluded row is left out; the axis carries the renamed title.</summary>
+    <Fact>
+    Public Sub Scatter_DrawsEachSectionAndMarksTheSelectedOnesLatestPoint()
+        Dim f = RecordedMainForm()
+        f.DataGridView19(22, 0).Value = AppText.UiStrings.ExcludedRowTag()
+        Dim s = Global.My.MyProject.Forms.Form33
+        s.NumericUpDown15.Value = 2
+        Analysis.CompressorSolver.TitleLabel = "HEAD"
+        s.plot_scatter(1)
+
+        Dim p = AppText.UiStrings.TrendSeriesPrefix()
+        Assert.Equal({11.0, 13.0, 15.0}, s.ResultChart.Series(p & 2).Points.Select(Function(q) q.XValue).ToArray())
+        Assert.Equal({12.0, 14.0}, s.ResultChart.Series(p & 1).Points.Select(Function(q) q.XValue).ToArray())
+        Dim cursor = s.ResultChart.Series(AppText.UiStrings.CursorSeriesName()).Points.Single()
+        Assert.Equal({15.0, 1005.0}, {cursor.XValue, cursor.YValues(0)})
+        Assert.Equal("HEAD", s.ResultChart.ChartAreas(0).AxisY.Title)
+        s.Dispose()
+    End Sub
+
+    ''' <summary>Form33 job: the index steps between 1 and the section count and stays there.</summary>
+    <Fact>
+    Public Sub ScatterIndex_StepsWithinTheSections()
+        RecordedMainForm()
+        Dim s = Global.My.MyProject.Forms.Form33
+        Dim n = Drag_Drop.N_PS
+        Drag_Drop.N_PS = 2
+        s.NumericUpDown15.Value = 1
+        Click(s.Button21)
+        Click(s.Button21)
+        Assert.Equal("2", s.NumericUpDown15.Text)
+        Click(s.Button20)
+        Click(s.Button20)
+        Assert.Equal("1", s.NumericUpDown15.Text)
+        Drag_Drop.N_PS = n
+        s.Dispose()
+    End Sub
+
+    ''' <summary>Form33 job: pause asks the main form's trend loop to pause and disables the buttons.</summary>
+    <Fact>
+    Public Sub Pause_SetsThePauseFlagAndDisablesThePauseButtons()
+        Dim f = RecordedMainForm()
+        Dim s = Global.My.MyProject.Forms.Form33
+        Analysis.CompressorSolver.IsDirty = False
+        Click(s.TSBT_PAUSE_SCAN)
+        Assert.True(Analysis.CompressorSolver.IsDirty)
+        Assert.False(s.TSBT_PAUSE_SCAN.Enabled)
+        Assert.False(f.pauseButton.Enabled)
+        Analysis.CompressorSolver.IsDirty = False
+        s.Dispose()
+    End Sub
+
+    ''' <summary>Form33 job: the axis rename; a blank answer falls back to the default name.</summary>
+    <Fact>
+    Public Sub AxisRename_BlankAnswerGivesTheDefaultName()
+        RecordedMainForm()
+        Dim s = Global.My.MyProject.Forms.Form33
+        Dim menu = s.CHANGEBASISToolStripMenuItem
+        DialogDriver.Answer(Sub() menu.PerformClick())
+        Assert.Equal(AppText.UiStrings.AxisNameDefault(), Analysis.CompressorSolver.TitleLabel)
+        Assert.Equal(AppText.UiStrings.AxisNameDefault(), s.ResultChart.ChartAreas(0).AxisY.Title)
+        s.Dispose()
+    End Sub
+
+    ''' <summary>Form33 job: the latest scan's readout, its clock time from the recording start.</summary>
+    <Fact>
+    Public Sub ScanReadout_ShowsTheLastRowAndItsClockTime()
+        Dim f = RecordedMainForm()
+        f.statusTextBox.Text = "12/15/2026 08:00:00"
+        f.TimeUnitCombo.SelectedIndex = 1
+        For Each c In {f.na, f.nb, f.nc}
+            If c.Items.Count = 0 Then c.Items.Add("x")
+            c.SelectedIndex = 0
+        Next
+        Dim s = Global.My.MyProject.Forms.Form33
+        s.TXTCYCLE.Text = "3"
+        s.plot_scanonly()
+
+        Assert.Equal("120", s.TXTSCAN.Text)
+        Assert.Equal("2", s.TXTTIME.Text)
+        Assert.Equal(CStr(#12/15/2026 8:02:00 AM#), s.TXTCOMMENT.Text)
+        Assert.Equal("12", s.TXTLEVELEN.Text)
+        Assert.Equal("3", s.TXTCYCLENO.Text)
+        s.Dispose()
+    End Sub
+
 End Class

@@ -226,7 +226,13 @@ Namespace CaldeZo
         Public Shared ThreadStart2 As ThreadStart
         Public Shared ReadOnly Property Instance As New ColorPropertyCache()
 
+        ''' <summary>Hands 004's log file (CompressorSolver.ReportTitle, and ReportSubtitle, the name to
+        ''' preselect) to the window, which reads 005's twins of those two values.</summary>
         Public Sub RunAnalyticsWorkflow()
+            If Not String.IsNullOrEmpty(Analysis.CompressorSolver.ReportTitle) Then
+                Global.App.Calculation.ChartBuilder.FirstLabelText = Analysis.CompressorSolver.ReportTitle
+                Global.App.Calculation.ChartBuilder.SecondLabelText = Analysis.CompressorSolver.ReportSubtitle
+            End If
             System.Windows.Forms.Application.Run(New QHmap.HistorianAnalytics())
         End Sub
     End Class

@@ -162,6 +162,7 @@ Partial Public Class Form1
     End Sub
     Private Sub UpdateTrendTick()
         AppActions.elapsedSeconds = (Now - AppActions.set_d).TotalSeconds
+        Form33.TXTCYCLE.Text = CStr(_cycleCount)
         If StatusTextBox.Text = "" Then
             StatusTextBox.Text = CStr(AppActions.set_d)
             TextBox324.Text = CStr(AppActions.set_d)

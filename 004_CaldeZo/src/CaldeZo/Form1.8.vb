@@ -75,7 +75,12 @@ Partial Public Class Form1
         CheckForUpdate()
     End Sub
 
-    Private Sub OnHistorianMenuClick(sender As Object, e As System.EventArgs)
+    Private Sub OnHistorianMenuClick(sender As Object, e As System.EventArgs) Handles HistorianAnalysisToolStripMenuItem.Click
+        ' The log file to analyse, as 005 asks for it before opening the same window.
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            CompressorSolver.ReportTitle = OpenFileDialog1.FileName
+            CompressorSolver.ReportSubtitle = System.IO.Path.GetFileNameWithoutExtension(OpenFileDialog1.FileName)
+        End If
         OpenHistorianAnalytics()
     End Sub
 

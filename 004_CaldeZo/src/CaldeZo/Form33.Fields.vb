@@ -88,10 +88,38 @@ Partial Class Form33
     Friend WithEvents trend_LB1 As ListBox
     Friend WithEvents trend_scatter As CheckBox
 
-    ''' <summary>Scatter chart of the recording on ResultChart (cursor series and TrendSeriesPrefix 1-20,
-    ''' Form33.6.vb:55-93). Which grid columns it plots against which axis is not in the files, so it
-    ''' draws nothing (README: incomplete).</summary>
+    ''' <summary>Scatter chart of the recording on ResultChart, whose hover tooltips name the series
+    ''' (Form33.6.vb:55-93): one point series per section (column 29 of the main form's trend grid),
+    ''' TrendSeriesPrefix and the section number, of polytropic head (column 26, Hpol) over volume
+    ''' flow (column 27, QFlow), rows tagged ExcludedRowTag left out as in plot_trend; the cursor
+    ''' series marks the latest point of the section in NumericUpDown15; the Y axis carries the name
+    ''' that the axis rename sets (CompressorSolver.TitleLabel). The recording (mode 1) and the
+    ''' rename (mode 0) both redraw the whole chart.</summary>
     Public Sub plot_scatter(ByVal mode As Integer)
+        Dim grid = Form65.DataGridView19
+        For Each s In ResultChart.Series
+            s.Points.Clear()
+        Next
+        Dim lastX, lastY As Double, found As Boolean
+        For r As Integer = 0 To grid.Rows.Count - 1
+            If grid.Rows(r).IsNewRow OrElse Not IsNumeric(grid.Item(29, r).Value) Then Continue For
+            If CStr(grid.Item(22, r).Value) = AppText.UiStrings.ExcludedRowTag Then Continue For
+            If Not IsNumeric(grid.Item(27, r).Value) OrElse Not IsNumeric(grid.Item(26, r).Value) Then Continue For
+            Dim name = AppText.UiStrings.TrendSeriesPrefix() & CInt(grid.Item(29, r).Value)
+            If ResultChart.Series.IsUniqueName(name) Then ResultChart.Series.Add(name).ChartType = DataVisualization.Charting.SeriesChartType.Point
+            ResultChart.Series(name).Points.AddXY(CDbl(grid.Item(27, r).Value), CDbl(grid.Item(26, r).Value))
+            If CInt(grid.Item(29, r).Value) = CInt(NumericUpDown15.Text) Then lastX = CDbl(grid.Item(27, r).Value) : lastY = CDbl(grid.Item(26, r).Value) : found = True
+        Next
+        Dim cursorName = AppText.UiStrings.CursorSeriesName()
+        If ResultChart.Series.IsUniqueName(cursorName) Then
+            With ResultChart.Series.Add(cursorName)
+                .ChartType = DataVisualization.Charting.SeriesChartType.Point
+                .Color = Color.Red
+                .MarkerSize = 12
+            End With
+        End If
+        If found Then ResultChart.Series(cursorName).Points.AddXY(lastX, lastY)
+        ResultChart.ChartAreas(0).AxisY.Title = Analysis.CompressorSolver.TitleLabel
     End Sub
 
 End Class

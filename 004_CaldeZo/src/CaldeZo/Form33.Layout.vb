@@ -605,6 +605,39 @@ Partial Class Form33
         trend_LB1.Name = "trend_LB1" : trend_LB1.Size = New Size(120, 60)
         trend_scatter.Name = "trend_scatter" : trend_scatter.Text = "trend_scatter" : trend_scatter.AutoSize = True
         side.Controls.AddRange(New Control() {TextBox1, Label1, TextBox2, TextBox3, Label6, TextBox4, Label7, TextBox5, Label8, TextBox6, Label9, TextBox7, Label10, TextBox8, Label11, TextBox9, Label12, TextBox10, Label13, TextBox11, Label18, Label19, Label20, Label25, Label14, TextBox12, Label15, TextBox13, Label16, TextBox14, Label22, TextBox15, Label17, TextBox16, TableLayoutPanel1, TableLayoutPanel3, Label21, TableLayoutPanel4, TableLayoutPanel2, Label23, Label24, Label26, Label27, Label2, Label3, Label30, Label39, Label36, Label37, Label38, Label40, Label41, TextBox17, TextBox18, TextBox19, Panel1, Panel3, Panel2, TextBox22, TextBox21, TextBox20, Label45, Label44, Label43, Label42, Label48, Label47, Label46, CheckBox1, Button1, Button2, Button3, Button4, Button5, Label50, Label51, Label52, Label53, TextBox24, TextBox23, Label54, Label55, TextBox25, Label59, Label60, Label61, Label29, Label32, TextBox26, Label34, Label49, TextBox27, Label56, TextBox28, Label57, Label63, Label64, Label65, Button6, Button7, Panel4, Panel5, Button8, Button9, Label33, TextBox29, Label35, TextBox30, Panel6, Button10, Button11, CheckBox2, TextBox31, TextBox32, TextBox33, TextBox34, Label62, Label5, TextBox38, TextBox37, TextBox36, TextBox35, TextBox39, Label31, CheckBox3, Label69, TextBox40, TextBox43, TextBox42, TextBox41, Label70, TextBox44, Label72, Label71, Label73, Label74, TextBox45, TextBox46, Label75, Panel7, Button12, Button13, TableLayoutPanel5, TextBox50, Label28, Label58, Label67, TableLayoutPanel7, Label4, TableLayoutPanel6, Label66, CheckBox4, CheckBox5, CheckBox6, CheckBox7, CheckBox8, Label68, TableLayoutPanel8, TableLayoutPanel9, TableLayoutPanel10, Label76, CheckBox9, CheckBox11, CheckBox10, TableLayoutPanel11, TableLayoutPanel12, TableLayoutPanel13, Panel8, CheckBox12, ComboBox1, TableLayoutPanel14, Label77, CheckBox13, TableLayoutPanel15, CheckBox14, Label78, Button14, Button17, Button18, Button20, Button21, Button24, Button25, Button26, Button27, Button28, Button30, Button31, Button32, Button33, CalibrateCheck, CheckBox60, CheckBox61, CheckBox62, CheckBox63, CheckBox64, CheckBox65, CheckBox66, CheckBox67, CheckBox68, CheckBox69, CheckBox71, CheckBox85, CheckBox86, CheckBox87, CtrlP5, LBLTOTALSHOTS, MessageList, NumericUpDown13, NumericUpDown14, NumericUpDown15, NumericUpDown16, Panel0, Panel00, Panel26, SecondaryCheck5, SecondaryCheck6, SecondaryCheck7, SecondaryCheck9, SecondaryCheck10, TSBT_PAUSE_SCAN, TXTCOMMENT, TXTCULTYPE, TXTCYCLE, TXTCYCLENO, TXTDATE, TXTGLYCOL, TXTINOCMED, TXTINOCSHIFT, TXTINOCTYPE, TXTLEVELEN, TXTPH1, TXTSCAN, TXTSENSOUT, TXTSHIFT, TXTTEM1, TXTTEM2, TXTTEMPEN, TXTTIME, TXTWITHLETTER, TrendAutoCheck, Y2SeriesCombo, enable_cursor_trend0, trend_LB1, trend_scatter})
+        ' The handlers of Form33.6.vb, joined to the controls that they show, hide, step or read.
+        TXTCYCLE.Text = "0"
+        NumericUpDown15.Minimum = 1
+        AddHandler CHANGEBASISToolStripMenuItem.Click, AddressOf SearchScatterByInput
+        AddHandler REFRESHToolStripMenuItem.Click, AddressOf RefreshPlots
+        AddHandler ResultChart.MouseMove, AddressOf UpdateCursorTooltips
+        AddHandler TrendChart.MouseMove, AddressOf UpdateTrendTooltips
+        AddHandler CheckBox1.CheckedChanged, AddressOf ToggleViewMode
+        AddHandler TSBT_PAUSE_SCAN.Click, AddressOf PauseTrendAndDisable
+        AddHandler TSBT_STOP_SCAN.Click, AddressOf ConfirmStopTrend
+        AddHandler ChartToolStripMenuItem.Click, AddressOf StartTrendMonitoring
+        AddHandler Button20.Click, AddressOf DecrementScatterIndex
+        AddHandler Button21.Click, AddressOf IncrementScatterIndex
+        AddHandler Button24.Click, AddressOf DecreaseHalfStep
+        AddHandler Button25.Click, AddressOf IncreaseHalfStep
+        AddHandler CheckBox68.CheckedChanged, AddressOf SyncPanelVisibility
+        AddHandler Button17.Click, AddressOf ActivateScatterMode
+        AddHandler Button18.Click, AddressOf ActivateTrendMode
+        AddHandler Button26.Click, AddressOf ActivateAlternateMode
+        AddHandler Button27.Click, AddressOf DeactivateAlternateMode
+        AddHandler Button28.Click, AddressOf ShowSecondaryPanel
+        AddHandler CheckBox61.CheckedChanged, AddressOf ToggleLabelText
+        AddHandler CheckBox65.Click, AddressOf SelectThirdOption
+        AddHandler CheckBox62.Click, AddressOf SelectFirstOption
+        AddHandler CheckBox85.CheckedChanged, AddressOf ToggleBkCaption
+        AddHandler CheckBox86.CheckedChanged, AddressOf ToggleBLCaption
+        AddHandler CheckBox63.CheckedChanged, AddressOf ToggleBlCaptionAlt
+        AddHandler CheckBox87.CheckedChanged, AddressOf ToggleBMCaption
+        AddHandler CheckBox64.CheckedChanged, AddressOf ToggleBmCaptionAlt
+        AddHandler Button30.Click, AddressOf ResetToScatterView
+        AddHandler CheckBox71.CheckedChanged, AddressOf SyncSeriesCheck
+        AddHandler CheckBox69.CheckedChanged, AddressOf SyncLegendCheck
+        AddHandler enable_cursor_trend0.CheckedChanged, AddressOf SyncOptionVisibility
         Controls.Add(chartGrid) : Controls.Add(side) : Controls.Add(menu)
         MainMenuStrip = menu
         ClientSize = New Size(1100, 700)
