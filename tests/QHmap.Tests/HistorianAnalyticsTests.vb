@@ -162,6 +162,29 @@ Public Class HistorianAnalyticsTests
     End Sub
 
     <Fact>
+    Public Sub AxisLimits_HoldWhileAutoscaleIsOff_AndZoomFollowsTheMenu()
+        Dim f = Open("20260102")
+        Dim axisY = f.Chart1.ChartAreas(0).AxisY
+        f.OptionCheck1.Checked = False
+        Assert.True(f.TextField9.Enabled)
+        f.TextField9.Text = "-10"
+        f.TextField10.Text = "5"
+        Assert.Equal(-10.0, axisY.Minimum)
+        Assert.Equal(5.0, axisY.Maximum)
+        ' A maximum at or below the minimum is not applied.
+        f.TextField10.Text = "-20"
+        Assert.Equal(5.0, axisY.Maximum)
+
+        f.OptionCheck1.Checked = True
+        Assert.True(Double.IsNaN(axisY.Minimum) And Double.IsNaN(axisY.Maximum))
+        Assert.Equal("", f.TextField9.Text)
+
+        f.ZoomXToolStripMenuItem.PerformClick()
+        Assert.True(f.Chart1.ChartAreas(0).CursorX.IsUserSelectionEnabled)
+        Assert.False(f.Chart1.ChartAreas(0).CursorY.IsUserSelectionEnabled)
+    End Sub
+
+    <Fact>
     Public Sub RangePick_ReportAndDataSet_FeasibleRanges()
         Dim f = Open("20260102")
         Pick(f, "20260102", 2, 8)
