@@ -138,4 +138,85 @@ Public Class DialogsTests
         s.Dispose()
     End Sub
 
+    ''' <summary>Form16 job: the dialog shows the main form's settings; OK writes the edits back;
+    ''' the advanced switch disables the main form's numbered boxes.</summary>
+    <Fact>
+    Public Sub Settings_ShowsEditsAndWritesBackTheMainFormsSettings()
+        Dim f = Global.My.MyProject.Forms.Form1
+        f.BackupPathTextBox.Text = "1"
+        f.ServerTextBox.Text = "plant"
+        f.ShowAdvancedCheckBox.Checked = False
+        Dim d = Global.My.MyProject.Forms.SettingsForm
+        d.Show()
+        Assert.Equal("plant", d.ServerTextBox.Text)
+        Assert.Equal(1, d.ThemeComboBox.SelectedIndex)
+        d.ServerTextBox.Text = "line 2"
+        d.ThemeComboBox.SelectedIndex = 2
+        d.ShowAdvancedCheckBox.Checked = True
+        Assert.False(f.TextBox149.Enabled)
+        Assert.False(f.ChannelGroup.Enabled)
+        d.OkButton.PerformClick()
+
+        Assert.Equal("line 2", f.ServerTextBox.Text)
+        Assert.Equal("2", f.BackupPathTextBox.Text)
+        Assert.True(f.ShowAdvancedCheckBox.Checked)
+        f.ShowAdvancedCheckBox.Checked = False
+    End Sub
+
+    ''' <summary>Form16 slip: Reset while the first theme is chosen stored 10000, which the next
+    ''' opening could not select.</summary>
+    <Fact>
+    Public Sub Settings_ResetKeepsAThemeTheNextOpeningCanSelect()
+        Dim f = Global.My.MyProject.Forms.Form1
+        f.BackupPathTextBox.Text = "0"
+        Dim d = Global.My.MyProject.Forms.SettingsForm
+        d.Show()
+        d.ResetButton.PerformClick()
+        d.OkButton.PerformClick()
+        Assert.Equal("0", f.BackupPathTextBox.Text)
+        d = Global.My.MyProject.Forms.SettingsForm
+        d.Show()
+        Assert.Equal(0, d.ThemeComboBox.SelectedIndex)
+        d.Close()
+    End Sub
+
+    ''' <summary>Form10 job: printed (here to the printer stand-in's preview), 10 columns make pages of columns 0-4, 5-8 and
+    ''' 9 (the first page started past column 1 before).</summary>
+    <Fact>
+    Public Sub ReportPrint_PagesTakeFiveThenFourColumnsFromTheFirst()
+        Dim r = Global.My.MyProject.Forms.ReportForm
+        r.ResultsGrid.Columns.Clear()
+        For c = 0 To 9
+            r.ResultsGrid.Columns.Add("c" & c, "c" & c)
+        Next
+        For i = 0 To 12
+            r.ResultsGrid.Rows.Add(Enumerable.Range(0, 10).Select(Function(c) CObj(i & "," & c)).ToArray())
+        Next
+        Dim lastCols As New List(Of String)
+        AddHandler r.PrintJob.EndPrint, Sub() lastCols.Add(r.StatusLabel.Text)
+        Dim pages = 0
+        AddHandler r.PrintJob.PrintPage, Sub(s, e) pages += 1
+        r.PrintJob.Print()
+        Assert.Equal(3, pages)
+        Assert.Equal({"9"}, lastCols.ToArray())
+        Application.OpenForms.OfType(Of Form).Last().Close()
+        r.Dispose()
+    End Sub
+
+    ''' <summary>Form7 job: the main form's report text, printed page by page in the menu's font.</summary>
+    <Fact>
+    Public Sub TextViewerPrint_PrintsTheWholeTextOnPages()
+        Dim v = Global.My.MyProject.Forms.Form7
+        v.RichTextBox1.Text = String.Join(vbLf, Enumerable.Range(1, 200).Select(Function(i) "line " & i))
+        Dim pages = 0
+        AddHandler v.PrintDocument1.PrintPage, Sub(s, e) pages += 1
+        Dim before = Application.OpenForms.Count
+        v.PrintToolStripMenuItem.PerformClick()
+        Dim preview = Application.OpenForms.OfType(Of Form).Last()
+        Assert.True(pages > 1)
+        Assert.Equal(pages, preview.Controls(0).Controls.Count)
+        preview.Close()
+        v.Dispose()
+    End Sub
+
 End Class

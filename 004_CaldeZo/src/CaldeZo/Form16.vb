@@ -132,9 +132,9 @@ Public Class Form16
         ShowAdvancedCheckBox.Checked = False
         SelectAllCheckBox.Checked = False
         BackupPathTextBox.Text = "10000"
-        ' BackupPathTextBox becomes "0" only if the index actually changes. If it was already 0,
-        ' no event fires and the "10000" set above remains.
         ThemeComboBox.SelectedIndex = 0
+        ' The change event writes the digit only when the index changes: written here too.
+        BackupPathTextBox.Text = CStr(ThemeComboBox.SelectedIndex)
         ConfirmCheckBox.Checked = False
         ShowHiddenCheckBox.Checked = False
     End Sub
@@ -147,15 +147,15 @@ Public Class Form16
                 ' Names are built from i: for i = 2 to 9 they are "19" to "26", "138" to "145" and
                 ' "149" to "156". Find searches child controls too, and (0) throws if no control
                 ' has that name.
-                MainForm.Controls.Find("" & i + 17, True)(0).Enabled = False
-                MainForm.Controls.Find("" & i + 136, True)(0).Enabled = False
-                MainForm.Controls.Find("" & i + 136 + 11, True)(0).Enabled = False
+                MainForm.Controls.Find("TextBox" & i + 17, True)(0).Enabled = False
+                MainForm.Controls.Find("TextBox" & i + 136, True)(0).Enabled = False
+                MainForm.Controls.Find("TextBox" & i + 136 + 11, True)(0).Enabled = False
             Next
         Else
             For i As Integer = 2 To 9
-                MainForm.Controls.Find("" & i + 17, True)(0).Enabled = True
-                MainForm.Controls.Find("" & i + 136, True)(0).Enabled = True
-                MainForm.Controls.Find("" & i + 136 + 11, True)(0).Enabled = True
+                MainForm.Controls.Find("TextBox" & i + 17, True)(0).Enabled = True
+                MainForm.Controls.Find("TextBox" & i + 136, True)(0).Enabled = True
+                MainForm.Controls.Find("TextBox" & i + 136 + 11, True)(0).Enabled = True
             Next
         End If
         Me.Close()
@@ -163,7 +163,7 @@ Public Class Form16
     ''' <summary>
     ''' While checked, the two carbon inputs are disabled in both this dialog and MainForm.
     ''' </summary>
-    Private Sub UseProxyCheckBox_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UseProxyCheckBox_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UseProxyCheckBox.CheckedChanged
         If UseProxyCheckBox.Checked Then
             OffsetTextBox.Enabled = False
             RetryTextBox.Enabled = False
@@ -184,16 +184,16 @@ Public Class Form16
         If ShowAdvancedCheckBox.Checked Then
             For i As Integer = 2 To 9
                 MainForm.ChannelGroup.Enabled = False
-                MainForm.Controls.Find("" & i + 17, True)(0).Enabled = False
-                MainForm.Controls.Find("" & i + 136, True)(0).Enabled = False
-                MainForm.Controls.Find("" & i + 136 + 11, True)(0).Enabled = False
+                MainForm.Controls.Find("TextBox" & i + 17, True)(0).Enabled = False
+                MainForm.Controls.Find("TextBox" & i + 136, True)(0).Enabled = False
+                MainForm.Controls.Find("TextBox" & i + 136 + 11, True)(0).Enabled = False
             Next
         Else
             For i As Integer = 2 To 9
                 MainForm.ChannelGroup.Enabled = True
-                MainForm.Controls.Find("" & i + 17, True)(0).Enabled = True
-                MainForm.Controls.Find("" & i + 136, True)(0).Enabled = True
-                MainForm.Controls.Find("" & i + 136 + 11, True)(0).Enabled = True
+                MainForm.Controls.Find("TextBox" & i + 17, True)(0).Enabled = True
+                MainForm.Controls.Find("TextBox" & i + 136, True)(0).Enabled = True
+                MainForm.Controls.Find("TextBox" & i + 136 + 11, True)(0).Enabled = True
             Next
         End If
     End Sub

@@ -29,6 +29,9 @@ Partial Class PromptPass
         Me.Label2 = New System.Windows.Forms.Label
         Me.Label3 = New System.Windows.Forms.Label
         Me.LoginTxt = New System.Windows.Forms.TextBox
+        ' The box and label are named PassTxt and Label1 (Name below), the fields the form adds.
+        Me.PassTxt = Me.LoginTxt
+        Me.Label1 = Me.Label3
         Me.Label4 = New System.Windows.Forms.Label
         Me.LinkLabel1 = New System.Windows.Forms.LinkLabel
         Me.Label5 = New System.Windows.Forms.Label
