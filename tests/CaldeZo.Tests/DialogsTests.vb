@@ -219,4 +219,34 @@ Public Class DialogsTests
         v.Dispose()
     End Sub
 
+    ''' <summary>HistorianAnalytics job: Form33's Load opens the suite's historian window on its own
+    ''' STA thread, handed the log file that 004 names (CompressorSolver.ReportTitle).</summary>
+    <Fact>
+    Public Sub Form33Load_OpensTheHistorianOnItsOwnThreadWithTheLogFile()
+        Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "caldezo-log")
+        IO.Directory.CreateDirectory(dir)
+        Dim log = IO.Path.Combine(dir, "run.log")
+        IO.File.WriteAllText(log, "")
+        Analysis.CompressorSolver.ReportTitle = log
+        Analysis.CompressorSolver.ReportSubtitle = "run"
+        RecordedMainForm()
+        Dim s = Global.My.MyProject.Forms.Form33
+        s.Show()
+        Dim h As QHmap.HistorianAnalytics = Nothing
+        For i = 1 To 100
+            Application.DoEvents()
+            h = Application.OpenForms.OfType(Of QHmap.HistorianAnalytics)().FirstOrDefault()
+            If h IsNot Nothing AndAlso h.IsHandleCreated Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Dim builder = GetType(QHmap.HistorianAnalytics).Assembly.GetType("App.Calculation.ChartBuilder")
+        Assert.NotNull(h)
+        Assert.Equal(log, builder.GetField("FirstLabelText").GetValue(Nothing))
+        Assert.Equal("run", builder.GetField("SecondLabelText").GetValue(Nothing))
+        Assert.False(Global.My.MyProject.Forms.Form1.PAuseToolStripMenuItem1.Enabled)
+        If h.IsHandleCreated Then h.Invoke(Sub() h.Close())
+        s.Close()
+        Assert.True(Global.My.MyProject.Forms.Form1.PAuseToolStripMenuItem1.Enabled)
+    End Sub
+
 End Class
