@@ -249,4 +249,47 @@ Public Class DialogsTests
         Assert.True(Global.My.MyProject.Forms.Form1.PAuseToolStripMenuItem1.Enabled)
     End Sub
 
+    ''' <summary>Form33 job: stop, once confirmed, ends the recording and hands the auto-save back.</summary>
+    <Fact>
+    Public Sub Stop_ConfirmedEndsTheRecording()
+        RecordedMainForm()
+        Dim s = Global.My.MyProject.Forms.Form33
+        Analysis.CompressorSolver.IsCalculationRunning = False
+        Analysis.CompressorSolver.AutoSave = False
+        Dim menu = s.TSBT_STOP_SCAN
+        Assert.Equal(1, DialogDriver.Answer(Sub() menu.PerformClick()))
+        Assert.True(Analysis.CompressorSolver.IsCalculationRunning)
+        Assert.True(Analysis.CompressorSolver.AutoSave)
+        Assert.False(s.TSBT_STOP_SCAN.Enabled)
+        Analysis.CompressorSolver.IsCalculationRunning = False
+        s.Dispose()
+    End Sub
+
+    ''' <summary>Form35 job: the section's row of the main form's table fills the dialog; OK writes the
+    ''' edits back to every row of that section only.</summary>
+    <Fact>
+    Public Sub SectionProperties_LoadAndWriteBackTheSectionsRows()
+        Dim g = Global.My.MyProject.Forms.Form1.RpntGrid
+        g.Rows.Clear()
+        For Each sec In {Drag_Drop.C_PS, Drag_Drop.C_PS + 1}
+            Dim r = g.Rows.Add()
+            g(0, r).Value = sec
+            g(11, r).Value = 2
+            g(12, r).Value = ""
+            g(13, r).Value = "2026-01-0" & sec
+        Next
+        Dim d As New Form35()
+        d.Show()
+        Application.DoEvents()
+        Assert.Equal(1, d.StatusComboBox.SelectedIndex)
+        Assert.Equal(0, d.PriorityComboBox.SelectedIndex)
+        Assert.Equal("2026-01-0" & Drag_Drop.C_PS, d.DateTextBox.Text)
+        d.PriorityComboBox.SelectedIndex = 2
+        d.AmountTextBox.Text = "12.5"
+        d.OkButton.PerformClick()
+
+        Assert.Equal({"3", "12.5"}, {CStr(g(12, 0).Value), CStr(g(14, 0).Value)})
+        Assert.Equal("", CStr(g(12, 1).Value))
+    End Sub
+
 End Class
