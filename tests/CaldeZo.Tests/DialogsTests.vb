@@ -254,6 +254,11 @@ Public Class DialogsTests
         Assert.Equal("run", builder.GetField("SecondLabelText").GetValue(Nothing))
         Assert.False(Global.My.MyProject.Forms.Form1.PAuseToolStripMenuItem1.Enabled)
         s.Close()
+        For i = 1 To 50
+            Application.DoEvents()
+            If s.IsDisposed Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
         Assert.True(Global.My.MyProject.Forms.Form1.PAuseToolStripMenuItem1.Enabled)
         If h.IsHandleCreated Then h.Invoke(Sub() h.Close())
     End Sub
