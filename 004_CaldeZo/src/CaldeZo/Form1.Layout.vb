@@ -318,6 +318,13 @@ Partial Public Class Form1
             ToolStripSeparator27, ToolStripMenuItem18, ToolStripSeparator28, SCATTERToolStripMenuItem,
             LOGDATAONLYToolStripMenuItem, SHOWALLDATAToolStripMenuItem, ToolStripSeparator29,
             CALCULATEToolStripMenuItem, ToolStripSeparator30)
+        ' Menu items whose check the code reads or follows toggle it when clicked.
+        For Each item As ToolStripMenuItem In {BasicMenuItem, Confirm_Control, DP_CONTROL, ExtendedMenuItem,
+            FL_CONTROL, GEARBOXToolStripMenuItem, HideMonitorMenuItem, IP_CONTROL, LegendHideToolStripMenuItem,
+            RESTOREFLOWToolStripMenuItem, SHOWCURSORToolStripMenuItem, ScatterChartOnlyToolStripMenuItem,
+            ShowFaultParametersMenuItem, ShowTriggersMenuItem, SwitchThemeColorToolStripMenuItem, ToolStripMenuItem5}
+            item.CheckOnClick = True
+        Next
         TreeView1.ContextMenuStrip = ContextMenuStrip1
         TreeView2.ContextMenuStrip = ContextMenuStrip2
         TreeView3.ContextMenuStrip = ContextMenuStrip3
@@ -360,6 +367,11 @@ Partial Public Class Form1
         AddNumbers(ComboBox8, 1)
         AddNumbers(ComboBox9, 1)
         AddNumbers(ComboBox10, 1)
+        ' The trend window reads the trend units, time unit and batch combos at every plot: they
+        ' start at their first item.
+        For Each box As ComboBox In {TimeUnitCombo, ComboBox8, ComboBox9, ComboBox10}
+            box.SelectedIndex = 0
+        Next
         AddNumbers(tblpnlcombo1, 2)
         AddNumbers(Combo10, 4)
         AddNumbers(comboxlblP3, 4)
@@ -369,6 +381,7 @@ Partial Public Class Form1
         AddNumbers(na, 1)
         AddNumbers(nb, 1)
         AddNumbers(nc, 1)
+        na.SelectedIndex = 0 : nb.SelectedIndex = 0 : nc.SelectedIndex = 0
         ComboBox1.Items.Add(AppText.UiStrings.ExportModeText())
         ' Grid columns: the declared ones, then unnamed ones up to the highest index the code reads; grids
         ' that the code fills row by row, counts or indexes by row get exactly the rows it reads first.
