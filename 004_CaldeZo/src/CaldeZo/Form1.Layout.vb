@@ -2,10 +2,11 @@
 ' its controls and no file created them: InitializeComponent creates every control and component
 ' declared WithEvents in a Form1 partial, names it after its field, and places it on the tabs,
 ' menus, panels and context menus that the code addresses. Positions come from docking and flow
-' panels; texts of clickable items are their names (the product's texts stay hidden). Combo
-' items are plain numbers in the counts the index logic needs; grids get the columns and rows the
-' code reads. Generated from the field declarations; which page holds which partial's controls is
-' inferred (TabControl index uses, declaration groups) and not known.
+' panels; texts of clickable items are their names (the product's texts stay hidden). Combo items
+' are plain numbers in the counts the index logic needs; grids get the columns and rows the code
+' reads; trees get the root nodes it looks up by key; text boxes it reads as numbers start at 0.
+' Generated from the field declarations: which page holds which partial's controls, and which menu
+' holds an item, is inferred from the index uses, the names and the declaration groups.
 Imports System.ComponentModel
 Imports System.Reflection
 Imports System.Runtime.CompilerServices
@@ -367,11 +368,6 @@ Partial Public Class Form1
         AddNumbers(ComboBox8, 1)
         AddNumbers(ComboBox9, 1)
         AddNumbers(ComboBox10, 1)
-        ' The trend window reads the trend units, time unit and batch combos at every plot: they
-        ' start at their first item.
-        For Each box As ComboBox In {TimeUnitCombo, ComboBox8, ComboBox9, ComboBox10}
-            box.SelectedIndex = 0
-        Next
         AddNumbers(tblpnlcombo1, 2)
         AddNumbers(Combo10, 4)
         AddNumbers(comboxlblP3, 4)
@@ -381,7 +377,6 @@ Partial Public Class Form1
         AddNumbers(na, 1)
         AddNumbers(nb, 1)
         AddNumbers(nc, 1)
-        na.SelectedIndex = 0 : nb.SelectedIndex = 0 : nc.SelectedIndex = 0
         ComboBox1.Items.Add(AppText.UiStrings.ExportModeText())
         ' Grid columns: the declared ones, then unnamed ones up to the highest index the code reads; grids
         ' that the code fills row by row, counts or indexes by row get exactly the rows it reads first.
