@@ -630,7 +630,7 @@ Partial Public Class Form1
             Dim item As Object = If(inContainer IsNot Nothing, inContainer.Invoke({_components}), Activator.CreateInstance(t))
             Dim name As String = via.PropertyName
             If t.GetProperty("Name", GetType(String)) IsNot Nothing Then item.Name = name
-            If TypeOf item Is ButtonBase OrElse TypeOf item Is ToolStripItem OrElse TypeOf item Is TabPage OrElse TypeOf item Is GroupBox Then item.Text = name
+            If TypeOf item Is ButtonBase OrElse TypeOf item Is TabPage OrElse TypeOf item Is GroupBox Then item.Text = name
             If TypeOf item Is ToolStripItem Then item.Text = System.Text.RegularExpressions.Regex.Replace(name, "(ToolStripMenuItem|MenuItem|Menu)$|^ToolStripButton", "")
             If TypeOf item Is DataGridView Then item.Size = New Size(640, 220)
             If TypeOf item Is Chart Then item.Size = New Size(720, 400)
