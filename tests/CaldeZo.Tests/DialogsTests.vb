@@ -16,7 +16,13 @@ Public Class DialogsTests
         DialogDriver.Answer(Sub() f.QHmapMenuItem.PerformClick())
         DialogDriver.Answer(Sub() f.FlowOrificeMeteringToolStripMenuItem.PerformClick())
         DialogDriver.Answer(Sub() f.BoilerFeedWaterInjectionToolStripMenuItem.PerformClick())
-        Dim forms = {CType(Opened(Of QHmap.MainForm)(), Form), Opened(Of FMD_Tool.Form35)(), Opened(Of QHmap.DewPointForm)()}
+        Dim map = Opened(Of QHmap.MainForm)()
+        ' The gas state that the sour-service form reads from the map's window (its Friend boxes).
+        For Each box In {"P1Txt", "T1Txt", "TextBox18", "TextBox19", "TextBox3"}
+            CType(GetType(QHmap.MainForm).GetProperty(box, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(map), Control).Text = "50"
+        Next
+        DialogDriver.Answer(Sub() f.SulfideStressCrackingRiskToolStripMenuItem.PerformClick())
+        Dim forms = {CType(map, Form), Opened(Of FMD_Tool.Form35)(), Opened(Of QHmap.DewPointForm)(), Opened(Of QHmap.MaterialService)()}
         For Each o In forms
             Assert.NotNull(o)
             o.Close()

@@ -24,9 +24,12 @@ Partial Public Class Form1
         f.Show()
     End Sub
 
-    ''' <summary>005's sour-service form reads the Q-H map's gas state (its main window).</summary>
+    ''' <summary>005's sour-service form reads the gas state of the Q-H map's main window: opened as
+    ''' 005 opens it, from that window's item.</summary>
     Private Sub OpenSulfideStressCracking(sender As Object, e As EventArgs) Handles SulfideStressCrackingRiskToolStripMenuItem.Click
-        Global.App.Calculation.Forms2.FormFactory.g.Show()
+        Dim map = Global.App.Calculation.Forms2.FormFactory.f
+        map.Show()
+        map.SscRiskAnalysisMenuItem.PerformClick()
     End Sub
 
     Private Sub OpenBoilerFeedWaterInjection(sender As Object, e As EventArgs) Handles BoilerFeedWaterInjectionToolStripMenuItem.Click
