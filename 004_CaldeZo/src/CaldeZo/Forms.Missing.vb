@@ -13,12 +13,13 @@ Namespace CaldeZo
         End Sub
     End Class
 
-    ''' <summary>Date/time picker dialog of Form1.ShowSettingsDialog (ShowDialog, DateTimePicker1).</summary>
-    Public Class Check_Date_Time_Original
-        Inherits Form
+    ''' <summary>The time picker is the date/time dialog of Form1.ShowSettingsDialog, which reaches it
+    ''' as Check_Date_Time_Original (ShowDialog, DateTimePicker1); its designer holds no control.</summary>
+    Partial Class DGD_Time_Picker_Form
         Friend WithEvents DateTimePicker1 As New DateTimePicker With {.Format = DateTimePickerFormat.Custom, .CustomFormat = "G", .Dock = DockStyle.Top}
         Friend WithEvents OkButton As New Button With {.Text = "OK", .DialogResult = DialogResult.OK, .Dock = DockStyle.Bottom}
         Public Sub New()
+            InitializeComponent()
             ClientSize = New Size(240, 60)
             Controls.AddRange({DateTimePicker1, OkButton})
             AcceptButton = OkButton

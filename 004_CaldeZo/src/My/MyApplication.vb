@@ -57,7 +57,7 @@ End Namespace
 
 ''' <summary>
 ''' The bare names under which the code reaches the forms (MainForm, Form65, Form18,
-''' NewProjectForm): each is the form the evidence names, through My.Forms.
+''' Check_Date_Time_Original, NewProjectForm): each is the form the evidence names, through My.Forms.
 ''' </summary>
 <Global.Microsoft.VisualBasic.HideModuleName()>
 Friend Module FormNames
@@ -78,6 +78,12 @@ Friend Module FormNames
     Friend ReadOnly Property Form18 As CaldeZo.Form16
         Get
             Return My.Forms.Form16
+        End Get
+    End Property
+
+    Friend ReadOnly Property Check_Date_Time_Original As CaldeZo.DGD_Time_Picker_Form
+        Get
+            Return My.Forms.DGD_Time_Picker_Form
         End Get
     End Property
 
