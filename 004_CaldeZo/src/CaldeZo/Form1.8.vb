@@ -102,7 +102,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OnHistorianButtonClick(sender As Object, e As System.EventArgs)
+    Private Sub OnHistorianButtonClick(sender As Object, e As System.EventArgs) Handles DATAHISTORIANToolStripMenuItem.Click
         OpenHistorianAnalytics()
     End Sub
 
