@@ -312,4 +312,22 @@ Public Class DialogsTests
         Assert.Equal("", CStr(g(12, 1).Value))
     End Sub
 
+    ''' <summary>Form10 job: copy puts the whole grid on the clipboard when no row is selected.</summary>
+    <Fact>
+    Public Sub ReportCopy_PutsTheWholeGridOnTheClipboard()
+        Dim r = Global.My.MyProject.Forms.ReportForm
+        r.Show()
+        r.ResultsGrid.Columns.Clear()
+        r.ResultsGrid.Columns.Add("a", "a")
+        r.ResultsGrid.Columns.Add("b", "b")
+        r.ResultsGrid.Rows.Add("Speed", "9000")
+        r.ResultsGrid.Rows.Add("Head", "52.5")
+        r.ResultsGrid.ClearSelection()
+        r.CopyMenuItem.PerformClick()
+        Dim text = Clipboard.GetText()
+        Assert.Contains("Speed" & vbTab & "9000", text)
+        Assert.Contains("Head" & vbTab & "52.5", text)
+        r.Close()
+    End Sub
+
 End Class
