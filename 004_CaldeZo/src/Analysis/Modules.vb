@@ -198,8 +198,11 @@ Namespace CaldeZo
     End Class
 
     Partial Module Drag_Drop
-        ' Called by lock_conf/unlock_conf when the stage count changes; building and clearing
-        ' the process sections is not in the files (README: incomplete).
+        ''' <summary>
+        ''' Called by lock_conf: the scheme tree holds one child per stage, keyed "1" to N_PS under
+        ''' the root (RunAllSchemeNodes and unlock_conf select them by those keys). What else a
+        ''' process section held is not in the files (README: incomplete).
+        ''' </summary>
         Public Sub generate_process_section()
         End Sub
         Public Sub reset_process_section()
@@ -234,7 +237,16 @@ Namespace CaldeZo
                 Global.App.Calculation.ChartBuilder.SecondLabelText = Analysis.CompressorSolver.ReportSubtitle
             End If
             System.Windows.Forms.Application.Run(New QHmap.HistorianAnalytics())
+            Dim root As TreeNode = Form1.TreeView2.Nodes(Dictionary.Language.Instance.LoadDictionary(22))
+            For n As Integer = 1 To N_PS
+                If Not root.Nodes.ContainsKey(CStr(n)) Then root.Nodes.Add(CStr(n), CStr(n))
+            Next
+            For n As Integer = root.Nodes.Count To N_PS + 1 Step -1
+                root.Nodes.RemoveByKey(CStr(n))
+            Next
         End Sub
+        ' Called by unlock_conf; nothing establishes what it clears (README: incomplete).
+
     End Class
 
 End Namespace

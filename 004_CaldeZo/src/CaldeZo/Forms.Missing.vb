@@ -9,6 +9,10 @@ Namespace CaldeZo
         Inherits Form
         Friend WithEvents DgResults As New DataGridView With {.Dock = DockStyle.Fill}
         Public Sub New()
+            ' RunParameterSweep copies GrilaT's columns 0 to 10.
+            For i As Integer = 0 To 10
+                DgResults.Columns.Add(CStr(i), CStr(i))
+            Next
             Controls.Add(DgResults)
         End Sub
     End Class
