@@ -204,7 +204,15 @@ Namespace CaldeZo
         ''' process section held is not in the files (README: incomplete).
         ''' </summary>
         Public Sub generate_process_section()
+            Dim root As TreeNode = Form1.TreeView2.Nodes(Dictionary.Language.Instance.LoadDictionary(22))
+            For n As Integer = 1 To N_PS
+                If Not root.Nodes.ContainsKey(CStr(n)) Then root.Nodes.Add(CStr(n), CStr(n))
+            Next
+            For n As Integer = root.Nodes.Count To N_PS + 1 Step -1
+                root.Nodes.RemoveByKey(CStr(n))
+            Next
         End Sub
+        ' Called by unlock_conf; nothing establishes what it clears (README: incomplete).
         Public Sub reset_process_section()
         End Sub
     End Module
@@ -237,16 +245,7 @@ Namespace CaldeZo
                 Global.App.Calculation.ChartBuilder.SecondLabelText = Analysis.CompressorSolver.ReportSubtitle
             End If
             System.Windows.Forms.Application.Run(New QHmap.HistorianAnalytics())
-            Dim root As TreeNode = Form1.TreeView2.Nodes(Dictionary.Language.Instance.LoadDictionary(22))
-            For n As Integer = 1 To N_PS
-                If Not root.Nodes.ContainsKey(CStr(n)) Then root.Nodes.Add(CStr(n), CStr(n))
-            Next
-            For n As Integer = root.Nodes.Count To N_PS + 1 Step -1
-                root.Nodes.RemoveByKey(CStr(n))
-            Next
         End Sub
-        ' Called by unlock_conf; nothing establishes what it clears (README: incomplete).
-
     End Class
 
 End Namespace
