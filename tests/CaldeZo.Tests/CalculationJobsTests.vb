@@ -1,0 +1,381 @@
+Imports Xunit
+Imports CaldeZo
+Imports AppText
+
+''' <summary>
+''' The calculation jobs of the main form (issue 10), each started from its menu item or control
+''' as the program joins it.
+''' </summary>
+Public Class CalculationJobsTests
+
+    Private Shared Function Shown() As Form1
+        Dim f = Global.My.MyProject.Forms.Form1
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>Job 1: the driver, coupling and driven menus write the code and count the stages.</summary>
+    <Fact>
+    Public Sub ConfigurationMenus_WriteTheCodeAndCountTheStages()
+        Dim f = Shown()
+        Drag_Drop.reset_conf()
+        f.EMOTORDOLToolStripMenuItem.PerformClick()
+        f.GEARBOXToolStripMenuItem.PerformClick()
+        f.INLINEDRIVETHROUGHToolStripMenuItem.PerformClick()
+        f.ToolStripMenuItem5.PerformClick()
+
+        Assert.Equal(2, Drag_Drop.N_PS)
+        Assert.StartsWith("121355", f.SummaryTextBox.Text)
+        Assert.Equal({"1", "2"}, f.TreeView2.Nodes(UiStrings.RootNodeKey()).Nodes.Cast(Of TreeNode).Select(Function(n) n.Name).ToArray())
+    End Sub
+
+    ''' <summary>
+    ''' Job 2: a code typed as digits replays the menu choices (a gas-turbine code, beyond Integer);
+    ''' the control-element items set digits 7-9 and Confirm joins the nine fields. An empty code
+    ''' box is skipped.
+    ''' </summary>
+    <Fact>
+    Public Sub CodeDigits_ReplayTheChoices_AndConfirmJoinsThem()
+        Dim f = Shown()
+        Drag_Drop.reset_conf()
+        f.CodeTextBox.Text = "411355111"
+        Assert.Equal("4", f.TextBox119.Text)
+        Assert.Equal("1", f.TextBox136.Text)
+        Assert.Equal(2, Drag_Drop.N_PS)
+        Assert.Equal({"1", "1", "1"}, {f.TextBox174.Text, f.TextBox173.Text, f.TextBox172.Text})
+
+        f.IP_CONTROL.PerformClick()
+        f.Confirm_Control.PerformClick()
+        Assert.Equal("2", f.TextBox177.Text)
+        Assert.StartsWith("4113552", f.SummaryTextBox.Text)
+
+        f.CodeTextBox.Text = ""
+        Assert.Equal("4", f.DigitTextBox1.Text)
+    End Sub
+
+    ''' <summary>Job 3: processing the selected scheme fills the result labels from its scheme_search row.</summary>
+    <Fact>
+    Public Sub ProcessScheme_FillsTheResultLabelsFromTheSchemeTable()
+        Dim f = Shown()
+        Drag_Drop.reset_conf()
+        f.INLINEENDDRIVEToolStripMenuItem.PerformClick()
+        f.TreeView_Scheme.Nodes.Clear()
+        f.TreeView_Scheme.SelectedNode = f.TreeView_Scheme.Nodes.Add("1", "S1")
+        f.N_CONFIGURATION.Rows.Add(2)
+        f.scheme_search.Rows.Clear()
+        f.scheme_search.Rows.Add("S1", 7, 2, 3, 4, 5, 0, 10, 8, 0, 0, 0, 12)
+
+        f.processMenuItem.PerformClick()
+
+        Assert.Equal({"2", "3", "10", "8", "12", "7", "4", "5", "10"},
+                     {f.lblNP1.Text, f.lblVP1.Text, f.lblVP1b.Text, f.lblP11.Text, f.lblP2.Text, f.lblVP12.Text, f.lblP12.Text, f.lblNP1b.Text, f.lblNP12.Text})
+    End Sub
+
+    ''' <summary>
+    ''' The one case the solve jobs read, as a loaded project holds it: case node "0" named C0, its
+    ''' line (diameter 0.5 m, length 100 m, pressure 5 + 0.1 MPa, methane) in Dg row 0 and its
+    ''' normal flow 100 m3/s in el; LB1 holds the temperature, 288.15 K.
+    ''' </summary>
+    Private Shared Sub LoadCase(f As Form1)
+        f.DataGridView3(22, 1).Value = 0
+        Dim cases = f.TreeView1.Nodes(UiStrings.CasesNodeKey())
+        If Not cases.Nodes.ContainsKey("0") Then cases.Nodes.Insert(0, "0", "C0")
+        Analysis.medie_rand.VERZD = "C0"
+        For c = 0 To f.Dg.ColumnCount - 1 : f.Dg(c, 0).Value = 0 : Next
+        f.Dg(0, 0).Value = 0.5 : f.Dg(2, 0).Value = 100 : f.Dg(4, 0).Value = 5 : f.Dg(5, 0).Value = 0.1 : f.Dg(15, 0).Value = 100
+        f.el.Rows.Clear()
+        f.el.Rows.Add("C0", 0, 0, 0, 0, 0, 0, 100, 0, 0, 0, 0, 0)
+        f.LB1.Text = "288.15"
+        f.LR2.Text = "0"
+    End Sub
+
+    ''' <summary>Runs action while a timer answers each modal dialog it opens: text into its first text box, then Enter (or Esc).</summary>
+    Private Shared Function Answer(action As Action, Optional text As String = Nothing, Optional cancel As Boolean = False) As Integer
+        Dim before = Application.OpenForms.Cast(Of Form)().ToList()
+        Dim count = 0
+        Dim t As New Timer() With {.Interval = 200}
+        AddHandler t.Tick,
+            Sub()
+                For Each d In Application.OpenForms.Cast(Of Form)().Where(Function(x) Not before.Contains(x) AndAlso x.Modal).ToList()
+                    count += 1
+                    Dim box = AllControls(d).OfType(Of TextBox)().FirstOrDefault()
+                    If text IsNot Nothing AndAlso box IsNot Nothing Then box.Text = text
+                    GetType(Form).GetMethod("ProcessDialogKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(d, {If(cancel, Keys.Escape, Keys.Enter)})
+                Next
+            End Sub
+        t.Start()
+        action()
+        t.Stop()
+        t.Dispose()
+        Return count
+    End Function
+
+    Private Shared Iterator Function AllControls(parent As Control) As IEnumerable(Of Control)
+        For Each c As Control In parent.Controls
+            Yield c
+            For Each child In AllControls(c)
+                Yield child
+            Next
+        Next
+    End Function
+
+    ''' <summary>
+    ''' Job 7, solve: Run on the case menu calculates the case through the engine and shows the
+    ''' line results: actual flow, velocity, volume and fill share.
+    ''' </summary>
+    <Fact>
+    Public Sub Solve_ShowsTheCaseResultsInTheLabels()
+        Dim f = Shown()
+        LoadCase(f)
+        f.RunToolStripMenuItem.PerformClick()
+
+        ' qRes = 100 * 0.101325 * 288.15 / (5.1 * 273.15) = 2.096; area 0.19635 m2; volume 19.635 m3.
+        Assert.Equal("2.1", f.LR1.Text)
+        Assert.Equal("10.7", f.LR3.Text)
+        Assert.Equal("19.6350", f.LR5.Text)
+        Assert.Equal("10.67", f.UA.Text)
+        Assert.Equal("1", f.US.Text)
+        Assert.Equal(0, f.Combo10.SelectedIndex)
+    End Sub
+
+    ''' <summary>
+    ''' Job 8: the history button stores the calculation time picked in the date dialog with the
+    ''' current inputs; picking that entry in the history list brings the inputs back.
+    ''' </summary>
+    <Fact>
+    Public Sub History_StoresAndReloadsTheInputs()
+        Dim f = Shown()
+        LoadCase(f)
+        f.LP2.Text = "5"
+        f.Tab.SelectedTab = f.TabPage2
+        Application.DoEvents()
+        Assert.Equal(1, Answer(Sub() f.Button5.PerformClick()))
+        Dim row = f.DStat.Rows.Count - 1
+        Assert.Equal("5", CStr(f.DStat(2, row).Value))
+        Assert.Equal(0.5, CDbl(f.DStat(11, row).Value))
+
+        f.LP2.Text = "9"
+        f.Comb1.SelectedIndex = row
+        Assert.Equal("5", f.LP2.Text)
+        Assert.Equal("0.5", f.TB1.Text)
+    End Sub
+
+    ''' <summary>Job 8: the sweep calculates every combination of the three ranges into the results table.</summary>
+    <Fact>
+    Public Sub Sweep_CalculatesEveryCombinationIntoTheResultsTable()
+        Dim f = Shown()
+        LoadCase(f)
+        f.CC5.Text = "1" : f.CQ5.Text = "2" : f.CC4.Text = "1" : f.CP5.Text = "1" : f.CC3.Text = "1" : f.CM5.Text = "3"
+        f.LP2.Text = "7"
+        f.parametersMenuItem.PerformClick()
+
+        Assert.Equal(6, f.GrilaT.Rows.Count)
+        Assert.Equal({1, 1, 3}, {CInt(f.GrilaT(5, 2).Value), CInt(f.GrilaT(6, 2).Value), CInt(f.GrilaT(7, 2).Value)})
+        Assert.Equal(6, Global.My.MyProject.Forms.Main_Table.DgResults.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        Assert.Equal("7", f.LP2.Text)
+        Global.My.MyProject.Forms.Main_Table.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Job 7, case comparison: solving all cases asks for the source group in the group dialog;
+    ''' OK adds a group for each case type, Cancel adds none and leaves the dialog in its edit layout.
+    ''' </summary>
+    <Fact>
+    Public Sub SolveAll_GroupDialog_OkAddsTheCaseGroups_CancelAddsNone()
+        Dim f = Shown()
+        Drag_Drop.reset_conf()
+        f.INLINEENDDRIVEToolStripMenuItem.PerformClick()
+        LoadCase(f)
+        Dim groups = f.GroupTree.Nodes(UiStrings.GroupsNodeKey())
+        groups.Nodes.Clear()
+        groups.Nodes.Add("0", "G0")
+        f.GroupDataGrid.Rows.Add(3)
+        f.GroupUnitsGrid.Rows.Add(3)
+        f.TreeView1.SelectedNode = f.TreeView1.Nodes(UiStrings.CasesNodeKey()).Nodes("1")
+        Dim dialog = Global.My.MyProject.Forms.GroupSelectForm
+
+        Assert.Equal(1, Answer(Sub() f.allMenuItem.PerformClick(), cancel:=True))
+        Assert.Equal(1, groups.Nodes.Count)
+        Assert.True(dialog.TextBox1.ReadOnly)
+
+        f.DataGridView3(22, 1).Value = 0
+        f.TreeView1.SelectedNode = f.TreeView1.Nodes(UiStrings.CasesNodeKey()).Nodes("1")
+        Assert.Equal(1, Answer(Sub() f.allMenuItem.PerformClick()))
+        Assert.Equal({"G0", UCase(UiStrings.FirstCaseType()), UCase(UiStrings.SecondCaseType())},
+                     groups.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).ToArray())
+    End Sub
+
+    ''' <summary>Job 6: the performance summary builds the report grid in the report window, one column per point.</summary>
+    <Fact>
+    Public Sub ReportGrid_HasACaptionColumnAndOneColumnPerPoint()
+        Dim f = Shown()
+        f.ModeBox.Text = "1"
+        f.LimitBox.Text = "100"
+        f.DataGridView3(22, 1).Value = 0
+        Dim points = f.ProjectTree.Nodes(UiStrings.PointsNodeKey())
+        points.Nodes.Clear()
+        points.Nodes.Add("0", "P1")
+        f.PointGrid.Rows.Clear()
+        f.PointGrid.Rows.Add("P1", 50, 0, 0, 0, 120, 0, 0, 0, 0, 0, 0, 0)
+        f.ComponentGrid.Rows.Clear()
+        f.ComponentGrid.Rows.Add()
+        For c = 0 To f.ComponentGrid.ColumnCount - 1 : f.ComponentGrid(c, 0).Value = 0 : Next
+        f.ComponentGrid(13, 0).Value = 1
+        f.ComponentGrid(15, 0).Value = 100
+
+        f.PerformanceSummaryToolStripMenuItem.PerformClick()
+
+        Dim report = Global.My.MyProject.Forms.ReportForm
+        Assert.True(report.Visible)
+        Assert.Equal(2, report.ResultsGrid.ColumnCount)
+        Assert.Equal(UiStrings.OptionCaption(), CStr(report.ResultsGrid(0, 0).Value))
+        ' A point in fault (status 1) is marked in its status row, 6 + 2 in mode 1.
+        Assert.Equal(Color.Red, report.ResultsGrid(1, 8).Style.BackColor)
+        Assert.Equal(UiStrings.FaultText(), CStr(report.ResultsGrid(1, 8).Value))
+        Assert.Equal("50", f.MaxValueBox.Text)
+        report.Close()
+    End Sub
+
+    Private Shared Sub Leave(box As Control)
+        GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(box, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Job 10: the input-mode, precision and unit toggles write the solver settings and switch the
+    ''' input groups; a number box that does not hold a number is reset.
+    ''' </summary>
+    <Fact>
+    Public Sub Toggles_WriteTheSolverSettings_AndResetABadNumber()
+        Dim f = Shown()
+        f.InputModeComboBox.SelectedIndex = 1
+        Assert.Equal(2, Analysis.CompressorSolver.PrecisionLevel)
+        Assert.True(f.AdvancedInputGroupBox.Enabled)
+        Assert.False(f.BasicInputGroupBox.Enabled)
+        Assert.Equal("2", f.TextBox216.Text)
+        f.InputModeComboBox.SelectedIndex = 0
+        Assert.False(f.AdvancedInputGroupBox.Enabled)
+
+        f.UnitSystemCheckBox.Checked = True
+        Assert.Equal(1, Analysis.CompressorSolver.DefaultUnitSystem)
+        f.UnitSystemCheckBox.Checked = False
+        Assert.Equal(0, Analysis.CompressorSolver.DefaultUnitSystem)
+
+        f.TextBox196.Text = "1.5"
+        Leave(f.TextBox196)
+        Assert.Equal(1.5, Analysis.CompressorSolver.RadialLength)
+        f.TextBox196.Text = "x"
+        Leave(f.TextBox196)
+        Assert.Equal(UiStrings.DefaultOptionText(), f.TextBox196.Text)
+        Assert.Equal(1.5, Analysis.CompressorSolver.RadialLength)
+
+        f.CheckBox28.Checked = True
+        f.ModeComboBox.SelectedIndex = 2
+        Assert.Equal("2", f.ModeTextBox.Text)
+        Assert.False(f.ModeComboBox.Enabled)
+    End Sub
+
+    ''' <summary>Job 11: leaving a tank box shows the fill ratio, volume over the gas density at the tank state.</summary>
+    <Fact>
+    Public Sub TankFill_ShowsVolumeOverDensity()
+        Dim f = Shown()
+        f.ShellInputTextBox1.Text = "100"
+        f.TankHeightTextBox.Text = "0.101325"
+        f.TankDiameterTextBox.Text = "273.15"
+        f.TankVolumeTextBox.Text = "7.17"
+        Leave(f.TankVolumeTextBox)
+
+        ' Methane at 0.101325 MPa and 273.15 K: 0.7165 kg/m3, so 7.17 fills 10.007.
+        Dim tip = CStr(f.ToolTip1.GetType().GetField("tooltip_window", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f.ToolTip1).Text)
+        Dim ratio = CDbl(tip.Replace(UiStrings.ResultPrefixText(), "").Replace(UiStrings.ResultSuffixText(), ""))
+        Assert.InRange(ratio, 10.0, 10.02)
+    End Sub
+
+    ''' <summary>
+    ''' Job 5: the theme menu check picks the settings dialog's theme (checked: the second) and the
+    ''' click applies it, which recolours the buttons only for the first, dark theme; the mode
+    ''' check box does the same for the same combo.
+    ''' </summary>
+    <Fact>
+    Public Sub ThemeSwitch_PicksTheTheme_AndOnlyTheDarkOneRecolours()
+        Dim f = Shown()
+        Dim settings = Global.My.MyProject.Forms.SettingsForm
+        f.SwitchThemeColorToolStripMenuItem.Checked = False
+        f.ToolButton1.BackColor = Color.Red
+        f.SwitchThemeColorToolStripMenuItem.PerformClick()
+        Assert.Equal(1, settings.ThemeComboBox.SelectedIndex)
+        Assert.Equal(Color.Red, f.ToolButton1.BackColor)
+        f.SwitchThemeColorToolStripMenuItem.PerformClick()
+        Assert.Equal(0, settings.ThemeComboBox.SelectedIndex)
+        Assert.Equal(Color.Black, f.ToolButton1.BackColor)
+
+        f.ModeCheckBox.Checked = True
+        Assert.Equal(1, settings.ThemeComboBox.SelectedIndex)
+        f.ModeCheckBox.Checked = False
+        Assert.Equal(0, settings.ThemeComboBox.SelectedIndex)
+    End Sub
+
+    ''' <summary>
+    ''' Job 9: adding a speed line copies the selected block at the speed typed in the input box,
+    ''' flow times the speed ratio and head times its square (the shipped fit file is neutral);
+    ''' a cancelled or non-numeric speed adds nothing.
+    ''' </summary>
+    <Fact>
+    Public Sub SpeedLine_AppendsTheBlockRescaledByTheFanLaws()
+        Dim f = Shown()
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Dim g = f.DataGridView21
+        g.Rows.Clear()
+        g.Rows.Add(3000, 100, 50, 10, "A")
+        g.Rows.Add(3000, 200, 40, 12, "A")
+        g.CurrentCell = g(0, 1)
+
+        Assert.Equal(1, Answer(Sub() f.AddSpeedLineToolStripMenuItem.PerformClick(), cancel:=True))
+        Assert.Null(g(0, 2).Value)
+        Assert.Equal(2, Answer(Sub() f.AddSpeedLineToolStripMenuItem.PerformClick(), "fast"))
+        Assert.Null(g(0, 2).Value)
+
+        Assert.Equal(1, Answer(Sub() f.AddSpeedLineToolStripMenuItem.PerformClick(), "3600"))
+        Assert.Equal({"3600", "120", "72", "10", "A"}, Enumerable.Range(0, 5).Select(Function(c) CStr(g(c, 2).Value)).ToArray())
+        Assert.Equal({"3600", "240", "57.6", "12", "A"}, Enumerable.Range(0, 5).Select(Function(c) CStr(g(c, 3).Value)).ToArray())
+    End Sub
+
+    ''' <summary>
+    ''' Job 3, all schemes: each stage's scheme node is selected and processed in turn; while the
+    ''' recording marker shows with more than one stage, neither process command runs.
+    ''' </summary>
+    <Fact>
+    Public Sub ProcessAllSchemes_VisitsEveryStage_ButNotWhileRecording()
+        Dim f = Shown()
+        Drag_Drop.reset_conf()
+        f.EMOTORDOLToolStripMenuItem.PerformClick()
+        f.DIRECTCOUPLINGToolStripMenuItem.PerformClick()
+        f.INLINEDRIVETHROUGHToolStripMenuItem.PerformClick()
+        f.ToolStripMenuItem5.PerformClick()
+        f.TreeView_Scheme.Nodes.Clear()
+        f.TreeView_Scheme.SelectedNode = f.TreeView_Scheme.Nodes.Add("1", "S1")
+        f.N_CONFIGURATION.Rows.Add(2)
+        f.scheme_search.Rows.Clear()
+        f.scheme_search.Rows.Add("S1", 7, 2, 3, 4, 5, 0, 10, 8, 0, 0, 0, 12)
+        Dim visited As New List(Of String)
+        Dim track As TreeViewEventHandler = Sub(s, e) visited.Add(e.Node.Name)
+        AddHandler f.TreeView2.AfterSelect, track
+        Try
+            f.ValueBox.Text = UiStrings.RootNodeText()
+            f.lblP2.Text = ""
+            f.ToolStripMenuItem2.PerformClick()
+            f.ToolStripMenuItem1.PerformClick()
+            Assert.Empty(visited)
+            Assert.Equal("", f.lblP2.Text)
+
+            f.ValueBox.Text = ""
+            f.ToolStripMenuItem2.PerformClick()
+            Assert.Equal({"1", "2"}, visited.Take(2).ToArray())
+            Assert.Equal("12", f.lblP2.Text)
+            Assert.Equal(0, Analysis.CompressorSolver.TrendStart)
+        Finally
+            RemoveHandler f.TreeView2.AfterSelect, track
+        End Try
+    End Sub
+
+End Class
