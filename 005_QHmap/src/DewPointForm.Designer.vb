@@ -72,7 +72,7 @@ Partial Class DewPointForm
         Me.ReportBox = New System.Windows.Forms.RichTextBox()
         Me.ToolTipHelper = New System.Windows.Forms.ToolTip(Me.components)
         Me.ContextHelp = New System.Windows.Forms.HelpProvider()
-        Me.ReportDocument = New System.Drawing.Printing.PrintDocument()
+        Me.ReportDocument = New PreviewPrintDocument()
         Me.MainLayout.SuspendLayout()
         Me.ContentLayout.SuspendLayout()
         Me.ReadoutLayout.SuspendLayout()
@@ -878,6 +878,6 @@ Partial Class DewPointForm
     Friend WithEvents ReportCaption As System.Windows.Forms.Label
     Friend WithEvents UnitComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents PrintButton As System.Windows.Forms.Button
-    Friend WithEvents ReportDocument As System.Drawing.Printing.PrintDocument
+    Friend WithEvents ReportDocument As PreviewPrintDocument
     Friend WithEvents ReportTitleLabel As System.Windows.Forms.Label
 End Class

@@ -17,7 +17,7 @@ Public Class MaterialService
         MyBase.Dispose()
     End Sub
 
-    Private Sub LOAD()
+    Private Sub LOAD() Handles Button2.Click
         ' CDbl throws if TextBox29 is not numeric. The humidity menu items write 80, 70 or 60 into
         ' it.
         Calculator.Threshold = CDbl(TextBox29.Text)

@@ -3,7 +3,7 @@ Imports App.Resources
 Partial Public Class StressAnalysis
     Inherits System.Windows.Forms.Form
 
-    Private Sub OnCloseClick(sender As Object, e As EventArgs)
+    Private Sub OnCloseClick(sender As Object, e As EventArgs) Handles Button2.Click
         Close()
     End Sub
 
@@ -306,12 +306,12 @@ Partial Public Class StressAnalysis
         READ_MATERIAL()
     End Sub
 
-    Private Sub OnStressCalcClick(sender As Object, e As EventArgs)
+    Private Sub OnStressCalcClick(sender As Object, e As EventArgs) Handles Button1.Click
         stress_calc()
 
     End Sub
 
-    Private Sub OnEmptyClick(sender As Object, e As EventArgs)
+    Private Sub OnEmptyClick(sender As Object, e As EventArgs) Handles Button3.Click
 
     End Sub
 

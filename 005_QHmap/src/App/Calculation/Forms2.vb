@@ -41,14 +41,14 @@ Namespace Global.App.Calculation
                 End Get
             End Property
 
-            ' ThermoProperties copies 28 boxes that no form declares, and PressureDropCalculator
-            ' (no caller) reads a cost form that none holds: both stay late bound.
-            Public Shared ReadOnly Property MainForm As Object
+            ' ThermoProperties copies the inlet and outlet property boxes, numbered as 003's Form1 result area.
+            Public Shared ReadOnly Property MainForm As MainForm
                 Get
                     Return f
                 End Get
             End Property
 
+            ' PressureDropCalculator (no caller) reads a cost form that none holds: it stays late bound.
             Public Shared Instance As Object
 
             ' The forms nothing else opens, behind the tree's detail nodes and the two menu openers.

@@ -1,0 +1,34 @@
+Imports System.Drawing.Printing
+
+' Stand-in for a printer. Mono prints through CUPS, and without an installed printer neither Print
+' nor its preview runs (InvalidPrinterException). Where no printer is installed, Print draws the
+' document's pages on blank A4 sheets and shows them in a preview window; with one, it prints.
+Public Class PreviewPrintDocument
+    Inherits PrintDocument
+
+    Public Shadows Sub Print()
+        If PrinterSettings.IsValid Then
+            MyBase.Print()
+            Return
+        End If
+        Dim sheet As New Rectangle(0, 0, 827, 1169)
+        Dim pages As New FlowLayoutPanel With {.FlowDirection = FlowDirection.TopDown, .WrapContents = False, .AutoSize = True}
+        Dim more As Boolean = True
+        OnBeginPrint(New PrintEventArgs())
+        While more
+            Dim page As New Bitmap(sheet.Width, sheet.Height)
+            Using g As Graphics = Graphics.FromImage(page)
+                g.Clear(Color.White)
+                Dim e As New PrintPageEventArgs(g, Rectangle.Inflate(sheet, -100, -100), sheet, DefaultPageSettings)
+                OnPrintPage(e)
+                more = e.HasMorePages
+            End Using
+            pages.Controls.Add(New PictureBox With {.Image = page, .SizeMode = PictureBoxSizeMode.AutoSize, .BorderStyle = BorderStyle.FixedSingle})
+        End While
+        OnEndPrint(New PrintEventArgs())
+        Dim preview As New Form With {.Text = DocumentName, .AutoScroll = True, .Size = New Size(880, 900)}
+        preview.Controls.Add(pages)
+        preview.Show()
+    End Sub
+
+End Class
