@@ -345,6 +345,10 @@ Partial Public Class Form1
         DigitTextBox5.ContextMenuStrip = Driven3
         DigitTextBox6.ContextMenuStrip = Driven4
         SummaryTextBox.ContextMenuStrip = Control_Element
+        ' Mono's text boxes carry their own edit menu, which would show instead of the strip.
+        For Each box As TextBox In {DigitTextBox1, DigitTextBox2, DigitTextBox3, DigitTextBox4, DigitTextBox5, DigitTextBox6, SummaryTextBox}
+            box.ContextMenu = Nothing
+        Next
         Panel_HMI.ContextMenuStrip = ContextMenuStrip_HMI
         ' Combo items in the counts the index logic relies on; ComboBox1 also holds the export mode
         ' text that ProcessSchemeData compares its text with.
@@ -593,7 +597,7 @@ Partial Public Class Form1
             Bin6Box, Bin7Box, Bin8Box, Bin9Box, Bin10Box, Bin11Box, Bin12Box, Bin13Box, Bin14Box, Bin15Box, Bin16Box,
             Bin17Box, Bin18Box, Bin19Box, Bin20Box, Bin21Box, CalibrationBox, CC3, CC4, CC5, CM5, CopyFlagTextBox,
             CP5, CQ5, cx, delta_pi, EndBox, EP_nominal_target, EP_target, FactorBox, FirstSampleBox, LB1, LB2, LB4,
-            LC5, LD2, LF1a, LF2, LM1, LP2, LQ2, LQ3, MaximumBox, MaxText0, MaxText1, MaxText2, MaxText3, MaxText4,
+            LC5, LD2, LF1a, LF2, LimitBox, LM1, LP2, LQ2, LQ3, LR2, MaximumBox, MaxText0, MaxText1, MaxText2, MaxText3, MaxText4,
             MaxText11, MaxText12, MaxText13, MaxText14, MaxText15, MinText0, MinText1, MinText2, MinText3, MinText4,
             MinText11, MinText12, MinText13, MinText14, MinText15, ModeBox, Pi_nominal_target, Po_target,
             PressureRatioTextBox, ProjectTypeBox, Qb, RatedValueBox, RmsBox, SamplesBox, SelectedPointBox,
