@@ -275,18 +275,26 @@ Public Class CalculationJobsTests
         Assert.False(f.ModeComboBox.Enabled)
     End Sub
 
-    ''' <summary>Job 11: leaving a tank box shows the fill ratio, volume over the gas density at the tank state.</summary>
+    ''' <summary>
+    ''' Job 11: leaving a tank box shows the fill ratio, volume over the gas density at the tank
+    ''' state; a box that does not hold a number shows nothing.
+    ''' </summary>
     <Fact>
     Public Sub TankFill_ShowsVolumeOverDensity()
         Dim f = Shown()
         f.ShellInputTextBox1.Text = "100"
         f.TankHeightTextBox.Text = "0.101325"
         f.TankDiameterTextBox.Text = "273.15"
+        Dim window = f.ToolTip1.GetType().GetField("tooltip_window", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f.ToolTip1)
+        window.Text = ""
+        f.TankVolumeTextBox.Text = "full"
+        Leave(f.TankVolumeTextBox)
+        Assert.Equal("", CStr(window.Text))
+
         f.TankVolumeTextBox.Text = "7.17"
         Leave(f.TankVolumeTextBox)
-
         ' Methane at 0.101325 MPa and 273.15 K: 0.7165 kg/m3, so 7.17 fills 10.007.
-        Dim tip = CStr(f.ToolTip1.GetType().GetField("tooltip_window", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f.ToolTip1).Text)
+        Dim tip = CStr(window.Text)
         Dim ratio = CDbl(tip.Replace(UiStrings.ResultPrefixText(), "").Replace(UiStrings.ResultSuffixText(), ""))
         Assert.InRange(ratio, 10.0, 10.02)
     End Sub
@@ -376,6 +384,19 @@ Public Class CalculationJobsTests
         Finally
             RemoveHandler f.TreeView2.AfterSelect, track
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Job 21: restarting all cases is refused with a message while no case is active (the state
+    ''' nothing in the program sets); the scheme selection stays as it was.
+    ''' </summary>
+    <Fact>
+    Public Sub RestartAllCases_IsRefusedWithoutAnActiveCase()
+        Dim f = Shown()
+        Dim selected = f.TreeView2.SelectedNode
+        Dim click = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Assert.Equal(1, Answer(Sub() click.Invoke(f.TOOLitem_refresh_clear_all, {EventArgs.Empty})))
+        Assert.Same(selected, f.TreeView2.SelectedNode)
     End Sub
 
 End Class
