@@ -265,6 +265,7 @@ Public Class DialogsTests
             inlet(n).Text = CStr(n + 1)
             outlet(n).Text = CStr(-n - 1)
         Next
+        ' The tree's last detail node (its handler runs only on a shown tree) opens it as follows.
         Forms2.FormFactory.GetDetailForm5().Show()
         Dim t = Opened(Of ThermoProperties)()
         Try

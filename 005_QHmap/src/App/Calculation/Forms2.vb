@@ -51,7 +51,10 @@ Namespace Global.App.Calculation
             ' PressureDropCalculator (no caller) reads a cost form that none holds: it stays late bound.
             Public Shared Instance As Object
 
-            ' The forms nothing else opens, behind the tree's detail nodes and the two menu openers.
+            ' The tree's five detail nodes show a form and keep it on top: the five tool forms that are
+            ' neither dialogs nor self-closing nor run on their own thread. Which node is which form is
+            ' not in the code; the menu items open MasterCurve, ProjectInfo, StressAnalysis and
+            ' DewPointForm too; ThermoProperties (node 651) opens only here.
             Public Shared Function GetDetailForm1() As Form
                 Return Global.QHmap.My.Forms.MasterCurve
             End Function
@@ -72,6 +75,7 @@ Namespace Global.App.Calculation
                 Return Global.QHmap.My.Forms.ThermoProperties
             End Function
 
+            ' The two plain openers: the disclaimer, which nothing else opens, and the historian's report window.
             Public Shared Function GetFormA() As Form
                 Return Global.QHmap.My.Forms.Disclaimer
             End Function
