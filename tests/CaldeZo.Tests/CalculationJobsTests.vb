@@ -122,12 +122,16 @@ Public Class CalculationJobsTests
 
     ''' <summary>
     ''' Job 7, solve: Run on the case menu calculates the case through the engine and shows the
-    ''' line results: actual flow, velocity, volume and fill share.
+    ''' line results (actual flow, velocity, volume and fill share) in the labels and the chart.
     ''' </summary>
     <Fact>
-    Public Sub Solve_ShowsTheCaseResultsInTheLabels()
+    Public Sub Solve_ShowsTheCaseResultsInTheLabelsAndTheChart()
         Dim f = Shown()
         LoadCase(f)
+        f.Chart1.Series.Clear()
+        f.US.Text = "0"
+        f.LH1b.Checked = True
+        f.ComboBox1.SelectedIndex = 0
         f.RunToolStripMenuItem.PerformClick()
 
         ' qRes = 100 * 0.101325 * 288.15 / (5.1 * 273.15) = 2.096; area 0.19635 m2; volume 19.635 m3.
@@ -137,6 +141,9 @@ Public Class CalculationJobsTests
         Assert.Equal("10.67", f.UA.Text)
         Assert.Equal("1", f.US.Text)
         Assert.Equal(0, f.Combo10.SelectedIndex)
+        ' The case's point on the map: pressure against line volume.
+        Dim point = f.Chart1.Series.Single().Points.Single()
+        Assert.Equal({5.1, 19.635}, {point.XValue, point.YValues(0)})
     End Sub
 
     ''' <summary>
