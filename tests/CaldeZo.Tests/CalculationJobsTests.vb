@@ -33,7 +33,7 @@ Public Class CalculationJobsTests
     ''' <summary>
     ''' Job 2: a code typed as digits replays the menu choices (a gas-turbine code, beyond Integer);
     ''' the control-element items set digits 7-9 and Confirm joins the nine fields. An empty code
-    ''' box is skipped.
+    ''' box is skipped. The right-click menu offers the elements the sections do not have yet.
     ''' </summary>
     <Fact>
     Public Sub CodeDigits_ReplayTheChoices_AndConfirmJoinsThem()
@@ -52,6 +52,15 @@ Public Class CalculationJobsTests
 
         f.CodeTextBox.Text = ""
         Assert.Equal("4", f.DigitTextBox1.Text)
+
+        ' A right click on the code offers only the control elements the trend grid's sections lack.
+        f.DataGridView3(22, 1).Value = 0
+        f.TrendGrid.Rows.Insert(0, 1)
+        f.TrendGrid(11, 0).Value = UiStrings.IpSectionKey()
+        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(
+            f.SummaryTextBox, {New MouseEventArgs(MouseButtons.Right, 1, 2, 2, 0)})
+        Assert.Equal({False, True, True, True}, {f.IP_CONTROL.Enabled, f.DP_CONTROL.Enabled, f.FL_CONTROL.Enabled, f.Confirm_Control.Enabled})
+        f.TrendGrid.Rows.RemoveAt(0)
     End Sub
 
     ''' <summary>Job 3: processing the selected scheme fills the result labels from its scheme_search row.</summary>
