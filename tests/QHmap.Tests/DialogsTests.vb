@@ -202,7 +202,7 @@ Public Class DialogsTests
         Assert.Equal(135.42, CDbl(g.TextBox22.Text), 2)
         Assert.Equal(StringTable.GetString1700(), g.TextBox18.Text)
         Assert.Equal(1.0, CDbl(g.TextBox11.Text), 9)                 ' CO2 partial pressure, bar
-        Assert.True(g.Chart2.Series.Cast(Of Object).Any(), "risk chart drawn")
+        Assert.True(g.Chart2.Series.Cast(Of Object).Any() AndAlso g.Chart3.Series.Cast(Of Object).Any(), "both risk charts drawn")
         Assert.NotEqual("", g.RichTextBox1.Text)
 
         ' No pressure: refused with a message, nothing computed.
