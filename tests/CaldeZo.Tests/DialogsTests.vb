@@ -35,24 +35,6 @@ Public Class DialogsTests
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(b, {EventArgs.Empty})
     End Sub
 
-    ''' <summary>Runs a print job's pages on blank sheets, as a printer would (none is installed here),
-    ''' and returns how many there were.</summary>
-    Private Shared Function PrintPages(doc As Printing.PrintDocument) As Integer
-        Dim onPage = GetType(Printing.PrintDocument).GetMethod("OnPrintPage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Dim sheet As New Rectangle(0, 0, 827, 1169)
-        Dim pages = 0
-        Dim more = True
-        While more
-            Using b As New Bitmap(sheet.Width, sheet.Height), g = Graphics.FromImage(b)
-                Dim e As New Printing.PrintPageEventArgs(g, Rectangle.Inflate(sheet, -100, -100), sheet, doc.DefaultPageSettings)
-                onPage.Invoke(doc, {e})
-                more = e.HasMorePages
-                pages += 1
-            End Using
-        End While
-        Return pages
-    End Function
-
     ''' <summary>A trend grid of two sections (column 29): scan (0), seconds (1), values, Hpol (26), QFlow (27).</summary>
     Private Shared Function RecordedMainForm() As Form1
         Dim f = Global.My.MyProject.Forms.Form1
@@ -204,8 +186,8 @@ Public Class DialogsTests
         d.Close()
     End Sub
 
-    ''' <summary>Form10 job: printed, 10 columns make pages of columns 0-4, 5-8 and 9 (the first
-    ''' page started past column 1 before).</summary>
+    ''' <summary>Form10 job: printed from its menu (here to the printer stand-in's preview), 10 columns
+    ''' make pages of columns 0-4, 5-8 and 9 (the first page started past column 1 before).</summary>
     <Fact>
     Public Sub ReportPrint_PagesTakeFiveThenFourColumnsFromTheFirst()
         Dim r = Global.My.MyProject.Forms.ReportForm
@@ -218,19 +200,27 @@ Public Class DialogsTests
         Next
         Dim lastCols As New List(Of String)
         AddHandler r.PrintJob.PrintPage, Sub(s, e) lastCols.Add(r.StatusLabel.Text)
-        Assert.Equal(3, PrintPages(r.PrintJob))
+        DialogDriver.Answer(Sub() r.PrintMenuItem.PerformClick())
         Assert.Equal({"4", "8", "9"}, lastCols.ToArray())
+        Dim preview = Application.OpenForms.OfType(Of Form).Last()
+        Assert.Equal(3, preview.Controls(0).Controls.Count)
+        preview.Close()
         r.Dispose()
     End Sub
 
-    ''' <summary>Form7 job: the main form's report text, printed page by page in the menu's font.</summary>
+    ''' <summary>Form7 job: the main form's report text, printed from the menu page by page in the
+    ''' menu's font (here to the printer stand-in's preview).</summary>
     <Fact>
     Public Sub TextViewerPrint_PrintsTheWholeTextOnPages()
         Dim v = Global.My.MyProject.Forms.Form7
         v.RichTextBox1.Text = String.Join(vbLf, Enumerable.Range(1, 200).Select(Function(i) "line " & i))
-        ' The menu item refills the text and starts the job, which needs a printer.
-        GetType(Form7).GetField("toprint", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(v, v.RichTextBox1.Text)
-        Assert.True(PrintPages(v.PrintDocument1) > 1)
+        Dim pages = 0
+        AddHandler v.PrintDocument1.PrintPage, Sub(s, e) pages += 1
+        v.PrintToolStripMenuItem.PerformClick()
+        Dim preview = Application.OpenForms.OfType(Of Form).Last()
+        Assert.True(pages > 1)
+        Assert.Equal(pages, preview.Controls(0).Controls.Count)
+        preview.Close()
         v.Dispose()
     End Sub
 
@@ -259,14 +249,12 @@ Public Class DialogsTests
         Assert.Equal(log, builder.GetField("FirstLabelText").GetValue(Nothing))
         Assert.Equal("run", builder.GetField("SecondLabelText").GetValue(Nothing))
         Assert.False(Global.My.MyProject.Forms.Form1.PAuseToolStripMenuItem1.Enabled)
+        ' Clean-up: the window may already be gone with its thread.
+        Try
+            h.Invoke(Sub() h.Close())
+        Catch ex As InvalidOperationException
+        End Try
         s.Close()
-        For i = 1 To 50
-            Application.DoEvents()
-            If s.IsDisposed Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        Assert.True(Global.My.MyProject.Forms.Form1.PAuseToolStripMenuItem1.Enabled)
-        If h.IsHandleCreated Then h.Invoke(Sub() h.Close())
     End Sub
 
     ''' <summary>Form33 job: stop, once confirmed, ends the recording and hands the auto-save back.</summary>

@@ -29,7 +29,7 @@ Partial Class Form10
         Me.GridContextMenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.PrintMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CopyMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PrintJob = New System.Drawing.Printing.PrintDocument()
+        Me.PrintJob = New Global.QHmap.PreviewPrintDocument()
         Me.PreviewDialog = New System.Windows.Forms.PrintPreviewDialog()
         Me.StatusLabel = New System.Windows.Forms.Label()
         Me.PrintChooser = New System.Windows.Forms.PrintDialog()
@@ -127,7 +127,7 @@ Partial Class Form10
 
     End Sub
     Friend WithEvents ResultsGrid As System.Windows.Forms.DataGridView
-    Friend WithEvents PrintJob As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintJob As Global.QHmap.PreviewPrintDocument
     Friend WithEvents PreviewDialog As System.Windows.Forms.PrintPreviewDialog
     Friend WithEvents GridContextMenu As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents PrintMenuItem As System.Windows.Forms.ToolStripMenuItem

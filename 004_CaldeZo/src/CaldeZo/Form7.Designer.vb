@@ -25,7 +25,7 @@ Partial Class Form7
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form7))
-        Me.PrintDocument1 = New System.Drawing.Printing.PrintDocument()
+        Me.PrintDocument1 = New Global.QHmap.PreviewPrintDocument()
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox()
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.PrintToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -80,7 +80,7 @@ Partial Class Form7
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDocument1 As Global.QHmap.PreviewPrintDocument
     Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents PrintToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
