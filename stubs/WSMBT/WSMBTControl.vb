@@ -1,6 +1,7 @@
 ' Stand-in for the Modbus TCP control (assembly WSMBT), which cannot be had here. A Modbus
 ' device is not rebuilt: Connect opens a real TCP connection to the given host and port within
 ' ConnectTimeout and reports failure, with an error string, when nothing answers.
+' ReadInputRegisters sends a Modbus TCP request (function 4) and returns the registers' values.
 Imports System.Net.Sockets
 
 Namespace WSMBT
@@ -18,6 +19,8 @@ Namespace WSMBT
         CONNECT_FAILED = 1
         CONNECT_TIMEOUT = 2
         NOT_CONNECTED = 3
+        RESPONSE_FAILED = 4
+        EXCEPTION_RESPONSE = 5
     End Enum
 
 End Namespace
@@ -29,6 +32,7 @@ Namespace ModbusTcp
 
         Private _client As TcpClient
         Private _lastError As String = ""
+        Private _transaction As Integer
 
         Public Property Mode As WSMBT.Mode
         Public Property ConnectTimeout As Integer = 1000
@@ -61,6 +65,45 @@ Namespace ModbusTcp
                 _lastError = ex.Message
                 Return WSMBT.Result.CONNECT_FAILED
             End Try
+        End Function
+
+        ''' <summary>Reads quantity input registers from startAddress (0-based) of the unit into
+        ''' values, each 0-65535.</summary>
+        Public Function ReadInputRegisters(unitId As Byte, startAddress As Integer, quantity As Integer,
+                                           values As Integer()) As WSMBT.Result
+            If Not Connected Then _lastError = "Not connected" : Return WSMBT.Result.NOT_CONNECTED
+            _transaction = (_transaction + 1) And &HFFFF
+            Dim request As Byte() = {CByte(_transaction >> 8), CByte(_transaction And &HFF), 0, 0, 0, 6, unitId, 4,
+                CByte(startAddress >> 8 And &HFF), CByte(startAddress And &HFF), CByte(quantity >> 8), CByte(quantity And &HFF)}
+            Try
+                Dim stream = _client.GetStream()
+                stream.Write(request, 0, request.Length)
+                Dim header = ReadExactly(stream, 9)
+                If (header(7) And &H80) <> 0 Then
+                    _lastError = "Modbus exception " & header(8)
+                    Return WSMBT.Result.EXCEPTION_RESPONSE
+                End If
+                Dim data = ReadExactly(stream, header(8))
+                For i = 0 To Math.Min(quantity, data.Length \ 2) - 1
+                    values(i) = CInt(data(2 * i)) << 8 Or data(2 * i + 1)
+                Next
+                _lastError = ""
+                Return WSMBT.Result.SUCCESS
+            Catch ex As Exception
+                _lastError = ex.Message
+                Return WSMBT.Result.RESPONSE_FAILED
+            End Try
+        End Function
+
+        Private Shared Function ReadExactly(stream As NetworkStream, count As Integer) As Byte()
+            Dim buffer(count - 1) As Byte
+            Dim done = 0
+            While done < count
+                Dim n = stream.Read(buffer, done, count - done)
+                If n = 0 Then Throw New System.IO.EndOfStreamException("Connection closed by the device")
+                done += n
+            End While
+            Return buffer
         End Function
 
         Public Function GetLastErrorString() As String

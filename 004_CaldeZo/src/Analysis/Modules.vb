@@ -15,9 +15,25 @@ Namespace Analysis
         ''' <summary>Seconds since set_d, written by the trend tick (Form1.7.vb:164).</summary>
         Public Shared elapsedSeconds As Double
 
-        ''' <summary>Reads one scan of the Modbus registers into the trend grid: the register map and
-        ''' the device protocol are not in the files (README: incomplete).</summary>
+        ''' <summary>One scan of the live trend (Form1.7 UpdateTrendTick): the registers of every stage
+        ''' (FormWorkflow.get_data_modbus_all), then one trend-grid row per stage with the scan number
+        ''' (column 0), the seconds since set_d (1), the stage's six register values in the columns
+        ''' Form33 plots with their units (flow 6, pressures 2 and 4, temperatures 3 and 5, speed 7)
+        ''' and the stage number (29, Form33's section filter).</summary>
         Public Shared Sub ReadScanData()
+            If Not FormWorkflow.get_data_modbus_all() Then Return
+            Dim grid = MainForm.DataGridView19
+            Dim scan = (grid.Rows.Count - If(grid.AllowUserToAddRows, 1, 0)) \ Math.Max(CaldeZo.Drag_Drop.N_PS, 1) + 1
+            ' Stages beyond the register table (built for fewer stages) have no values to add.
+            For stage = 1 To Math.Min(CaldeZo.Drag_Drop.N_PS, MainForm.DataGridView25.Rows.Count \ 6)
+                Dim r = grid.Rows.Add()
+                grid(0, r).Value = scan
+                grid(1, r).Value = elapsedSeconds
+                For t = 0 To 5
+                    grid(If(t = 0, 6, If(t = 5, 7, t + 1)), r).Value = MainForm.DataGridView25(9, 6 * (stage - 1) + t).Value
+                Next
+                grid(29, r).Value = stage
+            Next
         End Sub
 
         ''' <summary>Called by Form1.RunExternalAction; nothing establishes what it runs (incomplete).</summary>
@@ -159,8 +175,37 @@ Namespace Analysis
         End Sub
         Public Sub chart_map()
         End Sub
-        Public Sub get_data_modbus_all()
-        End Sub
+
+        ''' <summary>
+        ''' Reads every row of the Modbus register table (Form1.PopulateGridRowsA: six rows per stage,
+        ''' input-register addresses from 300001 in column 3) from the connected device, TCP or serial
+        ''' as connectModbus chose, into the value column (9), scaled from the raw range (columns 4-5)
+        ''' to the engineering range (EULOW/EUHIGH, columns 6-7). A failed read shows the device's
+        ''' error like a failed connect and ends the recording through errormodbus_trend.
+        ''' </summary>
+        Public Function get_data_modbus_all() As Boolean
+            Dim raw(0) As Integer
+            For Each row As DataGridViewRow In MainForm.DataGridView25.Rows
+                Dim address = CInt(row.Cells(3).Value) - 300001
+                Dim read As Boolean, message As String
+                If MainForm.ComboBoxModbusProtocol.SelectedIndex = 4 Or MainForm.ComboBoxModbusProtocol.SelectedIndex = 5 Then
+                    read = MainForm.WsmbsControl1.ReadInputRegisters(1, address, 1, raw) = WSMBS.Result.SUCCESS
+                    message = MainForm.WsmbsControl1.GetLastErrorString
+                Else
+                    read = MainForm.WsmbtControl1.ReadInputRegisters(1, address, 1, raw) = WSMBT.Result.SUCCESS
+                    message = MainForm.WsmbtControl1.GetLastErrorString
+                End If
+                If Not read Then
+                    MainForm.ConnectionStatusLabel.BackColor = Color.Red
+                    MainForm.ConnectionStatusLabel.Text = message
+                    MainForm.errormodbus_trend()
+                    Return False
+                End If
+                row.Cells(9).Value = CDbl(row.Cells(6).Value) + (raw(0) - CDbl(row.Cells(4).Value)) *
+                    (CDbl(row.Cells(7).Value) - CDbl(row.Cells(6).Value)) / (CDbl(row.Cells(5).Value) - CDbl(row.Cells(4).Value))
+            Next
+            Return True
+        End Function
         Public Sub load_csv_modbus()
         End Sub
         Public Sub Auto_Save_On()
@@ -213,6 +258,7 @@ Namespace CaldeZo
             Next
         End Sub
         ' Called by unlock_conf; nothing establishes what it clears (README: incomplete).
+
         Public Sub reset_process_section()
         End Sub
     End Module

@@ -1382,7 +1382,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function PathSeparator() As String
-            Return NameOf(PathSeparator)
+            Return IO.Path.DirectorySeparatorChar.ToString()
         End Function
 
         Public Shared Function PercentFormat() As String

@@ -577,7 +577,7 @@ Partial Public Class Form1
         My.Forms.ReportForm.Show()
     End Sub
 
-    Private Sub ExitAndCleanUp(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ExitAndCleanUp(ByVal sender As Object, ByVal e As EventArgs) Handles ExitToolStripMenuItem.Click
         If Analysis.CompressorSolver.ViewMode = 0 Then
             Dim myvar As String
             If IO.File.Exists(Analysis.CompressorSolver.ModelVersion & AppText.UiStrings.SectionLogFilePart() & Drag_Drop.C_PS) Then
@@ -617,7 +617,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ClearGridRows(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ClearGridRows(ByVal sender As Object, ByVal e As EventArgs) Handles DELETEToolStripMenuItem.Click
         TextBox262.Text = "0"
         DataGridView20.Rows.Clear()
         DataGridView21.Rows.Clear()
@@ -639,7 +639,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub CopyGridToClipboard(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub CopyGridToClipboard(ByVal sender As Object, ByVal e As EventArgs) Handles COPYToolStripMenuItem.Click
         TextBox262.Text = "0"
         DataGridView20.Rows.Clear()
         Try
@@ -649,7 +649,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ClearSelectedCells(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ClearSelectedCells(ByVal sender As Object, ByVal e As EventArgs) Handles CLEARToolStripMenuItem.Click
         TextBox262.Text = "0"
         DataGridView20.Rows.Clear()
 
@@ -660,7 +660,7 @@ Partial Public Class Form1
         Next
     End Sub
 
-    Private Sub CopyAndClearSelectedCells(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub CopyAndClearSelectedCells(ByVal sender As Object, ByVal e As EventArgs) Handles CUTToolStripMenuItem.Click
         TextBox262.Text = "0"
         DataGridView20.Rows.Clear()
 

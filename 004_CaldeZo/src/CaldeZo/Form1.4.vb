@@ -82,7 +82,7 @@ Partial Public Class Form1
         ZipFile.CreateFromDirectory(sFile, CompressorSolver.ModelVersion + UiStrings.gz() + DateTime.Now.ToString(UiStrings.rl()) + UiStrings.Sw(), CompressionLevel.Optimal, False)
         Directory.Delete(sFile, True)
     End Sub
-    Private Sub OnBackupClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnBackupClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles BackupMenu.Click
         ' The backup is skipped only when ValueBox holds UiStrings.rq() and there is more than one
         ' stage.
         If ValueBox.Text = UiStrings.rq() And Drag_Drop.N_PS > 1 Then
@@ -192,7 +192,7 @@ Partial Public Class Form1
         Process.Start(UiStrings.SY())
     End Sub
 
-    Private Sub ApplyTreeNodeTextToCells(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ApplyTreeNodeTextToCells(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem16.Click
         ' New rows are turned off during the loop, so the new-row placeholder cannot be written to
         ' and turned into a real row. A null SelectedNode throws before the setting is restored.
         DataGridView19.AllowUserToAddRows = False
@@ -203,7 +203,7 @@ Partial Public Class Form1
         DataGridView19.AllowUserToAddRows = True
     End Sub
 
-    Private Sub OnRefreshClick2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnRefreshClick2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles modbusParametersMenuItem.Click
         ShowDataView()
     End Sub
 
@@ -223,7 +223,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub CopyGridWithHeaders(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CopyGridWithHeaders(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem15.Click
         DataGridView19.AllowUserToAddRows = False
         ' Headers and the new-row placeholder are hidden only for the copy, so neither ends up on
         ' the clipboard. Both settings are restored after the Try, even when the copy fails.
@@ -239,7 +239,7 @@ Partial Public Class Form1
         DataGridView19.AllowUserToAddRows = True
     End Sub
 
-    Private Sub CopyGridAndFillSelected(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CopyGridAndFillSelected(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem12.Click
         Try
             Clipboard.SetDataObject(DataGridView19.GetClipboardContent())
         Catch ex As Exception
@@ -253,7 +253,7 @@ Partial Public Class Form1
         Next
     End Sub
 
-    Private Sub OnConnectionModeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnConnectionModeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxModbusProtocol.SelectedIndexChanged
         ' The connection is dropped before the enabled groups change.
         disconnectModbus()
 
@@ -276,7 +276,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ApplySelectedItemToRowsOne(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplySelectedItemToRowsOne(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboTUnit.SelectedIndexChanged
         ' Or evaluates both sides, so a null SelectedItem throws even when the grid is empty.
         If Not (ComboTUnit.SelectedItem.ToString = UiStrings.z() Or DataGridView25.Rows.Count = 0) Then
 
@@ -294,7 +294,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ApplySelectedItemToRowsTwo(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplySelectedItemToRowsTwo(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboPrUnit.SelectedIndexChanged
         If Not (ComboPrUnit.SelectedItem.ToString = UiStrings.z() Or DataGridView25.Rows.Count = 0) Then
 
 
@@ -312,7 +312,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ApplyPortSelectionToRows(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyPortSelectionToRows(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboFLUnit.SelectedIndexChanged
         If Not (ComboFLUnit.SelectedItem.ToString = UiStrings.z() Or DataGridView25.Rows.Count = 0) Then
 
 
@@ -331,17 +331,17 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ClearSelectedCellValues(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ClearSelectedCellValues(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem17.Click
         For Each cell As Object In DataGridView19.SelectedCells
             CallByName(cell, UiStrings.Sm(), CallType.Let, UiStrings.z())
         Next
     End Sub
 
-    Private Sub ClearGridRows2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ClearGridRows2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem18.Click
         DataGridView19.Rows.Clear()
     End Sub
 
-    Private Sub ShowAndPlotScatter(sender As Object, e As EventArgs)
+    Private Sub ShowAndPlotScatter(sender As Object, e As EventArgs) Handles SCATTERToolStripMenuItem.Click
         ' Showing the form before hiding it makes the default instance create its window and load,
         ' even when it ends up hidden.
         My.Forms.Scatter.Show()
@@ -355,7 +355,7 @@ Partial Public Class Form1
     Public Sub scatterrefresh()
         My.Forms.Scatter.plot_scatter(0)
     End Sub
-    Private Sub OnChartMouseMoveFu(sender As Object, e As MouseEventArgs)
+    Private Sub OnChartMouseMoveFu(sender As Object, e As MouseEventArgs) Handles Chart1.MouseMove
         If SHOWCURSORToolStripMenuItem.Checked = True Then
             Dim pt As Point
 
@@ -401,7 +401,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub OnChartMouseMoveKZ(sender As Object, e As MouseEventArgs)
+    Private Sub OnChartMouseMoveKZ(sender As Object, e As MouseEventArgs) Handles ChartScatter.MouseMove
 
         Dim pt As Point
 
@@ -431,7 +431,7 @@ Partial Public Class Form1
     Private Sub OnNoOpClick(sender As Object, e As EventArgs)
 
     End Sub
-    Private Sub HideExtraColumns(sender As Object, e As EventArgs)
+    Private Sub HideExtraColumns(sender As Object, e As EventArgs) Handles LOGDATAONLYToolStripMenuItem.Click
 
         ' Columns 0–8 always stay visible. With fewer than ten columns, the loop does nothing.
         For j As Integer = 9 To DataGridView19.Columns.Count - 1
@@ -444,7 +444,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ShowExtraColumns(sender As Object, e As EventArgs)
+    Private Sub ShowExtraColumns(sender As Object, e As EventArgs) Handles SHOWALLDATAToolStripMenuItem.Click
 
         For j As Integer = 9 To DataGridView19.Columns.Count - 1
             DataGridView19.Columns(j).Visible = True

@@ -343,7 +343,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ConnectClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ConnectClick(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton12.Click
         connectModbus()
     End Sub
 
@@ -355,7 +355,7 @@ Partial Public Class Form1
         ConnectionStatusLabel.Text = AppText.UiStrings.DisconnectedText()
     End Sub
 
-    Private Sub DisconnectClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub DisconnectClick(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton17.Click
         disconnectModbus()
     End Sub
 

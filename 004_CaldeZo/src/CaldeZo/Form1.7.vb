@@ -253,7 +253,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub OnStopClick(sender As Object, e As EventArgs)
+    Private Sub OnStopClick(sender As Object, e As EventArgs) Handles Button48.Click
         STOP_trend()
 
     End Sub
@@ -262,7 +262,7 @@ Partial Public Class Form1
         CompressorSolver.IsCalculationRunning = True
 
     End Sub
-    Private Sub OnPauseClick(sender As Object, e As EventArgs)
+    Private Sub OnPauseClick(sender As Object, e As EventArgs) Handles pauseButton.Click
         pause_trend()
     End Sub
     Sub pause_trend()
@@ -296,7 +296,7 @@ Partial Public Class Form1
             FormWorkflow.load_csv_modbus()
         End If
     End Sub
-    Private Sub OnBrowseFolderClick(sender As Object, e As EventArgs)
+    Private Sub OnBrowseFolderClick(sender As Object, e As EventArgs) Handles OpenToolStripMenuItem.Click, LoadProjectMenu.Click
 
         If Not (ValueBox.Text = "RECORDING" And Drag_Drop.N_PS > 1) Then
             Dim path As New FolderBrowserDialog
@@ -323,7 +323,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OnRefreshMapsClick(sender As Object, e As EventArgs)
+    Private Sub OnRefreshMapsClick(sender As Object, e As EventArgs) Handles SaveAsToolStripMenuItem.Click, SaveAsMenu.Click
         If ValueBox.Text <> "RECORDING" Or Drag_Drop.N_PS = 1 Then
             FormWorkflow.SaveTrendData()
             FormWorkflow.SaveProjectAs()
@@ -425,14 +425,14 @@ Partial Public Class Form1
         End If
 
     End Sub
-    Private Sub OnShowDataClick(sender As Object, e As EventArgs)
+    Private Sub OnShowDataClick(sender As Object, e As EventArgs) Handles MODBUSPARAMETERSToolStripMenuItem.Click
         ShowDataView()
     End Sub
 
-    Private Sub OnConnectClick(sender As Object, e As EventArgs)
+    Private Sub OnConnectClick(sender As Object, e As EventArgs) Handles Button46.Click
         connectModbus()
     End Sub
-    Private Sub OnDisconnectClick(sender As Object, e As EventArgs)
+    Private Sub OnDisconnectClick(sender As Object, e As EventArgs) Handles Button47.Click
         CompressorSolver.IsCalculationRunning = True
         ClearButton.Enabled = True
         TOOLitem_refresh_clear_all.Enabled = True
@@ -448,7 +448,7 @@ Partial Public Class Form1
     Private Sub OnEmptyClick(sender As Object, e As EventArgs)
     End Sub
 
-    Private Sub OnStartClick(sender As Object, e As EventArgs)
+    Private Sub OnStartClick(sender As Object, e As EventArgs) Handles RunButton.Click, SCANToolStripMenuItem.Click
         If Not (Application.OpenForms().OfType(Of Form33).Any) Then
             Form33.Show()
             Form33.Visible = False
@@ -586,7 +586,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OnStopTimerClick(sender As Object, e As EventArgs)
+    Private Sub OnStopTimerClick(sender As Object, e As EventArgs) Handles SCANToolStripMenuItem1.Click
         Calibrator.StopCalibration()
         If CompressorSolver.PlotCount <> 0 Then
             If Not (Application.OpenForms().OfType(Of Form33).Any) Then

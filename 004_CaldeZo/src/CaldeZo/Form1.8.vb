@@ -71,7 +71,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OnUpdateMenuClick(sender As Object, e As System.EventArgs)
+    Private Sub OnUpdateMenuClick(sender As Object, e As System.EventArgs) Handles CheckUpdateToolStripMenuItem.Click
         CheckForUpdate()
     End Sub
 
@@ -110,7 +110,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub OnToggleViewClick(sender As Object, e As EventArgs)
+    Private Sub OnToggleViewClick(sender As Object, e As EventArgs) Handles HideMonitorMenuItem.Click
         ' The window is toggled only while a Form33 is open. Otherwise the menu item is reset to
         ' unchecked.
         If Application.OpenForms.OfType(Of Form33).Any Then
@@ -126,7 +126,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OnGridVisibleCheckedChanged(sender As Object, e As EventArgs)
+    Private Sub OnGridVisibleCheckedChanged(sender As Object, e As EventArgs) Handles CheckBox42.CheckedChanged
         MyServices.FormRegistry.MonitorWindow.Visible = CheckBox42.Checked
     End Sub
 

@@ -2,7 +2,7 @@ Namespace CaldeZo
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub PrintChartPages(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintChartPages(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim savedWidth As Integer = Me.Width
         Dim savedHeight As Integer = Me.Height
         ' The form is held at 1090 x 810 while the charts are captured, so every printed chart
@@ -31,7 +31,6 @@ Partial Public Class Form1
         ' item this call draws nothing and printing stops. On any other item it moves to the next
         ' item and restarts at chart 0 on this same page.
         If ComboBox3.SelectedIndex = ComboBox3.Items.Count - 1 And ComboBox30.SelectedIndex = 12 Then
-            MsgBox(ComboBox3.SelectedIndex)
             e.HasMorePages = False
             Exit Sub
         End If
@@ -146,7 +145,7 @@ Partial Public Class Form1
     ''' Prints the same two-chart page layout as PrintChartPages, but only for the current ComboBox3
     ''' item. It never advances to another case.
     ''' </summary>
-    Private Sub PrintChartPagesScaled(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintChartPagesScaled(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
         Dim savedWidth As Integer = Me.Width
         Dim savedHeight As Integer = Me.Height
         Me.Width = 1090
@@ -265,7 +264,7 @@ Partial Public Class Form1
     ''' Prints one page holding the header block and the current Chart1 image. HasMorePages is never
     ''' set, so it keeps its default of False and the job ends after this page.
     ''' </summary>
-    Private Sub PrintChartSummary(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintChartSummary(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument3.PrintPage
         Dim caption As String
 
         Dim chartImage As Bitmap

@@ -1,0 +1,316 @@
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Threading
+Imports Xunit
+
+Public Class AcquisitionAndProjectTests
+
+    ''' <summary>
+    ''' A Modbus TCP device on 127.0.0.1 for one test: each input register holds 100 × (address + 1).
+    ''' It answers until the test ends or ten seconds have passed, whichever is first.
+    ''' </summary>
+    Private NotInheritable Class TestDevice
+        Implements IDisposable
+        Private ReadOnly _listener As New TcpListener(IPAddress.Loopback, 0)
+        Private ReadOnly _thread As Thread
+        Public ReadOnly Port As Integer
+
+        Public Sub New()
+            _listener.Start()
+            Port = CType(_listener.LocalEndpoint, IPEndPoint).Port
+            _thread = New Thread(AddressOf Serve) With {.IsBackground = True}
+            _thread.Start()
+        End Sub
+
+        Private Sub Serve()
+            Dim stopAt = DateTime.Now.AddSeconds(10)
+            Try
+                Using client = _listener.AcceptTcpClient(), stream = client.GetStream()
+                    client.ReceiveTimeout = 10000
+                    Dim request(11) As Byte
+                    While DateTime.Now < stopAt AndAlso stream.Read(request, 0, 12) = 12
+                        Dim address = request(8) * 256 + request(9), count = request(10) * 256 + request(11)
+                        Dim reply As New List(Of Byte)(request.Take(8))
+                        reply(5) = CByte(3 + 2 * count)
+                        reply.Add(CByte(2 * count))
+                        For i = 0 To count - 1
+                            Dim value = 100 * (address + i + 1)
+                            reply.Add(CByte(value >> 8)) : reply.Add(CByte(value And &HFF))
+                        Next
+                        stream.Write(reply.ToArray(), 0, reply.Count)
+                    End While
+                End Using
+            Catch ex As Exception
+            End Try
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            _listener.Stop()
+        End Sub
+        ''' <summary>Job 22: with no network the update check reports the unreachable server once and
+    ''' leaves the program's files as they were.</summary>
+    <Fact>
+    Public Sub UpdateCheck_Offline_ReportsAndDeletesNothing()
+        Dim f = Global.My.MyProject.Forms.Form1
+        f.Show()
+        Dim files = Directory.GetFiles(Application.StartupPath)
+        Dim shown = Answering(DialogResult.OK, Sub() f.CheckUpdateToolStripMenuItem.PerformClick())
+        Assert.Equal(1, shown.Count)
+        Assert.Equal(files, Directory.GetFiles(Application.StartupPath))
+        Done(f)
+    End Sub
+
+    ''' <summary>Jobs 19 and 18: File/New opens the new-project dialog, whose button creates the project
+    ''' folder and file in the folder chosen; the project menu's backup zips that folder beside it.</summary>
+    <Fact>
+    Public Sub Project_CreateThenBackup_ZipsTheProjectFolder()
+        Dim parent = Path.Combine(Path.GetTempPath(), "caldezo_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(parent)
+        Try
+            Dim f = Global.My.MyProject.Forms.Form1
+            f.Show()
+            f.DataGridView2(4, 0).Value = parent
+            f.NewToolStripMenuItem.PerformClick()
+            Dim dialog = Global.My.MyProject.Forms.Form4
+            dialog.TextBox2.Text = "pump1"
+            Dim shown = Answering(DialogResult.OK, Sub() dialog.Button2.PerformClick())
+            Dim folder = Path.Combine(parent, "pump1")
+            Assert.True(File.Exists(Path.Combine(folder, "pump1" & AppText.UiStrings.ProjectExtension())), String.Join("|", shown))
+            Assert.Equal(folder, Analysis.CompressorSolver.ModelVersion)
+            Assert.Equal("pump1" & AppText.UiStrings.ProjectExtension(), f.ProjectNameLabel.Text)
+
+            Directory.CreateDirectory(Path.Combine(folder, "sub"))
+            File.WriteAllText(Path.Combine(folder, "sub", "a.csv"), "1,2")
+            f.BackupMenu.PerformClick()
+            Dim zip = Directory.GetFiles(parent, "pump1_*.zip").Single()
+            Using archive = IO.Compression.ZipFile.OpenRead(zip)
+                Assert.Equal({"pump1" & AppText.UiStrings.ProjectExtension(), "sub/a.csv"},
+                             archive.Entries.Select(Function(en) en.FullName.Replace("\", "/")).OrderBy(Function(n) n).ToArray())
+            End Using
+            Assert.False(Directory.Exists(folder & AppText.UiStrings.Sv()))
+            Done(f)
+        Finally
+            Directory.Delete(parent, True)
+        End Try
+    End Sub
+
+End Class
+
+    ''' <summary>The main form with the Modbus register table of one stage built by its menu item.</summary>
+    Private Shared Function Form(stages As Integer) As CaldeZo.Form1
+        Dim f = Global.My.MyProject.Forms.Form1
+        f.Show()
+        CaldeZo.Drag_Drop.N_PS = stages
+        CaldeZo.Drag_Drop.C_PS = stages
+        Analysis.CompressorSolver.ExportCount = 0
+        f.DataGridView25.Rows.Clear()
+        f.DataGridView19.Rows.Clear()
+        f.MODBUSPARAMETERSToolStripMenuItem.PerformClick()
+        Return f
+    End Function
+
+    ''' <summary>Clicks a button as a user does: its tab pages brought to the front first.</summary>
+    Private Shared Sub Click(button As Button)
+        Dim c As Control = button
+        While c IsNot Nothing
+            If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
+            c = c.Parent
+        End While
+        button.PerformClick()
+    End Sub
+
+    ''' <summary>Runs action while a timer answers each modal dialog it opens: the button whose result
+    ''' or text is answer (a message box), else the accept button, after typing fileName into a
+    ''' file dialog's name box. Returns the texts of the dialogs answered.</summary>
+    Private Shared Function Answering(answer As DialogResult, action As Action, Optional fileName As String = Nothing) As List(Of String)
+        Dim before = Application.OpenForms.Cast(Of Form)().ToList()
+        Dim seen As New List(Of String)
+        Dim t As New System.Windows.Forms.Timer() With {.Interval = 300}
+        AddHandler t.Tick,
+            Sub()
+                For Each d In Application.OpenForms.Cast(Of Form)().Where(Function(x) Not before.Contains(x) AndAlso x.Modal).ToList()
+                    seen.Add(d.Text & ":" & String.Join(",", All(d).Select(Function(c) c.Text)))
+                    If fileName IsNot Nothing Then
+                        For Each box In All(d).OfType(Of ComboBox)().Where(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                            box.Text = fileName
+                        Next
+                    End If
+                    Dim b = All(d).OfType(Of Button)().FirstOrDefault(Function(x) x.DialogResult = answer OrElse x.Text.Replace("&", "") = answer.ToString())
+                    If b IsNot Nothing Then
+                        b.PerformClick()
+                    ElseIf d.AcceptButton IsNot Nothing Then
+                        d.AcceptButton.PerformClick()
+                    Else
+                        d.Close()
+                    End If
+                Next
+            End Sub
+        t.Start()
+        action()
+        t.Stop()
+        t.Dispose()
+        Return seen
+    End Function
+
+    Private Shared Iterator Function All(parent As Control) As IEnumerable(Of Control)
+        For Each c As Control In parent.Controls
+            Yield c
+            For Each child In All(c)
+                Yield child
+            Next
+        Next
+    End Function
+
+    ''' <summary>Pumps the form's messages until done, then half a second more, so the recording
+    ''' thread's last call (the plots) has run before the test ends.</summary>
+    Private Shared Sub WaitFor(done As Func(Of Boolean))
+        Dim stopAt = DateTime.Now.AddSeconds(15)
+        While Not done() AndAlso DateTime.Now < stopAt
+            Application.DoEvents()
+            Thread.Sleep(20)
+        End While
+        Dim settled = DateTime.Now.AddSeconds(0.5)
+        While DateTime.Now < settled
+            Application.DoEvents()
+            Thread.Sleep(20)
+        End While
+        ' The trend window's Load opened the historian window on a thread of its own: it is closed,
+        ' so that no second UI thread outlives the test.
+        For Each w In Application.OpenForms.OfType(Of QHmap.HistorianAnalytics)().ToList()
+            Dim shownBy = DateTime.Now.AddSeconds(5)
+            While Not w.IsHandleCreated AndAlso DateTime.Now < shownBy
+                Thread.Sleep(20)
+            End While
+            If w.IsHandleCreated Then w.Invoke(New Action(AddressOf w.Close))
+        Next
+    End Sub
+
+    ''' <summary>Puts the stage counts back and closes the main form, so the next test opens a new one.</summary>
+    Private Shared Sub Done(f As CaldeZo.Form1)
+        CaldeZo.Drag_Drop.N_PS = 0 : CaldeZo.Drag_Drop.C_PS = 0
+        Analysis.CompressorSolver.IsDirty = False
+        Analysis.CompressorSolver.IsCalculationRunning = False
+        f.Close()
+    End Sub
+
+    ''' <summary>Job 14: six register rows per stage, addresses from 300001; the unit combos set the rows they name.</summary>
+    <Fact>
+    Public Sub RegisterTable_SixRowsPerStage_UnitsFollowTheirCombos()
+        Dim f = Form(2)
+        Assert.Equal(12, f.DataGridView25.Rows.Count)
+        Assert.Equal(300007, CInt(f.DataGridView25(3, 6).Value))
+        Assert.Equal(2, CInt(f.DataGridView25(10, 11).Value))
+        f.ComboFLUnit.SelectedIndex = 8
+        Assert.Equal(f.ComboFLUnit.Items(8).ToString(), f.DataGridView25(8, 0).Value)
+        Assert.Equal(f.ComboFLUnit.Items(8).ToString(), f.DataGridView25(8, 6).Value)
+        Assert.NotEqual(f.ComboFLUnit.Items(8).ToString(), f.DataGridView25(8, 7).Value)
+        Assert.True(f.ToolStripButton19.Enabled)
+        Done(f)
+    End Sub
+
+    ''' <summary>Job 12: Run connects to the device, each scan reads the registers, scales them to the
+    ''' engineering range and adds a trend row; Pause ends the recording and disconnects.</summary>
+    <Fact>
+    Public Sub Trend_ReadsTheDeviceIntoTheTrendGrid_PauseEnds()
+        Using device As New TestDevice()
+            Dim f = Form(1)
+            For r = 0 To 5
+                f.DataGridView25(6, r).Value = 0
+                f.DataGridView25(7, r).Value = 655.35
+            Next
+            f.ComboBoxModbusProtocol.SelectedIndex = 0
+            f.TextBox105.Text = "127.0.0.1"
+            f.TextBox116.Text = CStr(device.Port)
+            f.TimeoutBox.Text = "2"
+            f.EndBox.Text = "0"
+            f.TextBox114.Text = "1000"
+            Click(f.RunButton)
+            WaitFor(Function() f.DataGridView19.Rows.Count > 2)
+            Click(f.pauseButton)
+            WaitFor(Function() f.ValueBox.Text <> "RECORDING")
+
+            Assert.Equal(1, CInt(f.DataGridView19(0, 0).Value))
+            Assert.Equal(2, CInt(f.DataGridView19(0, 1).Value))
+            ' Flow is register 0, the pressures 1 and 3, the temperatures 2 and 4, the speed 5.
+            Assert.Equal({1.0, 2.0, 3.0, 4.0, 5.0, 6.0},
+                         {6, 2, 3, 4, 5, 7}.Select(Function(c) Math.Round(CDbl(f.DataGridView19(c, 0).Value), 6)).ToArray())
+            Assert.Equal(1, CInt(f.DataGridView19(29, 0).Value))
+            Assert.Equal(Color.Red, f.ConnectionStatusLabel.BackColor)
+            Assert.True(f.ClearButton.Enabled)
+            Done(f)
+        End Using
+    End Sub
+
+    ''' <summary>With no device answering, the first scan fails, shows the connection's error and ends the recording.</summary>
+    <Fact>
+    Public Sub Trend_WithNoDevice_EndsWithTheError()
+        Dim probe As New TcpListener(IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port = CType(probe.LocalEndpoint, IPEndPoint).Port
+        probe.Stop()
+        Dim f = Form(1)
+        f.ComboBoxModbusProtocol.SelectedIndex = 0
+        f.TextBox105.Text = "127.0.0.1"
+        f.TextBox116.Text = CStr(port)
+        f.TimeoutBox.Text = "1"
+        f.EndBox.Text = "0"
+        f.TextBox114.Text = "1000"
+        Click(f.RunButton)
+        WaitFor(Function() f.ValueBox.Text <> "RECORDING")
+
+        Assert.Equal(0, f.DataGridView19.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        Assert.NotEqual("RECORDING", f.ValueBox.Text)
+        Assert.Equal(Color.Red, f.ConnectionStatusLabel.BackColor)
+        Assert.True(f.ClearButton.Enabled)
+        Done(f)
+    End Sub
+
+    ''' <summary>Job 22: with no network the update check reports the unreachable server once and
+    ''' leaves the program's files as they were.</summary>
+    <Fact>
+    Public Sub UpdateCheck_Offline_ReportsAndDeletesNothing()
+        Dim f = Global.My.MyProject.Forms.Form1
+        f.Show()
+        Dim files = Directory.GetFiles(Application.StartupPath)
+        Dim shown = Answering(DialogResult.OK, Sub() f.CheckUpdateToolStripMenuItem.PerformClick())
+        Assert.Equal(1, shown.Count)
+        Assert.Equal(files, Directory.GetFiles(Application.StartupPath))
+        Done(f)
+    End Sub
+
+    ''' <summary>Jobs 19 and 18: File/New opens the new-project dialog, whose button creates the project
+    ''' folder and file in the folder chosen; the project menu's backup zips that folder beside it.</summary>
+    <Fact>
+    Public Sub Project_CreateThenBackup_ZipsTheProjectFolder()
+        Dim parent = Path.Combine(Path.GetTempPath(), "caldezo_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(parent)
+        Try
+            Dim f = Global.My.MyProject.Forms.Form1
+            f.Show()
+            f.DataGridView2(4, 0).Value = parent
+            f.NewToolStripMenuItem.PerformClick()
+            Dim dialog = Global.My.MyProject.Forms.Form4
+            dialog.TextBox2.Text = "pump1"
+            Dim shown = Answering(DialogResult.OK, Sub() dialog.Button2.PerformClick())
+            Dim folder = Path.Combine(parent, "pump1")
+            Assert.True(File.Exists(Path.Combine(folder, "pump1" & AppText.UiStrings.ProjectExtension())), String.Join("|", shown))
+            Assert.Equal(folder, Analysis.CompressorSolver.ModelVersion)
+            Assert.Equal("pump1" & AppText.UiStrings.ProjectExtension(), f.ProjectNameLabel.Text)
+
+            Directory.CreateDirectory(Path.Combine(folder, "sub"))
+            File.WriteAllText(Path.Combine(folder, "sub", "a.csv"), "1,2")
+            f.BackupMenu.PerformClick()
+            Dim zip = Directory.GetFiles(parent, "pump1_*.zip").Single()
+            Using archive = IO.Compression.ZipFile.OpenRead(zip)
+                Assert.Equal({"pump1" & AppText.UiStrings.ProjectExtension(), "sub/a.csv"},
+                             archive.Entries.Select(Function(en) en.FullName.Replace("\", "/")).OrderBy(Function(n) n).ToArray())
+            End Using
+            Assert.False(Directory.Exists(folder & AppText.UiStrings.Sv()))
+            Done(f)
+        Finally
+            Directory.Delete(parent, True)
+        End Try
+    End Sub
+
+End Class
