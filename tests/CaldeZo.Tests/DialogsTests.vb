@@ -145,7 +145,7 @@ Public Class DialogsTests
     End Sub
 
     ''' <summary>Form16 job: the dialog shows the main form's settings; OK writes the edits back;
-    ''' the advanced switch disables the main form's numbered boxes.</summary>
+    ''' the advanced switch disables the main form's numbered boxes, the proxy switch its two inputs.</summary>
     <Fact>
     Public Sub Settings_ShowsEditsAndWritesBackTheMainFormsSettings()
         Dim f = Global.My.MyProject.Forms.Form1
@@ -161,6 +161,8 @@ Public Class DialogsTests
         d.ShowAdvancedCheckBox.Checked = True
         Assert.False(f.TextBox149.Enabled)
         Assert.False(f.ChannelGroup.Enabled)
+        d.UseProxyCheckBox.Checked = Not d.UseProxyCheckBox.Checked
+        Assert.Equal(Not d.UseProxyCheckBox.Checked, f.OffsetTextBox.Enabled)
         d.OkButton.PerformClick()
 
         Assert.Equal("line 2", f.ServerTextBox.Text)
