@@ -285,6 +285,13 @@ Public Class CalculationJobsTests
         Assert.Equal(UiStrings.DefaultOptionText(), f.TextBox196.Text)
         Assert.Equal(1.5, Analysis.CompressorSolver.RadialLength)
 
+        f.TextBox9.Text = "12.5"
+        Leave(f.TextBox9)
+        Assert.Equal("12.5", f.ltbx_feet_inches_total.Text)
+        f.TextBox9.Text = "long"
+        Leave(f.TextBox9)
+        Assert.Equal(UiStrings.DefaultEntryText(), f.TextBox9.Text)
+
         f.CheckBox28.Checked = True
         f.ModeComboBox.SelectedIndex = 2
         Assert.Equal("2", f.ModeTextBox.Text)

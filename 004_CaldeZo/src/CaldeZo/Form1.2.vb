@@ -238,7 +238,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ValidateAndFormatField(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ValidateAndFormatField(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox9.Leave
         activeTextBox = sender
         Dim output_double As Double
         If Double.TryParse(activeTextBox.Text, output_double) Then
