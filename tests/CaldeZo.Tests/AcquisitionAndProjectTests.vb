@@ -242,6 +242,54 @@ End Class
         End Using
     End Sub
 
+    ''' <summary>Job 13: with two stages the recording first loads each stage's section map from the
+    ''' project folder and works out its mass flow and thermal power (no correction chosen: factor
+    ''' 1), then each scan adds one trend row per stage.</summary>
+    <Fact>
+    Public Sub Trend_TwoStages_LoadsTheSectionMapsAndRecordsEachStage()
+        Dim folder = Path.Combine(Path.GetTempPath(), "caldezo_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Using device As New TestDevice()
+            Dim f = Form(2)
+            f.DataGridView2(4, 0).Value = folder
+            f.DataGridView2(1, 0).Value = "p"
+            For n = 1 To 2
+                File.WriteAllText(Path.Combine(folder, "p_section" & n & ".csv"), "GAS,100,300,4,0,0,2" & vbLf & "GAS,120,310,5,0,0,3" & vbLf)
+            Next
+            f.DataGridView3(0, 0).Value = 2 : f.DataGridView3(1, 0).Value = 4
+            f.DataGridView3(2, 0).Value = AppText.UiStrings.ListEndMarker()
+            f.SecondGrid.Rows.Insert(0, 1)
+            f.SecondGrid(9, 0).Value = 1
+            f.SecondGrid(15, 0).Value = 1
+            f.CheckBox10.Checked = True
+            For r = 0 To 11
+                f.DataGridView25(6, r).Value = 0
+                f.DataGridView25(7, r).Value = 655.35
+            Next
+            f.ComboBoxModbusProtocol.SelectedIndex = 0
+            f.TextBox105.Text = "127.0.0.1"
+            f.TextBox116.Text = CStr(device.Port)
+            f.TimeoutBox.Text = "2"
+            f.EndBox.Text = "0"
+            f.TextBox114.Text = "1000"
+            Click(f.RunButton)
+            WaitFor(Function() f.DataGridView19.Rows.Count > 4)
+            Click(f.pauseButton)
+            WaitFor(Function() f.ValueBox.Text <> "RECORDING")
+
+            Assert.Equal({1, 1, 2, 2}, Enumerable.Range(0, 4).Select(Function(r) CInt(f.DataGrid(13, r).Value)).ToArray())
+            For r = 0 To 3
+                Assert.True(CDbl(f.DataGrid(14, r).Value) > 0 AndAlso CDbl(f.DataGrid(15, r).Value) > 0 AndAlso
+                            Not Double.IsInfinity(CDbl(f.DataGrid(15, r).Value)), CStr(f.DataGrid(15, r).Value))
+            Next
+            Assert.Equal({1, 2}, {CInt(f.DataGridView19(29, 0).Value), CInt(f.DataGridView19(29, 1).Value)})
+            ' Stage 2's flow is register 6.
+            Assert.Equal(7.0, Math.Round(CDbl(f.DataGridView19(6, 1).Value), 6))
+            Done(f)
+        End Using
+        Directory.Delete(folder, True)
+    End Sub
+
     ''' <summary>With no device answering, the first scan fails, shows the connection's error and ends the recording.</summary>
     <Fact>
     Public Sub Trend_WithNoDevice_EndsWithTheError()

@@ -451,9 +451,8 @@ Partial Public Class Form1
                 ' give 3.
                 averageValue = averageValue / (valueCount)
 
-                If ComboBox2.SelectedIndex = 0 Then correctionFactor = 1
-                ' The box holds a percentage, so 5 gives a factor of 1.05. Any other index leaves
-                ' the factor at 0.
+                If ComboBox2.SelectedIndex <> 1 Then correctionFactor = 1
+                ' The box holds a percentage, so 5 gives a factor of 1.05.
                 If ComboBox2.SelectedIndex = 1 Then correctionFactor = TextBox51.Text / 100 + 1
 
                 'calculations
