@@ -39,13 +39,15 @@ Partial Public Class MainForm
             ' (design 3 over 2 over 1).
             For i = 1 To 10
                 If i = GetDesign1Cbox().SelectedIndex + 1 Then
-                    If GetDataGridView1().Item(i, 30).Value <> StringTable.NotAvailableText Then
+                    If GetDataGridView1().Item(i, 30).Value <> StringTable.NotAvailableText AndAlso GetDataGridView1().Item(i, 30).Value <> StringTable.EmptyText() Then
                         ' Scaling always starts from rows 30 and 33, so repeated calls do not
                         ' compound. Example: row 30 = 50 with factor 1.05 gives row 35 = 52.5.
-                        ' CDbl throws if the adjust box is not numeric.
+                        ' An empty cell stays empty rather than becoming a number 0 (which the
+                        ' text tests of the case rows cannot compare). CDbl throws if the adjust
+                        ' box is not numeric.
                         GetDataGridView1().Item(i, 35).Value = GetDataGridView1().Item(i, 30).Value * CDbl(GetAjustHead100Dsn1Txt().Text)
                     End If
-                    If GetDataGridView1().Item(i, 33).Value <> StringTable.NotAvailableText Then
+                    If GetDataGridView1().Item(i, 33).Value <> StringTable.NotAvailableText AndAlso GetDataGridView1().Item(i, 33).Value <> StringTable.EmptyText() Then
                         GetDataGridView1().Item(i, 36).Value = GetDataGridView1().Item(i, 33).Value * CDbl(GetAjustFlow100Dsn1Txt().Text)
                     End If
 
@@ -63,10 +65,10 @@ Partial Public Class MainForm
                 End If
 
                 If i = GetDesign2Cbox().SelectedIndex + 1 Then
-                    If GetDataGridView1().Item(i, 30).Value <> StringTable.NotAvailableText Then
+                    If GetDataGridView1().Item(i, 30).Value <> StringTable.NotAvailableText AndAlso GetDataGridView1().Item(i, 30).Value <> StringTable.EmptyText() Then
                         GetDataGridView1().Item(i, 35).Value = GetDataGridView1().Item(i, 30).Value * CDbl(GetAjustHead100Dsn2Txt().Text)
                     End If
-                    If GetDataGridView1().Item(i, 33).Value <> StringTable.NotAvailableText Then
+                    If GetDataGridView1().Item(i, 33).Value <> StringTable.NotAvailableText AndAlso GetDataGridView1().Item(i, 33).Value <> StringTable.EmptyText() Then
                         GetDataGridView1().Item(i, 36).Value = GetDataGridView1().Item(i, 33).Value * CDbl(GetAjustFlow100Dsn2Txt().Text)
                     End If
 
@@ -82,10 +84,10 @@ Partial Public Class MainForm
                 End If
 
                 If i = GetDesign3Cbox().SelectedIndex + 1 Then
-                    If GetDataGridView1().Item(i, 30).Value <> StringTable.NotAvailableText Then
+                    If GetDataGridView1().Item(i, 30).Value <> StringTable.NotAvailableText AndAlso GetDataGridView1().Item(i, 30).Value <> StringTable.EmptyText() Then
                         GetDataGridView1().Item(i, 35).Value = GetDataGridView1().Item(i, 30).Value * CDbl(GetAjustHead100Dsn3Txt().Text)
                     End If
-                    If GetDataGridView1().Item(i, 33).Value <> StringTable.NotAvailableText Then
+                    If GetDataGridView1().Item(i, 33).Value <> StringTable.NotAvailableText AndAlso GetDataGridView1().Item(i, 33).Value <> StringTable.EmptyText() Then
                         GetDataGridView1().Item(i, 36).Value = GetDataGridView1().Item(i, 33).Value * CDbl(GetAjustFlow100Dsn3Txt().Text)
                     End If
 
