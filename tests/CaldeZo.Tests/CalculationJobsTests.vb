@@ -422,4 +422,33 @@ Public Class CalculationJobsTests
         Assert.Same(selected, f.TreeView2.SelectedNode)
     End Sub
 
+    ''' <summary>
+    ''' Job 7, case comparison: Solve > Selected shows the primary case on the map tab; with
+    ''' comparison on and both cases in the list it leaves the secondary shown and marks the pair.
+    ''' </summary>
+    <Fact>
+    Public Sub SolveSelected_ShowsThePrimaryCase_OrComparesBoth()
+        Dim f = Shown()
+        Dim saved = f.ComboBox3.Items.Cast(Of Object).ToArray()
+        Try
+            f.ComboBox3.Items.Clear()
+            f.ComboBox3.Items.AddRange({UiStrings.SecondaryCaseName(), UiStrings.PrimaryCaseName()})
+            f.CompareCasesCheckBox.Checked = False
+            f.Tab.SelectedIndex = 0
+            f.selectedMenuItem.PerformClick()
+            Assert.Equal(3, f.Tab.SelectedIndex)
+            Assert.Equal(UiStrings.PrimaryCaseName(), f.ComboBox3.Text)
+            Assert.Equal(0, Analysis.CompressorSolver.PanOffset)
+
+            f.CompareCasesCheckBox.Checked = True
+            f.selectedMenuItem.PerformClick()
+            Assert.Equal(UiStrings.SecondaryCaseName(), f.ComboBox3.Text)
+            Assert.Equal(1, Analysis.CompressorSolver.PanOffset)
+        Finally
+            f.CompareCasesCheckBox.Checked = False
+            f.ComboBox3.Items.Clear()
+            f.ComboBox3.Items.AddRange(saved)
+        End Try
+    End Sub
+
 End Class
