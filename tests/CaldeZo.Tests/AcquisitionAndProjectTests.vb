@@ -61,6 +61,46 @@ Public Class AcquisitionAndProjectTests
         Done(f)
     End Sub
 
+    ''' <summary>Job 4: Chart1's print preview shows the chart page (here through the printer stand-in,
+    ''' as no printer is installed) with the project header, without a message box in between.</summary>
+    <Fact>
+    Public Sub PrintPreview_ShowsTheChartPage()
+        Dim f = Global.My.MyProject.Forms.Form1
+        f.Show()
+        f.DataGridView2(0, 0).Value = "Plant A"
+        Dim pages = 0
+        AddHandler f.PrintDocument3.PrintPage, Sub(s, e) pages += 1
+        Dim before = Application.OpenForms.Count
+        Dim shown = Answering(DialogResult.OK, Sub() f.PrintPreviewToolStripMenuItem.PerformClick())
+        Assert.Empty(shown)
+        Assert.Equal(1, pages)
+        Dim preview = Application.OpenForms.Cast(Of Form)().Last()
+        Assert.Equal(before + 1, Application.OpenForms.Count)
+        Assert.Equal(1, preview.Controls(0).Controls.Count)
+        preview.Close()
+        Done(f)
+    End Sub
+
+    ''' <summary>Job 20: File/Exit asks first; No keeps the program and its temporary files.</summary>
+    <Fact>
+    Public Sub Exit_AnsweredNo_KeepsTheProgramAndItsFiles()
+        Dim folder = Path.Combine(Path.GetTempPath(), "caldezo_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim temp = folder & AppText.UiStrings.TempFileOne()
+        File.WriteAllText(temp, "")
+        Analysis.CompressorSolver.ModelVersion = folder
+        Analysis.CompressorSolver.ViewMode = 0
+        Dim f = Global.My.MyProject.Forms.Form1
+        f.Show()
+        Dim shown = Answering(DialogResult.No, Sub() f.ExitToolStripMenuItem.PerformClick())
+        Assert.Equal(1, shown.Count)
+        Assert.True(f.Visible)
+        Assert.Equal(FormWindowState.Normal, f.WindowState)
+        Assert.True(File.Exists(temp))
+        Done(f)
+        Directory.Delete(folder, True)
+    End Sub
+
     ''' <summary>Jobs 19 and 18: File/New opens the new-project dialog, whose button creates the project
     ''' folder and file in the folder chosen; the project menu's backup zips that folder beside it.</summary>
     <Fact>
@@ -325,6 +365,46 @@ End Class
         Assert.Equal(1, shown.Count)
         Assert.Equal(files, Directory.GetFiles(Application.StartupPath))
         Done(f)
+    End Sub
+
+    ''' <summary>Job 4: Chart1's print preview shows the chart page (here through the printer stand-in,
+    ''' as no printer is installed) with the project header, without a message box in between.</summary>
+    <Fact>
+    Public Sub PrintPreview_ShowsTheChartPage()
+        Dim f = Global.My.MyProject.Forms.Form1
+        f.Show()
+        f.DataGridView2(0, 0).Value = "Plant A"
+        Dim pages = 0
+        AddHandler f.PrintDocument3.PrintPage, Sub(s, e) pages += 1
+        Dim before = Application.OpenForms.Count
+        Dim shown = Answering(DialogResult.OK, Sub() f.PrintPreviewToolStripMenuItem.PerformClick())
+        Assert.Empty(shown)
+        Assert.Equal(1, pages)
+        Dim preview = Application.OpenForms.Cast(Of Form)().Last()
+        Assert.Equal(before + 1, Application.OpenForms.Count)
+        Assert.Equal(1, preview.Controls(0).Controls.Count)
+        preview.Close()
+        Done(f)
+    End Sub
+
+    ''' <summary>Job 20: File/Exit asks first; No keeps the program and its temporary files.</summary>
+    <Fact>
+    Public Sub Exit_AnsweredNo_KeepsTheProgramAndItsFiles()
+        Dim folder = Path.Combine(Path.GetTempPath(), "caldezo_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim temp = folder & AppText.UiStrings.TempFileOne()
+        File.WriteAllText(temp, "")
+        Analysis.CompressorSolver.ModelVersion = folder
+        Analysis.CompressorSolver.ViewMode = 0
+        Dim f = Global.My.MyProject.Forms.Form1
+        f.Show()
+        Dim shown = Answering(DialogResult.No, Sub() f.ExitToolStripMenuItem.PerformClick())
+        Assert.Equal(1, shown.Count)
+        Assert.True(f.Visible)
+        Assert.Equal(FormWindowState.Normal, f.WindowState)
+        Assert.True(File.Exists(temp))
+        Done(f)
+        Directory.Delete(folder, True)
     End Sub
 
     ''' <summary>Jobs 19 and 18: File/New opens the new-project dialog, whose button creates the project

@@ -27,12 +27,12 @@ Partial Class Form1
     Friend WithEvents TextBox74 As TextBox
     Friend WithEvents TextBox73 As TextBox
     Friend WithEvents TextBox79 As TextBox
-    Friend WithEvents PrintDocument1 As Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDocument1 As Global.QHmap.PreviewPrintDocument
     Friend WithEvents ToolStripSeparator11 As ToolStripSeparator
     Friend WithEvents ProcessDataSheetToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents PrintDocument2 As Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDocument2 As Global.QHmap.PreviewPrintDocument
     Friend WithEvents PrintOverallQHMapToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents PrintDocument3 As Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDocument3 As Global.QHmap.PreviewPrintDocument
     Friend WithEvents PrintPreviewDialog1 As PrintPreviewDialog
     Friend WithEvents PrintDialog1 As PrintDialog
     Friend WithEvents ExportToHYSYSToolStripMenuItem As ToolStripMenuItem

@@ -50,6 +50,8 @@ Partial Public Class Form1
             Clipboard.SetDataObject(New Bitmap(imageStream))
             Dim dataObject As IDataObject = Clipboard.GetDataObject()
             chartImage = dataObject.GetData(AppText.UiStrings.BitmapFormatName(), True)
+            ' Mono's clipboard keeps no images: the chart's own bitmap is drawn then.
+            If chartImage Is Nothing Then chartImage = New Bitmap(imageStream)
 
 
             ' chartCount starts at 0 on every call, so every page repeats the full header block,
@@ -184,6 +186,8 @@ Partial Public Class Form1
 
             Dim dataObject As IDataObject = Clipboard.GetDataObject()
             chartImage = dataObject.GetData(AppText.UiStrings.BitmapFormatName(), True)
+            ' Mono's clipboard keeps no images: the chart's own bitmap is drawn then.
+            If chartImage Is Nothing Then chartImage = scaledImage
 
 
             If chartCount = 1 Then
@@ -277,6 +281,8 @@ Partial Public Class Form1
         Clipboard.SetDataObject(scaledImage)
         Dim dataObject As IDataObject = Clipboard.GetDataObject()
         chartImage = dataObject.GetData(AppText.UiStrings.BitmapFormatName(), True)
+        ' Mono's clipboard keeps no images: the chart's own bitmap is drawn then.
+        If chartImage Is Nothing Then chartImage = scaledImage
 
         caption = AppText.UiStrings.ReportTitle()
         format.LineAlignment = StringAlignment.Near
