@@ -461,6 +461,28 @@ Public Class MainFormJobsTests
     End Sub
 
     <Fact>
+    Public Sub Overlays_DrawIsoTemperaturesAndLabelTheAntisurgeValveCv()
+        Dim f = Start()
+        Try
+            EnterCase(f, "0.5", "300", "10000", "1.5", "80")
+            Calculate(f)
+            f.ShowIsoTemperaturesMenuItem.PerformClick()
+            Dim iso = f.Chart1.Series.Where(Function(s) s.Name.StartsWith(StringTable.GetString1806()) AndAlso s.Points.Count > 0).ToList()
+            Assert.NotEmpty(iso)
+            Assert.EndsWith(StringTable.UnitSeparator() & f.TemperatureUnitCbox.SelectedItem.ToString(), iso(0).Points(0).Label)
+
+            ' Valve data: edge ratio, C, the two pressure drops, no own temperature, C given.
+            f.AsvConfTxt.Text = "0.1,0.7,2,2,,0,0,0,0,1"
+            f.AntisurgeValveCvToolStripMenuItem.PerformClick()
+            Dim label = f.Chart1.Series(StringTable.GetString1809() & 1).Points(0).Label
+            Assert.StartsWith(StringTable.GetString1830(), label)
+            Assert.True(CDbl(label.Substring(StringTable.GetString1830().Length)) > 0, "Cv at 105 %")
+        Finally
+            Finish(f)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Cost_FollowsThePowerAndTheDriver()
         Dim f = Start()
         Try
