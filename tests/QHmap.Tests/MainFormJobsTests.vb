@@ -192,8 +192,12 @@ Public Class MainFormJobsTests
         Dim f = Start()
         Try
             EnterCase(f, "0.5", "300", "250", "1.5", "80")
-            ' The last flow unit is the orifice: the Δp units take the flow units' place.
-            f.OrificeMethSpecifiedChkBox.Checked = True
+            ' Picking the last flow unit, the orifice, switches the method on: the Δp units take
+            ' the flow units' place.
+            f.FlowUnitCbox.SelectedIndex = f.FlowUnitCbox.Items.Count - 1
+            GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.FlowUnitCbox, {EventArgs.Empty})
+            Assert.True(f.OrificeMethSpecifiedChkBox.Checked)
+            Assert.Equal(0, f.FlowUnitCbox.SelectedIndex)
             Assert.True(f.DpUnitCbox.Visible And Not f.FlowUnitCbox.Visible)
             f.DpUnitCbox.SelectedIndex = 2
             f.FmdConfTxt.Text = "100,200,0,0,293.15,0.011,0,0,0,0,0,0"
