@@ -27,8 +27,4 @@ Public Class Contour_Progress_Bar
         ProgressBar1.Value = CInt(Math.Floor(100 * App.Calculation.ChartBuilder.SeriesIndex / total))
     End Sub
 
-    Friend Function GetProgressTimer() As Timer
-        Return Timer1
-    End Function
-
 End Class
