@@ -48,94 +48,7 @@ Public Class AcquisitionAndProjectTests
         Public Sub Dispose() Implements IDisposable.Dispose
             _listener.Stop()
         End Sub
-        ''' <summary>Job 22: with no network the update check reports the unreachable server once and
-    ''' leaves the program's files as they were.</summary>
-    <Fact>
-    Public Sub UpdateCheck_Offline_ReportsAndDeletesNothing()
-        Dim f = Global.My.MyProject.Forms.Form1
-        f.Show()
-        Dim files = Directory.GetFiles(Application.StartupPath)
-        Dim shown = Answering(DialogResult.OK, Sub() f.CheckUpdateToolStripMenuItem.PerformClick())
-        Assert.Equal(1, shown.Count)
-        Assert.Equal(files, Directory.GetFiles(Application.StartupPath))
-        Done(f)
-    End Sub
-
-    ''' <summary>Job 4: Chart1's print preview shows the chart page (here through the printer stand-in,
-    ''' as no printer is installed) with the project header, without a message box in between.</summary>
-    <Fact>
-    Public Sub PrintPreview_ShowsTheChartPage()
-        Dim f = Global.My.MyProject.Forms.Form1
-        f.Show()
-        f.DataGridView2(0, 0).Value = "Plant A"
-        Dim pages = 0
-        AddHandler f.PrintDocument3.PrintPage, Sub(s, e) pages += 1
-        Dim before = Application.OpenForms.Count
-        Dim shown = Answering(DialogResult.OK, Sub() f.PrintPreviewToolStripMenuItem.PerformClick())
-        Assert.Empty(shown)
-        Assert.Equal(1, pages)
-        Dim preview = Application.OpenForms.Cast(Of Form)().Last()
-        Assert.Equal(before + 1, Application.OpenForms.Count)
-        Assert.Equal(1, preview.Controls(0).Controls.Count)
-        preview.Close()
-        Done(f)
-    End Sub
-
-    ''' <summary>Job 20: File/Exit asks first; No keeps the program and its temporary files.</summary>
-    <Fact>
-    Public Sub Exit_AnsweredNo_KeepsTheProgramAndItsFiles()
-        Dim folder = Path.Combine(Path.GetTempPath(), "caldezo_" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(folder)
-        Dim temp = folder & AppText.UiStrings.TempFileOne()
-        File.WriteAllText(temp, "")
-        Analysis.CompressorSolver.ModelVersion = folder
-        Analysis.CompressorSolver.ViewMode = 0
-        Dim f = Global.My.MyProject.Forms.Form1
-        f.Show()
-        Dim shown = Answering(DialogResult.No, Sub() f.ExitToolStripMenuItem.PerformClick())
-        Assert.Equal(1, shown.Count)
-        Assert.True(f.Visible)
-        Assert.Equal(FormWindowState.Normal, f.WindowState)
-        Assert.True(File.Exists(temp))
-        Done(f)
-        Directory.Delete(folder, True)
-    End Sub
-
-    ''' <summary>Jobs 19 and 18: File/New opens the new-project dialog, whose button creates the project
-    ''' folder and file in the folder chosen; the project menu's backup zips that folder beside it.</summary>
-    <Fact>
-    Public Sub Project_CreateThenBackup_ZipsTheProjectFolder()
-        Dim parent = Path.Combine(Path.GetTempPath(), "caldezo_" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(parent)
-        Try
-            Dim f = Global.My.MyProject.Forms.Form1
-            f.Show()
-            f.DataGridView2(4, 0).Value = parent
-            f.NewToolStripMenuItem.PerformClick()
-            Dim dialog = Global.My.MyProject.Forms.Form4
-            dialog.TextBox2.Text = "pump1"
-            Dim shown = Answering(DialogResult.OK, Sub() dialog.Button2.PerformClick())
-            Dim folder = Path.Combine(parent, "pump1")
-            Assert.True(File.Exists(Path.Combine(folder, "pump1" & AppText.UiStrings.ProjectExtension())), String.Join("|", shown))
-            Assert.Equal(folder, Analysis.CompressorSolver.ModelVersion)
-            Assert.Equal("pump1" & AppText.UiStrings.ProjectExtension(), f.ProjectNameLabel.Text)
-
-            Directory.CreateDirectory(Path.Combine(folder, "sub"))
-            File.WriteAllText(Path.Combine(folder, "sub", "a.csv"), "1,2")
-            f.BackupMenu.PerformClick()
-            Dim zip = Directory.GetFiles(parent, "pump1_*.zip").Single()
-            Using archive = IO.Compression.ZipFile.OpenRead(zip)
-                Assert.Equal({"pump1" & AppText.UiStrings.ProjectExtension(), "sub/a.csv"},
-                             archive.Entries.Select(Function(en) en.FullName.Replace("\", "/")).OrderBy(Function(n) n).ToArray())
-            End Using
-            Assert.False(Directory.Exists(folder & AppText.UiStrings.Sv()))
-            Done(f)
-        Finally
-            Directory.Delete(parent, True)
-        End Try
-    End Sub
-
-End Class
+    End Class
 
     ''' <summary>The main form with the Modbus register table of one stage built by its menu item.</summary>
     Private Shared Function Form(stages As Integer) As CaldeZo.Form1
@@ -187,9 +100,12 @@ End Class
                 Next
             End Sub
         t.Start()
-        action()
-        t.Stop()
-        t.Dispose()
+        Try
+            action()
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
         Return seen
     End Function
 
@@ -407,6 +323,83 @@ End Class
         Directory.Delete(folder, True)
     End Sub
 
+    ''' <summary>Job 19: File/Open first offers to save the open project, then shows the project window.</summary>
+    <Fact>
+    Public Sub Open_AsksToSaveThenShowsTheProjectWindow()
+        Dim f = Global.My.MyProject.Forms.Form1
+        f.Show()
+        Dim shown = Answering(DialogResult.No, Sub() f.OpenToolStripMenuItem.PerformClick())
+        Assert.Equal(1, shown.Count)
+        Assert.True(Application.OpenForms.OfType(Of CaldeZo.Form17)().Any())
+        Global.My.MyProject.Forms.Form17.Close()
+        Done(f)
+    End Sub
+
+    ''' <summary>Job 15: the trend grid's menu clears, fills with the gas chosen in the tree, hides and
+    ''' shows the computed columns and empties the grid; the map grid's menu clears its cells.</summary>
+    <Fact>
+    Public Sub TrendGridMenus_EditTheSelectedCells()
+        Dim f = Global.My.MyProject.Forms.Form1
+        f.Show()
+        Dim g = f.DataGridView19
+        g.Rows.Clear()
+        g.Rows.Add(2)
+        g(2, 0).Value = "5" : g(3, 0).Value = "6"
+        g.ClearSelection()
+        g(2, 0).Selected = True
+        f.ToolStripMenuItem17.PerformClick()
+        Assert.Equal("", "" & g(2, 0).Value)
+        Assert.Equal("6", g(3, 0).Value)
+        Dim gas = f.TreeView1.Nodes.Add("N2", "N2")
+        f.TreeView1.SelectedNode = gas
+        f.ToolStripMenuItem16.PerformClick()
+        Assert.Equal("N2", g(2, 0).Value)
+        gas.Remove()
+        f.LOGDATAONLYToolStripMenuItem.PerformClick()
+        Assert.False(g.Columns(9).Visible)
+        Assert.True(g.Columns(8).Visible)
+        f.SHOWALLDATAToolStripMenuItem.PerformClick()
+        Assert.True(g.Columns(9).Visible)
+        f.ToolStripMenuItem18.PerformClick()
+        Assert.Equal(0, g.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+
+        Dim m = f.DataGridView21
+        If m.Rows.Count = 0 Then m.Rows.Add()
+        m(1, 0).Value = "7"
+        m.ClearSelection()
+        m(1, 0).Selected = True
+        f.CLEARToolStripMenuItem.PerformClick()
+        Assert.Equal(AppText.UiStrings.BlankText(), "" & m(1, 0).Value)
+        Done(f)
+    End Sub
+
+    ''' <summary>Jobs 16 and 17: with the cursor shown, moving over a point of a numbered series gives
+    ''' that series its tooltip; the scatter item opens the trend window.</summary>
+    <Fact>
+    Public Sub ChartCursor_TooltipsThePointUnderTheMouse_ScatterOpensTheWindow()
+        Dim f = Global.My.MyProject.Forms.Form1
+        f.Show()
+        f.Tab.SelectedIndex = 3
+        Application.DoEvents()
+        Dim s = f.Chart1.Series.Add(AppText.UiStrings.SZ() & "1")
+        s.Points.AddXY(0.5, 0.5)
+        Dim area = f.Chart1.ChartAreas(0)
+        Dim x = CInt(area.AxisX.ValueToPixelPosition(0.5)), y = CInt(area.AxisY.ValueToPixelPosition(0.5))
+        Dim move = GetType(Control).GetMethod("OnMouseMove", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        f.SHOWCURSORToolStripMenuItem.Checked = False
+        move.Invoke(f.Chart1, {New MouseEventArgs(MouseButtons.None, 0, x, y, 0)})
+        Assert.True(String.IsNullOrEmpty(s.ToolTip))
+        f.SHOWCURSORToolStripMenuItem.Checked = True
+        move.Invoke(f.Chart1, {New MouseEventArgs(MouseButtons.None, 0, x, y, 0)})
+        Assert.Equal(AppText.UiStrings.kA() & 1 & AppText.UiStrings.ka(), s.ToolTip)
+        f.Chart1.Series.Remove(s)
+
+        f.SCATTERToolStripMenuItem.PerformClick()
+        Assert.True(Global.My.MyProject.Forms.Form33.Visible)
+        WaitFor(Function() True)
+        Done(f)
+    End Sub
+
     ''' <summary>Jobs 19 and 18: File/New opens the new-project dialog, whose button creates the project
     ''' folder and file in the folder chosen; the project menu's backup zips that folder beside it.</summary>
     <Fact>
@@ -435,6 +428,12 @@ End Class
                              archive.Entries.Select(Function(en) en.FullName.Replace("\", "/")).OrderBy(Function(n) n).ToArray())
             End Using
             Assert.False(Directory.Exists(folder & AppText.UiStrings.Sv()))
+
+            ' Save As copies the project file, once per stage, to the name given.
+            CaldeZo.Drag_Drop.N_PS = 1
+            Answering(DialogResult.OK, Sub() f.SaveAsToolStripMenuItem.PerformClick(), Path.Combine(parent, "copy1"))
+            Assert.True(File.Exists(Path.Combine(parent, "copy1" & AppText.UiStrings.ReportSuffix() & AppText.UiStrings.GraphExtensionA())))
+            Assert.Equal("pump1", f.DataGridView2(1, 0).Value)
             Done(f)
         Finally
             Directory.Delete(parent, True)

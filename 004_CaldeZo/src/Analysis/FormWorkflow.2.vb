@@ -635,13 +635,14 @@ Partial Module FormWorkflow
                 Newpath = CStr(MainForm.DataGridView2(4, 0).Value) & UiStrings.PathSeparator() & CStr(MainForm.DataGridView2(5, 0).Value)  'COPY PROJECT REPORT FILE 
                 Newpath1 = destination & UiStrings.ReportSuffix() & extnsn_O
                 ' With DoNothing, cancelling an error dialog raises no exception and the loop
-                ' carries on with the next file.
-                My.Computer.FileSystem.CopyFile(Newpath, Newpath1, UIOption.OnlyErrorDialogs, UICancelOption.DoNothing)
+                ' carries on with the next file. (FileIO.FileSystem, not the My.Computer proxy, whose
+                ' CopyFile copies a folder under Mono.)
+                FileIO.FileSystem.CopyFile(Newpath, Newpath1, UIOption.OnlyErrorDialogs, UICancelOption.DoNothing)
 
                 Newpath = CStr(MainForm.DataGridView2(4, 0).Value) & UiStrings.PathSeparator() & source1 & UiStrings.ReportSuffix() & extnsn      ' COPY COMPLETED REPORT FILE 
                 If File.Exists(Newpath) Then
                     Newpath1 = destination & UiStrings.ReportSuffix() & extnsn
-                    My.Computer.FileSystem.CopyFile(Newpath, Newpath1, UIOption.OnlyErrorDialogs, UICancelOption.DoNothing)
+                    FileIO.FileSystem.CopyFile(Newpath, Newpath1, UIOption.OnlyErrorDialogs, UICancelOption.DoNothing)
                 End If
 
 
@@ -651,14 +652,14 @@ Partial Module FormWorkflow
                 Newpath = CStr(MainForm.DataGridView2(4, 0).Value) & UiStrings.PlacardSuffix() & CStr(s)  'COPY PLACKARD FILE 
                 If File.Exists(Newpath) Then
                     Newpath1 = parentPath & UiStrings.PlacardSuffix() & CStr(s)
-                    My.Computer.FileSystem.CopyFile(Newpath, Newpath1, UIOption.OnlyErrorDialogs, UICancelOption.DoNothing)
+                    FileIO.FileSystem.CopyFile(Newpath, Newpath1, UIOption.OnlyErrorDialogs, UICancelOption.DoNothing)
                 End If
 
 
                 Newpath = CStr(MainForm.DataGridView2(4, 0).Value) & UiStrings.PathSeparator() & source1 & UiStrings.CompletedSuffix() ' COPY COMPLETED REPORT FILE ON IDIRECTORY 
                 If File.Exists(Newpath) Then
                     Newpath1 = destination & UiStrings.CompletedSuffix()
-                    My.Computer.FileSystem.CopyFile(Newpath, Newpath1, UIOption.OnlyErrorDialogs, UICancelOption.DoNothing)
+                    FileIO.FileSystem.CopyFile(Newpath, Newpath1, UIOption.OnlyErrorDialogs, UICancelOption.DoNothing)
                 End If
 
                 ' Puts the original name back and saves again, so the open project keeps its own

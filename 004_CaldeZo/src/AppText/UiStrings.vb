@@ -1594,7 +1594,7 @@ Namespace Global.AppText
         End Function
 
         Public Shared Function SaveFilter() As String
-            Return NameOf(SaveFilter)
+            Return "Files|*.*"
         End Function
 
         Public Shared Function SavePrompt() As String
