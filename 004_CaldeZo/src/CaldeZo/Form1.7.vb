@@ -285,7 +285,7 @@ Partial Public Class Form1
         ActionRunner.clear_database_offline()
     End Sub
 
-    Private Sub OnShowConsoleClick(sender As Object, e As EventArgs)
+    Private Sub OnShowConsoleClick(sender As Object, e As EventArgs) Handles consoleMenuItem.Click
         If ValueBox.Text <> "RECORDING" Or Drag_Drop.N_PS = 1 Then
             Utilities_ProcessTV.show_console()
         End If
