@@ -412,6 +412,11 @@ Public Class AcquisitionAndProjectTests
             f.DataGridView2(4, 0).Value = parent
             f.NewToolStripMenuItem.PerformClick()
             Dim dialog = Global.My.MyProject.Forms.Form4
+            ' Without a name the dialog asks for one and makes no folder.
+            Assert.Equal(1, Answering(DialogResult.OK, Sub() dialog.Button2.PerformClick()).Count)
+            Assert.Empty(Directory.GetDirectories(parent))
+            f.NewToolStripMenuItem.PerformClick()
+            dialog = Global.My.MyProject.Forms.Form4
             dialog.TextBox2.Text = "pump1"
             Dim shown = Answering(DialogResult.OK, Sub() dialog.Button2.PerformClick())
             Dim folder = Path.Combine(parent, "pump1")
@@ -421,6 +426,11 @@ Public Class AcquisitionAndProjectTests
 
             Directory.CreateDirectory(Path.Combine(folder, "sub"))
             File.WriteAllText(Path.Combine(folder, "sub", "a.csv"), "1,2")
+            ' No backup while a recording of several stages runs.
+            f.ValueBox.Text = "RECORDING" : CaldeZo.Drag_Drop.N_PS = 2
+            f.BackupMenu.PerformClick()
+            Assert.Empty(Directory.GetFiles(parent, "*.zip"))
+            f.ValueBox.Text = "" : CaldeZo.Drag_Drop.N_PS = 0
             f.BackupMenu.PerformClick()
             Dim zip = Directory.GetFiles(parent, "pump1_*.zip").Single()
             Using archive = IO.Compression.ZipFile.OpenRead(zip)
