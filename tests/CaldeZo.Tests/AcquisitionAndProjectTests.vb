@@ -50,13 +50,23 @@ Public Class AcquisitionAndProjectTests
         End Sub
     End Class
 
-    ''' <summary>The main form with the Modbus register table of one stage built by its menu item.</summary>
-    Private Shared Function Form(stages As Integer) As CaldeZo.Form1
+    ''' <summary>A new main form, shown as the program shows it (earlier tests may have left theirs
+    ''' in any state).</summary>
+    Private Shared Function Fresh() As CaldeZo.Form1
+        Global.My.MyProject.Forms.Form1 = Nothing
         Dim f = Global.My.MyProject.Forms.Form1
         f.Show()
+        Return f
+    End Function
+
+    ''' <summary>The main form with the Modbus register table of one stage built by its menu item.</summary>
+    Private Shared Function Form(stages As Integer) As CaldeZo.Form1
+        Dim f = Fresh()
         CaldeZo.Drag_Drop.N_PS = stages
         CaldeZo.Drag_Drop.C_PS = stages
         Analysis.CompressorSolver.ExportCount = 0
+        ' No recording started yet, as in a program just opened.
+        Analysis.AppActions.set_d = New DateTime(2000, 1, 1)
         f.DataGridView25.Rows.Clear()
         f.DataGridView19.Rows.Clear()
         f.MODBUSPARAMETERSToolStripMenuItem.PerformClick()
@@ -274,8 +284,7 @@ Public Class AcquisitionAndProjectTests
     ''' leaves the program's files as they were.</summary>
     <Fact>
     Public Sub UpdateCheck_Offline_ReportsAndDeletesNothing()
-        Dim f = Global.My.MyProject.Forms.Form1
-        f.Show()
+        Dim f = Fresh()
         Dim files = Directory.GetFiles(Application.StartupPath)
         Dim shown = Answering(DialogResult.OK, Sub() f.CheckUpdateToolStripMenuItem.PerformClick())
         Assert.Equal(1, shown.Count)
@@ -287,8 +296,7 @@ Public Class AcquisitionAndProjectTests
     ''' as no printer is installed) with the project header, without a message box in between.</summary>
     <Fact>
     Public Sub PrintPreview_ShowsTheChartPage()
-        Dim f = Global.My.MyProject.Forms.Form1
-        f.Show()
+        Dim f = Fresh()
         f.DataGridView2(0, 0).Value = "Plant A"
         Dim pages = 0
         AddHandler f.PrintDocument3.PrintPage, Sub(s, e) pages += 1
@@ -312,8 +320,7 @@ Public Class AcquisitionAndProjectTests
         File.WriteAllText(temp, "")
         Analysis.CompressorSolver.ModelVersion = folder
         Analysis.CompressorSolver.ViewMode = 0
-        Dim f = Global.My.MyProject.Forms.Form1
-        f.Show()
+        Dim f = Fresh()
         Dim shown = Answering(DialogResult.No, Sub() f.ExitToolStripMenuItem.PerformClick())
         Assert.Equal(1, shown.Count)
         Assert.True(f.Visible)
@@ -326,8 +333,7 @@ Public Class AcquisitionAndProjectTests
     ''' <summary>Job 19: File/Open first offers to save the open project, then shows the project window.</summary>
     <Fact>
     Public Sub Open_AsksToSaveThenShowsTheProjectWindow()
-        Dim f = Global.My.MyProject.Forms.Form1
-        f.Show()
+        Dim f = Fresh()
         Dim shown = Answering(DialogResult.No, Sub() f.OpenToolStripMenuItem.PerformClick())
         Assert.Equal(1, shown.Count)
         Assert.True(Application.OpenForms.OfType(Of CaldeZo.Form17)().Any())
@@ -339,8 +345,7 @@ Public Class AcquisitionAndProjectTests
     ''' shows the computed columns and empties the grid; the map grid's menu clears its cells.</summary>
     <Fact>
     Public Sub TrendGridMenus_EditTheSelectedCells()
-        Dim f = Global.My.MyProject.Forms.Form1
-        f.Show()
+        Dim f = Fresh()
         Dim g = f.DataGridView19
         g.Rows.Clear()
         g.Rows.Add(2)
@@ -377,8 +382,7 @@ Public Class AcquisitionAndProjectTests
     ''' that series its tooltip; the scatter item opens the trend window.</summary>
     <Fact>
     Public Sub ChartCursor_TooltipsThePointUnderTheMouse_ScatterOpensTheWindow()
-        Dim f = Global.My.MyProject.Forms.Form1
-        f.Show()
+        Dim f = Fresh()
         f.Tab.SelectedIndex = 3
         Application.DoEvents()
         Dim s = f.Chart1.Series.Add(AppText.UiStrings.SZ() & "1")
@@ -407,8 +411,7 @@ Public Class AcquisitionAndProjectTests
         Dim parent = Path.Combine(Path.GetTempPath(), "caldezo_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(parent)
         Try
-            Dim f = Global.My.MyProject.Forms.Form1
-            f.Show()
+            Dim f = Fresh()
             f.DataGridView2(4, 0).Value = parent
             f.NewToolStripMenuItem.PerformClick()
             Dim dialog = Global.My.MyProject.Forms.Form4

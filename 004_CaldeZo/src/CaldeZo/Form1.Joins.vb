@@ -38,13 +38,5 @@ Partial Class Form1
         NewProjectForm.Show()
     End Sub
 
-    ''' <summary>The trend window (Form33) reads the trend units, the time unit and the batch combos
-    ''' at every plot, and nothing chose them: they start at their first item.</summary>
-    Private Sub SelectTrendDefaults(sender As Object, e As EventArgs) Handles MyBase.Load
-        For Each box As ComboBox In {TimeUnitCombo, ComboBox8, ComboBox9, ComboBox10, na, nb, nc}
-            box.SelectedIndex = 0
-        Next
-    End Sub
-
 End Class
 End Namespace

@@ -381,6 +381,11 @@ Partial Public Class Form1
         AddNumbers(na, 1)
         AddNumbers(nb, 1)
         AddNumbers(nc, 1)
+        ' The trend window reads the trend units, the time unit and the batch combos at every plot:
+        ' they start at their first item.
+        For Each box As ComboBox In {TimeUnitCombo, ComboBox8, ComboBox9, ComboBox10, na, nb, nc}
+            box.SelectedIndex = 0
+        Next
         ComboBox1.Items.Add(AppText.UiStrings.ExportModeText())
         ' Grid columns: the declared ones, then unnamed ones up to the highest index the code reads; grids
         ' that the code fills row by row, counts or indexes by row get exactly the rows it reads first.
