@@ -11,9 +11,12 @@ runner="$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 passed=0; failed=0
 for proj in $(grep -o 'tests/[^"]*\.vbproj' Suite.slnx); do
   name=$(basename "$proj" .vbproj)
-  log=$(mktemp)
-  timeout 1500 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$(dirname "$proj")/bin/Debug/net48/$name.dll" -noshadow 2>&1 | tee "$log"
+  # Each run gets its own home and temp folder: Mono's file dialogs open the last folder they saw
+  # (kept under ~/.mono) and list it whole, and the licence checks read Mono's registry there.
+  sandbox=$(mktemp -d); log="$sandbox/run.log"
+  HOME="$sandbox" TMPDIR="$sandbox" timeout 600 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$(dirname "$proj")/bin/Debug/net48/$name.dll" -noshadow 2>&1 | tee "$log"
   sum=$(grep -oE "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+" "$log" | tail -1)
+  rm -rf "$sandbox"
   if [ -z "$sum" ]; then failed=$((failed + 1)); continue; fi
   read -r total errors fails skipped <<< "$(echo "$sum" | grep -oE "[0-9]+" | tr '\n' ' ')"
   passed=$((passed + total - errors - fails - skipped)); failed=$((failed + errors + fails))
