@@ -13,10 +13,17 @@ for proj in $(grep -o 'tests/[^"]*\.vbproj' Suite.slnx); do
   name=$(basename "$proj" .vbproj)
   # Each run gets its own home and temp folder: Mono's file dialogs open the last folder they saw
   # (kept under ~/.mono) and list it whole, and the licence checks read Mono's registry there.
-  sandbox=$(mktemp -d); log="$sandbox/run.log"
-  HOME="$sandbox" TMPDIR="$sandbox" timeout 600 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$(dirname "$proj")/bin/Debug/net48/$name.dll" -noshadow 2>&1 | tee "$log"
-  sum=$(grep -oE "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+" "$log" | tail -1)
-  rm -rf "$sandbox"
+  # 004 and 005 run the historian window on a second UI thread, as their code does; Mono's text
+  # drawing (Pango) is not thread-safe and now and then aborts the runtime. A run that ends with
+  # no summary is run once more, and says so; failed tests are never rerun.
+  for attempt in 1 2; do
+    sandbox=$(mktemp -d); log="$sandbox/run.log"
+    HOME="$sandbox" TMPDIR="$sandbox" timeout 600 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$(dirname "$proj")/bin/Debug/net48/$name.dll" -noshadow 2>&1 | tee "$log"
+    sum=$(grep -oE "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+" "$log" | tail -1)
+    rm -rf "$sandbox"
+    [ -n "$sum" ] && break
+    echo "$name: the runtime ended the run before its summary (attempt $attempt)"
+  done
   if [ -z "$sum" ]; then failed=$((failed + 1)); continue; fi
   read -r total errors fails skipped <<< "$(echo "$sum" | grep -oE "[0-9]+" | tr '\n' ' ')"
   passed=$((passed + total - errors - fails - skipped)); failed=$((failed + errors + fails))

@@ -67,6 +67,11 @@ Public Class AcquisitionAndProjectTests
         Analysis.CompressorSolver.ExportCount = 0
         ' No recording started yet, as in a program just opened.
         Analysis.AppActions.set_d = New DateTime(2000, 1, 1)
+        ' The trend window's Load opens the historian on this log, named by its day as the historian reads it.
+        Dim logs = Path.Combine(Path.GetTempPath(), "caldezo_logs")
+        Directory.CreateDirectory(logs)
+        Analysis.CompressorSolver.ReportTitle = Path.Combine(logs, "20261215.log")
+        File.WriteAllText(Analysis.CompressorSolver.ReportTitle, "")
         f.DataGridView25.Rows.Clear()
         f.DataGridView19.Rows.Clear()
         f.MODBUSPARAMETERSToolStripMenuItem.PerformClick()

@@ -232,7 +232,7 @@ Public Class DialogsTests
     Public Sub Form33Load_OpensTheHistorianOnItsOwnThreadWithTheLogFile()
         Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "caldezo-log")
         IO.Directory.CreateDirectory(dir)
-        Dim log = IO.Path.Combine(dir, "run.log")
+        Dim log = IO.Path.Combine(dir, "20261215.log")
         IO.File.WriteAllText(log, "")
         Analysis.CompressorSolver.ReportTitle = log
         Analysis.CompressorSolver.ReportSubtitle = "run"
