@@ -11,16 +11,16 @@ Namespace ImpellerStress
         Friend WithEvents TextBox3 As New TextBox With {.Location = New Point(90, 44), .Width = 300}
 
         Public Sub New()
-            Dim ok As New Button With {.Text = "OK", .DialogResult = DialogResult.OK, .Location = New Point(234, 80)}
-            Dim cancel As New Button With {.Text = "Cancel", .DialogResult = DialogResult.Cancel, .Location = New Point(315, 80)}
-            Controls.AddRange({New Label With {.Text = "Code", .Location = New Point(8, 15), .AutoSize = True}, TextBox2,
-                               New Label With {.Text = "Check", .Location = New Point(8, 47), .AutoSize = True}, TextBox3, ok, cancel})
+            Dim ok As New Button With {.Text = NameOf(DialogResult.OK), .DialogResult = DialogResult.OK, .Location = New Point(234, 80)}
+            Dim cancel As New Button With {.Text = NameOf(DialogResult.Cancel), .DialogResult = DialogResult.Cancel, .Location = New Point(315, 80)}
+            Controls.AddRange({New Label With {.Text = NameOf(TextBox2), .Location = New Point(8, 15), .AutoSize = True}, TextBox2,
+                               New Label With {.Text = NameOf(TextBox3), .Location = New Point(8, 47), .AutoSize = True}, TextBox3, ok, cancel})
             AcceptButton = ok
             CancelButton = cancel
             ClientSize = New Size(402, 115)
             FormBorderStyle = FormBorderStyle.FixedDialog
             StartPosition = FormStartPosition.CenterScreen
-            Text = "Activation"
+            Text = NameOf(Form3)
         End Sub
     End Class
 

@@ -11,16 +11,16 @@ Namespace ImpellerStress
         Friend WithEvents TextBox2 As New TextBox With {.Location = New Point(90, 12), .Width = 300, .ReadOnly = True}
 
         Public Sub New()
-            Dim ok As New Button With {.Text = "OK", .DialogResult = DialogResult.OK, .Location = New Point(234, 80)}
-            Dim cancel As New Button With {.Text = "Cancel", .DialogResult = DialogResult.Cancel, .Location = New Point(315, 80)}
-            Controls.AddRange({New Label With {.Text = "Machine ID", .Location = New Point(8, 15), .AutoSize = True}, TextBox2,
-                               New Label With {.Text = "Key", .Location = New Point(8, 47), .AutoSize = True}, TextBox1, ok, cancel})
+            Dim ok As New Button With {.Text = NameOf(DialogResult.OK), .DialogResult = DialogResult.OK, .Location = New Point(234, 80)}
+            Dim cancel As New Button With {.Text = NameOf(DialogResult.Cancel), .DialogResult = DialogResult.Cancel, .Location = New Point(315, 80)}
+            Controls.AddRange({New Label With {.Text = NameOf(TextBox2), .Location = New Point(8, 15), .AutoSize = True}, TextBox2,
+                               New Label With {.Text = NameOf(TextBox1), .Location = New Point(8, 47), .AutoSize = True}, TextBox1, ok, cancel})
             AcceptButton = ok
             CancelButton = cancel
             ClientSize = New Size(402, 115)
             FormBorderStyle = FormBorderStyle.FixedDialog
             StartPosition = FormStartPosition.CenterScreen
-            Text = "Registration"
+            Text = NameOf(Registration1)
         End Sub
     End Class
 
