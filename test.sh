@@ -14,11 +14,12 @@ for proj in $(grep -o 'tests/[^"]*\.vbproj' Suite.slnx); do
   # Each run gets its own home and temp folder: Mono's file dialogs open the last folder they saw
   # (kept under ~/.mono) and list it whole, and the licence checks read Mono's registry there.
   # 004 and 005 run the historian window on a second UI thread, as their code does; Mono's text
-  # drawing (Pango) is not thread-safe and now and then aborts the runtime. A run that ends with
-  # no summary is run once more, and says so; failed tests are never rerun.
-  for attempt in 1 2; do
+  # drawing (Pango, fontconfig) is not thread-safe and now and then aborts the runtime, whose crash
+  # reporter may then hang: the runtime itself is stopped after five minutes. A run that ends with
+  # no summary is run again, up to three times, and says so; failed tests are never rerun.
+  for attempt in 1 2 3; do
     sandbox=$(mktemp -d); log="$sandbox/run.log"
-    HOME="$sandbox" TMPDIR="$sandbox" timeout 600 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$(dirname "$proj")/bin/Debug/net48/$name.dll" -noshadow 2>&1 | tee "$log"
+    HOME="$sandbox" TMPDIR="$sandbox" timeout -k 10 360 xvfb-run -a -s "-screen 0 1280x1024x24" timeout -k 10 300 mono "$runner" "$(dirname "$proj")/bin/Debug/net48/$name.dll" -noshadow 2>&1 | tee "$log"
     sum=$(grep -oE "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+" "$log" | tail -1)
     rm -rf "$sandbox"
     [ -n "$sum" ] && break
