@@ -298,6 +298,25 @@ Public Class CalculationJobsTests
         Assert.False(f.ModeComboBox.Enabled)
     End Sub
 
+    ''' <summary>The view toggles: each check box or checked menu item shows or hides the columns, the
+    ''' tab or the menu choice it names.</summary>
+    <Fact>
+    Public Sub ViewToggles_ShowAndHideWhatTheyName()
+        Dim f = Shown()
+        f.Column8Toggle.Checked = True
+        f.Column8Toggle.Checked = False
+        Assert.False(f.DataGridView25.Columns(8).Visible)
+        f.ShowTriggersMenuItem.PerformClick()
+        Assert.Equal(f.ShowTriggersMenuItem.Checked, f.resultGrid.Columns(26).Visible)
+        f.ShowTabCheckBox.Checked = Not f.ShowTabCheckBox.Checked
+        Assert.Equal(f.ShowTabCheckBox.Checked, f.TabControl1.TabPages.Contains(f.TabPage31))
+        f.BasicMenuItem.Checked = False
+        f.BasicMenuItem.PerformClick()
+        Assert.False(f.ExtendedMenuItem.Checked)
+        f.ExtendedMenuItem.PerformClick()
+        Assert.False(f.BasicMenuItem.Checked)
+    End Sub
+
     ''' <summary>
     ''' Job 11: leaving a tank box shows the fill ratio, volume over the gas density at the tank
     ''' state; a box that does not hold a number shows nothing.

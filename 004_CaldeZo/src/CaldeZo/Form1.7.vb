@@ -277,7 +277,7 @@ Partial Public Class Form1
         TOOLitem_refresh_clear_all.Enabled = True
 
     End Sub
-    Private Sub OnOptionsToggled(sender As Object, e As EventArgs)
+    Private Sub OnOptionsToggled(sender As Object, e As EventArgs) Handles activeCheckBox.CheckedChanged
         StartBox.Enabled = ActiveCheckBox.Checked
         NameTextBox.Enabled = ActiveCheckBox.Checked
     End Sub
@@ -475,25 +475,25 @@ Partial Public Class Form1
         Calibrator.RunCalibration()
     End Sub
 
-    Private Sub OnColumn9Toggled(sender As Object, e As EventArgs)
+    Private Sub OnColumn9Toggled(sender As Object, e As EventArgs) Handles Column9Toggle.CheckedChanged
         DataGridView25.Columns(9).Visible = Column9Toggle.Checked
     End Sub
 
-    Private Sub OnColumn8Toggled(sender As Object, e As EventArgs)
+    Private Sub OnColumn8Toggled(sender As Object, e As EventArgs) Handles Column8Toggle.CheckedChanged
         DataGridView25.Columns(8).Visible = Column8Toggle.Checked
     End Sub
 
-    Private Sub OnColumn11Toggled(sender As Object, e As EventArgs)
+    Private Sub OnColumn11Toggled(sender As Object, e As EventArgs) Handles activeCheckBox.CheckedChanged
         DataGridView25.Columns(11).Visible = ActiveCheckBox.Checked
     End Sub
 
-    Private Sub OnGroup1Toggled(sender As Object, e As EventArgs)
+    Private Sub OnGroup1Toggled(sender As Object, e As EventArgs) Handles ShowFaultParametersMenuItem.CheckedChanged
         ResultGrid.Columns(1).Visible = ShowFaultParametersMenuItem.Checked
         ResultGrid.Columns(2).Visible = ShowFaultParametersMenuItem.Checked
         ResultGrid.Columns(3).Visible = ShowFaultParametersMenuItem.Checked
     End Sub
 
-    Private Sub OnGroup2Toggled(sender As Object, e As EventArgs)
+    Private Sub OnGroup2Toggled(sender As Object, e As EventArgs) Handles ShowTriggersMenuItem.CheckedChanged
         ResultGrid.Columns(7).Visible = ShowTriggersMenuItem.Checked
         ResultGrid.Columns(8).Visible = ShowTriggersMenuItem.Checked
         ResultGrid.Columns(9).Visible = ShowTriggersMenuItem.Checked
@@ -524,7 +524,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OnTabVisibilityChanged(sender As Object, e As EventArgs)
+    Private Sub OnTabVisibilityChanged(sender As Object, e As EventArgs) Handles ShowTabCheckBox.CheckedChanged
         TabControl1.TabPages.Remove(TabPage31)
         If ShowTabCheckBox.Checked Then
             TabControl1.TabPages.Insert(1, TabPage31)
@@ -542,7 +542,7 @@ Partial Public Class Form1
         InfoForm.Show()
     End Sub
 
-    Private Sub OnResizeLayout(sender As Object, e As EventArgs)
+    Private Sub OnResizeLayout(sender As Object, e As EventArgs) Handles Me.Resize
         If Me.Width > 880 Then
             ButtonPanel.Height = 21
             ButtonPanel.Width = 520
@@ -578,7 +578,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OnStatusTextChanged(sender As Object, e As EventArgs)
+    Private Sub OnStatusTextChanged(sender As Object, e As EventArgs) Handles ModeLabel.TextChanged
         If ModeLabel.Text = "" Then
             TOOLitem_refresh_clear_all.Enabled = True
         Else
@@ -673,7 +673,7 @@ Partial Public Class Form1
     Private Sub OnEmptyClickThree(sender As Object, e As EventArgs)
     End Sub
 
-    Private Sub OnControlsCheckedChanged(sender As Object, e As EventArgs)
+    Private Sub OnControlsCheckedChanged(sender As Object, e As EventArgs) Handles CheckBox10.CheckedChanged
         If Not CheckBox10.Checked AndAlso (ComboBox18.Items.Count = 0 OrElse ComboBox18.SelectedItem.ToString() = "") Then
             FormWorkflow.LoadDefaultSelection()
         End If

@@ -130,12 +130,12 @@ Partial Public Class Form1
         MyServices.FormRegistry.MonitorWindow.Visible = CheckBox42.Checked
     End Sub
 
-    Private Sub OnFirstOptionClick(sender As Object, e As EventArgs)
+    Private Sub OnFirstOptionClick(sender As Object, e As EventArgs) Handles BasicMenuItem.Click
         ' This and the handler below keep the two menu items mutually exclusive.
         ExtendedMenuItem.Checked = Not BasicMenuItem.Checked
     End Sub
 
-    Private Sub OnSecondOptionClick(sender As Object, e As EventArgs)
+    Private Sub OnSecondOptionClick(sender As Object, e As EventArgs) Handles ExtendedMenuItem.Click
         BasicMenuItem.Checked = Not ExtendedMenuItem.Checked
     End Sub
 
