@@ -154,6 +154,10 @@ Public Class AcquisitionAndProjectTests
                 Thread.Sleep(20)
             End While
             If w.IsHandleCreated Then w.Invoke(New Action(AddressOf w.Close))
+            Dim closedBy = DateTime.Now.AddSeconds(5)
+            While Not w.IsDisposed AndAlso DateTime.Now < closedBy
+                Thread.Sleep(20)
+            End While
         Next
     End Sub
 

@@ -299,7 +299,7 @@ Public Class CalculationJobsTests
     End Sub
 
     ''' <summary>The view toggles: each check box or checked menu item shows or hides the columns, the
-    ''' tab or the menu choice it names.</summary>
+    ''' tab, the grid or the choice it names.</summary>
     <Fact>
     Public Sub ViewToggles_ShowAndHideWhatTheyName()
         Dim f = Shown()
@@ -315,6 +315,11 @@ Public Class CalculationJobsTests
         Assert.False(f.ExtendedMenuItem.Checked)
         f.ExtendedMenuItem.PerformClick()
         Assert.False(f.BasicMenuItem.Checked)
+        f.CheckBox15.Checked = True
+        f.CheckBox15.Checked = False
+        Assert.False(f.DataGridView15.Visible)
+        f.RESTOREFLOWToolStripMenuItem.PerformClick()
+        Assert.Equal(f.RESTOREFLOWToolStripMenuItem.Checked, f.CheckBox25RestoreFlow.Checked)
     End Sub
 
     ''' <summary>

@@ -256,6 +256,10 @@ Public Class DialogsTests
             h.Invoke(Sub() h.Close())
         Catch ex As InvalidOperationException
         End Try
+        For i = 1 To 100
+            If h.IsDisposed Then Exit For
+            Threading.Thread.Sleep(50)
+        Next
         s.Close()
     End Sub
 

@@ -407,7 +407,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ToggleVisibilityOfPanel(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToggleVisibilityOfPanel(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox15.CheckedChanged
         If (Me.CheckBox15.Checked = True) Then
             DataGridView15.Visible = True
         Else
@@ -543,7 +543,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub UpdateCellLabelsOnCellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+    Private Sub UpdateCellLabelsOnCellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles DataGridView16.CellClick
         If e.ColumnIndex = 1 And e.RowIndex = 2 Then
             Label363.Text = CStr(DataGridView16(1, 2).Value)
         End If

@@ -45,7 +45,7 @@ Partial Public Class Form1
             activeTextBox.Focus()
         End If
     End Sub
-    Private Sub UpdateStatusTextIfEnabled(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UpdateStatusTextIfEnabled(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.CheckedChanged
         If ToolStripMenuItem5.Checked = True Then
             If CompressorSolver.PanOffset = 1 Then
                 ComboBox3.Text = UiStrings.Bs()

@@ -282,7 +282,7 @@ Partial Public Class Form1
         ComboBox44.SelectedIndex = 93
     End Sub
 
-    Private Sub SyncCheckedState(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SyncCheckedState(ByVal sender As Object, ByVal e As EventArgs) Handles RESTOREFLOWToolStripMenuItem.CheckedChanged
         CheckBox25RestoreFlow.Checked = RESTOREFLOWToolStripMenuItem.Checked
     End Sub
     Private Sub RunExternalAction(ByVal sender As Object, ByVal e As EventArgs)
@@ -359,7 +359,7 @@ Partial Public Class Form1
         disconnectModbus()
     End Sub
 
-    Private Sub TreeNodeSelected(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TreeNodeSelected(ByVal sender As Object, ByVal e As EventArgs) Handles TreeView1.AfterSelect
         ' Assumes a node is selected; SelectedNode is Nothing when none is.
         TextBoxGas.Text = TreeView1.SelectedNode.Text
     End Sub
