@@ -6,6 +6,14 @@ Imports Xunit
 
 Public Class AcquisitionAndProjectTests
 
+    ''' <summary>The trend window's Load opens the historian window on a second UI thread, as its code
+    ''' does (tested once, in DialogsTests). Mono's text drawing is not thread-safe and now and then
+    ''' aborts the runtime when two UI threads draw, so here that thread starts empty.</summary>
+    Public Sub New()
+        CaldeZo.ColorPropertyCache.ThreadStart2 = Sub()
+                                                   End Sub
+    End Sub
+
     ''' <summary>
     ''' A Modbus TCP device on 127.0.0.1 for one test: each input register holds 100 × (address + 1).
     ''' It answers until the test ends or ten seconds have passed, whichever is first.

@@ -3,6 +3,13 @@ Imports CaldeZo
 
 Public Class DialogsTests
 
+    ''' <summary>Form33's Load opens the historian window on a second UI thread; only the test of that
+    ''' job lets it (see AcquisitionAndProjectTests).</summary>
+    Public Sub New()
+        CaldeZo.ColorPropertyCache.ThreadStart2 = Sub()
+                                                   End Sub
+    End Sub
+
     Private Shared Function Opened(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().LastOrDefault()
     End Function
@@ -144,16 +151,19 @@ Public Class DialogsTests
         s.Dispose()
     End Sub
 
-    ''' <summary>Form16 job: the dialog shows the main form's settings; OK writes the edits back;
-    ''' the advanced switch disables the main form's numbered boxes, the proxy switch its two inputs.</summary>
+    ''' <summary>Form16 job: the Settings menu opens the dialog with the main form's settings; OK writes
+    ''' the edits back; the advanced switch disables the main form's numbered boxes, the proxy switch
+    ''' its two inputs.</summary>
     <Fact>
     Public Sub Settings_ShowsEditsAndWritesBackTheMainFormsSettings()
         Dim f = Global.My.MyProject.Forms.Form1
+        f.Show()
         f.BackupPathTextBox.Text = "1"
         f.ServerTextBox.Text = "plant"
         f.ShowAdvancedCheckBox.Checked = False
-        Dim d = Global.My.MyProject.Forms.SettingsForm
-        d.Show()
+        f.SettingsToolStripMenuItem.PerformClick()
+        Dim d = Opened(Of Form16)()
+        Assert.NotNull(d)
         Assert.Equal("plant", d.ServerTextBox.Text)
         Assert.Equal(1, d.ThemeComboBox.SelectedIndex)
         d.ServerTextBox.Text = "line 2"
@@ -236,6 +246,7 @@ Public Class DialogsTests
         IO.File.WriteAllText(log, "")
         Analysis.CompressorSolver.ReportTitle = log
         Analysis.CompressorSolver.ReportSubtitle = "run"
+        CaldeZo.ColorPropertyCache.ThreadStart2 = Nothing
         RecordedMainForm()
         Dim s = Global.My.MyProject.Forms.Form33
         s.Show()

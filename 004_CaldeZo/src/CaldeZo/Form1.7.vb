@@ -309,7 +309,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OnShowHelpClick(sender As Object, e As EventArgs)
+    Private Sub OnShowHelpClick(sender As Object, e As EventArgs) Handles SettingsToolStripMenuItem.Click
         If ValueBox.Text <> "RECORDING" Or Drag_Drop.N_PS = 1 Then
             Form18.Show()
             Form18.TopMost = True
