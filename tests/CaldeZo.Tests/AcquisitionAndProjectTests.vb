@@ -106,13 +106,13 @@ Public Class AcquisitionAndProjectTests
         AddHandler t.Tick,
             Sub()
                 For Each d In Application.OpenForms.Cast(Of Form)().Where(Function(x) Not before.Contains(x) AndAlso x.Modal).ToList()
-                    seen.Add(d.Text & ":" & String.Join(",", All(d).Select(Function(c) c.Text)))
+                    seen.Add(d.Text & ":" & String.Join(",", AllControls(d).Select(Function(c) c.Text)))
                     If fileName IsNot Nothing Then
-                        For Each box In All(d).OfType(Of ComboBox)().Where(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                        For Each box In AllControls(d).OfType(Of ComboBox)().Where(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
                             box.Text = fileName
                         Next
                     End If
-                    Dim b = All(d).OfType(Of Button)().FirstOrDefault(Function(x) x.DialogResult = answer OrElse x.Text.Replace("&", "") = answer.ToString())
+                    Dim b = AllControls(d).OfType(Of Button)().FirstOrDefault(Function(x) x.DialogResult = answer OrElse x.Text.Replace("&", "") = answer.ToString())
                     If b IsNot Nothing Then
                         b.PerformClick()
                     ElseIf d.AcceptButton IsNot Nothing Then
@@ -130,15 +130,6 @@ Public Class AcquisitionAndProjectTests
             t.Dispose()
         End Try
         Return seen
-    End Function
-
-    Private Shared Iterator Function All(parent As Control) As IEnumerable(Of Control)
-        For Each c As Control In parent.Controls
-            Yield c
-            For Each child In All(c)
-                Yield child
-            Next
-        Next
     End Function
 
     ''' <summary>Pumps the form's messages until done, then half a second more, so the recording

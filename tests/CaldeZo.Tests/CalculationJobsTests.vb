@@ -120,15 +120,6 @@ Public Class CalculationJobsTests
         Return count
     End Function
 
-    Private Shared Iterator Function AllControls(parent As Control) As IEnumerable(Of Control)
-        For Each c As Control In parent.Controls
-            Yield c
-            For Each child In AllControls(c)
-                Yield child
-            Next
-        Next
-    End Function
-
     ''' <summary>
     ''' Job 7, solve: Run on the case menu calculates the case through the engine and shows the
     ''' line results (actual flow, velocity, volume and fill share) in the labels and the chart.

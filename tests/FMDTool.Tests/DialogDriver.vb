@@ -27,7 +27,8 @@ Public Module DialogDriver
         Return count
     End Function
 
-    Private Iterator Function AllControls(parent As Control) As IEnumerable(Of Control)
+    ''' <summary>Every control under parent, at any depth.</summary>
+    Public Iterator Function AllControls(parent As Control) As IEnumerable(Of Control)
         For Each c As Control In parent.Controls
             Yield c
             For Each child In AllControls(c)

@@ -46,15 +46,6 @@ Public Class MainFormJobsTests
         Return seen
     End Function
 
-    Private Shared Iterator Function AllControls(parent As Control) As IEnumerable(Of Control)
-        For Each c As Control In parent.Controls
-            Yield c
-            For Each child In AllControls(c)
-                Yield child
-            Next
-        Next
-    End Function
-
     ''' <summary>Starts MainForm as the program does; the registration dialog is cancelled each time.</summary>
     Private Shared Function Start() As MainForm
         Dim f = Global.QHmap.My.MyProject.Forms.MainForm
