@@ -8,6 +8,10 @@ Public Class StartTests
     ''' <summary>Opens the main form as the program does: My.Forms' Form1, shown, so Load runs.</summary>
     <Fact>
     Public Sub Start_SelectsTheFirstProjectNodeAndAppliesTheThemeOfTheMenuCheck()
+        ' A main form that an earlier test left open is closed, so this one starts afresh.
+        For Each open In Application.OpenForms.OfType(Of CaldeZo.Form1)().ToList()
+            open.Close()
+        Next
         Dim f = Global.My.MyProject.Forms.Form1
         f.Show()
         Application.DoEvents()
