@@ -160,6 +160,25 @@ Public Class AcquisitionAndProjectTests
         Next
     End Sub
 
+    ''' <summary>Points the trend at the test device, each of the first registers scaled to 0-655.35,
+    ''' records until the trend grid holds more than rowsWanted rows, then pauses.</summary>
+    Private Shared Sub RecordFromDevice(f As CaldeZo.Form1, device As TestDevice, registers As Integer, rowsWanted As Integer)
+        For r = 0 To registers - 1
+            f.DataGridView25(6, r).Value = 0
+            f.DataGridView25(7, r).Value = 655.35
+        Next
+        f.ComboBoxModbusProtocol.SelectedIndex = 0
+        f.TextBox105.Text = "127.0.0.1"
+        f.TextBox116.Text = CStr(device.Port)
+        f.TimeoutBox.Text = "2"
+        f.EndBox.Text = "0"
+        f.TextBox114.Text = "1000"
+        Click(f.RunButton)
+        WaitFor(Function() f.DataGridView19.Rows.Count > rowsWanted)
+        Click(f.pauseButton)
+        WaitFor(Function() f.ValueBox.Text <> "RECORDING")
+    End Sub
+
     ''' <summary>Puts the stage counts back and closes the main form, so the next test opens a new one.</summary>
     Private Shared Sub Done(f As CaldeZo.Form1)
         CaldeZo.Drag_Drop.N_PS = 0 : CaldeZo.Drag_Drop.C_PS = 0
@@ -189,20 +208,7 @@ Public Class AcquisitionAndProjectTests
     Public Sub Trend_ReadsTheDeviceIntoTheTrendGrid_PauseEnds()
         Using device As New TestDevice()
             Dim f = Form(1)
-            For r = 0 To 5
-                f.DataGridView25(6, r).Value = 0
-                f.DataGridView25(7, r).Value = 655.35
-            Next
-            f.ComboBoxModbusProtocol.SelectedIndex = 0
-            f.TextBox105.Text = "127.0.0.1"
-            f.TextBox116.Text = CStr(device.Port)
-            f.TimeoutBox.Text = "2"
-            f.EndBox.Text = "0"
-            f.TextBox114.Text = "1000"
-            Click(f.RunButton)
-            WaitFor(Function() f.DataGridView19.Rows.Count > 2)
-            Click(f.pauseButton)
-            WaitFor(Function() f.ValueBox.Text <> "RECORDING")
+            RecordFromDevice(f, device, 6, 2)
 
             Assert.Equal(1, CInt(f.DataGridView19(0, 0).Value))
             Assert.Equal(2, CInt(f.DataGridView19(0, 1).Value))
@@ -236,20 +242,7 @@ Public Class AcquisitionAndProjectTests
             f.SecondGrid(9, 0).Value = 1
             f.SecondGrid(15, 0).Value = 1
             f.CheckBox10.Checked = True
-            For r = 0 To 11
-                f.DataGridView25(6, r).Value = 0
-                f.DataGridView25(7, r).Value = 655.35
-            Next
-            f.ComboBoxModbusProtocol.SelectedIndex = 0
-            f.TextBox105.Text = "127.0.0.1"
-            f.TextBox116.Text = CStr(device.Port)
-            f.TimeoutBox.Text = "2"
-            f.EndBox.Text = "0"
-            f.TextBox114.Text = "1000"
-            Click(f.RunButton)
-            WaitFor(Function() f.DataGridView19.Rows.Count > 4)
-            Click(f.pauseButton)
-            WaitFor(Function() f.ValueBox.Text <> "RECORDING")
+            RecordFromDevice(f, device, 12, 4)
 
             Assert.Equal({1, 1, 2, 2}, Enumerable.Range(0, 4).Select(Function(r) CInt(f.DataGrid(13, r).Value)).ToArray())
             For r = 0 To 3
