@@ -99,7 +99,7 @@ Public Class AcquisitionAndProjectTests
     ''' <summary>Runs action while a timer answers each modal dialog it opens: the button whose result
     ''' or text is answer (a message box), else the accept button, after typing fileName into a
     ''' file dialog's name box. Returns the texts of the dialogs answered.</summary>
-    Private Shared Function Answering(answer As DialogResult, action As Action, Optional fileName As String = Nothing) As List(Of String)
+    Friend Shared Function Answering(answer As DialogResult, action As Action, Optional fileName As String = Nothing) As List(Of String)
         Dim before = Application.OpenForms.Cast(Of Form)().ToList()
         Dim seen As New List(Of String)
         Dim t As New System.Windows.Forms.Timer() With {.Interval = 300}

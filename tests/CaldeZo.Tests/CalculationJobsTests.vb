@@ -82,22 +82,18 @@ Public Class CalculationJobsTests
     End Sub
 
     ''' <summary>
-    ''' The one case the solve jobs read, as a loaded project holds it: case node "0" named C0, its
-    ''' line (diameter 0.5 m, length 100 m, pressure 5 + 0.1 MPa, methane) in Dg row 0 and its
-    ''' normal flow 100 m3/s in el; LB1 holds the temperature, 288.15 K.
+    ''' The main form as the program starts, with the base case's values typed into its cells: the
+    ''' line (diameter 0.5 m, length 100 m, pressure 5 + 0.1 MPa, methane) in its Dg row and its
+    ''' normal flow 100 m3/s in its el row; LB1 holds the temperature, 288.15 K.
     ''' </summary>
-    Private Shared Sub LoadCase(f As Form1)
-        f.DataGridView3(22, 1).Value = 0
-        Dim cases = f.TreeView1.Nodes(UiStrings.CasesNodeKey())
-        If Not cases.Nodes.ContainsKey("0") Then cases.Nodes.Insert(0, "0", "C0")
-        Analysis.medie_rand.VERZD = "C0"
-        For c = 0 To f.Dg.ColumnCount - 1 : f.Dg(c, 0).Value = 0 : Next
+    Private Shared Function WithBaseCase() As Form1
+        Global.My.MyProject.Forms.Form1 = Nothing
+        Dim f = Shown()
         f.Dg(0, 0).Value = 0.5 : f.Dg(2, 0).Value = 100 : f.Dg(4, 0).Value = 5 : f.Dg(5, 0).Value = 0.1 : f.Dg(15, 0).Value = 100
-        f.el.Rows.Clear()
-        f.el.Rows.Add("C0", 0, 0, 0, 0, 0, 0, 100, 0, 0, 0, 0, 0)
+        f.el(7, 0).Value = 100
         f.LB1.Text = "288.15"
-        f.LR2.Text = "0"
-    End Sub
+        Return f
+    End Function
 
     ''' <summary>Runs action while a timer answers each modal dialog it opens: text into its first text box, then Enter (or Esc).</summary>
     Private Shared Function Answer(action As Action, Optional text As String = Nothing, Optional cancel As Boolean = False) As Integer
@@ -126,8 +122,7 @@ Public Class CalculationJobsTests
     ''' </summary>
     <Fact>
     Public Sub Solve_ShowsTheCaseResultsInTheLabelsAndTheChart()
-        Dim f = Shown()
-        LoadCase(f)
+        Dim f = WithBaseCase()
         f.Chart1.Series.Clear()
         f.US.Text = "0"
         f.LH1b.Checked = True
@@ -152,8 +147,7 @@ Public Class CalculationJobsTests
     ''' </summary>
     <Fact>
     Public Sub History_StoresAndReloadsTheInputs()
-        Dim f = Shown()
-        LoadCase(f)
+        Dim f = WithBaseCase()
         f.LP2.Text = "5"
         f.Tab.SelectedTab = f.TabPage2
         Application.DoEvents()
@@ -171,8 +165,7 @@ Public Class CalculationJobsTests
     ''' <summary>Job 8: the sweep calculates every combination of the three ranges into the results table.</summary>
     <Fact>
     Public Sub Sweep_CalculatesEveryCombinationIntoTheResultsTable()
-        Dim f = Shown()
-        LoadCase(f)
+        Dim f = WithBaseCase()
         f.CC5.Text = "1" : f.CQ5.Text = "2" : f.CC4.Text = "1" : f.CP5.Text = "1" : f.CC3.Text = "1" : f.CM5.Text = "3"
         f.LP2.Text = "7"
         f.parametersMenuItem.PerformClick()
@@ -185,32 +178,63 @@ Public Class CalculationJobsTests
     End Sub
 
     ''' <summary>
-    ''' Job 7, case comparison: solving all cases asks for the source group in the group dialog;
-    ''' OK adds a group for each case type, Cancel adds none and leaves the dialog in its edit layout.
+    ''' The case tree's menu: Add Case copies the case picked in the case dialog (Cancel adds none),
+    ''' a renamed case is found by its new name, each case is solved from its own values, and Delete
+    ''' removes a case with its rows (never the base case) and closes up the keys.
     ''' </summary>
     <Fact>
-    Public Sub SolveAll_GroupDialog_OkAddsTheCaseGroups_CancelAddsNone()
-        Dim f = Shown()
+    Public Sub Cases_AreAddedRenamedSolvedAndDeletedFromTheCaseMenu()
+        Dim f = WithBaseCase()
+        Dim cases = f.TreeView1.Nodes(UiStrings.CasesNodeKey())
+        Assert.Equal(1, Answer(Sub() f.AddCaseToolStripMenuItem.PerformClick(), cancel:=True))
+        Assert.Equal(1, cases.Nodes.Count)
+        Assert.Equal(1, Answer(Sub() f.AddCaseToolStripMenuItem.PerformClick()))
+        Assert.Equal({"0", "1"}, cases.Nodes.Cast(Of TreeNode).Select(Function(n) n.Name).ToArray())
+        Assert.Equal({0.5, 100.0}, {CDbl(f.Dg(0, 1).Value), CDbl(f.el(7, 1).Value)})
+
+        f.TreeView1.SelectedNode = cases.Nodes("1")
+        Assert.Equal(1, Answer(Sub() f.RenameCaseToolStripMenuItem.PerformClick(), "C1"))
+        Assert.Equal({"C1", "C1"}, {cases.Nodes("1").Text, CStr(f.el(0, 1).Value)})
+        f.Dg(0, 1).Value = 1
+        f.RunToolStripMenuItem.PerformClick()
+        Assert.Equal("78.5398", f.LR5.Text)
+        f.TreeView1.SelectedNode = cases.Nodes("0")
+        f.RunToolStripMenuItem.PerformClick()
+        Assert.Equal("19.6350", f.LR5.Text)
+
+        Assert.Equal(1, Answer(Sub() f.AddCaseToolStripMenuItem.PerformClick()))
+        f.DeleteCaseToolStripMenuItem.PerformClick()
+        Assert.Equal(3, cases.Nodes.Count)
+        f.TreeView1.SelectedNode = cases.Nodes("1")
+        f.DeleteCaseToolStripMenuItem.PerformClick()
+        Assert.Equal({"0", "1"}, cases.Nodes.Cast(Of TreeNode).Select(Function(n) n.Name).ToArray())
+        Assert.Equal("2", cases.Nodes("1").Text)
+        Assert.Equal({2, 2, 1}, {f.Dg.Rows.Count, f.el.Rows.Count, CInt(f.DataGridView3(22, 1).Value)})
+        Assert.Equal(0.5, CDbl(f.Dg(0, 1).Value))
+    End Sub
+
+    ''' <summary>
+    ''' Job 7, case comparison: solving all cases asks for the source case in the case dialog; Cancel
+    ''' adds none and leaves the dialog in its edit layout, OK adds a case of each case type.
+    ''' </summary>
+    <Fact>
+    Public Sub SolveAll_CaseDialog_OkAddsTheCaseTypes_CancelAddsNone()
+        Dim f = WithBaseCase()
         Drag_Drop.reset_conf()
         f.INLINEENDDRIVEToolStripMenuItem.PerformClick()
-        LoadCase(f)
-        Dim groups = f.GroupTree.Nodes(UiStrings.GroupsNodeKey())
-        groups.Nodes.Clear()
-        groups.Nodes.Add("0", "G0")
-        f.GroupDataGrid.Rows.Add(3)
-        f.GroupUnitsGrid.Rows.Add(3)
-        f.TreeView1.SelectedNode = f.TreeView1.Nodes(UiStrings.CasesNodeKey()).Nodes("1")
+        Answer(Sub() f.AddCaseToolStripMenuItem.PerformClick())
+        Dim cases = f.TreeView1.Nodes(UiStrings.CasesNodeKey())
+        f.TreeView1.SelectedNode = cases.Nodes("1")
         Dim dialog = Global.My.MyProject.Forms.GroupSelectForm
 
         Assert.Equal(1, Answer(Sub() f.allMenuItem.PerformClick(), cancel:=True))
-        Assert.Equal(1, groups.Nodes.Count)
+        Assert.Equal(2, cases.Nodes.Count)
         Assert.True(dialog.TextBox1.ReadOnly)
 
-        f.DataGridView3(22, 1).Value = 0
-        f.TreeView1.SelectedNode = f.TreeView1.Nodes(UiStrings.CasesNodeKey()).Nodes("1")
         Assert.Equal(1, Answer(Sub() f.allMenuItem.PerformClick()))
-        Assert.Equal({"G0", UCase(UiStrings.FirstCaseType()), UCase(UiStrings.SecondCaseType())},
-                     groups.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).ToArray())
+        Assert.Equal({UiStrings.PrimaryCaseName(), "1", UCase(UiStrings.FirstCaseType()), UCase(UiStrings.SecondCaseType())},
+                     cases.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).ToArray())
+        Assert.Same(cases.Nodes("0"), f.TreeView1.SelectedNode)
     End Sub
 
     ''' <summary>Job 6: the performance summary builds the report grid in the report window, one column per point.</summary>
@@ -425,15 +449,26 @@ Public Class CalculationJobsTests
     End Sub
 
     ''' <summary>
-    ''' Job 21: restarting all cases is refused with a message while no case is active (the state
-    ''' nothing in the program sets); the scheme selection stays as it was.
+    ''' Job 21: restarting all cases asks first once a case is solved (the active case; answered No
+    ''' here, as Yes restarts the program), and is refused with a message while no case is active,
+    ''' as after Solve > All has set the cases inactive; the scheme selection stays as it was.
     ''' </summary>
     <Fact>
-    Public Sub RestartAllCases_IsRefusedWithoutAnActiveCase()
-        Dim f = Shown()
+    Public Sub RestartAllCases_AsksOnceACaseIsSolved_IsRefusedWithoutAnActiveCase()
+        Dim f = WithBaseCase()
+        Drag_Drop.reset_conf()
+        f.INLINEENDDRIVEToolStripMenuItem.PerformClick()
+        Answer(Sub() f.AddCaseToolStripMenuItem.PerformClick())
+        f.RunToolStripMenuItem.PerformClick()
         Dim selected = f.TreeView2.SelectedNode
         Dim click = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-        Assert.Equal(1, Answer(Sub() click.Invoke(f.TOOLitem_refresh_clear_all, {EventArgs.Empty})))
+        Dim shown = AcquisitionAndProjectTests.Answering(DialogResult.No, Sub() click.Invoke(f.TOOLitem_refresh_clear_all, {EventArgs.Empty}))
+        Assert.Contains("No", shown.Single())
+
+        f.TreeView1.SelectedNode = f.TreeView1.Nodes(UiStrings.CasesNodeKey()).Nodes("1")
+        Answer(Sub() f.allMenuItem.PerformClick(), cancel:=True)
+        shown = AcquisitionAndProjectTests.Answering(DialogResult.No, Sub() click.Invoke(f.TOOLitem_refresh_clear_all, {EventArgs.Empty}))
+        Assert.DoesNotContain("No", shown.Single())
         Assert.Same(selected, f.TreeView2.SelectedNode)
     End Sub
 

@@ -778,6 +778,7 @@ Module CalculationModule
             Form1.Combo10.SelectedIndex = 0
         End If
         SaveInputsToFile()
+        FormWorkflow.SetCaseState(1)
     End Sub
 End Module
 End Namespace

@@ -3,7 +3,7 @@ Imports AppText
 Namespace Analysis
 Module CaseTreeOperations
     ''' <summary>
-    ''' _sourceColumn holds the GroupDataGrid row chosen as the copy source and is read later by
+    ''' _sourceColumn holds the Dg row chosen as the copy source and is read later by
     ''' CopyColumnData. _dialogCancelled is 1 after the group dialog was cancelled, until
     ''' ProcessCaseTree clears it.
     ''' </summary>
@@ -13,12 +13,12 @@ Module CaseTreeOperations
         ' Child nodes are looked up by key, so group nodes must be named "0" to Count-1. A missing
         ' key gives Nothing and the assignment throws. Clearing starts at key 1, so key 0 keeps
         ' its check unless its text matches below.
-        For a = 1 To My.Forms.MainForm.GroupTree.Nodes(UiStrings.GroupsNodeKey).Nodes.Count - 1
-            My.Forms.MainForm.GroupTree.Nodes(UiStrings.GroupsNodeKey).Nodes(CStr(a)).Checked = False
+        For a = 1 To My.Forms.MainForm.TreeView1.Nodes(UiStrings.CasesNodeKey).Nodes.Count - 1
+            My.Forms.MainForm.TreeView1.Nodes(UiStrings.CasesNodeKey).Nodes(CStr(a)).Checked = False
         Next
-        For a = 0 To My.Forms.MainForm.GroupTree.Nodes(UiStrings.GroupsNodeKey).Nodes.Count - 1
-            If My.Forms.MainForm.GroupTree.Nodes(UiStrings.GroupsNodeKey).Nodes(CStr(a)).Text = UiStrings.SecondCaseType Then
-                My.Forms.MainForm.GroupTree.Nodes(UiStrings.GroupsNodeKey).Nodes(CStr(a)).Checked = True
+        For a = 0 To My.Forms.MainForm.TreeView1.Nodes(UiStrings.CasesNodeKey).Nodes.Count - 1
+            If My.Forms.MainForm.TreeView1.Nodes(UiStrings.CasesNodeKey).Nodes(CStr(a)).Text = UiStrings.SecondCaseType Then
+                My.Forms.MainForm.TreeView1.Nodes(UiStrings.CasesNodeKey).Nodes(CStr(a)).Checked = True
             End If
         Next
     End Sub
@@ -27,12 +27,12 @@ Module CaseTreeOperations
     ''' Same as CheckMatchingNodes, but checks nodes of either case type.
     ''' </summary>
     Sub CheckAllMatchingNodes()
-        For a = 1 To My.Forms.MainForm.GroupTree.Nodes(UiStrings.GroupsNodeKey).Nodes.Count - 1
-            My.Forms.MainForm.GroupTree.Nodes(UiStrings.GroupsNodeKey).Nodes(CStr(a)).Checked = False
+        For a = 1 To My.Forms.MainForm.TreeView1.Nodes(UiStrings.CasesNodeKey).Nodes.Count - 1
+            My.Forms.MainForm.TreeView1.Nodes(UiStrings.CasesNodeKey).Nodes(CStr(a)).Checked = False
         Next
-        For a = 0 To My.Forms.MainForm.GroupTree.Nodes(UiStrings.GroupsNodeKey).Nodes.Count - 1
-            If My.Forms.MainForm.GroupTree.Nodes(UiStrings.GroupsNodeKey).Nodes(CStr(a)).Text = UiStrings.FirstCaseType Or My.Forms.MainForm.GroupTree.Nodes(UiStrings.GroupsNodeKey).Nodes(CStr(a)).Text = UiStrings.SecondCaseType Then
-                My.Forms.MainForm.GroupTree.Nodes(UiStrings.GroupsNodeKey).Nodes(CStr(a)).Checked = True
+        For a = 0 To My.Forms.MainForm.TreeView1.Nodes(UiStrings.CasesNodeKey).Nodes.Count - 1
+            If My.Forms.MainForm.TreeView1.Nodes(UiStrings.CasesNodeKey).Nodes(CStr(a)).Text = UiStrings.FirstCaseType Or My.Forms.MainForm.TreeView1.Nodes(UiStrings.CasesNodeKey).Nodes(CStr(a)).Text = UiStrings.SecondCaseType Then
+                My.Forms.MainForm.TreeView1.Nodes(UiStrings.CasesNodeKey).Nodes(CStr(a)).Checked = True
             End If
         Next
     End Sub
@@ -44,8 +44,8 @@ Module CaseTreeOperations
     Sub HasMatchingNode(ByRef RxTxx As Integer)
 
         RxTxx = 0
-        For a = 0 To My.Forms.MainForm.GroupTree.Nodes(UiStrings.GroupsNodeKey).Nodes.Count - 1
-            If My.Forms.MainForm.GroupTree.Nodes(UiStrings.GroupsNodeKey).Nodes(CStr(a)).Text = UiStrings.FirstCaseType Or My.Forms.MainForm.GroupTree.Nodes(UiStrings.GroupsNodeKey).Nodes(CStr(a)).Text = UiStrings.SecondCaseType Then
+        For a = 0 To My.Forms.MainForm.TreeView1.Nodes(UiStrings.CasesNodeKey).Nodes.Count - 1
+            If My.Forms.MainForm.TreeView1.Nodes(UiStrings.CasesNodeKey).Nodes(CStr(a)).Text = UiStrings.FirstCaseType Or My.Forms.MainForm.TreeView1.Nodes(UiStrings.CasesNodeKey).Nodes(CStr(a)).Text = UiStrings.SecondCaseType Then
                 RxTxx = 1
             End If
         Next
@@ -148,7 +148,7 @@ Module CaseTreeOperations
             ' Column 22 of settings row 1 holds the highest group key, so keys 0 to that value are
             ' listed. With 3 there are four entries, and the combo index equals the group key.
             For cv_oO As Object = 1 To My.Forms.MainForm.DataGridView3.Item(22, 1).Value + 1
-                My.Forms.GroupSelectForm.ComboBox1.Items.Add(My.Forms.MainForm.GroupTree.Nodes.Item(UiStrings.GroupsNodeKey).Nodes(CStr(cv_oO - 1)).Text)
+                My.Forms.GroupSelectForm.ComboBox1.Items.Add(My.Forms.MainForm.TreeView1.Nodes.Item(UiStrings.CasesNodeKey).Nodes(CStr(cv_oO - 1)).Text)
             Next
             My.Forms.GroupSelectForm.ComboBox1.SelectedIndex = 0
             Dim result = My.Forms.GroupSelectForm.ShowDialog()
@@ -186,7 +186,7 @@ Module CaseTreeOperations
             My.Forms.MainForm.DataGridView3.Item(23, 1).Value = 0
         End If
 
-        Dim trnNode() As TreeNode = My.Forms.MainForm.GroupTree.Nodes.Find(UiStrings.GroupsNodeKey, True)
+        Dim trnNode() As TreeNode = My.Forms.MainForm.TreeView1.Nodes.Find(UiStrings.CasesNodeKey, True)
         Dim newGroupName As String = typE
         newGroupName = StrConv(typE, VbStrConv.Uppercase)
         If newGroupName <> UiStrings.EmptyValue Then
@@ -202,6 +202,7 @@ Module CaseTreeOperations
             End If
         End If
 
+        AddCaseRows()
         ' Data is saved before and after the copy, and CopyFlagTextBox is 1 only while rows are
         ' copied.
         FormWorkflow.SaveTrendData()
@@ -210,17 +211,17 @@ Module CaseTreeOperations
         ' Columns 0 to 14, then 15 to 35, are copied from source row zz into the new row, in both
         ' the value grid and the units grid.
         For col = 0 To 14
-            My.Forms.MainForm.GroupDataGrid.Item(col, CInt(My.Forms.MainForm.DataGridView3.Item(22, 1).Value)).Value = My.Forms.MainForm.GroupDataGrid.Item(col, zz).Value
+            My.Forms.MainForm.Dg.Item(col, CInt(My.Forms.MainForm.DataGridView3.Item(22, 1).Value)).Value = My.Forms.MainForm.Dg.Item(col, zz).Value
             My.Forms.MainForm.GroupUnitsGrid.Item(col, CInt(My.Forms.MainForm.DataGridView3.Item(22, 1).Value)).Value = My.Forms.MainForm.GroupUnitsGrid.Item(col, zz).Value
         Next
         For col = 1 To 21
-            My.Forms.MainForm.GroupDataGrid.Item(col + 14, CInt(My.Forms.MainForm.DataGridView3.Item(22, 1).Value)).Value = My.Forms.MainForm.GroupDataGrid.Item(col + 14, zz).Value
+            My.Forms.MainForm.Dg.Item(col + 14, CInt(My.Forms.MainForm.DataGridView3.Item(22, 1).Value)).Value = My.Forms.MainForm.Dg.Item(col + 14, zz).Value
             My.Forms.MainForm.GroupUnitsGrid.Item(col + 14, CInt(My.Forms.MainForm.DataGridView3.Item(22, 1).Value)).Value = My.Forms.MainForm.GroupUnitsGrid.Item(col + 14, zz).Value
         Next
         ' Selecting the root first makes the next line a real selection change even when group 0
         ' was already selected.
-        My.Forms.MainForm.GroupTree.SelectedNode = My.Forms.MainForm.GroupTree.Nodes.Item(UiStrings.GroupsNodeKey)
-        My.Forms.MainForm.GroupTree.SelectedNode = My.Forms.MainForm.GroupTree.Nodes.Item(UiStrings.GroupsNodeKey).Nodes(0)
+        My.Forms.MainForm.TreeView1.SelectedNode = My.Forms.MainForm.TreeView1.Nodes.Item(UiStrings.CasesNodeKey)
+        My.Forms.MainForm.TreeView1.SelectedNode = My.Forms.MainForm.TreeView1.Nodes.Item(UiStrings.CasesNodeKey).Nodes(0)
         My.Forms.MainForm.CopyFlagTextBox.Text = 0
         FormWorkflow.SaveTrendData()
 
@@ -248,19 +249,28 @@ Module CaseTreeOperations
             My.Forms.MainForm.DataGridView3.Item(22, 1).Value = 1
 
         End If
+        AddCaseRows()
         FormWorkflow.SaveTrendData()
 
         My.Forms.MainForm.CopyFlagTextBox.Text = 1
         For col = 0 To 14
-            My.Forms.MainForm.GroupDataGrid.Item(col, CInt(My.Forms.MainForm.DataGridView3.Item(22, 1).Value)).Value = My.Forms.MainForm.GroupDataGrid.Item(col, _sourceColumn).Value
+            My.Forms.MainForm.Dg.Item(col, CInt(My.Forms.MainForm.DataGridView3.Item(22, 1).Value)).Value = My.Forms.MainForm.Dg.Item(col, _sourceColumn).Value
             My.Forms.MainForm.GroupUnitsGrid.Item(col, CInt(My.Forms.MainForm.DataGridView3.Item(22, 1).Value)).Value = My.Forms.MainForm.GroupUnitsGrid.Item(col, _sourceColumn).Value
         Next
         For col = 1 To 21
-            My.Forms.MainForm.GroupDataGrid.Item(col + 14, CInt(My.Forms.MainForm.DataGridView3.Item(22, 1).Value)).Value = My.Forms.MainForm.GroupDataGrid.Item(col + 14, _sourceColumn).Value
+            My.Forms.MainForm.Dg.Item(col + 14, CInt(My.Forms.MainForm.DataGridView3.Item(22, 1).Value)).Value = My.Forms.MainForm.Dg.Item(col + 14, _sourceColumn).Value
             My.Forms.MainForm.GroupUnitsGrid.Item(col + 14, CInt(My.Forms.MainForm.DataGridView3.Item(22, 1).Value)).Value = My.Forms.MainForm.GroupUnitsGrid.Item(col + 14, _sourceColumn).Value
         Next
         My.Forms.MainForm.CopyFlagTextBox.Text = 0
         FormWorkflow.SaveTrendData()
+    End Sub
+
+    ''' <summary>Gives Dg and GroupUnitsGrid a row for every case key up to the highest, DataGridView3(22, 1).</summary>
+    Sub AddCaseRows()
+        Do While My.Forms.MainForm.Dg.Rows.Count <= CInt(My.Forms.MainForm.DataGridView3.Item(22, 1).Value)
+            My.Forms.MainForm.Dg.Rows.Add()
+            My.Forms.MainForm.GroupUnitsGrid.Rows.Add()
+        Loop
     End Sub
 
 End Module

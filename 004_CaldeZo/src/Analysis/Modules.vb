@@ -161,11 +161,19 @@ Namespace Analysis
         End Sub
         Public Sub ResetCells()
         End Sub
-        Public Sub SetCaseState(ByRef state As Integer)
-        End Sub
         Public Sub SwitchSection(ByVal section As Integer)
         End Sub
         Public Sub UpdateCalculation()
+        End Sub
+
+        ''' <summary>
+        ''' Sets the state of the current case: 1 active (a solved case, RunCalculation), 0 inactive
+        ''' (ProcessCaseTree, before it adds cases). Restart and the document item need an active case
+        ''' (CompressorSolver.ActiveCase = 1); CaseStatusTextBox shows ActiveCaseText while it is.
+        ''' </summary>
+        Public Sub SetCaseState(ByRef state As Integer)
+            CompressorSolver.ActiveCase = state
+            MainForm.CaseStatusTextBox.Text = If(state = 1, AppText.UiStrings.ActiveCaseText(), "")
         End Sub
         Public Sub UpdateCaseView()
         End Sub

@@ -360,8 +360,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TreeNodeSelected(ByVal sender As Object, ByVal e As EventArgs) Handles TreeView1.AfterSelect
-        ' Assumes a node is selected; SelectedNode is Nothing when none is.
+        ' Assumes a node is selected; SelectedNode is Nothing when none is. The selected case is the
+        ' current case that the calculation reads.
         TextBoxGas.Text = TreeView1.SelectedNode.Text
+        Analysis.medie_rand.VERZD = TreeView1.SelectedNode.Text
     End Sub
 
     ''' <summary>

@@ -38,5 +38,56 @@ Partial Class Form1
         NewProjectForm.Show()
     End Sub
 
+    ''' <summary>
+    ''' The case tree's menu. Add Case: the case dialog picks the case to copy, and PromptAndAddCase
+    ''' adds the copy keyed one above the highest key, named after its key; its el row copies the
+    ''' source's. Rename Case renames the selected case and its el row (the calculation matches
+    ''' both by name). Delete Case removes a case other than the base case (key 0, which the solve
+    ''' jobs select) with its rows, and the keys above it move down, so they stay 0 to the highest.
+    ''' </summary>
+    Private Sub OnAddCaseClick(sender As Object, e As EventArgs) Handles AddCaseToolStripMenuItem.Click
+        Dim key As Integer = CInt(DataGridView3(22, 1).Value) + 1
+        Dim source As Integer
+        Analysis.CaseTreeOperations.PromptAndAddCase(CStr(key), 0, source)
+        If Analysis.CaseTreeOperations._dialogCancelled = 1 Then Analysis.CaseTreeOperations._dialogCancelled = 0 : Return
+        Dim sourceName As String = TreeView1.Nodes(AppText.UiStrings.CasesNodeKey()).Nodes(CStr(source)).Text
+        Dim row As Integer = el.Rows.Add(CStr(key))
+        For Each reference As DataGridViewRow In el.Rows
+            If CStr(reference.Cells(0).Value) = sourceName Then
+                For c = 1 To el.ColumnCount - 1 : el(c, row).Value = reference.Cells(c).Value : Next
+            End If
+        Next
+    End Sub
+
+    Private Sub OnRenameCaseClick(sender As Object, e As EventArgs) Handles RenameCaseToolStripMenuItem.Click
+        Dim node As TreeNode = TreeView1.SelectedNode
+        If node Is Nothing OrElse node.Parent IsNot TreeView1.Nodes(AppText.UiStrings.CasesNodeKey()) Then Return
+        Dim name As String = InputBox(RenameCaseToolStripMenuItem.Text, , node.Text)
+        If name = "" Then Return
+        For Each reference As DataGridViewRow In el.Rows
+            If CStr(reference.Cells(0).Value) = node.Text Then reference.Cells(0).Value = name
+        Next
+        node.Text = name
+        TreeNodeSelected(TreeView1, EventArgs.Empty)
+    End Sub
+
+    Private Sub OnDeleteCaseClick(sender As Object, e As EventArgs) Handles DeleteCaseToolStripMenuItem.Click
+        Dim cases As TreeNode = TreeView1.Nodes(AppText.UiStrings.CasesNodeKey())
+        Dim node As TreeNode = TreeView1.SelectedNode
+        If node Is Nothing OrElse node.Parent IsNot cases OrElse node.Name = "0" Then Return
+        Dim key As Integer = CInt(node.Name)
+        For Each reference In el.Rows.Cast(Of DataGridViewRow)().Where(Function(r) CStr(r.Cells(0).Value) = node.Text).ToList()
+            el.Rows.Remove(reference)
+        Next
+        Dg.Rows.RemoveAt(key)
+        GroupUnitsGrid.Rows.RemoveAt(key)
+        node.Remove()
+        For k = key + 1 To CInt(DataGridView3(22, 1).Value)
+            cases.Nodes(CStr(k)).Name = CStr(k - 1)
+        Next
+        DataGridView3(22, 1).Value = CInt(DataGridView3(22, 1).Value) - 1
+        TreeView1.SelectedNode = cases.Nodes("0")
+    End Sub
+
 End Class
 End Namespace

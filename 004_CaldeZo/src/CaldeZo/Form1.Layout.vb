@@ -52,7 +52,7 @@ Partial Public Class Form1
             GroupBox16, DataGridView3, ComboBox1, Label26, Label94, Label38, TextBox9, GroupBox2, Label50, Label49,
             Label48, Label47, Label46, Label45, Label44, Label43, Label42, Label41, Label40, Label39, AlarmEventGrid,
             CalibrationLabel, CalibrationPanel, CaseStatusTextBox, CloseLabel, CopyFlagTextBox,
-            DefinitionSectionCombo, DefinitionTabs, DeleteProjectLabel, DeviationGrid, EntryGrid, GroupDataGrid,
+            DefinitionSectionCombo, DefinitionTabs, DeleteProjectLabel, DeviationGrid, EntryGrid,
             GroupUnitsGrid, InputSetupGrid, LinkCrosshairsCheck, ModeIndicatorBox, NewProjectLabel, NumberLabel,
             PageCountBox, PreliminaryCheck, PreliminaryMenuA, PreliminaryMenuB, PreliminaryMenuC, ProjectNameLabel,
             ProjectTypeBox, ReadingGrid, SaveProjectLabel, SectionBox, SectionNavigator, SelectedPointBox,
@@ -479,14 +479,15 @@ Partial Public Class Form1
         FixRows(EH, 1)
         AddColumns(el, 13)
         FixRows(el, 0)
+        el.Rows.Add(AppText.UiStrings.PrimaryCaseName())
         AddColumns(GasGrid, 27)
         FixRows(GasGrid, 0)
         AddColumns(Grila_alfa, 2)
         FixRows(Grila_alfa, 0)
         AddColumns(GrilaT, 11)
         FixRows(GrilaT, 0)
-        AddColumns(GroupDataGrid, 36)
         AddColumns(GroupUnitsGrid, 36)
+        FixRows(GroupUnitsGrid, 1)
         AddColumns(hL, 2)
         FixRows(hL, 59)
         AddColumns(InputSetupGrid, 24)
@@ -508,11 +509,13 @@ Partial Public Class Form1
         FixRows(SetupGrid2, 2)
         ' Tree roots looked up by key, with the first child where the code selects one before any is added.
         TreeView2.Nodes.Add(AppText.UiStrings.RootNodeKey(), AppText.UiStrings.RootNodeKey()).Nodes.Add("1", "1")
-        TreeView1.Nodes.Add(AppText.UiStrings.CasesNodeKey(), AppText.UiStrings.CasesNodeKey()).Nodes.Add("1", "1")
+        ' The cases: the base case (the primary case) keyed "0", its Dg row 0 and el row; DataGridView3(22, 1)
+        ' holds the highest case key.
+        TreeView1.SelectedNode = TreeView1.Nodes.Add(AppText.UiStrings.CasesNodeKey(), AppText.UiStrings.CasesNodeKey()).Nodes.Add("0", AppText.UiStrings.PrimaryCaseName())
+        DataGridView3(22, 1).Value = 0
         ProjectTree.Nodes.Add(AppText.UiStrings.ProjectRootKey(), AppText.UiStrings.ProjectRootKey()).Nodes.Add("1", "1")
         ProjectTree.Nodes.Add(AppText.UiStrings.PointsNodeKey(), AppText.UiStrings.PointsNodeKey())
         VariableTree.Nodes.Add(AppText.UiStrings.VariableRootKey(), AppText.UiStrings.VariableRootKey()).Nodes.Add("1", "1")
-        GroupTree.Nodes.Add(AppText.UiStrings.GroupsNodeKey(), AppText.UiStrings.GroupsNodeKey())
         TreeView1.Nodes.Add(AppText.UiStrings.TreeNodeKey(), AppText.UiStrings.TreeNodeKey()).Nodes.Add(AppText.UiStrings.DefaultEntryText(), AppText.UiStrings.DefaultEntryText())
         ' Charts: the code adds its series, but reads ChartAreas(0).
         Chart1.ChartAreas.Add(New ChartArea())
@@ -592,7 +595,7 @@ Partial Public Class Form1
             LineShape260, LineShape259, LineShape258, LineShape257, LineShape256, LineShape255, LineShape262)
         ' The form: menu and tool strip on top, the trees on the left, the tabs filling the rest.
         Dim trees As New FlowLayoutPanel With {.Dock = DockStyle.Left, .Width = 230, .AutoScroll = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False}
-        trees.Controls.AddRange({TreeView1, TreeView2, TreeView3, ProjectTree, VariableTree, GroupTree, TreeView_Scheme})
+        trees.Controls.AddRange({TreeView1, TreeView2, TreeView3, ProjectTree, VariableTree, TreeView_Scheme})
         Tab.Dock = DockStyle.Fill
         Controls.AddRange({Tab, trees, ToolStrip1, MenuStrip1})
         MainMenuStrip = MenuStrip1

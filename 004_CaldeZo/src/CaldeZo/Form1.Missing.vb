@@ -171,8 +171,6 @@ Partial Class Form1
     Friend WithEvents GenerateMobileExcelMenu As ToolStripMenuItem
     Friend WithEvents Grila_alfa As DataGridView
     Friend WithEvents GrilaT As DataGridView
-    Friend WithEvents GroupDataGrid As DataGridView
-    Friend WithEvents GroupTree As TreeView
     Friend WithEvents GroupUnitsGrid As DataGridView
     Friend WithEvents HeightTextBox As TextBox
     Friend WithEvents hL As DataGridView
