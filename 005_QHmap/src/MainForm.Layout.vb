@@ -135,7 +135,9 @@ Partial Class MainForm
         ToolTip1 = New ToolTip(_components)
         OpenFileDialog1 = New OpenFileDialog
         SaveFileDialog1 = New SaveFileDialog
-        PrintDocument = New System.Drawing.Printing.PrintDocument
+        ' Grid and chart print through the printer stand-in (a preview where no printer is installed).
+        PrintDocument = New PreviewPrintDocument
+        Chart1.Printing.PrintDocument = New PreviewPrintDocument
         PrintDialog = New PrintDialog
         PrintPreviewDialog = New PrintPreviewDialog
         NameControls()

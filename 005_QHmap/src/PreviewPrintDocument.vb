@@ -3,25 +3,25 @@ Imports System.Drawing.Printing
 ' Stand-in for a printer. Mono prints through CUPS, and without an installed printer neither Print
 ' nor its preview runs (InvalidPrinterException). Where no printer is installed, Print draws the
 ' document's pages on blank A4 sheets and shows them in a preview window; with one, it prints.
+' The pages are drawn as BeginPrint is raised, which then cancels the printer's job, so a call
+' through a variable typed PrintDocument (a form's field, the chart's PrintingManager) reaches it.
 Public Class PreviewPrintDocument
     Inherits PrintDocument
 
-    Public Shadows Sub Print()
-        If PrinterSettings.IsValid Then
-            MyBase.Print()
-            Return
-        End If
+    Protected Overrides Sub OnBeginPrint(ByVal e As PrintEventArgs)
+        MyBase.OnBeginPrint(e)
+        If PrinterSettings.IsValid OrElse e.Cancel Then Return
+        e.Cancel = True
         Dim sheet As New Rectangle(0, 0, 827, 1169)
         Dim pages As New FlowLayoutPanel With {.FlowDirection = FlowDirection.TopDown, .WrapContents = False, .AutoSize = True}
         Dim more As Boolean = True
-        OnBeginPrint(New PrintEventArgs())
         While more
             Dim page As New Bitmap(sheet.Width, sheet.Height)
             Using g As Graphics = Graphics.FromImage(page)
                 g.Clear(Color.White)
-                Dim e As New PrintPageEventArgs(g, Rectangle.Inflate(sheet, -100, -100), sheet, DefaultPageSettings)
-                OnPrintPage(e)
-                more = e.HasMorePages
+                Dim args As New PrintPageEventArgs(g, Rectangle.Inflate(sheet, -100, -100), sheet, DefaultPageSettings)
+                OnPrintPage(args)
+                more = args.HasMorePages
             End Using
             pages.Controls.Add(New PictureBox With {.Image = page, .SizeMode = PictureBoxSizeMode.AutoSize, .BorderStyle = BorderStyle.FixedSingle})
         End While

@@ -83,18 +83,27 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Private ReadOnly _chart As Chart
         Private _document As PrintDocument
 
-        Public ReadOnly Property PrintDocument As PrintDocument
+        Public Property PrintDocument As PrintDocument
             Get
                 If _document Is Nothing Then _document = New PrintDocument()
                 Return _document
             End Get
+            Set(ByVal value As PrintDocument)
+                _document = value
+            End Set
         End Property
 
         Friend Sub New(ByVal chart As Chart)
             _chart = chart
         End Sub
 
+        ''' <summary>Mono's preview needs an installed printer: without one the document is printed,
+        ''' which a printer stand-in set as PrintDocument shows as a preview.</summary>
         Public Sub PrintPreview()
+            If Not PrintDocument.PrinterSettings.IsValid Then
+                PrintDocument.Print()
+                Return
+            End If
             Using dialog As New PrintPreviewDialog()
                 dialog.Document = PrintDocument
                 dialog.ShowDialog()

@@ -348,36 +348,45 @@ Public Class MainFormJobsTests
         End Try
     End Sub
 
+    ''' <summary>Runs a print item, accepting its print dialog; returns the pages the printer
+    ''' stand-in shows (no printer is installed here) and closes its preview.</summary>
+    Private Shared Function PrintedPages(item As ToolStripMenuItem) As List(Of Bitmap)
+        Dim before = Application.OpenForms.Cast(Of Form)().ToList()
+        Assert.Single(Answer(Sub() item.PerformClick()))
+        Dim preview = Application.OpenForms.Cast(Of Form)().Single(Function(x) Not before.Contains(x))
+        Dim pages = preview.Controls(0).Controls.Cast(Of PictureBox)().Select(Function(p) New Bitmap(p.Image)).ToList()
+        preview.Close()
+        Return pages
+    End Function
+
+    Private Shared Function Inked(page As Bitmap, top As Integer, height As Integer) As Boolean
+        Return Enumerable.Range(0, page.Width).Any(Function(x) Enumerable.Range(top, height).Any(Function(y) page.GetPixel(x, y).ToArgb() <> Color.White.ToArgb()))
+    End Function
+
     <Fact>
-    Public Sub Print_DrawsTheGridWithTheDesignHeaderAndPreviewsTheChart()
+    Public Sub Print_GridGoesToThePreviewUnderItsDesignHeader()
         Dim f = Start()
         Try
             EnterCase(f, "0.5", "300", "10000", "1.5", "80")
             Calculate(f)
             f.TabControl1.SelectedIndex = 2
             f.InitAllBtn.PerformClick()
-            ' No printer here: the grid's pages are drawn on blank sheets as the document raises
-            ' its events; the header rows carry the design's speed, diameter and frame.
-            Dim doc = f.PrintDocument
-            Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
-            GetType(Drawing.Printing.PrintDocument).GetMethod("OnBeginPrint", flags).Invoke(doc, {New Drawing.Printing.PrintEventArgs()})
-            Dim pages = 0
-            Dim more = True
-            While more And pages < 10
-                Using sheet As New Bitmap(1100, 850), g = Graphics.FromImage(sheet)
-                    g.Clear(Color.White)
-                    Dim page As New Drawing.Printing.PrintPageEventArgs(g, New Rectangle(45, 140, 1030, 695), New Rectangle(0, 0, 1100, 850), doc.DefaultPageSettings)
-                    GetType(Drawing.Printing.PrintDocument).GetMethod("OnPrintPage", flags).Invoke(doc, {page})
-                    more = page.HasMorePages
-                    pages += 1
-                    Dim inked = Function(top As Integer) Enumerable.Range(45, 400).Any(Function(x) Enumerable.Range(top, 15).Any(Function(y) sheet.GetPixel(x, y).ToArgb() <> Color.White.ToArgb()))
-                    Assert.True(inked(80) And inked(145), "design line and grid")
-                End Using
-            End While
-            Assert.Equal(2, pages)
-            ' The chart goes through the print dialog (its preview needs a printer to lay pages
-            ' out, so the dialog is cancelled here); the markers come back either way.
-            Assert.Single(Answer(Sub() f.PrintMenuItem1.PerformClick(), replies:={DialogResult.Cancel}))
+            Dim page = Assert.Single(PrintedPages(f.PrintMenuItem))
+            Assert.True(Inked(page, 75, 20) And Inked(page, 150, 20), "design line and grid")
+        Finally
+            Finish(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Print_ChartGoesToThePreviewAndGetsItsMarkersBack()
+        Dim f = Start()
+        Try
+            EnterCase(f, "0.5", "300", "10000", "1.5", "80")
+            Calculate(f)
+            ' The chart fills the page inside its margins.
+            Dim page = Assert.Single(PrintedPages(f.PrintMenuItem1))
+            Assert.True(Inked(page, 100, 50) And Not Inked(page, 0, 90), "chart inside the margins")
             Assert.Equal(8, f.Chart1.Series(StringTable.CachedText637() & 1).MarkerSize)
         Finally
             Finish(f)
