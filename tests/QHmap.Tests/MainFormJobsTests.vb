@@ -409,6 +409,37 @@ Public Class MainFormJobsTests
     End Sub
 
     <Fact>
+    Public Sub Cursor_OnAPointFollowsTheMouseOnceAndReturns()
+        Dim f = Start()
+        Try
+            EnterCase(f, "0.5", "300", "10000", "1.5", "80")
+            Calculate(f)
+            f.CursorXyMenuItem.PerformClick()
+            Dim area = f.Chart1.ChartAreas(0)
+            Dim point = f.Chart1.Series(StringTable.CachedText637() & 1).Points(0)
+            Dim pixel As New Point(CInt(area.AxisX.ValueToPixelPosition(point.XValue)), CInt(area.AxisY.ValueToPixelPosition(point.YValues(0))))
+            ' The mouse itself stays off the chart: with the mouse on the control, Mono's ToolTip.Show
+            ' places its window under the mouse and the chart gets MouseMove again (see README).
+            System.Windows.Forms.Cursor.Position = f.Chart1.PointToScreen(New Point(-5, -5))
+            Application.DoEvents()
+            Dim moves = 0
+            AddHandler f.Chart1.MouseMove, Sub(s, e) moves += 1
+            Dim raise = GetType(Control).GetMethod("OnMouseMove", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            raise.Invoke(f.Chart1, {New MouseEventArgs(MouseButtons.None, 0, pixel.X, pixel.Y, 0)})
+            For n = 1 To 5
+                Application.DoEvents()
+            Next
+            ' The cursor lines and the chart's repaint raise no MouseMove of their own.
+            Assert.Equal(1, moves)
+            Assert.Equal(Color.Blue, area.CursorX.LineColor)
+            Assert.Equal(area.AxisX.PixelPositionToValue(pixel.X), area.CursorX.Position, 9)
+            Assert.Equal(area.AxisY.PixelPositionToValue(pixel.Y), area.CursorY.Position, 9)
+        Finally
+            Finish(f)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Options_MenuAndBoxesFollowEachOther()
         Dim f = Start()
         Try
