@@ -67,11 +67,20 @@ Public Class AcquisitionAndProjectTests
         Return f
     End Function
 
-    ''' <summary>The main form with the Modbus register table of one stage built by its menu item.</summary>
+    ''' <summary>The main form configured from its driver, coupling and driven menus with one stage or
+    ''' two, the last section chosen in the scheme tree, and the Modbus register table built by its
+    ''' menu item.</summary>
     Private Shared Function Form(stages As Integer) As CaldeZo.Form1
         Dim f = Fresh()
-        CaldeZo.Drag_Drop.N_PS = stages
-        CaldeZo.Drag_Drop.C_PS = stages
+        f.EMOTORDOLToolStripMenuItem.PerformClick()
+        f.GEARBOXToolStripMenuItem.PerformClick()
+        If stages = 1 Then
+            f.INLINEENDDRIVEToolStripMenuItem.PerformClick()
+        Else
+            f.INLINEDRIVETHROUGHToolStripMenuItem.PerformClick()
+            f.ToolStripMenuItem5.PerformClick()
+        End If
+        Section(f, stages)
         Analysis.CompressorSolver.ExportCount = 0
         ' No recording started yet, as in a program just opened.
         Analysis.AppActions.set_d = New DateTime(2000, 1, 1)
@@ -85,6 +94,11 @@ Public Class AcquisitionAndProjectTests
         f.MODBUSPARAMETERSToolStripMenuItem.PerformClick()
         Return f
     End Function
+
+    ''' <summary>Selects section n in the scheme tree, as a user clicks its node.</summary>
+    Private Shared Sub Section(f As CaldeZo.Form1, n As Integer)
+        f.TreeView2.SelectedNode = f.TreeView2.Nodes(AppText.UiStrings.RootNodeKey()).Nodes(CStr(n))
+    End Sub
 
     ''' <summary>Clicks a button as a user does: its tab pages brought to the front first.</summary>
     Private Shared Sub Click(button As Button)
@@ -163,6 +177,13 @@ Public Class AcquisitionAndProjectTests
     ''' <summary>Points the trend at the test device, each of the first registers scaled to 0-655.35,
     ''' records until the trend grid holds more than rowsWanted rows, then pauses.</summary>
     Private Shared Sub RecordFromDevice(f As CaldeZo.Form1, device As TestDevice, registers As Integer, rowsWanted As Integer)
+        Record(f, device, registers, rowsWanted)
+        Click(f.pauseButton)
+        WaitFor(Function() f.ValueBox.Text <> "RECORDING")
+    End Sub
+
+    ''' <summary>Points the trend at the test device and records until the trend grid holds more than rowsWanted rows.</summary>
+    Private Shared Sub Record(f As CaldeZo.Form1, device As TestDevice, registers As Integer, rowsWanted As Integer)
         For r = 0 To registers - 1
             f.DataGridView25(6, r).Value = 0
             f.DataGridView25(7, r).Value = 655.35
@@ -175,13 +196,11 @@ Public Class AcquisitionAndProjectTests
         f.TextBox114.Text = "1000"
         Click(f.RunButton)
         WaitFor(Function() f.DataGridView19.Rows.Count > rowsWanted)
-        Click(f.pauseButton)
-        WaitFor(Function() f.ValueBox.Text <> "RECORDING")
     End Sub
 
     ''' <summary>Puts the stage counts back and closes the main form, so the next test opens a new one.</summary>
     Private Shared Sub Done(f As CaldeZo.Form1)
-        CaldeZo.Drag_Drop.N_PS = 0 : CaldeZo.Drag_Drop.C_PS = 0
+        CaldeZo.Drag_Drop.N_PS = 0
         Analysis.CompressorSolver.IsDirty = False
         Analysis.CompressorSolver.IsCalculationRunning = False
         f.Close()
@@ -255,6 +274,26 @@ Public Class AcquisitionAndProjectTests
             Done(f)
         End Using
         Directory.Delete(folder, True)
+    End Sub
+
+    ''' <summary>Job 12 with two stages: the recording ends as its loop says, once the current process
+    ''' section, the scheme tree's selection, is the last; until then Stop leaves it running.</summary>
+    <Fact>
+    Public Sub Trend_TwoStages_StopEndsOnceTheLastSectionIsSelected()
+        Using device As New TestDevice()
+            Dim f = Form(2)
+            Section(f, 1)
+            Record(f, device, 12, 2)
+            Click(f.Button48)
+            Dim rows = f.DataGridView19.Rows.Count
+            WaitFor(Function() f.DataGridView19.Rows.Count > rows + 2)
+            Assert.Equal("RECORDING", f.ValueBox.Text)
+            Section(f, 2)
+            WaitFor(Function() f.ValueBox.Text <> "RECORDING")
+            Assert.Equal("WELCOME", f.ValueBox.Text)
+            Assert.Equal(Color.Red, f.ConnectionStatusLabel.BackColor)
+            Done(f)
+        End Using
     End Sub
 
     ''' <summary>With no device answering, the first scan fails, shows the connection's error and ends the recording.</summary>

@@ -162,6 +162,8 @@ Namespace Analysis
         Public Sub ResetCells()
         End Sub
         Public Sub SwitchSection(ByVal section As Integer)
+            ' The current process section: the scheme tree's selection, 0 when lock_conf's stage count changes.
+            CaldeZo.Drag_Drop.C_PS = section
         End Sub
         Public Sub UpdateCalculation()
         End Sub

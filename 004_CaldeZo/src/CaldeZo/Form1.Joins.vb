@@ -89,5 +89,12 @@ Partial Class Form1
         TreeView1.SelectedNode = cases.Nodes("0")
     End Sub
 
+    ''' <summary>The scheme tree's node is the current process section (Drag_Drop.C_PS): its children
+    ''' are keyed by their section number (RunAllSchemeNodes selects and reselects them so); the root
+    ''' is none.</summary>
+    Private Sub OnSchemeNodeSelected(sender As Object, e As TreeViewEventArgs) Handles TreeView2.AfterSelect
+        Analysis.FormWorkflow.SwitchSection(If(e.Node?.Parent Is Nothing, 0, CInt(e.Node.Name)))
+    End Sub
+
 End Class
 End Namespace
