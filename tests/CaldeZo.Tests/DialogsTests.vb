@@ -23,17 +23,33 @@ Public Class DialogsTests
         DialogDriver.Answer(Sub() f.QHmapMenuItem.PerformClick())
         DialogDriver.Answer(Sub() f.FlowOrificeMeteringToolStripMenuItem.PerformClick())
         DialogDriver.Answer(Sub() f.BoilerFeedWaterInjectionToolStripMenuItem.PerformClick())
-        Dim map = Opened(Of QHmap.MainForm)()
-        ' The gas state that the sour-service form reads from the map's window (its Friend boxes).
-        For Each box In {"P1Txt", "T1Txt", "TextBox18", "TextBox19", "TextBox3"}
-            CType(GetType(QHmap.MainForm).GetProperty(box, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(map), Control).Text = "50"
-        Next
-        DialogDriver.Answer(Sub() f.SulfideStressCrackingRiskToolStripMenuItem.PerformClick())
-        Dim forms = {CType(map, Form), Opened(Of FMD_Tool.Form35)(), Opened(Of QHmap.DewPointForm)(), Opened(Of QHmap.MaterialService)()}
+        Dim forms = {CType(Opened(Of QHmap.MainForm)(), Form), Opened(Of FMD_Tool.Form35)(), Opened(Of QHmap.DewPointForm)()}
         For Each o In forms
             Assert.NotNull(o)
             o.Close()
         Next
+        f.Close()
+    End Sub
+
+    ''' <summary>Utility's sour-service item shows the Q-H map and leaves 004 up: the user gives the
+    ''' map's inlet, then picks its Tools menu's risk item, whose results land in the map's boxes.</summary>
+    <Fact>
+    Public Sub SulfideStressCrackingItem_ShowsTheMapForTheInletFirst()
+        Dim f = Global.My.MyProject.Forms.Form1
+        f.Show()
+        Application.DoEvents()
+        DialogDriver.Answer(Sub() f.SulfideStressCrackingRiskToolStripMenuItem.PerformClick())
+        Dim map = Opened(Of QHmap.MainForm)()
+        Assert.True(map.Visible AndAlso f.Visible)
+        Assert.Null(Opened(Of QHmap.MaterialService)())
+        ' The map's Friend controls.
+        Dim member = Function(name As String) GetType(QHmap.MainForm).GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(map)
+        For Each box In {"P1Txt", "T1Txt", "TextBox18", "TextBox19", "TextBox3"}
+            CType(member(box), Control).Text = "50"
+        Next
+        CType(member("SscRiskAnalysisMenuItem"), ToolStripMenuItem).PerformClick()
+        Assert.NotEqual("", CType(member("CalcRelHumText"), Control).Text)
+        map.Close()
         f.Close()
     End Sub
 

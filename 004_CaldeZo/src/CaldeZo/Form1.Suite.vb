@@ -24,12 +24,11 @@ Partial Public Class Form1
         f.Show()
     End Sub
 
-    ''' <summary>005's sour-service form reads the gas state of the Q-H map's main window: opened as
-    ''' 005 opens it, from that window's item.</summary>
+    ''' <summary>005's sour-service form reads the inlet given on the Q-H map's main window as it loads:
+    ''' the map is shown, and the user gives the inlet and then picks the risk item of its Tools menu,
+    ''' as 005 is used.</summary>
     Private Sub OpenSulfideStressCracking(sender As Object, e As EventArgs) Handles SulfideStressCrackingRiskToolStripMenuItem.Click
-        Dim map = Global.App.Calculation.Forms2.FormFactory.f
-        map.Show()
-        map.SscRiskAnalysisMenuItem.PerformClick()
+        Global.App.Calculation.Forms2.FormFactory.f.Show()
     End Sub
 
     Private Sub OpenBoilerFeedWaterInjection(sender As Object, e As EventArgs) Handles BoilerFeedWaterInjectionToolStripMenuItem.Click
