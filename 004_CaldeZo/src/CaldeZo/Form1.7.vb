@@ -696,17 +696,17 @@ Partial Public Class Form1
         If MsgBox("", MsgBoxStyle.YesNo, "") <> MsgBoxResult.No Then
             Dim currentCase As Integer = Drag_Drop.C_PS
             If Drag_Drop.N_PS = 0 Then
-                TreeView2.SelectedNode = TreeView2.Nodes("").Nodes(CStr(1))
+                TreeView2.SelectedNode = TreeView2.Nodes(AppText.UiStrings.RootNodeKey()).Nodes(CStr(1))
                 CheckBox10.Checked = False
                 FormWorkflow.UpdateSelectedCase()
             Else
                 For i = 1 To Drag_Drop.N_PS
-                    TreeView2.SelectedNode = TreeView2.Nodes("").Nodes(CStr(i))
+                    TreeView2.SelectedNode = TreeView2.Nodes(AppText.UiStrings.RootNodeKey()).Nodes(CStr(i))
                     CheckBox10.Checked = False
                     FormWorkflow.UpdateSelectedCase()
                 Next
             End If
-            TreeView2.SelectedNode = TreeView2.Nodes("").Nodes(CStr(currentCase))
+            TreeView2.SelectedNode = TreeView2.Nodes(AppText.UiStrings.RootNodeKey()).Nodes(CStr(currentCase))
             FormWorkflow.chart_map()
             Application.Restart()
         End If
