@@ -35,6 +35,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Private _selectionStart, _selectionEnd As Point
         Private _toolTip As ToolTip
         Private _toolTipText As String = ""
+        Private _lastMove As MouseEventArgs
 
         Public Sub New()
             SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.UserPaint Or ControlStyles.ResizeRedraw, True)
@@ -145,6 +146,9 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         End Sub
 
         Protected Overrides Sub OnMouseMove(ByVal e As MouseEventArgs)
+            ' Mono raises MouseMove again without movement each time a window shown under the pointer makes the chart left and entered.
+            If _lastMove IsNot Nothing AndAlso _lastMove.Location = e.Location AndAlso _lastMove.Button = e.Button Then Return
+            _lastMove = e
             MyBase.OnMouseMove(e)
             If _selectionArea IsNot Nothing Then
                 _selectionEnd = e.Location

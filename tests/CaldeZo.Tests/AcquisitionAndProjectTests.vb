@@ -431,7 +431,8 @@ Public Class AcquisitionAndProjectTests
         Dim x = CInt(area.AxisX.ValueToPixelPosition(0.5)), y = CInt(area.AxisY.ValueToPixelPosition(0.5))
         Dim move = GetType(Control).GetMethod("OnMouseMove", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
         f.SHOWCURSORToolStripMenuItem.Checked = False
-        move.Invoke(f.Chart1, {New MouseEventArgs(MouseButtons.None, 0, x, y, 0)})
+        ' A pixel aside: the chart ignores a MouseMove at the same spot as the one before.
+        move.Invoke(f.Chart1, {New MouseEventArgs(MouseButtons.None, 0, x + 1, y, 0)})
         Assert.True(String.IsNullOrEmpty(s.ToolTip))
         f.SHOWCURSORToolStripMenuItem.Checked = True
         move.Invoke(f.Chart1, {New MouseEventArgs(MouseButtons.None, 0, x, y, 0)})

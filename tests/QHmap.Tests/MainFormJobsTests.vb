@@ -426,10 +426,12 @@ Public Class MainFormJobsTests
             AddHandler f.Chart1.MouseMove, Sub(s, e) moves += 1
             Dim raise = GetType(Control).GetMethod("OnMouseMove", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
             raise.Invoke(f.Chart1, {New MouseEventArgs(MouseButtons.None, 0, pixel.X, pixel.Y, 0)})
+            ' Again at the same spot, as Mono raises it when the tooltip's window makes the chart left and entered.
+            raise.Invoke(f.Chart1, {New MouseEventArgs(MouseButtons.None, 0, pixel.X, pixel.Y, 0)})
             For n = 1 To 5
                 Application.DoEvents()
             Next
-            ' The cursor lines and the chart's repaint raise no MouseMove of their own.
+            ' The repeat, the cursor lines and the chart's repaint raise no MouseMove.
             Assert.Equal(1, moves)
             Assert.Equal(Color.Blue, area.CursorX.LineColor)
             Assert.Equal(area.AxisX.PixelPositionToValue(pixel.X), area.CursorX.Position, 9)
