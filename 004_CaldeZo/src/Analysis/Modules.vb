@@ -151,21 +151,9 @@ Namespace Analysis
         ''' <summary>Flags that the section files are deleted on the next switch (Drag_Drop.vb:17, :169).</summary>
         Public file_delete_when_switching As Integer
 
-        ' Members FormWorkflow's callers use and the files do not hold; nothing establishes what
-        ' they do (README: incomplete).
-        Public Sub Data_Aquisition_Process()
-        End Sub
-        Public Sub LoadDefaultSelection()
-        End Sub
-        Public Sub LoadInputData()
-        End Sub
-        Public Sub ResetCells()
-        End Sub
+        ''' <summary>The current process section: the scheme tree's selection, 0 when lock_conf's stage count changes.</summary>
         Public Sub SwitchSection(ByVal section As Integer)
-            ' The current process section: the scheme tree's selection, 0 when lock_conf's stage count changes.
             CaldeZo.Drag_Drop.C_PS = section
-        End Sub
-        Public Sub UpdateCalculation()
         End Sub
 
         ''' <summary>
@@ -176,6 +164,19 @@ Namespace Analysis
         Public Sub SetCaseState(ByRef state As Integer)
             CompressorSolver.ActiveCase = state
             MainForm.CaseStatusTextBox.Text = If(state = 1, AppText.UiStrings.ActiveCaseText(), "")
+        End Sub
+
+        ' Members FormWorkflow's callers use and the files do not hold; nothing establishes what
+        ' they do (README: incomplete).
+        Public Sub Data_Aquisition_Process()
+        End Sub
+        Public Sub LoadDefaultSelection()
+        End Sub
+        Public Sub LoadInputData()
+        End Sub
+        Public Sub ResetCells()
+        End Sub
+        Public Sub UpdateCalculation()
         End Sub
         Public Sub UpdateCaseView()
         End Sub
