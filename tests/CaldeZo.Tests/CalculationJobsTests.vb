@@ -237,23 +237,15 @@ Public Class CalculationJobsTests
         Assert.Same(cases.Nodes("0"), f.TreeView1.SelectedNode)
     End Sub
 
-    ''' <summary>Job 6: the performance summary builds the report grid in the report window, one column per point.</summary>
+    ''' <summary>Job 6: the performance summary builds the report grid in the report window, one column per case.</summary>
     <Fact>
-    Public Sub ReportGrid_HasACaptionColumnAndOneColumnPerPoint()
-        Dim f = Shown()
+    Public Sub ReportGrid_HasACaptionColumnAndOneColumnPerCase()
+        Dim f = WithBaseCase()
         f.ModeBox.Text = "1"
         f.LimitBox.Text = "100"
-        f.DataGridView3(22, 1).Value = 0
-        Dim points = f.ProjectTree.Nodes(UiStrings.PointsNodeKey())
-        points.Nodes.Clear()
-        points.Nodes.Add("0", "P1")
-        f.PointGrid.Rows.Clear()
-        f.PointGrid.Rows.Add("P1", 50, 0, 0, 0, 120, 0, 0, 0, 0, 0, 0, 0)
-        f.ComponentGrid.Rows.Clear()
-        f.ComponentGrid.Rows.Add()
-        For c = 0 To f.ComponentGrid.ColumnCount - 1 : f.ComponentGrid(c, 0).Value = 0 : Next
-        f.ComponentGrid(13, 0).Value = 1
-        f.ComponentGrid(15, 0).Value = 100
+        f.el(1, 0).Value = 50
+        f.el(5, 0).Value = 120
+        f.Dg(13, 0).Value = 1
 
         f.PerformanceSummaryToolStripMenuItem.PerformClick()
 
@@ -261,7 +253,7 @@ Public Class CalculationJobsTests
         Assert.True(report.Visible)
         Assert.Equal(2, report.ResultsGrid.ColumnCount)
         Assert.Equal(UiStrings.OptionCaption(), CStr(report.ResultsGrid(0, 0).Value))
-        ' A point in fault (status 1) is marked in its status row, 6 + 2 in mode 1.
+        ' A case in fault (status 1 in its Dg column 13) is marked in its status row, 6 + 2 in mode 1.
         Assert.Equal(Color.Red, report.ResultsGrid(1, 8).Style.BackColor)
         Assert.Equal(UiStrings.FaultText(), CStr(report.ResultsGrid(1, 8).Value))
         Assert.Equal("50", f.MaxValueBox.Text)

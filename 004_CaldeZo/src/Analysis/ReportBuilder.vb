@@ -4,7 +4,7 @@ Namespace Analysis
     Module ReportBuilder
         ''' <summary>
         ''' Fills ReportGrid when a project is loaded. Column 0 holds captions, column 1 the
-        ''' summary, and each PointGrid row gets its own column (grid column col for PointGrid row
+        ''' summary, and each el row gets its own column (grid column col for el row
         ''' col-1). The input is reloaded and recalculated before any grid is read.
         ''' </summary>
         Public Sub BuildReportGrid()
@@ -126,9 +126,9 @@ Namespace Analysis
                     If CStr(My.Forms.MainForm.DataGridView3(K - 1, 0).Value) = UiStrings.DefaultMarker Then rowIndex = K - 1 : Exit For
                 Next
 
-                R = My.Forms.MainForm.PointGrid.Rows.Count
+                R = My.Forms.MainForm.el.Rows.Count
                 For idx As Integer = 1 To R
-                    P(idx) = My.Forms.MainForm.PointGrid(1, idx - 1).Value
+                    P(idx) = My.Forms.MainForm.el(1, idx - 1).Value
                     ' B starts at 0, so the peak is never below 0. With no points, both B and O
                     ' stay 0.
                     B = Math.Max(P(idx), B)
@@ -153,57 +153,57 @@ Namespace Analysis
                     ' SettingsGrid(22, 1) holds the highest node key, so K-1 covers keys 0 up to
                     ' that value.
                     For K = 1 To My.Forms.MainForm.DataGridView3(22, 1).Value + 1
-                        ' Node key K-1 and ComponentGrid row K-1 must describe the same item. A
+                        ' Node key K-1 and Dg row K-1 must describe the same item. A
                         ' point is matched by comparing the node text with the point name in
-                        ' PointGrid column 0. If no node matches, X, Y, T, Z and S keep the
+                        ' el column 0. If no node matches, X, Y, T, Z and S keep the
                         ' previous column's values, and X is still 0 on the first column.
-                        If My.Forms.MainForm.ProjectTree.Nodes(UiStrings.PointsNodeKey).Nodes(CStr(K - 1)).Text = CStr(My.Forms.MainForm.PointGrid.Item(0, col - 1).Value) Then
-                            U = My.Forms.MainForm.PointGrid.Item(5, col - 1).Value
-                            T = My.Forms.MainForm.ComponentGrid.Item(5, K - 1).Value
-                            Z = My.Forms.MainForm.ComponentGrid.Item(12, K - 1).Value
+                        If My.Forms.MainForm.TreeView1.Nodes(UiStrings.CasesNodeKey).Nodes(CStr(K - 1)).Text = CStr(My.Forms.MainForm.el.Item(0, col - 1).Value) Then
+                            U = My.Forms.MainForm.el.Item(5, col - 1).Value
+                            T = My.Forms.MainForm.Dg.Item(5, K - 1).Value
+                            Z = My.Forms.MainForm.Dg.Item(12, K - 1).Value
                             ' Y is read here for the deviation in row 6+M. Further down it is
                             ' overwritten with the corrected value, so this read must stay first.
-                            Y = My.Forms.MainForm.ComponentGrid.Item(4, K - 1).Value
+                            Y = My.Forms.MainForm.Dg.Item(4, K - 1).Value
                             X = 1
-                            If My.Forms.MainForm.ComponentGrid.Item(13, K - 1).Value = 1 Then
+                            If My.Forms.MainForm.Dg.Item(13, K - 1).Value = 1 Then
                                 My.Forms.ReportForm.ResultsGrid.Columns(col).DefaultCellStyle.BackColor = Color.Red
                                 My.Forms.ReportForm.ResultsGrid.Columns(col).ToolTipText = UiStrings.FaultTip
                             End If
-                            If My.Forms.MainForm.ComponentGrid.Item(13, K - 1).Value = 7 Then
+                            If My.Forms.MainForm.Dg.Item(13, K - 1).Value = 7 Then
                                 My.Forms.ReportForm.ResultsGrid.Columns(col).DefaultCellStyle.BackColor = Color.Yellow
                                 My.Forms.ReportForm.ResultsGrid.Columns(col).ToolTipText = UiStrings.WarningTip
                             End If
-                            If My.Forms.MainForm.ComponentGrid.Item(13, K - 1).Value = 3 Then
+                            If My.Forms.MainForm.Dg.Item(13, K - 1).Value = 3 Then
                                 My.Forms.ReportForm.ResultsGrid.Columns(col).DefaultCellStyle.BackColor = Color.Orange
                                 My.Forms.ReportForm.ResultsGrid.Columns(col).ToolTipText = UiStrings.ServiceTip
                             End If
-                            If My.Forms.MainForm.ComponentGrid.Item(13, K - 1).Value = 2 Then
-                                ' Status 2 shows flow minus Y, and also minus ComponentGrid column
+                            If My.Forms.MainForm.Dg.Item(13, K - 1).Value = 2 Then
+                                ' Status 2 shows flow minus Y, and also minus Dg column
                                 ' 5 when the unit option is off. Example: flow 120 and Y 100 give
                                 ' 20. With column 5 at 5 and the option off, it gives 15.
                                 My.Forms.ReportForm.ResultsGrid(col, 6 + M).Style.BackColor = Color.White
                                 My.Forms.ReportForm.ResultsGrid(col, 6 + M).Style.ForeColor = Color.Black
                                 If My.Forms.MainForm.UnitBox.Text = UiStrings.UnitOption Then
-                                    My.Forms.ReportForm.ResultsGrid(col, 6 + M).Value = Format(My.Forms.MainForm.PointGrid.Item(5, col - 1).Value * X - Y, UiStrings.NumberFormat) + UiStrings.DeviationSuffix
+                                    My.Forms.ReportForm.ResultsGrid(col, 6 + M).Value = Format(My.Forms.MainForm.el.Item(5, col - 1).Value * X - Y, UiStrings.NumberFormat) + UiStrings.DeviationSuffix
                                 Else
-                                    My.Forms.ReportForm.ResultsGrid(col, 6 + M).Value = Format(My.Forms.MainForm.PointGrid.Item(5, col - 1).Value * X - Y - CDbl(My.Forms.MainForm.ComponentGrid.Item(5, K - 1).Value), UiStrings.NumberFormat) + UiStrings.DeviationSuffix
+                                    My.Forms.ReportForm.ResultsGrid(col, 6 + M).Value = Format(My.Forms.MainForm.el.Item(5, col - 1).Value * X - Y - CDbl(My.Forms.MainForm.Dg.Item(5, K - 1).Value), UiStrings.NumberFormat) + UiStrings.DeviationSuffix
                                 End If
                             End If
-                            If My.Forms.MainForm.ComponentGrid.Item(13, K - 1).Value = 3 Then
+                            If My.Forms.MainForm.Dg.Item(13, K - 1).Value = 3 Then
                                 My.Forms.ReportForm.ResultsGrid(col, 6 + M).Style.BackColor = Color.White
                                 My.Forms.ReportForm.ResultsGrid(col, 6 + M).Style.ForeColor = Color.Black
                                 My.Forms.ReportForm.ResultsGrid(col, 6 + M).Value = UiStrings.ServiceTip
                             End If
                             ' Status 0 resets the flow cell's style only. Its value is written
                             ' further down.
-                            If My.Forms.MainForm.ComponentGrid.Item(13, K - 1).Value = 0 Then
+                            If My.Forms.MainForm.Dg.Item(13, K - 1).Value = 0 Then
                                 My.Forms.ReportForm.ResultsGrid(col, 8 + M).Style.BackColor = Color.White
                                 My.Forms.ReportForm.ResultsGrid(col, 8 + M).ToolTipText = UiStrings.EmptyText
                             End If
                             For idx As Integer = 1 To 21
-                                ' S(1..21) come from ComponentGrid columns 15 to 35, so S(18) is
+                                ' S(1..21) come from Dg columns 15 to 35, so S(18) is
                                 ' column 32.
-                                S(idx) = My.Forms.MainForm.ComponentGrid.Item(idx + 14, K - 1).Value
+                                S(idx) = My.Forms.MainForm.Dg.Item(idx + 14, K - 1).Value
                             Next
                         End If
                     Next
@@ -247,14 +247,14 @@ Namespace Analysis
                     End If
 
                     If My.Forms.MainForm.ModeBox.Text = 3 Then My.Forms.ReportForm.ResultsGrid(1, 6).Value = Format(C * 1.1, UiStrings.NumberFormat)
-                    My.Forms.ReportForm.ResultsGrid(col, 4 + M).Value = My.Forms.MainForm.PointGrid.Item(0, col - 1).Value
+                    My.Forms.ReportForm.ResultsGrid(col, 4 + M).Value = My.Forms.MainForm.el.Item(0, col - 1).Value
                     My.Forms.ReportForm.ResultsGrid(col, 5 + M).Value = UiStrings.TypePrefix & CaldeZo.Drag_Drop.C_PS
                     My.Forms.ReportForm.ResultsGrid(col, 7 + M).Value = UiStrings.EmptyText
-                    My.Forms.ReportForm.ResultsGrid(col, 8 + M).Value = Format(My.Forms.MainForm.PointGrid.Item(5, col - 1).Value * X, UiStrings.NumberFormat)
+                    My.Forms.ReportForm.ResultsGrid(col, 8 + M).Value = Format(My.Forms.MainForm.el.Item(5, col - 1).Value * X, UiStrings.NumberFormat)
                     My.Forms.ReportForm.ResultsGrid(col, 9 + M).Value = UiStrings.EmptyText
                     My.Forms.ReportForm.ResultsGrid(col, 9 + M).Style.Font = New Font(UiStrings.GridFontName, 7, FontStyle.Bold)
-                    G = My.Forms.MainForm.PointGrid.Item(2, col - 1).Value
-                    I = My.Forms.MainForm.PointGrid.Item(3, col - 1).Value
+                    G = My.Forms.MainForm.el.Item(2, col - 1).Value
+                    I = My.Forms.MainForm.el.Item(3, col - 1).Value
                     My.Forms.ReportForm.ResultsGrid(col, 10 + M).Value = G
                     My.Forms.ReportForm.ResultsGrid(col, 11 + M).Value = I
 
@@ -271,7 +271,7 @@ Namespace Analysis
                     Call CompressorSolver.Zotpx(G, I, D, S(1))
 
                     My.Forms.ReportForm.ResultsGrid(col, 12 + M).Value = UiStrings.EmptyText
-                    My.Forms.ReportForm.ResultsGrid(col, 13 + M).Value = My.Forms.MainForm.PointGrid.Item(4, col - 1).Value
+                    My.Forms.ReportForm.ResultsGrid(col, 13 + M).Value = My.Forms.MainForm.el.Item(4, col - 1).Value
                     Q = My.Forms.ReportForm.ResultsGrid(col, 13 + M).Value
 
                     ' This is a fixed state for Dotpx. The E it returns divides the flow for row
@@ -282,15 +282,15 @@ Namespace Analysis
                     Call CompressorSolver.SubAuto(Pa, F, S(1))
                     Call CompressorSolver.Dotpx(Pa, F, E, S(1))
 
-                    My.Forms.ReportForm.ResultsGrid(col, 7 + M).Value = Format(My.Forms.MainForm.PointGrid.Item(5, col - 1).Value * X / E, UiStrings.NumberFormat)
+                    My.Forms.ReportForm.ResultsGrid(col, 7 + M).Value = Format(My.Forms.MainForm.el.Item(5, col - 1).Value * X / E, UiStrings.NumberFormat)
                     My.Forms.ReportForm.ResultsGrid(col, 14 + M).Value = Format(H, UiStrings.PropertyFormat)
                     My.Forms.ReportForm.ResultsGrid(col, 15 + M).Value = Format(J, UiStrings.PropertyFormat)
                     My.Forms.ReportForm.ResultsGrid(col, 16 + M).Value = Format(D, UiStrings.FractionFormat)
-                    My.Forms.ReportForm.ResultsGrid(col, 17 + M).Value = Format(My.Forms.MainForm.PointGrid.Item(6, col - 1).Value * X, UiStrings.PercentFormat)
+                    My.Forms.ReportForm.ResultsGrid(col, 17 + M).Value = Format(My.Forms.MainForm.el.Item(6, col - 1).Value * X, UiStrings.PercentFormat)
                     My.Forms.ReportForm.ResultsGrid(col, 18 + M).Value = UiStrings.EmptyText
 
-                    N = My.Forms.MainForm.PointGrid.Item(7, col - 1).Value
-                    P2 = My.Forms.MainForm.PointGrid.Item(8, col - 1).Value
+                    N = My.Forms.MainForm.el.Item(7, col - 1).Value
+                    P2 = My.Forms.MainForm.el.Item(8, col - 1).Value
 
                     My.Forms.ReportForm.ResultsGrid(col, 19 + M).Value = N
                     My.Forms.ReportForm.ResultsGrid(col, 20 + M).Value = P2
@@ -303,16 +303,16 @@ Namespace Analysis
                     My.Forms.ReportForm.ResultsGrid(col, 21 + M).Value = Format(A, UiStrings.PropertyFormat)
                     My.Forms.ReportForm.ResultsGrid(col, 22 + M).Value = Format(AB, UiStrings.PropertyFormat)
                     My.Forms.ReportForm.ResultsGrid(col, 23 + M).Value = Format(W, UiStrings.FractionFormat)
-                    AL = My.Forms.MainForm.PointGrid.Item(12, col - 1).Value
+                    AL = My.Forms.MainForm.el.Item(12, col - 1).Value
                     My.Forms.ReportForm.ResultsGrid(col, 24 + M).Value = Format(AL, UiStrings.NumberFormat)
-                    ' Corrected value = base (PointGrid column 12) + peak (column 1) × factor /
+                    ' Corrected value = base (el column 12) + peak (column 1) × factor /
                     ' 10000. Example: base 50, peak 200, factor 25 give 50 + 0.5 = 50.5.
-                    Y = CDbl(My.Forms.MainForm.PointGrid.Item(12, col - 1).Value) + CDbl(My.Forms.MainForm.PointGrid.Item(1, col - 1).Value) * CDbl(My.Forms.MainForm.FactorBox.Text) / 10000
+                    Y = CDbl(My.Forms.MainForm.el.Item(12, col - 1).Value) + CDbl(My.Forms.MainForm.el.Item(1, col - 1).Value) * CDbl(My.Forms.MainForm.FactorBox.Text) / 10000
 
                     My.Forms.ReportForm.ResultsGrid(col, 25 + M).Value = Format(Y, UiStrings.NumberFormat)
-                    My.Forms.ReportForm.ResultsGrid(col, 26 + M).Value = My.Forms.MainForm.PointGrid.Item(1, col - 1).Value
-                    My.Forms.ReportForm.ResultsGrid(col, 27 + M).Value = My.Forms.MainForm.PointGrid.Item(10, col - 1).Value
-                    My.Forms.ReportForm.ResultsGrid(col, 28 + M).Value = My.Forms.MainForm.PointGrid.Item(11, col - 1).Value * 1
+                    My.Forms.ReportForm.ResultsGrid(col, 26 + M).Value = My.Forms.MainForm.el.Item(1, col - 1).Value
+                    My.Forms.ReportForm.ResultsGrid(col, 27 + M).Value = My.Forms.MainForm.el.Item(10, col - 1).Value
+                    My.Forms.ReportForm.ResultsGrid(col, 28 + M).Value = My.Forms.MainForm.el.Item(11, col - 1).Value * 1
                     For K = 1 To 21
                         My.Forms.ReportForm.ResultsGrid(col, 30 + K + M).Value = Format(S(K) * 100, UiStrings.FractionFormat)
                     Next
@@ -374,10 +374,10 @@ nnn:
                     End If
                 Next
 
-                For row As Integer = 1 To My.Forms.MainForm.PointGrid.Rows.Count
+                For row As Integer = 1 To My.Forms.MainForm.el.Rows.Count
                     For K = 1 To My.Forms.MainForm.DataGridView3(22, 1).Value + 1
-                        If My.Forms.MainForm.ProjectTree.Nodes(UiStrings.PointsNodeKey).Nodes(CStr(K - 1)).Text = CStr(My.Forms.MainForm.PointGrid.Item(0, row - 1).Value) Then
-                            isAlarm = My.Forms.MainForm.ComponentGrid.Item(13, K - 1).Value = 1 Or My.Forms.MainForm.ComponentGrid.Item(13, K - 1).Value = 7
+                        If My.Forms.MainForm.TreeView1.Nodes(UiStrings.CasesNodeKey).Nodes(CStr(K - 1)).Text = CStr(My.Forms.MainForm.el.Item(0, row - 1).Value) Then
+                            isAlarm = My.Forms.MainForm.Dg.Item(13, K - 1).Value = 1 Or My.Forms.MainForm.Dg.Item(13, K - 1).Value = 7
                         End If
                     Next
                 Next
@@ -391,7 +391,7 @@ nnn:
         End Sub
 
         ''' <summary>
-        ''' Takes the peak of PointGrid column 1 by the same rule as the report. It starts from 0
+        ''' Takes the peak of el column 1 by the same rule as the report. It starts from 0
         ''' and writes the result to MaxValueBox.
         ''' </summary>
         Public Sub ShowPeakValue()
@@ -403,8 +403,8 @@ nnn:
             If My.Forms.MainForm.DataStateBox.Text <> UiStrings.NoProjectText Then
                 FormWorkflow.LoadInputData()
                 FormWorkflow.UpdateCalculation()
-                For K = 1 To My.Forms.MainForm.PointGrid.Rows.Count
-                    l(K) = My.Forms.MainForm.PointGrid.Item(1, K - 1).Value
+                For K = 1 To My.Forms.MainForm.el.Rows.Count
+                    l(K) = My.Forms.MainForm.el.Item(1, K - 1).Value
                     p = Math.Max(l(K), p)
                 Next
                 My.Forms.MainForm.MaxValueBox.Text = p

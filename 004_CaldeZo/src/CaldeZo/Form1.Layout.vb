@@ -160,8 +160,7 @@ Partial Public Class Form1
         PutOnPage(mapTabPage, itemComboBox, optionCheckBox, pauseButton, statusTextBox, infoLabel, firstRadioButton,
             secondRadioButton, activeCheckBox, autoCheckBox, repeatCheckBox, mapGroupBox)
         PutOnPage(reportTabPage, reportGroupBox, reportOptionsGroupBox, CheckBox42, Button54, SolvedLabel,
-            ComponentGrid, DataStateBox, FactorBox, LimitBox, MaxValueBox, ModeBox, OptionCheck, PointGrid,
-            RatedValueBox, UnitBox)
+            DataStateBox, FactorBox, LimitBox, MaxValueBox, ModeBox, OptionCheck, RatedValueBox, UnitBox)
         PutOnPage(TabPage17, TextBox294, TextBox297, Label283, CheckBox17, CheckBox29, TextBox298, Label291,
             TextBox299, Label293, Button29, Button28, GroupBox35, GroupBox26, GroupBox37, Label318)
         PutOnPage(TabPage30, TableLayoutPanel1, Panel3, GroupBox21, GroupBox47, TableLayoutPanel2, GroupBox46,
@@ -460,7 +459,6 @@ Partial Public Class Form1
             DataGridViewTextBoxColumn133, DataGridViewTextBoxColumn134, DataGridViewTextBoxColumn135,
             DataGridViewTextBoxColumn136, DataGridViewTextBoxColumn137, Ps, Column106, Column108)
         FixRows(resultGrid, 0)
-        AddColumns(ComponentGrid, 36)
         AddColumns(DataGridView55, 36)
         AddColumns(DataGridView56, 9)
         FixRows(DataGridView56, 1)
@@ -498,8 +496,6 @@ Partial Public Class Form1
         FixRows(OverviewGrid, 0)
         AddColumns(ResultGrid2, 36)
         FixRows(ResultGrid2, 0)
-        AddColumns(PointGrid, 13)
-        FixRows(PointGrid, 0)
         AddColumns(RpntGrid, 23)
         FixRows(RpntGrid, 0)
         AddColumns(scheme_search, 13)
@@ -514,7 +510,6 @@ Partial Public Class Form1
         TreeView1.SelectedNode = TreeView1.Nodes.Add(AppText.UiStrings.CasesNodeKey(), AppText.UiStrings.CasesNodeKey()).Nodes.Add("0", AppText.UiStrings.PrimaryCaseName())
         DataGridView3(22, 1).Value = 0
         ProjectTree.Nodes.Add(AppText.UiStrings.ProjectRootKey(), AppText.UiStrings.ProjectRootKey()).Nodes.Add("1", "1")
-        ProjectTree.Nodes.Add(AppText.UiStrings.PointsNodeKey(), AppText.UiStrings.PointsNodeKey())
         VariableTree.Nodes.Add(AppText.UiStrings.VariableRootKey(), AppText.UiStrings.VariableRootKey()).Nodes.Add("1", "1")
         TreeView1.Nodes.Add(AppText.UiStrings.TreeNodeKey(), AppText.UiStrings.TreeNodeKey()).Nodes.Add(AppText.UiStrings.DefaultEntryText(), AppText.UiStrings.DefaultEntryText())
         ' Charts: the code adds its series, but reads ChartAreas(0).

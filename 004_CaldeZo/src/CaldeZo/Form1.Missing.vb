@@ -95,7 +95,6 @@ Partial Class Form1
     Friend WithEvents ComboBox26 As ComboBox
     Friend WithEvents comboxlblP3 As ComboBox
     Friend WithEvents CompareCasesCheckBox As CheckBox
-    Friend WithEvents ComponentGrid As DataGridView
     Friend WithEvents ConfigureMenu As ToolStripMenuItem
     Friend WithEvents ConfigureOptionsMenu As ToolStripMenuItem
     Friend WithEvents ConfirmCheckBox As CheckBox
@@ -320,7 +319,6 @@ Partial Class Form1
     Friend WithEvents PL_INLINE As TextBox
     Friend WithEvents PLI_ETH_Universal_Inline_NDM As CheckBox
     Friend WithEvents Po_target As TextBox
-    Friend WithEvents PointGrid As DataGridView
     Friend WithEvents PortTextBox As TextBox
     Friend WithEvents PositionToExcelMenu As ToolStripMenuItem
     Friend WithEvents PositionTotalMenu As ToolStripMenuItem
