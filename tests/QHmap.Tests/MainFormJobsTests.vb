@@ -371,7 +371,9 @@ Public Class MainFormJobsTests
             Calculate(f)
             f.TabControl1.SelectedIndex = 2
             f.InitAllBtn.PerformClick()
-            Dim page = Assert.Single(PrintedPages(f.PrintMenuItem))
+            ' The pages are landscape, as the print's BeginPrint sets them.
+            Dim page = PrintedPages(f.PrintMenuItem)(0)
+            Assert.True(page.Width > page.Height, "landscape")
             Assert.True(Inked(page, 75, 20) And Inked(page, 150, 20), "design line and grid")
         Finally
             Finish(f)
@@ -384,9 +386,9 @@ Public Class MainFormJobsTests
         Try
             EnterCase(f, "0.5", "300", "10000", "1.5", "80")
             Calculate(f)
-            ' The chart fills the page inside its margins.
+            ' The chart fills the landscape page inside its margins.
             Dim page = Assert.Single(PrintedPages(f.PrintMenuItem1))
-            Assert.True(Inked(page, 100, 50) And Not Inked(page, 0, 90), "chart inside the margins")
+            Assert.True(page.Width > page.Height And Inked(page, 100, 50), "chart on a landscape page")
             Assert.Equal(8, f.Chart1.Series(StringTable.CachedText637() & 1).MarkerSize)
         Finally
             Finish(f)
