@@ -182,7 +182,8 @@ Public Class AcquisitionAndProjectTests
         WaitFor(Function() f.ValueBox.Text <> "RECORDING")
     End Sub
 
-    ''' <summary>Points the trend at the test device and records until the trend grid holds more than rowsWanted rows.</summary>
+    ''' <summary>Points the trend at the test device and records until the trend grid holds more than
+    ''' rowsWanted rows; the timeout, the scan interval and the clear count keep their start values.</summary>
     Private Shared Sub Record(f As CaldeZo.Form1, device As TestDevice, registers As Integer, rowsWanted As Integer)
         For r = 0 To registers - 1
             f.DataGridView25(6, r).Value = 0
@@ -191,9 +192,6 @@ Public Class AcquisitionAndProjectTests
         f.ComboBoxModbusProtocol.SelectedIndex = 0
         f.TextBox105.Text = "127.0.0.1"
         f.TextBox116.Text = CStr(device.Port)
-        f.TimeoutBox.Text = "2"
-        f.EndBox.Text = "0"
-        f.TextBox114.Text = "1000"
         Click(f.RunButton)
         WaitFor(Function() f.DataGridView19.Rows.Count > rowsWanted)
     End Sub
@@ -307,9 +305,6 @@ Public Class AcquisitionAndProjectTests
         f.ComboBoxModbusProtocol.SelectedIndex = 0
         f.TextBox105.Text = "127.0.0.1"
         f.TextBox116.Text = CStr(port)
-        f.TimeoutBox.Text = "1"
-        f.EndBox.Text = "0"
-        f.TextBox114.Text = "1000"
         Click(f.RunButton)
         WaitFor(Function() f.ValueBox.Text <> "RECORDING")
 

@@ -595,11 +595,13 @@ Partial Public Class Form1
         Controls.AddRange({Tab, trees, ToolStrip1, MenuStrip1})
         MainMenuStrip = MenuStrip1
         ' Text boxes that the code reads as numbers before anyone types (SaveTrendData runs first in
-        ' most jobs) start at 0; the timeout box starts at the text that means "no timeout".
+        ' most jobs) start at 0; the timeout box starts at the text that means "no timeout", so the
+        ' connection waits EndBox's seconds, which are also the scan interval: one second. The trend
+        ' grid is cleared every TextBox114 scans: 1000.
         For Each box As TextBox In {AverageBox, BackupPathTextBox, Bin1Box, Bin2Box, Bin3Box, Bin4Box, Bin5Box,
             Bin6Box, Bin7Box, Bin8Box, Bin9Box, Bin10Box, Bin11Box, Bin12Box, Bin13Box, Bin14Box, Bin15Box, Bin16Box,
             Bin17Box, Bin18Box, Bin19Box, Bin20Box, Bin21Box, CalibrationBox, CC3, CC4, CC5, CM5, CopyFlagTextBox,
-            CP5, CQ5, cx, delta_pi, EndBox, EP_nominal_target, EP_target, FactorBox, FirstSampleBox, LB1, LB2, LB4,
+            CP5, CQ5, cx, delta_pi, EP_nominal_target, EP_target, FactorBox, FirstSampleBox, LB1, LB2, LB4,
             LC5, LD2, LF1a, LF2, LimitBox, LM1, LP2, LQ2, LQ3, LR2, MaximumBox, MaxText0, MaxText1, MaxText2, MaxText3, MaxText4,
             MaxText11, MaxText12, MaxText13, MaxText14, MaxText15, MinText0, MinText1, MinText2, MinText3, MinText4,
             MinText11, MinText12, MinText13, MinText14, MinText15, ModeBox, Pi_nominal_target, Po_target,
@@ -611,11 +613,13 @@ Partial Public Class Form1
             ShellInputTextBox21, SpareBox, StatBox, StationBox, SumBox, TextBox9, TextBox10, TextBox11, TextBox12,
             TextBox13, TextBox14, TextBox15, TextBox16, TextBox17, TextBox18, TextBox19, TextBox20, TextBox21,
             TextBox22, TextBox23, TextBox24, TextBox25, TextBox26, TextBox27, TextBox28, TextBox29, TextBox30,
-            TextBox51, TextBox56, TextBox85, TextBox87, TextBox114, TextBox196, TextBox197, TextBox306, US,
+            TextBox51, TextBox56, TextBox85, TextBox87, TextBox196, TextBox197, TextBox306, US,
             VP_EP_nominal_target, VP_EP_target, VP_nominal_target}
             box.Text = "0"
         Next
         TimeoutBox.Text = AppText.UiStrings.NoValueText()
+        EndBox.Text = "1"
+        TextBox114.Text = "1000"
         ClientSize = New Size(1074, 771)
         ResumeLayout(False)
         PerformLayout()
