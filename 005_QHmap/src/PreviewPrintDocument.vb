@@ -15,13 +15,14 @@ Public Class PreviewPrintDocument
         e.Cancel = True
         ' Without a printer Mono's Landscape and Margins getters throw, but Bounds answers: the A4
         ' paper less the margins, placed at the left and top margins, its width and height swapped
-        ' on a landscape page. Reaching past a portrait sheet's width, it is landscape, and the
-        ' right and bottom margins are what the paper's other side leaves.
+        ' on a landscape page. Reaching past a portrait sheet's width, it is landscape; as Mono takes
+        ' the left and right margins off the short side before the swap, the two sides' difference
+        ' is moved from the height to the width.
         Dim sheet As New Rectangle(0, 0, 827, 1169)
         Dim area As Rectangle = DefaultPageSettings.Bounds
         If area.Right > sheet.Width Then
-            area = Rectangle.FromLTRB(area.X, area.Y, sheet.Height - (sheet.Width - area.X - area.Height),
-                                      sheet.Width - (sheet.Height - area.Y - area.Width))
+            Dim turn As Integer = sheet.Height - sheet.Width
+            area = New Rectangle(area.X, area.Y, area.Height + turn, area.Width - turn)
             sheet = New Rectangle(0, 0, sheet.Height, sheet.Width)
         End If
         Dim pages As New FlowLayoutPanel With {.FlowDirection = FlowDirection.TopDown, .WrapContents = False, .AutoSize = True}
