@@ -477,8 +477,9 @@ Public Class Form35
         OpenFileDialog1.Filter = StringTable.ResourceText282()
         OpenFileDialog1.FileName = StringTable.ResourceText49()
         If OpenFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-            Me.TextBox30.Text = OpenFileDialog1.FileName
+            Me.TextBox38.Text = OpenFileDialog1.FileName
             Dim sr As New System.IO.StreamReader(OpenFileDialog1.FileName)
+            Try
             If Not (sr Is Nothing) Then
                 Me.TextBox1.Text = sr.ReadLine()
                 Me.TextBox2.Text = sr.ReadLine()
@@ -531,6 +532,9 @@ Public Class Form35
                 Me.CheckBox1.Checked = CBool(sr.ReadLine())
                 sr.Close()
             End If
+            Finally
+                sr.Close()
+            End Try
         End If
     End Sub
 
