@@ -95,6 +95,27 @@ Public Class Form27Tests
     End Sub
 
     <Fact>
+    Public Sub Calculate_AgainWithFewerStagesClearsTheDroppedStage_AndANegativeUseEmptiesTheBar()
+        Dim f = OpenForm()
+        SetStage(f.ComboBox1, 0, f.TextBox58, "300", f.TextBox302, "0.3")
+        SetStage(f.ComboBox2, 3, f.TextBox57, "300", f.TextBox31, "0.3")
+        f.Button06.PerformClick()
+        Dim before = {f.TextBox29.Text, CStr(f.ProgressBar21.Value)}
+        f.TextBox57.Text = ""
+        f.Button06.PerformClick()
+        Dim after = {f.TextBox28.Text, f.TextBox29.Text, f.TextBox112.Text, f.TextBox102.Text, CStr(f.ProgressBar21.Value)}
+        ' Above a factor of about 0.583 the use turns negative, and the bar shows 0.
+        f.TextBox302.Text = "0.7"
+        f.Button06.PerformClick()
+        Dim negative = {CDbl(f.TextBox28.Text) < 0, f.ProgressBar20.Value = 0}
+        f.Close()
+
+        Assert.Equal({"20.33", "20"}, before)
+        Assert.Equal({"48.39", "", "", "", "0"}, after)
+        Assert.Equal({True, True}, negative)
+    End Sub
+
+    <Fact>
     Public Sub Calculate_OptionsPickTheAlternateAllowableAndTheOverspeedFactors()
         Dim f = OpenForm()
         SetStage(f.ComboBox1, 0, f.TextBox58, "300", f.TextBox302, "0.3")

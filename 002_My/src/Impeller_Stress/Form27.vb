@@ -30,7 +30,7 @@ Partial Public Class Form27
     Sub stress_calc()
         Dim flg, fld As Integer
         Dim i As Integer
-        Dim fldd(10) As Integer
+        Dim fldd(10) As Double
         Dim pth As String = Application.StartupPath & StringTable.GetText202()
         If File.Exists(pth) Then
         Else
@@ -51,6 +51,21 @@ Partial Public Class Form27
         ProgressBar26.ForeColor = Color.Green
         ProgressBar27.ForeColor = Color.Green
         ProgressBar28.ForeColor = Color.Green
+        ProgressBar20.Value = 0
+        ProgressBar21.Value = 0
+        ProgressBar22.Value = 0
+        ProgressBar23.Value = 0
+        ProgressBar24.Value = 0
+        ProgressBar25.Value = 0
+        ProgressBar26.Value = 0
+        ProgressBar27.Value = 0
+        ProgressBar28.Value = 0
+        For i = 1 To 9
+            Me.Controls.Find(StringTable.GetText200() & (i + 9), True)(0).Text = String.Empty
+            Me.Controls.Find(StringTable.GetText200() & (i + 18), True)(0).Text = String.Empty
+            Me.Controls.Find(StringTable.GetText200() & (i + 27), True)(0).Text = String.Empty
+            Me.Controls.Find(StringTable.GetText200() & (i + 36), True)(0).Text = String.Empty
+        Next
         Using MyReader1 As New Microsoft.VisualBasic.FileIO.TextFieldParser(pth)
             Dim currentRow1 As String()
             MyReader1.TextFieldType = Microsoft.VisualBasic.FileIO.FieldType.Delimited
@@ -61,10 +76,10 @@ Partial Public Class Form27
             ' unselected combo has SelectedIndex -1 and never matches.
             flg = -1
             While MyReader1.EndOfData = False
-                flg = flg + 1
                 fld = 0
                 Try
                     currentRow1 = MyReader1.ReadFields()
+                    flg = flg + 1
                     ' Loop through all fields in the file. 
                     ' If any lines are corrupt, report an error and continue parsing. 
                     Dim currentField1 As String
@@ -252,8 +267,8 @@ Partial Public Class Form27
             ' number implicitly.
             machlimit(i) = (-2.8548387 * 10 ^ 6 * factor(i) + 1.6646236 * 10 ^ 6) / (1000 * Me.Controls.Find(StringTable.GetText200() & (65 - i), True)(0).Text)
             If Me.Controls.Find(StringTable.GetText200() & (i), True)(0).Text <> StringTable.GetText49() Then
-                ' fldd is an Integer array, so the allowable value from controls 1 to 9 is rounded
-                ' to a whole number before it is used as a divisor.
+                ' fldd is a Double array, so the allowable value from controls 1 to 9 is used as a
+                ' divisor without rounding.
                 fldd(i) = CDbl(Me.Controls.Find(StringTable.GetText200() & (i), True)(0).Text)
                 Qbym2(i) = ((Q(i)) ^ 2 / machlimit(i))
                 ' This is a percentage of the allowable value. For example, Qbym2 = 40 with fldd =
@@ -267,7 +282,7 @@ Partial Public Class Form27
                 ' ProgressBar.Value is an Integer bounded by Minimum and Maximum, which default to
                 ' 0 and 100. Values up to 100 are rounded into it. Anything above 100 is capped at
                 ' 100 and marked red.
-                ProgressBar20.Value = ns(1)
+                ProgressBar20.Value = CInt(Math.Max(ns(1), ProgressBar20.Minimum))
             Else
                 ProgressBar20.Value = 100
                 ProgressBar20.ForeColor = Color.Red
@@ -276,7 +291,7 @@ Partial Public Class Form27
         End If
         If nimp >= 2 Then
             If ns(2) <= 100 Then
-                ProgressBar21.Value = ns(2)
+                ProgressBar21.Value = CInt(Math.Max(ns(2), ProgressBar21.Minimum))
             Else
                 ProgressBar21.Value = 100
                 ProgressBar21.ForeColor = Color.Red
@@ -284,7 +299,7 @@ Partial Public Class Form27
         End If
         If nimp >= 3 Then
             If ns(3) <= 100 Then
-                ProgressBar22.Value = ns(3)
+                ProgressBar22.Value = CInt(Math.Max(ns(3), ProgressBar22.Minimum))
             Else
                 ProgressBar22.Value = 100
                 ProgressBar22.ForeColor = Color.Red
@@ -293,7 +308,7 @@ Partial Public Class Form27
         End If
         If nimp >= 4 Then
             If ns(4) <= 100 Then
-                ProgressBar23.Value = ns(4)
+                ProgressBar23.Value = CInt(Math.Max(ns(4), ProgressBar23.Minimum))
             Else
                 ProgressBar23.Value = 100
                 ProgressBar23.ForeColor = Color.Red
@@ -302,7 +317,7 @@ Partial Public Class Form27
         End If
         If nimp >= 5 Then
             If ns(5) <= 100 Then
-                ProgressBar24.Value = ns(5)
+                ProgressBar24.Value = CInt(Math.Max(ns(5), ProgressBar24.Minimum))
             Else
                 ProgressBar24.Value = 100
                 ProgressBar24.ForeColor = Color.Red
@@ -311,7 +326,7 @@ Partial Public Class Form27
         End If
         If nimp >= 6 Then
             If ns(6) <= 100 Then
-                ProgressBar25.Value = ns(6)
+                ProgressBar25.Value = CInt(Math.Max(ns(6), ProgressBar25.Minimum))
             Else
                 ProgressBar25.Value = 100
                 ProgressBar25.ForeColor = Color.Red
@@ -320,7 +335,7 @@ Partial Public Class Form27
         End If
         If nimp >= 7 Then
             If ns(7) <= 100 Then
-                ProgressBar26.Value = ns(7)
+                ProgressBar26.Value = CInt(Math.Max(ns(7), ProgressBar26.Minimum))
             Else
                 ProgressBar26.Value = 100
                 ProgressBar26.ForeColor = Color.Red
@@ -329,7 +344,7 @@ Partial Public Class Form27
         End If
         If nimp >= 8 Then
             If ns(8) <= 100 Then
-                ProgressBar27.Value = ns(8)
+                ProgressBar27.Value = CInt(Math.Max(ns(8), ProgressBar27.Minimum))
             Else
                 ProgressBar27.Value = 100
                 ProgressBar27.ForeColor = Color.Red
@@ -338,7 +353,7 @@ Partial Public Class Form27
         End If
         If nimp = 9 Then
             If ns(9) <= 100 Then
-                ProgressBar28.Value = ns(9)
+                ProgressBar28.Value = CInt(Math.Max(ns(9), ProgressBar28.Minimum))
             Else
                 ProgressBar28.Value = 100
                 ProgressBar28.ForeColor = Color.Red
