@@ -7,29 +7,29 @@ Partial Public Class Form1
         ' TextBox number.
         Dim val(21), sum As Double
 
-        ' CDbl uses the current culture and throws InvalidCastException on empty or non-numeric
-        ' text, so one blank field stops the whole calculation.
-        val(1) = CDbl(TextBox1.Text)
-        val(2) = CDbl(TextBox2.Text)
-        val(3) = CDbl(TextBox3.Text)
-        val(4) = CDbl(TextBox4.Text)
-        val(5) = CDbl(TextBox5.Text)
-        val(6) = CDbl(TextBox6.Text)
-        val(7) = CDbl(TextBox7.Text)
-        val(8) = CDbl(TextBox8.Text)
-        val(9) = CDbl(TextBox9.Text)
-        val(10) = CDbl(TextBox10.Text)
-        val(11) = CDbl(TextBox11.Text)
-        val(12) = CDbl(TextBox12.Text)
-        val(13) = CDbl(TextBox13.Text)
-        val(14) = CDbl(TextBox14.Text)
-        val(15) = CDbl(TextBox15.Text)
-        val(16) = CDbl(TextBox16.Text)
-        val(17) = CDbl(TextBox17.Text)
-        val(18) = CDbl(TextBox18.Text)
-        val(19) = CDbl(TextBox19.Text)
-        val(20) = CDbl(TextBox20.Text)
-        val(21) = CDbl(TextBox21.Text)
+        ' An empty field counts as zero. CDbl uses the current culture and throws
+        ' InvalidCastException on non-numeric text.
+        val(1) = ComponentValue(TextBox1.Text)
+        val(2) = ComponentValue(TextBox2.Text)
+        val(3) = ComponentValue(TextBox3.Text)
+        val(4) = ComponentValue(TextBox4.Text)
+        val(5) = ComponentValue(TextBox5.Text)
+        val(6) = ComponentValue(TextBox6.Text)
+        val(7) = ComponentValue(TextBox7.Text)
+        val(8) = ComponentValue(TextBox8.Text)
+        val(9) = ComponentValue(TextBox9.Text)
+        val(10) = ComponentValue(TextBox10.Text)
+        val(11) = ComponentValue(TextBox11.Text)
+        val(12) = ComponentValue(TextBox12.Text)
+        val(13) = ComponentValue(TextBox13.Text)
+        val(14) = ComponentValue(TextBox14.Text)
+        val(15) = ComponentValue(TextBox15.Text)
+        val(16) = ComponentValue(TextBox16.Text)
+        val(17) = ComponentValue(TextBox17.Text)
+        val(18) = ComponentValue(TextBox18.Text)
+        val(19) = ComponentValue(TextBox19.Text)
+        val(20) = ComponentValue(TextBox20.Text)
+        val(21) = ComponentValue(TextBox21.Text)
 
         For i = 1 To 21
             sum = sum + val(i)
@@ -67,6 +67,11 @@ Partial Public Class Form1
 
 
     End Sub
+
+    Private Function ComponentValue(text As String) As Double
+        If String.IsNullOrWhiteSpace(text) Then Return 0
+        Return CDbl(text)
+    End Function
 
     Private Sub ApplyModeToggle(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
 
@@ -194,6 +199,7 @@ Partial Public Class Form1
             Dim a As New System.IO.StreamReader(OpenFileDialog1.FileName)
 
             If a IsNot Nothing Then
+                Try
 
                 ' ReadLine returns Nothing past the end of the file, so a shorter file leaves the
                 ' remaining fields without a value.
@@ -232,7 +238,9 @@ Partial Public Class Form1
                 CheckBox4.Checked = a.ReadLine()
 
 
-                a.Close()
+                Finally
+                    a.Close()
+                End Try
 
             End If
 
