@@ -273,6 +273,10 @@ Partial Public Class Form1
         ' Pressures above 70 are rejected; -99 is written to the result boxes.
         If p3 > 70 Then
             MsgBox(StringTable.GetString44(), , StringTable.GetString45())
+            If r = 2 Then
+                MarkOutletRejected()
+                Exit Sub
+            End If
             TextBox24.Text = -99
             TextBox25.Text = -99
             TextBox26.Text = -99
@@ -300,6 +304,10 @@ Partial Public Class Form1
 
 
                 MsgBox(StringTable.GetString46(), , StringTable.GetString45())
+                If r = 2 Then
+                    MarkOutletRejected()
+                    Exit Sub
+                End If
                 TextBox24.Text = -99
                 TextBox25.Text = -99
                 TextBox26.Text = -99
@@ -418,6 +426,27 @@ Partial Public Class Form1
 
         End If
 
+    End Sub
+
+    Private Sub MarkOutletRejected()
+        TextBox51.Text = -99
+        TextBox49.Text = -99
+        TextBox48.Text = -99
+        TextBox47.Text = -99
+        TextBox46.Text = -99
+        TextBox45.Text = -99
+        TextBox44.Text = -99
+        TextBox43.Text = -99
+        TextBox42.Text = -99
+        TextBox41.Text = -99
+        TextBox40.Text = -99
+        TextBox39.Text = -99
+        TextBox61.Text = -99
+        TextBox50.Text = StringTable.GetString30()
+        TextBox68.Text = StringTable.GetString30()
+        TextBox55.Text = StringTable.GetString30()
+        TextBox69.Text = StringTable.GetString30()
+        TextBox60.Text = StringTable.GetString30()
     End Sub
 
     Sub calc()

@@ -135,6 +135,25 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub Calculate_OutletAbove70WritesMinus99ToTheOutletAndKeepsTheInlet()
+        Dim f = NewCase()
+        Click(f.Button1)
+        Dim inlet = {f.TextBox25.Text, f.TextBox23.Text}
+        f.CheckBox3.Checked = False
+        f.TextBox52.Text = "80"
+        f.TextBox53.Text = "400"
+        Dim shown = DialogDriver.Answer(Sub() Click(f.Button1))
+        Dim after = {f.TextBox25.Text, f.TextBox23.Text}
+        Dim outlet = {f.TextBox51.Text, f.TextBox39.Text, f.TextBox61.Text}
+        Dim normalFlow = CDbl(f.TextBox65.Text)
+        f.Dispose()
+        Assert.Equal(1, shown)
+        Assert.Equal(inlet, after)
+        Assert.All(outlet, Sub(v) Assert.Equal("-99", v))
+        Assert.Equal(1000 / CDbl(inlet(1)) * 22.414, normalFlow, 6)
+    End Sub
+
+    <Fact>
     Public Sub StabilityCheck_WithoutAComputableStateBlanksTheResults()
         Dim f = NewCase()
         f.CheckBox2.Checked = True
