@@ -280,17 +280,18 @@ Public Class Form2
                 End If
 
                 ' Rows are appended after any rows already in the grid. Nothing is cleared first.
-                DataGridView1.Rows.Add(currentRow)  'Makes vertical length
+                Dim addedRow As Integer = DataGridView1.Rows.Add(currentRow)  'Makes vertical length
 
-                ' This is checked after every added row, not only the first. Whenever row 0 starts
-                ' with a non-numeric value, that row is taken as the header line and kept for
+                ' This is checked after every added row, not only the first. Whenever the added row
+                ' starts with a non-numeric value, that row is taken as the header line and kept for
                 ' saving.
-                If IsNumeric(DataGridView1.Rows(0).Cells(0).Value) = False Then         'If column head names exist they are
+                If IsNumeric(DataGridView1.Rows(addedRow).Cells(0).Value) = False Then  'If column head names exist they are
                     columnarray = currentRow                                            'temporarily stored
-                    DataGridView1.Rows.RemoveAt(0)                                      'And removed from the grid
+                    DataGridView1.Rows.RemoveAt(addedRow)                               'And removed from the grid
                 End If
 
             End While
+            objReader.Close()
         End If
     End Sub
 
@@ -305,6 +306,7 @@ Public Class Form2
         Dim headers As String() = (From column As DataGridViewColumn In DataGridView1.Columns Select column.HeaderText).ToArray()
         ' The new-row placeholder is left out. Empty cells are written as the GetString30 value.
         Dim rows = From dgrow As DataGridViewRow In DataGridView1.Rows Where Not dgrow.IsNewRow Select Array.ConvertAll(dgrow.Cells.Cast(Of DataGridViewCell)().ToArray, Function(cell) If(cell.Value IsNot Nothing, cell.Value.ToString(), Localization.StringTable.GetString30()))
+        If String.IsNullOrEmpty(TextBox1.Text) Then Exit Sub
         Using sw As New System.IO.StreamWriter(TextBox1.Text) 'Looping through the lines to write the file. Uses tabs and newlines
             ' The header line comes from columnarray, not from the grid's column names.
             sw.WriteLine(String.Join(ControlChars.Tab, columnarray))
