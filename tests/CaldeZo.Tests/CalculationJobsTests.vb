@@ -141,6 +141,21 @@ Public Class CalculationJobsTests
         Assert.Equal({5.1, 19.635}, {point.XValue, point.YValues(0)})
     End Sub
 
+    <Fact>
+    Public Sub Solve_AfterARunWithoutTheMapPoint_PlotsTheCase()
+        Dim f = WithBaseCase()
+        f.Chart1.Series.Clear()
+        f.US.Text = "0"
+        f.ComboBox1.SelectedIndex = 0
+        f.LH1b.Checked = False
+        f.RunToolStripMenuItem.PerformClick()
+        Assert.Empty(f.Chart1.Series.Single().Points)
+        f.LH1b.Checked = True
+        f.RunToolStripMenuItem.PerformClick()
+        Dim point = f.Chart1.Series.Single().Points.Single()
+        Assert.Equal({5.1, 19.635}, {point.XValue, point.YValues(0)})
+    End Sub
+
     ''' <summary>
     ''' Job 8: the history button stores the calculation time picked in the date dialog with the
     ''' current inputs; picking that entry in the history list brings the inputs back.

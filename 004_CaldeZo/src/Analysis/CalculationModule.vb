@@ -228,7 +228,7 @@ Module CalculationModule
             If CInt(Form1.US.Text) = 1 Then
                 ' The serie series keeps a single point: the previous one is removed before the
                 ' new one is added, so Points(0) below is the new point.
-                If Form1.LH1b.Checked = True Then Form1.Chart1.Series(serie).Points.RemoveAt(0)
+                If Form1.LH1b.Checked = True AndAlso Form1.Chart1.Series(serie).Points.Count > 0 Then Form1.Chart1.Series(serie).Points.RemoveAt(0)
                 ' Chart3's series are recreated on every run, so each deviation series holds only
                 ' the one column added below.
                 Form1.Chart3.Series.Clear()
@@ -540,7 +540,7 @@ Module CalculationModule
             Form1.LR5.Text = Format(volT, fmP4)
             ' IsUniqueName returning True means no series of that name exists yet. These checks
             ' let the method run whether or not the series was created.
-            If CInt(Form1.US.Text) = 1 AndAlso Not Form1.Chart1.Series.IsUniqueName(serie) Then
+            If CInt(Form1.US.Text) = 1 AndAlso Not Form1.Chart1.Series.IsUniqueName(serie) AndAlso Form1.Chart1.Series(serie).Points.Count > 0 Then
                 Form1.Chart1.Series(serie).Points.RemoveAt(0)
             End If
             If CInt(Form1.US.Text) = 0 Then
