@@ -5,12 +5,10 @@ Public Class Disclaimer
 
 #Region " Accept Checkbox "
     ''' <summary>
-    ''' Unticking never disables Continue again; only its click resets both.
+    ''' Continue is enabled only while the box is ticked; its click resets both.
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBox1.CheckedChanged
-        If CheckBox1.Checked Then
-            Button1.Enabled = True
-        End If
+        Button1.Enabled = CheckBox1.Checked
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
