@@ -144,9 +144,15 @@ Partial Public Class Form1
                 A1(3) = CDbl(line(5))
             End While
         Catch ex As Exception
-            ' On a read or conversion error a message is shown and the values read so far are
-            ' still used. Unread values stay 0.
+            ' On a read or conversion error a message is shown and the neutral 0, 0, 1 is
+            ' returned without fitting.
             MsgBox(UiStrings.FitFileErrorMessage())
+            x = 0
+            y = 0
+            z = 1
+            Exit Sub
+        Finally
+            TextFieldParser1.Close()
         End Try
         ' When the second and third values are both 1, the neutral 0, 0, 1 is returned without
         ' fitting, whatever the first point holds.
