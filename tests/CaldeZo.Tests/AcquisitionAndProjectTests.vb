@@ -239,6 +239,17 @@ Public Class AcquisitionAndProjectTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Trend_WithAnEmptyClearInterval_KeepsRecording()
+        Using device As New TestDevice()
+            Dim f = Form(1)
+            f.TextBox114.Text = ""
+            RecordFromDevice(f, device, 6, 3)
+            Assert.Equal({1, 2, 3}, Enumerable.Range(0, 3).Select(Function(r) CInt(f.DataGridView19(0, r).Value)).ToArray())
+            Done(f)
+        End Using
+    End Sub
+
     ''' <summary>Job 13: with two stages the recording first loads each stage's section map from the
     ''' project folder and works out its mass flow and thermal power (no correction chosen: factor
     ''' 1), then each scan adds one trend row per stage.</summary>

@@ -56,7 +56,7 @@ Partial Public Class Form1
             End If
             _cycleCount = iter
             If iter > 0 Then
-                Thread.Sleep(CInt(EndBox.Text) * 1000)
+                Thread.Sleep(CInt(Me.Invoke(New Func(Of String)(Function() EndBox.Text))) * 1000)
             End If
             If CompressorSolver.IsCalculationRunning And Drag_Drop.C_PS = Drag_Drop.N_PS Then
                 Me.Invoke(New UiAction(AddressOf ResetControlsStopped))
@@ -68,7 +68,8 @@ Partial Public Class Form1
                 Me.Invoke(New UiAction(AddressOf UpdateTrendTick))
             End If
 
-            If iter Mod CInt(TextBox114.Text) = 0 And iter > 0 Then
+            Dim clearEvery As Integer
+            If iter > 0 AndAlso Integer.TryParse(CStr(Me.Invoke(New Func(Of String)(Function() TextBox114.Text))), clearEvery) AndAlso clearEvery > 0 AndAlso iter Mod clearEvery = 0 Then
                 Me.Invoke(New UiAction(AddressOf ClearRows))
             End If
             iter = iter + 1
@@ -674,7 +675,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub OnControlsCheckedChanged(sender As Object, e As EventArgs) Handles CheckBox10.CheckedChanged
-        If Not CheckBox10.Checked AndAlso (ComboBox18.Items.Count = 0 OrElse ComboBox18.SelectedItem.ToString() = "") Then
+        If Not CheckBox10.Checked AndAlso (ComboBox18.Items.Count = 0 OrElse ComboBox18.SelectedItem Is Nothing OrElse ComboBox18.SelectedItem.ToString() = "") Then
             FormWorkflow.LoadDefaultSelection()
         End If
         ComboBox18.Enabled = Not CheckBox10.Checked
@@ -759,6 +760,10 @@ Partial Public Class Form1
                 For Each entry As ZipArchiveEntry In archive.Entries
                     Dim destinationPath As String = Path.GetFullPath(Path.Combine(targetFolder, entry.FullName))
                     If Not destinationPath.StartsWith(baseFolder, StringComparison.OrdinalIgnoreCase) Then
+                        Continue For
+                    End If
+                    Directory.CreateDirectory(Path.GetDirectoryName(destinationPath))
+                    If String.IsNullOrEmpty(entry.Name) Then
                         Continue For
                     End If
                     entry.ExtractToFile(destinationPath, True)
