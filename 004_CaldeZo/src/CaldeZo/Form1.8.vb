@@ -18,6 +18,8 @@ Partial Public Class Form1
         Catch ex As Exception
             MsgBox(UiStrings.UpdateServerUnreachableMessage())
             Exit Sub 'Server version file not accessible, Exit Sub
+        Finally
+            k4.Dispose()
         End Try
 
         Dim p3 As String
@@ -56,6 +58,8 @@ Partial Public Class Form1
             p2 = k4.DownloadString(UiStrings.UpdateVersionUrl())
         Catch ex As Exception
             Exit Sub 'fail silently
+        Finally
+            k4.Dispose()
         End Try
 
         Dim p3 As String = System.IO.File.ReadAllText(UiStrings.LocalVersionFilePath())
