@@ -541,7 +541,7 @@ Namespace CaldeZo
                 'Define DataTable columns
                 DT.Columns.Add(AppText.UiStrings.TimeColumnName, GetType(Double))
                 ' The time column is typed Double so the sort below orders it numerically.
-                DT.Columns.Add(AppText.UiStrings.ValueColumnName)
+                DT.Columns.Add(AppText.UiStrings.ValueColumnName, GetType(Double))
                 'fill the datatable in (x,y) components to later sort it
                 If lastscan <> 0 Then
                     lastscan = Analysis.MyServices.Forms.MainForm.DataGridView19.Rows.Count - 3
