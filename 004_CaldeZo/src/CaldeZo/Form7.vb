@@ -16,6 +16,7 @@ Public Class Form7
         e.Graphics.MeasureString(toprint, font, size, sf, charsfit, linesfit)
         buffer = toprint.Substring(0, charsfit)
         e.Graphics.DrawString(buffer, font, Brushes.Black, bounds, sf)
+        sf.Dispose()
         If (charsfit < toprint.Length) Then
             ' Only the unprinted tail is kept, and the next PrintPage call starts from it.
             toprint = toprint.Substring(charsfit)
