@@ -59,7 +59,7 @@ Partial Public Class HistorianAnalytics
 
             If AutoScaleCheckBox.Checked = False Then
 
-                If YMinTextBox.Text <> AppText.UiStrings.z And YMaxTextBox.Text <> AppText.UiStrings.z Then
+                If YMinTextBox.Text <> AppText.UiStrings.z And YMaxTextBox.Text <> AppText.UiStrings.z AndAlso IsNumeric(YMinTextBox.Text) AndAlso IsNumeric(YMaxTextBox.Text) Then
                     ' If the maximum is not greater than the minimum, the method returns before
                     ' any series is cleared or refilled, so the previous points stay on the chart.
                     If CDbl(YMaxTextBox.Text) > CDbl(YMinTextBox.Text) Then
@@ -220,10 +220,11 @@ Partial Public Class HistorianAnalytics
                             Dim opcase3 As Char() = opcase1
                             Dim opcase_valuell1 As Integer = Len(opcase)
 
-                            ' If this call throws, the point below is still added, using whatever
-                            ' value jnet_out held before the call.
+                            ' If this call throws, the row is skipped and no point is added for
+                            ' it.
                             jnet_inout(c_ns, c_ps, f_feed, inven, jnet_out, Drag_Drop.C_PS, opcase_valuell, opcase3, opcase_valuell1, opcase, Len(opcase1), Len(opcase))
                         Catch ex As Exception
+                            Continue For
                         End Try
                         TrendChart.Series(AppText.UiStrings.mt).Points.AddXY(CDbl(_dataTable.Rows(i).Item(1)) / _currentIndex, jnet_out)
                         ' Deviation is 100 * (predicted - actual) / predicted. For example, a
@@ -312,7 +313,7 @@ Partial Public Class HistorianAnalytics
             If EfficiencyToolStripMenuItem.Checked = True Then
                 Dim SELECTED_DP2 As DataVisualization.Charting.HitTestResult
                 SELECTED_DP2 = TrendChart.HitTest(e.X, e.Y)
-                If (SELECTED_DP2.ChartElementType = DataVisualization.Charting.ChartElementType.DataPoint) Then
+                If (SELECTED_DP2.ChartElementType = DataVisualization.Charting.ChartElementType.DataPoint) AndAlso SELECTED_DP2.Series IsNot Nothing AndAlso SELECTED_DP2.Series.Name = AppText.UiStrings.mf Then
                     If (_pendingCount = 0) Then
 
                         TrendChart.Series(AppText.UiStrings.mf).LabelForeColor = System.Drawing.Color.Red
@@ -352,7 +353,7 @@ Partial Public Class HistorianAnalytics
                         If EndIndexTextBox.Text <> AppText.UiStrings.z Then
                             LoadStatisticsArrays()
                         End If
-                        Dim cp As New Point(CInt(_dataTable.Rows(SELECTED_DP2.PointIndex).Item(1)), e.Y)
+                        Dim cp As New Point(CInt(TrendChart.ChartAreas(0).AxisX.ValueToPixelPosition(CDbl(_dataTable.Rows(SELECTED_DP2.PointIndex).Item(1)) / _currentIndex)), e.Y)
                         ' An interval of 0 lets the cursor sit at any position rather than
                         ' snapping.
                         TrendChart.ChartAreas(0).CursorX.Interval = 0
@@ -361,7 +362,7 @@ Partial Public Class HistorianAnalytics
                         TrendChart.ChartAreas(0).CursorX.IsUserEnabled = True
                         TrendChart.ChartAreas(0).CursorX.SetCursorPixelPosition(cp, True)
                     End If
-                    ' This counts every data-point hit. It is 0 for the start pick and 1 for the
+                    ' This counts every data-point hit on the main series. It is 0 for the start pick and 1 for the
                     ' end pick; from 2 on, clicks change nothing here.
                     _pendingCount += 1
                 End If
