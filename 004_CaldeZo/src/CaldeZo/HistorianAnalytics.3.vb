@@ -81,7 +81,7 @@ Namespace CaldeZo
                 ' Fixed limits apply only while autoscale is off. When both boxes hold values and
                 ' max is not above min (min 10, max 5), neither limit is applied. A single filled
                 ' box sets only that end.
-                If Not ((TextBox9.Text <> UiStrings.z() And TextBox10.Text <> UiStrings.z()) AndAlso CDbl(Me.TextBox10.Text) <= CDbl(Me.TextBox9.Text)) Then
+                If Not ((TextBox9.Text <> UiStrings.z() And TextBox10.Text <> UiStrings.z()) AndAlso IsNumeric(Me.TextBox9.Text) AndAlso IsNumeric(Me.TextBox10.Text) AndAlso CDbl(Me.TextBox10.Text) <= CDbl(Me.TextBox9.Text)) Then
 
                     If Me.TextBox9.Text <> UiStrings.z() Then
                         ' Text that fails to convert leaves the current limit in place.
@@ -193,13 +193,13 @@ Namespace CaldeZo
             reset()
             Me.ListBox5.Items.Clear()
             load_logfiles()
+            ListboxSorting(Me.ListBox4)
             For index As Integer = 0 To Me.ListBox4.Items.Count - 1
                 If Me.ListBox4.Items(index).ToString() = CompressorSolver.ReportSubtitle Then
                     Me.ListBox4.SelectedIndex = index
                 End If
             Next
 
-            ListboxSorting(Me.ListBox4)
             UpdateAvailableList(Me.ListBox4)
             Load_signal_btn()
             plot_chart()
