@@ -191,8 +191,8 @@ Partial Public Class HistorianAnalytics
         Dim i As Integer
         ' The scan is seeded with the maximum, so the result never exceeds it.
         Minimum = max(vector, dimension)
-        ' Indices 1 to dimension are scanned, so vector must have at least dimension+1 elements.
-        For i = 1 To dimension Step 1
+        ' Indices 0 to dimension are scanned, so vector must have at least dimension+1 elements.
+        For i = 0 To dimension Step 1
             If vector(i) < Minimum Then
                 Minimum = vector(i)
             End If
