@@ -53,11 +53,11 @@ Partial Public Class HistorianAnalytics
 
     End Sub
     ''' <summary>
-    ''' Returns the largest of vector(1) to vector(dimension). Element 0 is never read. When
-    ''' dimension is below 1 the loop does not run and 0 is returned.
+    ''' Returns the largest of vector(0) to vector(dimension).
     ''' </summary>
     Function max(ByRef vector As Array, ByRef dimension As Integer) As Double
         Dim aux As Double
+        aux = vector(0)
         For ais = 1 To dimension
             If vector(ais) > aux Then
                 aux = vector(ais)
