@@ -80,6 +80,7 @@ Partial Class PromptPass
         Me.LoginTxt.Name = "PassTxt"
         Me.LoginTxt.Size = New System.Drawing.Size(178, 20)
         Me.LoginTxt.TabIndex = 6
+        Me.LoginTxt.UseSystemPasswordChar = True
         '
         'Label4
         '
@@ -132,7 +133,7 @@ Partial Class PromptPass
         Me.MinimizeBox = False
         Me.Name = "PromptPass"
         Me.Text = "dateset.Models/Set/Sensor"
-        Me.ClientSize = New System.Drawing.Size(322, 141)
+        Me.ClientSize = New System.Drawing.Size(336, 182)
         Me.Name = "PromptPass"
         Me.ResumeLayout(False)
         Me.PerformLayout()
