@@ -3,12 +3,24 @@ Imports App.Calculation
 Public Class ANN_Settings
 
     Private Sub OkButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click
-        ' CInt and CDbl throw on non-numeric text, and fields assigned before the failing one are
-        ' already stored.
-        ChartBuilder.MaxIterations = CInt(Me.IterationsTextBox.Text)
-        ChartBuilder.Tolerance = CDbl(Me.RmseTextBox.Text)
+        ' CInt and CDbl throw on non-numeric text, so all fields are converted before any is
+        ' stored, and the dialog stays open when one of them cannot be converted.
+        Dim iterations As Integer
+        Dim tolerance As Double
+        Dim precision As Integer
+        Try
+            iterations = CInt(Me.IterationsTextBox.Text)
+            tolerance = CDbl(Me.RmseTextBox.Text)
+            precision = CInt(Me.UnitsTextBox.Text)
+        Catch ex As InvalidCastException
+            Exit Sub
+        Catch ex As OverflowException
+            Exit Sub
+        End Try
+        ChartBuilder.MaxIterations = iterations
+        ChartBuilder.Tolerance = tolerance
         ChartBuilder.ErrorCount = Me.MethodComboBox.SelectedIndex
-        ChartBuilder.Precision = CInt(Me.UnitsTextBox.Text)
+        ChartBuilder.Precision = precision
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
 
     End Sub
