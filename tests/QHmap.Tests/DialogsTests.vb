@@ -188,22 +188,35 @@ Public Class DialogsTests
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(button, {EventArgs.Empty})
     End Sub
 
-    <Fact>
-    Public Sub MaterialService_Button2RunsTheCheckOnItsOwnInputsAndRefusesEmptyOnes()
+    ''' <summary>The service check's own inputs: 5 MPa, 313.15 K, 2 % CO2, the given H2S and 0.2 % water.</summary>
+    Private Shared Function MaterialServiceWith(h2s As String) As MaterialService
         SetInlet("0.2")
+        Main.TextBox19.Text = h2s
         Dim g = Forms2.FormFactory.g
         g.TextBox6.Text = "5"
         g.TextBox7.Text = "313.15"
         g.ComboBox1.SelectedIndex = 0
         g.TextBox3.Text = "2"
-        g.TextBox4.Text = "0.1"
+        g.TextBox4.Text = h2s
         g.TextBox5.Text = "0.2"
+        Return g
+    End Function
+
+    <Fact>
+    Public Sub MaterialService_Button2RunsTheCheckOnItsOwnInputsAndRefusesEmptyOnes()
+        Dim g = MaterialServiceWith("0.1")
         Assert.Equal(0, DialogDriver.Answer(Sub() Click(g.Button2)))
         Assert.Equal(135.42, CDbl(g.TextBox22.Text), 2)
         Assert.Equal(StringTable.GetString1700(), g.TextBox18.Text)
         Assert.Equal(1.0, CDbl(g.TextBox11.Text), 9)                 ' CO2 partial pressure, bar
         Assert.True(g.Chart2.Series.Cast(Of Object).Any() AndAlso g.Chart3.Series.Cast(Of Object).Any(), "both risk charts drawn")
         Assert.NotEqual("", g.RichTextBox1.Text)
+
+        ' 4 % H2S puts the point below line D: region 3, which sets BE.
+        g = MaterialServiceWith("4")
+        Assert.Equal(0, DialogDriver.Answer(Sub() Click(g.Button2)))
+        Assert.Equal(StringTable.GetString1754(), g.TextBox24.Text)
+        Assert.True(g.CheckBox12.Checked)
 
         ' No pressure: refused with a message, nothing computed.
         g.TextBox6.Text = ""

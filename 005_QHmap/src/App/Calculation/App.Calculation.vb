@@ -965,7 +965,7 @@ Module Calculator
                 Exit Sub
             End If
 
-            flag = 1
+            flag = 3
 
         End If
 
