@@ -29,7 +29,7 @@ Module PressureDropCalculator
                 If Forms2.FormFactory.Instance.SubTypeComboBox.SelectedIndex = 1 Then total = total + 0.378 * (horsePower ^ 0.81) * quantity
                 If Forms2.FormFactory.Instance.SubTypeComboBox.SelectedIndex = 2 Then total = total + 1.1 * (horsePower ^ 0.81) * quantity
             End If
-            If Forms2.FormFactory.Instance.OptionComboBox.SelectedIndex = 2 Then total = total + 1044.16 * ((horsePower / 1000.0 / 1.34102209) ^ (-0.22)) * (horsePower / 1.34102209) / 1000.0
+            If Forms2.FormFactory.Instance.OptionComboBox.SelectedIndex = 2 AndAlso horsePower <> 0 Then total = total + 1044.16 * ((horsePower / 1000.0 / 1.34102209) ^ (-0.22)) * (horsePower / 1.34102209) / 1000.0 * quantity
             ' The extra is entered in thousands, because total is shown divided by 1000.
             If Forms2.FormFactory.Instance.ExtraTextBox.Text <> App.Resources.StringTable.EmptyText() Then total = total + CDbl(Forms2.FormFactory.Instance.ExtraTextBox.Text) * 1000
             Forms2.FormFactory.Instance.ResultTextBox.Text = Format(total / 1000, App.Resources.StringTable.NumberFormat())
