@@ -728,7 +728,7 @@ Partial Class DewPointForm
         'UnitComboBox
         '
         Me.UnitComboBox.FormattingEnabled = True
-        Me.UnitComboBox.Items.AddRange(New Object() {"120", "20", "30", "40", "50", "60", "70", "80", "90", "100", "110", "120", "130", "140", "150", "160"})
+        Me.UnitComboBox.Items.AddRange(New Object() {"10", "20", "30", "40", "50", "60", "70", "80", "90", "100", "110", "120", "130", "140", "150", "160"})
         Me.UnitComboBox.Location = New System.Drawing.Point(92, 101)
         Me.UnitComboBox.Name = "UnitComboBox"
         Me.UnitComboBox.Size = New System.Drawing.Size(57, 21)
