@@ -4,13 +4,13 @@ Imports System.Drawing.Printing
 Public Class DewPointForm
 
     Private Sub ComputeButton_Click(sender As System.Object, e As System.EventArgs) Handles ComputeButton.Click
-        ' Only emptiness is checked; non-numeric text still reaches the conversions in
+        ' Every entry must be present and numeric before it reaches the conversions in
         ' DPSUBRF.
-        If OptionBoxA.Text = "" Or OptionBoxB.Text = "" Or OptionBoxC.Text = "" Or OptionBoxD.Text = "" Or OptionBoxE.Text = "" Or OptionBoxF.Text = "" Or InputBoxA.Text = "" Then
+        If OptionBoxA.Text = "" Or OptionBoxB.Text = "" Or OptionBoxC.Text = "" Or OptionBoxD.Text = "" Or OptionBoxE.Text = "" Or OptionBoxF.Text = "" Or InputBoxA.Text = "" Or Not IsNumeric(OptionBoxA.Text) Or Not IsNumeric(OptionBoxB.Text) Or Not IsNumeric(OptionBoxC.Text) Or Not IsNumeric(OptionBoxD.Text) Or Not IsNumeric(OptionBoxE.Text) Or Not IsNumeric(OptionBoxF.Text) Or Not IsNumeric(InputBoxA.Text) Then
             MsgBox("参数错误，请重新设计参数。")
             Return
         End If
-        If ReadoutBox.Text = "" Or SelectionBox.Text = "" Then
+        If ReadoutBox.Text = "" Or SelectionBox.Text = "" Or Not IsNumeric(ReadoutBox.Text) Or Not IsNumeric(SelectionBox.Text) Then
             MsgBox("参数错误，请重新设计参数。")
             Return
         End If
