@@ -112,7 +112,7 @@ Partial Public Class HistorianAnalytics
         If OptionCheck1.Checked = False Then
             ' Limits are applied only if they do not form a range where the maximum is at or below
             ' the minimum. If only one field is filled, only that limit is set.
-            If Not ((TextField9.Text <> StringTable.EmptyText() And TextField10.Text <> StringTable.EmptyText()) AndAlso CDbl(TextField10.Text) <= CDbl(TextField9.Text)) Then
+            If Not ((TextField9.Text <> StringTable.EmptyText() And TextField10.Text <> StringTable.EmptyText()) AndAlso IsNumeric(TextField9.Text) AndAlso IsNumeric(TextField10.Text) AndAlso CDbl(TextField10.Text) <= CDbl(TextField9.Text)) Then
                 If TextField9.Text <> StringTable.EmptyText() Then
                     Try
                         ' A value that cannot be applied is ignored, and the previous limit stays
@@ -248,6 +248,9 @@ Partial Public Class HistorianAnalytics
 
         load_logfiles()
 
+        ' Sorting rebuilds the list from parsed dates, so every file name must be a date in the
+        ' CachedText489 format.
+        ListboxSorting(ItemList1)
 
         For i = 0 To Me.ItemList1.Items.Count - 1
             If Me.ItemList1.Items(i).ToString = ChartBuilder.SecondLabelText Then
@@ -256,10 +259,6 @@ Partial Public Class HistorianAnalytics
 
             End If
         Next
-
-        ' Sorting rebuilds the list from parsed dates, so every file name must be a date in the
-        ' CachedText489 format.
-        ListboxSorting(ItemList1)
 
         timedateseparator()
 
@@ -362,6 +361,7 @@ Partial Public Class HistorianAnalytics
 
         ' The dropped name is added to ItemList2 only if no exact match is already there, which
         ' prevents duplicates.
+        If Not e.Data.GetDataPresent(DataFormats.Text) Then Exit Sub
         If ItemList2.FindStringExact(e.Data.GetData(DataFormats.Text).ToString) = -1 Then
 
             ItemList2.Items.Add(e.Data.GetData(DataFormats.Text).ToString)
@@ -387,6 +387,7 @@ Partial Public Class HistorianAnalytics
     End Sub
 
     Private Sub DropOnRight(sender As Object, e As DragEventArgs) Handles ItemList1.DragDrop
+        If Not e.Data.GetDataPresent(DataFormats.Text) Then Exit Sub
         If ItemList1.FindStringExact(e.Data.GetData(DataFormats.Text).ToString) = -1 Then
 
             ItemList1.Items.Add(e.Data.GetData(DataFormats.Text).ToString)

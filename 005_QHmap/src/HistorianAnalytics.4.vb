@@ -420,15 +420,15 @@ Partial Public Class HistorianAnalytics
         reset()
         ItemList2.Items.Clear()
         load_logfiles()
+        Dim sortList As ListBox = ItemList1
+        ListboxSorting(sortList)
+        descend(sortList)
         Dim MMM As Integer
         For MMM = 0 To ItemList1.Items.Count - 1
             If ItemList1.Items(MMM).ToString = ChartBuilder.SecondLabelText Then
                 ItemList1.SelectedIndex = MMM
             End If
         Next
-        Dim sortList As ListBox = ItemList1
-        ListboxSorting(sortList)
-        descend(sortList)
 
         If ItemList1.Items.Count <> 0 Then
             ItemList1.SetSelected(ItemList1.Items.Count - 1, True)
