@@ -395,7 +395,8 @@ Partial Public Class MainForm
     ''' example on each visit to tab 1, because every assignment overwrites the previous one.
     ''' </summary>
     Private Sub SetupGridHeaders()
-        GetDataGridView1.Rows(7).Cells(0).Style.Font = New Font(Me.Font, Me.Font.Style Or FontStyle.Bold)
+        Static boldHeaderFont As Font = New Font(Me.Font, Me.Font.Style Or FontStyle.Bold)
+        GetDataGridView1.Rows(7).Cells(0).Style.Font = boldHeaderFont
         GetDataGridView1.Item(0, 0).Value = StringTable.CachedText527()
         GetDataGridView1.Item(0, 1).Value = StringTable.CachedText528() & GetPressureUnitCbox.SelectedItem.ToString()
         GetDataGridView1.Item(0, 2).Value = StringTable.CachedText529() & GetTemperatureUnitCbox.SelectedItem.ToString()
@@ -441,15 +442,16 @@ Partial Public Class MainForm
         GetDataGridView1.Item(0, 36).Value = StringTable.CachedText563()
         ' Rows 29 to 36 hold the calculated results and are set in italics to set them apart from
         ' the input rows.
+        Static italicResultFont As Font = New Font(Me.Font, Me.Font.Style Or FontStyle.Italic)
         For columnIndex As Integer = 0 To GetDataGridView1.Columns.Count - 1
-            GetDataGridView1.Rows(29).Cells(columnIndex).Style.Font = New Font(Me.Font, Me.Font.Style Or FontStyle.Italic)
-            GetDataGridView1.Rows(30).Cells(columnIndex).Style.Font = New Font(Me.Font, Me.Font.Style Or FontStyle.Italic)
-            GetDataGridView1.Rows(31).Cells(columnIndex).Style.Font = New Font(Me.Font, Me.Font.Style Or FontStyle.Italic)
-            GetDataGridView1.Rows(32).Cells(columnIndex).Style.Font = New Font(Me.Font, Me.Font.Style Or FontStyle.Italic)
-            GetDataGridView1.Rows(33).Cells(columnIndex).Style.Font = New Font(Me.Font, Me.Font.Style Or FontStyle.Italic)
-            GetDataGridView1.Rows(34).Cells(columnIndex).Style.Font = New Font(Me.Font, Me.Font.Style Or FontStyle.Italic)
-            GetDataGridView1.Rows(35).Cells(columnIndex).Style.Font = New Font(Me.Font, Me.Font.Style Or FontStyle.Italic)
-            GetDataGridView1.Rows(36).Cells(columnIndex).Style.Font = New Font(Me.Font, Me.Font.Style Or FontStyle.Italic)
+            GetDataGridView1.Rows(29).Cells(columnIndex).Style.Font = italicResultFont
+            GetDataGridView1.Rows(30).Cells(columnIndex).Style.Font = italicResultFont
+            GetDataGridView1.Rows(31).Cells(columnIndex).Style.Font = italicResultFont
+            GetDataGridView1.Rows(32).Cells(columnIndex).Style.Font = italicResultFont
+            GetDataGridView1.Rows(33).Cells(columnIndex).Style.Font = italicResultFont
+            GetDataGridView1.Rows(34).Cells(columnIndex).Style.Font = italicResultFont
+            GetDataGridView1.Rows(35).Cells(columnIndex).Style.Font = italicResultFont
+            GetDataGridView1.Rows(36).Cells(columnIndex).Style.Font = italicResultFont
         Next
         ' In trial mode, input rows 9 to 28 of every case column become read-only. Column 0, which
         ' holds the labels, is excluded.
