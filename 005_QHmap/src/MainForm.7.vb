@@ -37,10 +37,10 @@ Partial Public Class MainForm
             y2 = y2 - Q9
 
             ' Same-sign residuals mean no root lies between the limits, so the bracket is widened
-            ' and retried. On the fortieth pass the search gives up with diam set to 0.
+            ' and retried. On the fortieth pass the search gives up with N0 set to 0.
             If y1 * y2 >= 0 Then
                 If i <> 40 Then Continue Do
-                diam = 0
+                N0 = 0
                 Exit Do
             End If
             Dim j As Integer
@@ -412,8 +412,8 @@ Partial Public Class MainForm
         Dim QoutFrameSizeBest, QoutFrameSizeWorst As Double
 
         If Not (CaseDsn1Txt.Text = Resources2.StringTable.CachedText590()) Then
-            If Not (Q1Dsn1Txt.Text = Resources2.StringTable.MissingValueText() Or Q2Dsn1Txt.Text = Resources2.StringTable.MissingValueText() Or HpDsn1Txt.Text = Resources2.StringTable.MissingValueText() Or NimpDsn1Txt.Text = Resources2.StringTable.MissingValueText() Or D2Dsn1Txt.Text = Resources2.StringTable.MissingValueText()) Then
-                If Not (Q1Dsn1Txt.Text = Resources2.StringTable.CachedText588() Or Q2Dsn1Txt.Text = Resources2.StringTable.CachedText588() Or HpDsn1Txt.Text = Resources2.StringTable.CachedText588() Or NimpDsn1Txt.Text = Resources2.StringTable.CachedText588() Or D2Dsn1Txt.Text = Resources2.StringTable.CachedText588()) Then
+            If Not (Q1Dsn1Txt.Text = Resources2.StringTable.MissingValueText() Or Q2Dsn1Txt.Text = Resources2.StringTable.MissingValueText() Or HpDsn1Txt.Text = Resources2.StringTable.MissingValueText() Or NimpDsn1Txt.Text = Resources2.StringTable.MissingValueText() Or D2Dsn1Txt.Text = Resources2.StringTable.MissingValueText() Or rpmDsn1Txt.Text = Resources2.StringTable.MissingValueText()) Then
+                If Not (Q1Dsn1Txt.Text = Resources2.StringTable.CachedText588() Or Q2Dsn1Txt.Text = Resources2.StringTable.CachedText588() Or HpDsn1Txt.Text = Resources2.StringTable.CachedText588() Or NimpDsn1Txt.Text = Resources2.StringTable.CachedText588() Or D2Dsn1Txt.Text = Resources2.StringTable.CachedText588() Or rpmDsn1Txt.Text = Resources2.StringTable.CachedText588()) Then
                     Dim imp0 As Double
                     Dim qin As Double
                     Dim qout As Double
@@ -473,8 +473,8 @@ Partial Public Class MainForm
 
         ' Same steps as the first case, using the second case's controls.
         If Not (CaseDsn2Txt.Text = Resources2.StringTable.CachedText590()) Then
-            If Not (Q1Dsn2Txt.Text = Resources2.StringTable.MissingValueText() Or Q2Dsn2Txt.Text = Resources2.StringTable.MissingValueText() Or HpDsn2Txt.Text = Resources2.StringTable.MissingValueText() Or NimpDsn2Txt.Text = Resources2.StringTable.MissingValueText() Or D2Dsn2Txt.Text = Resources2.StringTable.MissingValueText()) Then
-                If Not (Q1Dsn2Txt.Text = Resources2.StringTable.CachedText588() Or Q2Dsn2Txt.Text = Resources2.StringTable.CachedText588() Or HpDsn2Txt.Text = Resources2.StringTable.CachedText588() Or NimpDsn2Txt.Text = Resources2.StringTable.CachedText588() Or D2Dsn2Txt.Text = Resources2.StringTable.CachedText588()) Then
+            If Not (Q1Dsn2Txt.Text = Resources2.StringTable.MissingValueText() Or Q2Dsn2Txt.Text = Resources2.StringTable.MissingValueText() Or HpDsn2Txt.Text = Resources2.StringTable.MissingValueText() Or NimpDsn2Txt.Text = Resources2.StringTable.MissingValueText() Or D2Dsn2Txt.Text = Resources2.StringTable.MissingValueText() Or rpmDsn2Txt.Text = Resources2.StringTable.MissingValueText()) Then
+                If Not (Q1Dsn2Txt.Text = Resources2.StringTable.CachedText588() Or Q2Dsn2Txt.Text = Resources2.StringTable.CachedText588() Or HpDsn2Txt.Text = Resources2.StringTable.CachedText588() Or NimpDsn2Txt.Text = Resources2.StringTable.CachedText588() Or D2Dsn2Txt.Text = Resources2.StringTable.CachedText588() Or rpmDsn2Txt.Text = Resources2.StringTable.CachedText588()) Then
                     Dim imp0 As Double
                     Dim qin As Double
                     Dim qout As Double
@@ -526,8 +526,8 @@ Partial Public Class MainForm
 
         ' Same steps again, using the third case's controls.
         If Not (CaseDsn3Txt.Text = Resources2.StringTable.CachedText590()) Then
-            If Not (GetQ1Dsn3TextBox.Text = Resources2.StringTable.MissingValueText() Or Q2Dsn3Txt.Text = Resources2.StringTable.MissingValueText() Or GetHpDsn3TextBox.Text = Resources2.StringTable.MissingValueText() Or NimpDsn3Txt.Text = Resources2.StringTable.MissingValueText() Or D2Dsn3Txt.Text = Resources2.StringTable.MissingValueText()) Then
-                If Not (GetQ1Dsn3TextBox.Text = Resources2.StringTable.CachedText588() Or Q2Dsn3Txt.Text = Resources2.StringTable.CachedText588() Or GetHpDsn3TextBox.Text = Resources2.StringTable.CachedText588() Or NimpDsn3Txt.Text = Resources2.StringTable.CachedText588() Or D2Dsn3Txt.Text = Resources2.StringTable.CachedText588()) Then
+            If Not (GetQ1Dsn3TextBox.Text = Resources2.StringTable.MissingValueText() Or Q2Dsn3Txt.Text = Resources2.StringTable.MissingValueText() Or GetHpDsn3TextBox.Text = Resources2.StringTable.MissingValueText() Or NimpDsn3Txt.Text = Resources2.StringTable.MissingValueText() Or D2Dsn3Txt.Text = Resources2.StringTable.MissingValueText() Or GetRpmDsn3TextBox.Text = Resources2.StringTable.MissingValueText()) Then
+                If Not (GetQ1Dsn3TextBox.Text = Resources2.StringTable.CachedText588() Or Q2Dsn3Txt.Text = Resources2.StringTable.CachedText588() Or GetHpDsn3TextBox.Text = Resources2.StringTable.CachedText588() Or NimpDsn3Txt.Text = Resources2.StringTable.CachedText588() Or D2Dsn3Txt.Text = Resources2.StringTable.CachedText588() Or GetRpmDsn3TextBox.Text = Resources2.StringTable.CachedText588()) Then
                     Dim imp0 As Double
                     Dim qin As Double
                     Dim qout As Double
