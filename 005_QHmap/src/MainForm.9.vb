@@ -16,6 +16,7 @@ Partial Public Class MainForm
     Public Sub Print_Chart_Preview()
         Dim printDocument1 As System.Drawing.Printing.PrintDocument = Chart1.Printing.PrintDocument
 
+        RemoveHandler printDocument1.PrintPage, AddressOf Me.PrintChartPage
         AddHandler printDocument1.PrintPage, AddressOf Me.PrintChartPage
 
         ' Set up the printer.
@@ -45,7 +46,9 @@ Partial Public Class MainForm
 
             ' Markers of every series are hidden first. The two named families below then get a
             ' small size back, so only they carry markers in the preview.
+            Dim savedSizes(Chart1.Series.Count - 1) As Integer
             For s = 0 To Chart1.Series.Count - 1
+                savedSizes(s) = Chart1.Series.Item(s).MarkerSize
                 Chart1.Series.Item(s).MarkerSize = 0
             Next s
 
@@ -72,6 +75,9 @@ Partial Public Class MainForm
 
             Next
             Chart1.Printing.PrintPreview()
+            For s = 0 To savedSizes.Length - 1
+                Chart1.Series.Item(s).MarkerSize = savedSizes(s)
+            Next s
         End If
         ' This runs whether the dialog was accepted or cancelled. It sets both families to size 8.
         For rx = 0 To 10
@@ -293,8 +299,8 @@ Partial Public Class MainForm
 
         Dim cha1 As ChartArea = Chart1.ChartAreas.Item(0)
 
-        Dim posX As Double = cha1.AxisX.PixelPositionToValue(Double.NaN)
-        Dim posY As Double = cha1.AxisY.PixelPositionToValue(Double.NaN)
+        Dim posX As Double = cha1.AxisX.PixelPositionToValue(old_posx)
+        Dim posY As Double = cha1.AxisY.PixelPositionToValue(old_posy)
 
 
         Return New Tuple(Of Double, Double)(posX, posY)
