@@ -402,7 +402,7 @@ Public Class MaterialService
 
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             TextBox30.Text = OpenFileDialog1.FileName
-            Dim fileNum As New System.IO.StreamReader(OpenFileDialog1.FileName)
+            Using fileNum As New System.IO.StreamReader(OpenFileDialog1.FileName)
 
 
             If fileNum IsNot Nothing Then
@@ -435,6 +435,7 @@ Public Class MaterialService
                 fileNum.Close()
 
             End If
+            End Using
 
 
         End If
