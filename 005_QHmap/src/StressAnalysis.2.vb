@@ -19,7 +19,7 @@ Partial Public Class StressAnalysis
     Public Sub stress_calc()
 
         Dim row, vt, i As Integer
-        Dim yieldStr(10) As Integer
+        Dim yieldStr(10) As Double
         Dim fname3 As String
         Dim fieldsArray() As String
         Dim rowText As String
@@ -42,6 +42,15 @@ Partial Public Class StressAnalysis
         ProgressBar7.ForeColor = Color.Green
         ProgressBar8.ForeColor = Color.Green
         ProgressBar9.ForeColor = Color.Green
+        ProgressBar1.Value = ProgressBar1.Minimum
+        ProgressBar2.Value = ProgressBar2.Minimum
+        ProgressBar3.Value = ProgressBar3.Minimum
+        ProgressBar4.Value = ProgressBar4.Minimum
+        ProgressBar5.Value = ProgressBar5.Minimum
+        ProgressBar6.Value = ProgressBar6.Minimum
+        ProgressBar7.Value = ProgressBar7.Minimum
+        ProgressBar8.Value = ProgressBar8.Minimum
+        ProgressBar9.Value = ProgressBar9.Minimum
         Using reader As New FileIO.TextFieldParser(fname3)
             reader.TextFieldType = FileIO.FieldType.Delimited
             reader.SetDelimiters(StringTable.Q())
@@ -51,10 +60,10 @@ Partial Public Class StressAnalysis
             row = -1
             While Not reader.EndOfData
 
-                row = row + 1
                 vt = 0
                 Try
                     fieldsArray = reader.ReadFields
+                    row = row + 1
                     For Each rowText In fieldsArray
                         vt = vt + 1
                         If row = ComboBox1.SelectedIndex Then
@@ -132,6 +141,12 @@ Partial Public Class StressAnalysis
             End If
             nimp = i
         Next
+        For i = nimp + 1 To 9
+            Me.Controls.Find(StringTable.CachedText583() & (i + 9), True)(0).Text = String.Empty
+            Me.Controls.Find(StringTable.CachedText583() & (i + 18), True)(0).Text = String.Empty
+            Me.Controls.Find(StringTable.CachedText583() & (i + 27), True)(0).Text = String.Empty
+            Me.Controls.Find(StringTable.CachedText583() & (i + 36), True)(0).Text = String.Empty
+        Next
         ' CDbl throws on a blank or non-numeric speed, so the calculation needs a value here.
         speed = CDbl(TextBox46.Text)
         ' The factors are either 1.00 and 1.15, or 1.05 and 1.2075.
@@ -161,8 +176,7 @@ Partial Public Class StressAnalysis
             ' divisor is field 4 of the chosen material.
             shapeFactor(i) = (-2854838.7 * ratio(i) + 1664623.6) / (1000 * CDbl(Me.Controls.Find(StringTable.CachedText583() & (65 - i), True)(0).Text))
             If Me.Controls.Find(StringTable.CachedText583() & i, True)(0).Text <> StringTable.p() Then
-                ' CInt rounds the yield to a whole number before the division.
-                yieldStr(i) = CInt(CDbl(Me.Controls.Find(StringTable.CachedText583() & i, True)(0).Text))
+                yieldStr(i) = CDbl(Me.Controls.Find(StringTable.CachedText583() & i, True)(0).Text)
                 stress(i) = tipSpeed(i) ^ 2 / shapeFactor(i)
                 ' This is the stress as a percentage of yield. A wheel with a blank yield keeps 0,
                 ' and its bar shows 0.
@@ -174,7 +188,7 @@ Partial Public Class StressAnalysis
             ' A bar value cannot exceed 100, so higher shares are clamped and shown in red
             ' instead.
             If utilization(1) <= 100 Then
-                ProgressBar1.Value = CInt(utilization(1))
+                ProgressBar1.Value = CInt(Math.Max(utilization(1), ProgressBar1.Minimum))
             Else
                 ProgressBar1.Value = 100
                 ProgressBar1.ForeColor = Color.Red
@@ -182,7 +196,7 @@ Partial Public Class StressAnalysis
         End If
         If nimp >= 2 Then
             If utilization(2) <= 100 Then
-                ProgressBar2.Value = CInt(utilization(2))
+                ProgressBar2.Value = CInt(Math.Max(utilization(2), ProgressBar2.Minimum))
             Else
                 ProgressBar2.Value = 100
                 ProgressBar2.ForeColor = Color.Red
@@ -190,7 +204,7 @@ Partial Public Class StressAnalysis
         End If
         If nimp >= 3 Then
             If utilization(3) <= 100 Then
-                ProgressBar3.Value = CInt(utilization(3))
+                ProgressBar3.Value = CInt(Math.Max(utilization(3), ProgressBar3.Minimum))
             Else
                 ProgressBar3.Value = 100
                 ProgressBar3.ForeColor = Color.Red
@@ -198,7 +212,7 @@ Partial Public Class StressAnalysis
         End If
         If nimp >= 4 Then
             If utilization(4) <= 100 Then
-                ProgressBar4.Value = CInt(utilization(4))
+                ProgressBar4.Value = CInt(Math.Max(utilization(4), ProgressBar4.Minimum))
             Else
                 ProgressBar4.Value = 100
                 ProgressBar4.ForeColor = Color.Red
@@ -206,7 +220,7 @@ Partial Public Class StressAnalysis
         End If
         If nimp >= 5 Then
             If utilization(5) <= 100 Then
-                ProgressBar5.Value = CInt(utilization(5))
+                ProgressBar5.Value = CInt(Math.Max(utilization(5), ProgressBar5.Minimum))
             Else
                 ProgressBar5.Value = 100
                 ProgressBar5.ForeColor = Color.Red
@@ -214,7 +228,7 @@ Partial Public Class StressAnalysis
         End If
         If nimp >= 6 Then
             If utilization(6) <= 100 Then
-                ProgressBar6.Value = CInt(utilization(6))
+                ProgressBar6.Value = CInt(Math.Max(utilization(6), ProgressBar6.Minimum))
             Else
                 ProgressBar6.Value = 100
                 ProgressBar6.ForeColor = Color.Red
@@ -222,7 +236,7 @@ Partial Public Class StressAnalysis
         End If
         If nimp >= 7 Then
             If utilization(7) <= 100 Then
-                ProgressBar7.Value = CInt(utilization(7))
+                ProgressBar7.Value = CInt(Math.Max(utilization(7), ProgressBar7.Minimum))
             Else
                 ProgressBar7.Value = 100
                 ProgressBar7.ForeColor = Color.Red
@@ -230,7 +244,7 @@ Partial Public Class StressAnalysis
         End If
         If nimp >= 8 Then
             If utilization(8) <= 100 Then
-                ProgressBar8.Value = CInt(utilization(8))
+                ProgressBar8.Value = CInt(Math.Max(utilization(8), ProgressBar8.Minimum))
             Else
                 ProgressBar8.Value = 100
                 ProgressBar8.ForeColor = Color.Red
@@ -239,7 +253,7 @@ Partial Public Class StressAnalysis
         ' nimp is at most 9, so this equals the >= test used above.
         If nimp = 9 Then
             If utilization(9) <= 100 Then
-                ProgressBar9.Value = CInt(utilization(9))
+                ProgressBar9.Value = CInt(Math.Max(utilization(9), ProgressBar9.Minimum))
             Else
                 ProgressBar9.Value = 100
                 ProgressBar9.ForeColor = Color.Red

@@ -121,6 +121,23 @@ Public Class DialogsTests
                 s.Button1.PerformClick()
                 Assert.Equal("590", s.TextBox1.Text)
                 Assert.Equal(59.23, CDbl(s.TextBox28.Text), 2)
+
+                ' A second wheel, then the same run without it: its boxes and its bar are cleared.
+                s.CheckBox1.Checked = False
+                s.ComboBox2.SelectedIndex = 0
+                s.TextBox48.Text = "0.3"
+                s.TextBox72.Text = "300"
+                s.Button1.PerformClick()
+                Assert.Equal(53, s.ProgressBar2.Value)
+                s.TextBox48.Text = ""
+                s.Button1.PerformClick()
+                Assert.Equal({"", "", ""}, {s.TextBox29.Text, s.TextBox38.Text, s.TextBox11.Text})
+                Assert.Equal(0, s.ProgressBar2.Value)
+                ' Above a ratio of about 0.583 the share turns negative, and the bar shows 0.
+                s.TextBox47.Text = "0.7"
+                s.Button1.PerformClick()
+                Assert.True(CDbl(s.TextBox28.Text) < 0)
+                Assert.Equal(0, s.ProgressBar1.Value)
                 s.Button2.PerformClick()
                 Assert.False(s.Visible)
             Finally
