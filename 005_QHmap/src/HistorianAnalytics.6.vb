@@ -63,7 +63,7 @@ Partial Public Class HistorianAnalytics
 
             If OptionCheck1.Checked = False Then
 
-                If TextField9.Text <> StringTable.EmptyText() And TextField10.Text <> StringTable.EmptyText() Then
+                If TextField9.Text <> StringTable.EmptyText() And TextField10.Text <> StringTable.EmptyText() AndAlso IsNumeric(TextField9.Text) AndAlso IsNumeric(TextField10.Text) Then
                     ' If the maximum is not greater than the minimum, the method returns before
                     ' any series is cleared or refilled, so the previous points stay on the chart.
                     If CDbl(TextField10.Text) > CDbl(TextField9.Text) Then
@@ -224,10 +224,11 @@ Partial Public Class HistorianAnalytics
                             Dim opcase3 As Char() = opcase1
                             Dim opcase_valuell1 As Integer = Len(opcase)
 
-                            ' If this call throws, the point below is still added, using whatever
-                            ' value jnet_out held before the call.
+                            ' If this call throws, the row is skipped and no point is added for
+                            ' it.
                             jnet_inout(c_ns, c_ps, f_feed, inven, jnet_out, ChartBuilder.MinimumStep, opcase_valuell, opcase3, opcase_valuell1, opcase, Len(opcase1), Len(opcase))
                         Catch ex As Exception
+                            Continue For
                         End Try
                         Chart1.Series(StringTable.PredictionSeriesName()).Points.AddXY(CDbl(DatasetTable.Rows(i).Item(1)) / CurrentIteration, jnet_out)
                         ' Deviation is 100 * (predicted - actual) / predicted. For example, a
@@ -317,7 +318,7 @@ Partial Public Class HistorianAnalytics
             If EfficiencyMenuItem.Checked = True Then
                 Dim SELECTED_DP2 As HitTestResult
                 SELECTED_DP2 = Chart1.HitTest(e.X, e.Y)
-                If (SELECTED_DP2.ChartElementType = ChartElementType.DataPoint) Then
+                If (SELECTED_DP2.ChartElementType = ChartElementType.DataPoint) AndAlso SELECTED_DP2.Series IsNot Nothing AndAlso SELECTED_DP2.Series.Name = StringTable.CachedText441() Then
                     If (PlotIndex = 0) Then
 
                         Chart1.Series(StringTable.CachedText441()).LabelForeColor = System.Drawing.Color.Red
@@ -357,7 +358,7 @@ Partial Public Class HistorianAnalytics
                         If InputTextBox5.Text <> StringTable.EmptyText() Then
                             PrepareStatistics()
                         End If
-                        Dim cp As New Point(CInt(DatasetTable.Rows(SELECTED_DP2.PointIndex).Item(1)), e.Y)
+                        Dim cp As New Point(CInt(Chart1.ChartAreas(0).AxisX.ValueToPixelPosition(CDbl(DatasetTable.Rows(SELECTED_DP2.PointIndex).Item(1)) / CurrentIteration)), e.Y)
                         ' An interval of 0 lets the cursor sit at any position rather than
                         ' snapping.
                         Chart1.ChartAreas(0).CursorX.Interval = 0
@@ -366,7 +367,7 @@ Partial Public Class HistorianAnalytics
                         Chart1.ChartAreas(0).CursorX.IsUserEnabled = True
                         Chart1.ChartAreas(0).CursorX.SetCursorPixelPosition(cp, True)
                     End If
-                    ' This counts every data-point hit. It is 0 for the start pick and 1 for the
+                    ' This counts every data-point hit on the main series. It is 0 for the start pick and 1 for the
                     ' end pick; from 2 on, clicks change nothing here (reset starts a new pick).
                     PlotIndex += 1
                 End If
