@@ -3,13 +3,10 @@ Imports System.IO
 Public Class Disclaimer
 
     ''' <summary>
-    ''' Only checking enables the button; unchecking again leaves it enabled.
+    ''' The button is enabled only while the box is checked.
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBox1.CheckedChanged
-        If CheckBox1.Checked = True Then
-            Button1.Enabled = True
-
-        End If
+        Button1.Enabled = CheckBox1.Checked
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click

@@ -317,6 +317,9 @@ Public Class DialogsTests
         Assert.False(d.Button1.Enabled)
         d.CheckBox1.Checked = True
         Assert.True(d.Button1.Enabled)
+        d.CheckBox1.Checked = False
+        Assert.False(d.Button1.Enabled)
+        d.CheckBox1.Checked = True
         d.Button1.PerformClick()
         Assert.Equal(DialogResult.OK, d.DialogResult)
         Assert.False(d.Visible)
