@@ -278,6 +278,8 @@ Partial Public Class MainForm
         Catch ex As Exception
             MsgBox(StringTable.CachedText621())
             Return
+        Finally
+            wClient.Dispose()
         End Try
 
         If Not webAnsw = File.ReadAllText(StringTable.CachedText522()) Then
