@@ -204,7 +204,7 @@ Public Class AcquisitionAndProjectTests
         f.Close()
     End Sub
 
-    ''' <summary>Job 14: six register rows per stage, addresses from 300001; the unit combos set the rows they name.</summary>
+    ''' <summary>Six register rows per stage, addresses from 300001; the unit combos set the rows they name.</summary>
     <Fact>
     Public Sub RegisterTable_SixRowsPerStage_UnitsFollowTheirCombos()
         Dim f = Form(2)
@@ -219,7 +219,7 @@ Public Class AcquisitionAndProjectTests
         Done(f)
     End Sub
 
-    ''' <summary>Job 12: Run connects to the device, each scan reads the registers, scales them to the
+    ''' <summary>Run connects to the device, each scan reads the registers, scales them to the
     ''' engineering range and adds a trend row; Pause ends the recording and disconnects.</summary>
     <Fact>
     Public Sub Trend_ReadsTheDeviceIntoTheTrendGrid_PauseEnds()
@@ -250,7 +250,7 @@ Public Class AcquisitionAndProjectTests
         End Using
     End Sub
 
-    ''' <summary>Job 13: with two stages the recording first loads each stage's section map from the
+    ''' <summary>With two stages the recording first loads each stage's section map from the
     ''' project folder and works out its mass flow and thermal power (no correction chosen: factor
     ''' 1), then each scan adds one trend row per stage.</summary>
     <Fact>
@@ -285,7 +285,7 @@ Public Class AcquisitionAndProjectTests
         Directory.Delete(folder, True)
     End Sub
 
-    ''' <summary>Job 12 with two stages: the recording ends as its loop says, once the current process
+    ''' <summary>With two stages, the recording ends as its loop says, once the current process
     ''' section, the scheme tree's selection, is the last; until then Stop leaves it running.</summary>
     <Fact>
     Public Sub Trend_TwoStages_StopEndsOnceTheLastSectionIsSelected()
@@ -326,7 +326,7 @@ Public Class AcquisitionAndProjectTests
         Done(f)
     End Sub
 
-    ''' <summary>Job 22: with no network the update check reports the unreachable server once and
+    ''' <summary>With no network the update check reports the unreachable server once and
     ''' leaves the program's files as they were.</summary>
     <Fact>
     Public Sub UpdateCheck_Offline_ReportsAndDeletesNothing()
@@ -338,7 +338,7 @@ Public Class AcquisitionAndProjectTests
         Done(f)
     End Sub
 
-    ''' <summary>Job 4: Chart1's print preview shows the chart page (here through the printer stand-in,
+    ''' <summary>Chart1's print preview shows the chart page (here through the printer stand-in,
     ''' as no printer is installed) with the project header, without a message box in between.</summary>
     <Fact>
     Public Sub PrintPreview_ShowsTheChartPage()
@@ -357,7 +357,7 @@ Public Class AcquisitionAndProjectTests
         Done(f)
     End Sub
 
-    ''' <summary>Job 20: File/Exit asks first; No keeps the program and its temporary files.</summary>
+    ''' <summary>File/Exit asks first; No keeps the program and its temporary files.</summary>
     <Fact>
     Public Sub Exit_AnsweredNo_KeepsTheProgramAndItsFiles()
         Dim folder = Path.Combine(Path.GetTempPath(), "caldezo_" & Guid.NewGuid().ToString("N"))
@@ -376,7 +376,7 @@ Public Class AcquisitionAndProjectTests
         Directory.Delete(folder, True)
     End Sub
 
-    ''' <summary>Job 19: File/Open first offers to save the open project, then shows the project window.</summary>
+    ''' <summary>File/Open first offers to save the open project, then shows the project window.</summary>
     <Fact>
     Public Sub Open_AsksToSaveThenShowsTheProjectWindow()
         Dim f = Fresh()
@@ -387,7 +387,7 @@ Public Class AcquisitionAndProjectTests
         Done(f)
     End Sub
 
-    ''' <summary>Job 15: the trend grid's menu clears, fills with the gas chosen in the tree, hides and
+    ''' <summary>The trend grid's menu clears, fills with the gas chosen in the tree, hides and
     ''' shows the computed columns and empties the grid; the map grid's menu clears its cells.</summary>
     <Fact>
     Public Sub TrendGridMenus_EditTheSelectedCells()
@@ -424,7 +424,7 @@ Public Class AcquisitionAndProjectTests
         Done(f)
     End Sub
 
-    ''' <summary>Jobs 16 and 17: with the cursor shown, moving over a point of a numbered series gives
+    ''' <summary>With the cursor shown, moving over a point of a numbered series gives
     ''' that series its tooltip; the scatter item opens the trend window.</summary>
     <Fact>
     Public Sub ChartCursor_TooltipsThePointUnderTheMouse_ScatterOpensTheWindow()
@@ -451,7 +451,7 @@ Public Class AcquisitionAndProjectTests
         Done(f)
     End Sub
 
-    ''' <summary>Jobs 19 and 18: File/New opens the new-project dialog, whose button creates the project
+    ''' <summary>File/New opens the new-project dialog, whose button creates the project
     ''' folder and file in the folder chosen; the project menu's backup zips that folder beside it.</summary>
     <Fact>
     Public Sub Project_CreateThenBackup_ZipsTheProjectFolder()

@@ -3,7 +3,7 @@ Imports CaldeZo
 Imports AppText
 
 ''' <summary>
-''' The calculation jobs of the main form (issue 10), each started from its menu item or control
+''' The calculation jobs of the main form, each started from its menu item or control
 ''' as the program joins it.
 ''' </summary>
 Public Class CalculationJobsTests
@@ -15,7 +15,7 @@ Public Class CalculationJobsTests
         Return f
     End Function
 
-    ''' <summary>Job 1: the driver, coupling and driven menus write the code and count the stages.</summary>
+    ''' <summary>The driver, coupling and driven menus write the code and count the stages.</summary>
     <Fact>
     Public Sub ConfigurationMenus_WriteTheCodeAndCountTheStages()
         Dim f = Shown()
@@ -31,7 +31,7 @@ Public Class CalculationJobsTests
     End Sub
 
     ''' <summary>
-    ''' Job 2: a code typed as digits replays the menu choices (a gas-turbine code, beyond Integer);
+    ''' A code typed as digits replays the menu choices (a gas-turbine code, beyond Integer);
     ''' the control-element items set digits 7-9 and Confirm joins the nine fields. An empty code
     ''' box is skipped. The right-click menu offers the elements the sections do not have yet.
     ''' </summary>
@@ -63,7 +63,7 @@ Public Class CalculationJobsTests
         f.TrendGrid.Rows.RemoveAt(0)
     End Sub
 
-    ''' <summary>Job 3: processing the selected scheme fills the result labels from its scheme_search row.</summary>
+    ''' <summary>Processing the selected scheme fills the result labels from its scheme_search row.</summary>
     <Fact>
     Public Sub ProcessScheme_FillsTheResultLabelsFromTheSchemeTable()
         Dim f = Shown()
@@ -117,7 +117,7 @@ Public Class CalculationJobsTests
     End Function
 
     ''' <summary>
-    ''' Job 7, solve: Run on the case menu calculates the case through the engine and shows the
+    ''' Solve: Run on the case menu calculates the case through the engine and shows the
     ''' line results (actual flow, velocity, volume and fill share) in the labels and the chart.
     ''' </summary>
     <Fact>
@@ -157,7 +157,7 @@ Public Class CalculationJobsTests
     End Sub
 
     ''' <summary>
-    ''' Job 8: the history button stores the calculation time picked in the date dialog with the
+    ''' The history button stores the calculation time picked in the date dialog with the
     ''' current inputs; picking that entry in the history list brings the inputs back.
     ''' </summary>
     <Fact>
@@ -177,7 +177,7 @@ Public Class CalculationJobsTests
         Assert.Equal("0.5", f.TB1.Text)
     End Sub
 
-    ''' <summary>Job 8: the sweep calculates every combination of the three ranges into the results table.</summary>
+    ''' <summary>The sweep calculates every combination of the three ranges into the results table.</summary>
     <Fact>
     Public Sub Sweep_CalculatesEveryCombinationIntoTheResultsTable()
         Dim f = WithBaseCase()
@@ -229,7 +229,7 @@ Public Class CalculationJobsTests
     End Sub
 
     ''' <summary>
-    ''' Job 7, case comparison: solving all cases asks for the source case in the case dialog; Cancel
+    ''' Case comparison: solving all cases asks for the source case in the case dialog; Cancel
     ''' adds none and leaves the dialog in its edit layout, OK adds a case of each case type.
     ''' </summary>
     <Fact>
@@ -252,7 +252,7 @@ Public Class CalculationJobsTests
         Assert.Same(cases.Nodes("0"), f.TreeView1.SelectedNode)
     End Sub
 
-    ''' <summary>Job 6: the performance summary builds the report grid in the report window, one column per case.</summary>
+    ''' <summary>The performance summary builds the report grid in the report window, one column per case.</summary>
     <Fact>
     Public Sub ReportGrid_HasACaptionColumnAndOneColumnPerCase()
         Dim f = WithBaseCase()
@@ -280,7 +280,7 @@ Public Class CalculationJobsTests
     End Sub
 
     ''' <summary>
-    ''' Job 10: the input-mode, precision and unit toggles write the solver settings and switch the
+    ''' The input-mode, precision and unit toggles write the solver settings and switch the
     ''' input groups; a number box that does not hold a number is reset.
     ''' </summary>
     <Fact>
@@ -345,7 +345,7 @@ Public Class CalculationJobsTests
     End Sub
 
     ''' <summary>
-    ''' Job 11: leaving a tank box shows the fill ratio, volume over the gas density at the tank
+    ''' Leaving a tank box shows the fill ratio, volume over the gas density at the tank
     ''' state; a box that does not hold a number shows nothing.
     ''' </summary>
     <Fact>
@@ -369,7 +369,7 @@ Public Class CalculationJobsTests
     End Sub
 
     ''' <summary>
-    ''' Job 5: the theme menu check picks the settings dialog's theme (checked: the second) and the
+    ''' The theme menu check picks the settings dialog's theme (checked: the second) and the
     ''' click applies it, which recolours the buttons only for the first, dark theme; the mode
     ''' check box does the same for the same combo.
     ''' </summary>
@@ -393,7 +393,7 @@ Public Class CalculationJobsTests
     End Sub
 
     ''' <summary>
-    ''' Job 9: adding a speed line copies the selected block at the speed typed in the input box,
+    ''' Adding a speed line copies the selected block at the speed typed in the input box,
     ''' flow times the speed ratio and head times its square (the shipped fit file is neutral);
     ''' a cancelled or non-numeric speed adds nothing.
     ''' </summary>
@@ -418,7 +418,7 @@ Public Class CalculationJobsTests
     End Sub
 
     ''' <summary>
-    ''' Job 3, all schemes: each stage's scheme node is selected and processed in turn; while the
+    ''' All schemes: each stage's scheme node is selected and processed in turn; while the
     ''' recording marker shows with more than one stage, neither process command runs.
     ''' </summary>
     <Fact>
@@ -456,7 +456,7 @@ Public Class CalculationJobsTests
     End Sub
 
     ''' <summary>
-    ''' Job 21: restarting all cases asks first once a case is solved (the active case; answered No
+    ''' Restarting all cases asks first once a case is solved (the active case; answered No
     ''' here, as Yes restarts the program), and is refused with a message while no case is active,
     ''' as after Solve > All has set the cases inactive; the scheme selection stays as it was.
     ''' </summary>
@@ -480,7 +480,7 @@ Public Class CalculationJobsTests
     End Sub
 
     ''' <summary>
-    ''' Job 7, case comparison: Solve > Selected shows the primary case on the map tab; with
+    ''' Case comparison: Solve > Selected shows the primary case on the map tab; with
     ''' comparison on and both cases in the list it leaves the secondary shown and marks the pair.
     ''' </summary>
     <Fact>

@@ -4,7 +4,7 @@ Imports CaldeZo
 Public Class ConfigurationTests
 
     ''' <summary>
-    ''' Job 1: each choice writes one digit of the configuration code; locking joins the nine digits
+    ''' Each choice writes one digit of the configuration code; locking joins the nine digits
     ''' into the code and counts the stages from the stage digits.
     ''' </summary>
     <Fact>

@@ -15,7 +15,7 @@ Public Class ModbusTests
         Return f
     End Function
 
-    ''' <summary>Job 12: the TCP connection turns the status label green when the device answers.</summary>
+    ''' <summary>The TCP connection turns the status label green when the device answers.</summary>
     <Fact>
     Public Sub Connect_ToAListeningDevice_ShowsConnected()
         Dim listener As New TcpListener(IPAddress.Loopback, 0)

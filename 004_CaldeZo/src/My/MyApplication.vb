@@ -74,7 +74,7 @@ Friend Module FormNames
         End Get
     End Property
 
-    ''' <summary>Form18.ModeComboBox is the settings dialog's ThemeComboBox (job 5, Form1.7.vb:509).</summary>
+    ''' <summary>Form18.ModeComboBox is the settings dialog's ThemeComboBox.</summary>
     Friend ReadOnly Property Form18 As CaldeZo.Form16
         Get
             Return My.Forms.Form16
