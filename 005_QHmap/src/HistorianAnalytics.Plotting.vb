@@ -1,5 +1,5 @@
 ' The members HistorianAnalytics calls that neither copy of the class holds, written from their
-' callers, and 004's plot_chart and range pick (004_CaldeZo/src/CaldeZo/HistorianAnalytics.2.vb)
+' callers, and 004's plot_chart and range pick (004_CaldeZo/src/CaldeZo/HistorianAnalytics.Chart.vb)
 ' under this copy's names.
 ' A log file, <date in CachedText489 form><CachedText447> in the folder of the chosen file, holds
 ' one scan a line, its fields split by CachedText508 as in the data sets WriteDataSet writes: the

@@ -2,7 +2,7 @@
 ' hidden texts, so each is a placeholder (its own name), or the plainest value of the form the
 ' code needs: number formats (decimals after the names fmP1/fmP2/fmP4), a date format that
 ' Convert.ToDateTime reads back (comment at CalculationModule.vb:442), an installed font family,
-' and the case node key (VERZV_ = the key of the cases node, Form1.3.vb:424).
+' and the case node key (VERZV_ = the key of the cases node, Form1.MapModeling.vb:424).
 Namespace Analysis
     Partial Module CalculationModule
         Friend ReadOnly fmP1 As String = "0.0"

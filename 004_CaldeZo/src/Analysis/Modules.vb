@@ -8,11 +8,11 @@ Namespace Analysis
 
     ''' <summary>Recording clock of the live acquisition (Form1.7 start_trend, Form33).</summary>
     Public NotInheritable Class AppActions
-        ''' <summary>Start time of the recording; 1 Jan 2000 means "not started" (Form1.7.vb:21, :45).</summary>
+        ''' <summary>Start time of the recording; 1 Jan 2000 means "not started" (Form1.Recording.vb:21, :45).</summary>
         Public Shared set_d As Date = New DateTime(2000, 1, 1, 0, 0, 0)
-        ''' <summary>set_d as text, kept to restore it on a restart of the trend (Form1.7.vb:47-49).</summary>
+        ''' <summary>set_d as text, kept to restore it on a restart of the trend (Form1.Recording.vb:47-49).</summary>
         Public Shared settime As String = ""
-        ''' <summary>Seconds since set_d, written by the trend tick (Form1.7.vb:164).</summary>
+        ''' <summary>Seconds since set_d, written by the trend tick (Form1.Recording.vb:164).</summary>
         Public Shared elapsedSeconds As Double
 
         ''' <summary>One scan of the live trend (Form1.7 UpdateTrendTick): the registers of every stage
@@ -66,12 +66,12 @@ Namespace Analysis
         Public Shared Sub stopdaequip()
         End Sub
 
-        ''' <summary>Exit after ExitAndCleanUp deleted the temporary files (Form1.2.vb:614).</summary>
+        ''' <summary>Exit after ExitAndCleanUp deleted the temporary files (Form1.TrainConfig.vb:614).</summary>
         Public Shared Sub ExitAfterCleanup()
             System.Windows.Forms.Application.Exit()
         End Sub
 
-        ''' <summary>Exit that keeps the temporary files (Form1.2.vb, the other branch).</summary>
+        ''' <summary>Exit that keeps the temporary files (Form1.TrainConfig.vb, the other branch).</summary>
         Public Shared Sub ExitKeepingFiles()
             System.Windows.Forms.Application.Exit()
         End Sub
@@ -105,7 +105,7 @@ Namespace Analysis
         End Sub
     End Class
 
-    ''' <summary>Redraw of the map chart for the current mode (Form1.vb:338 / Form1.7.vb:507, twins).</summary>
+    ''' <summary>Redraw of the map chart for the current mode (Form1.vb:338 / Form1.Recording.vb:507, twins).</summary>
     Public NotInheritable Class ModeRefresher
         Public Shared Sub DrawChart()
         End Sub
@@ -122,7 +122,7 @@ Namespace Analysis
         End Sub
     End Class
 
-    ''' <summary>Project tree registration (FormWorkflow.2.vb:23-25); not in the files (incomplete).</summary>
+    ''' <summary>Project tree registration (FormWorkflow.Project.vb:23-25); not in the files (incomplete).</summary>
     Public NotInheritable Class NodeBuilder
         Public Shared Sub Process_TV_Location()
         End Sub
@@ -245,7 +245,7 @@ Namespace CaldeZo
         End Sub
     End Class
 
-    ''' <summary>Copies a shipped document to a target folder (Form1.8.vb:163-172) before it is opened.</summary>
+    ''' <summary>Copies a shipped document to a target folder (Form1.UpdateCheck.vb:163-172) before it is opened.</summary>
     Public NotInheritable Class FileDeployer
         Public Shared Sub Extract(ByVal source As String, ByVal targetPath As String, ByVal fileName As String, ByVal overwrite As Boolean)
             System.IO.Directory.CreateDirectory(targetPath)
@@ -274,7 +274,7 @@ Namespace CaldeZo
         End Sub
     End Module
 
-    ''' <summary>Reloads case n (Form1.7.vb:779); not in the files (incomplete).</summary>
+    ''' <summary>Reloads case n (Form1.Recording.vb:779); not in the files (incomplete).</summary>
     Public NotInheritable Class CaseLoader
         Public Shared Sub Reload(ByVal n As Integer)
         End Sub

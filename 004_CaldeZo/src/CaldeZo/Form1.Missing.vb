@@ -509,7 +509,7 @@ Partial Class Form1
     Friend WithEvents Xw As TextBox
     Friend WithEvents XX As TextBox
     ' Found by name (prefix & number): text boxes 10-30 (percentages, FormWorkflow.vb:85,
-    ' TrendCalculator.vb:14, FormWorkflow.2.vb:216) and 156-158, labels 7-28 (FormWorkflow.vb:176-179).
+    ' TrendCalculator.vb:14, FormWorkflow.Project.vb:216) and 156-158, labels 7-28 (FormWorkflow.vb:176-179).
     Friend WithEvents TextBox11 As TextBox
     Friend WithEvents TextBox12 As TextBox
     Friend WithEvents TextBox13 As TextBox
@@ -554,7 +554,7 @@ Partial Class Form1
     Friend Sub initial_comp()
     End Sub
 
-    ''' <summary>Thread target started while the update downloads (Form1.7.vb:728); nothing
+    ''' <summary>Thread target started while the update downloads (Form1.Recording.vb:728); nothing
     ''' establishes what it shows, so it does nothing (README: incomplete).</summary>
     Private Sub RunResultsWorkflow()
     End Sub

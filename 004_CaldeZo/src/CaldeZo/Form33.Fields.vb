@@ -89,7 +89,7 @@ Partial Class Form33
     Friend WithEvents trend_scatter As CheckBox
 
     ''' <summary>Scatter chart of the recording on ResultChart, whose hover tooltips name the series
-    ''' (Form33.6.vb:55-93): one point series per section (column 29 of the main form's trend grid),
+    ''' (Form33.Handlers.vb:55-93): one point series per section (column 29 of the main form's trend grid),
     ''' TrendSeriesPrefix and the section number, of polytropic head (column 26, Hpol) over volume
     ''' flow (column 27, QFlow), rows tagged ExcludedRowTag left out as in plot_trend; the cursor
     ''' series marks the latest point of the section in NumericUpDown15; the Y axis carries the name
