@@ -530,7 +530,6 @@ Public Class Form35
                 ' Set last, so its CheckedChanged enables or disables the boxes to match the
                 ' loaded mode.
                 Me.CheckBox1.Checked = CBool(sr.ReadLine())
-                sr.Close()
             End If
             Finally
                 sr.Close()

@@ -432,8 +432,6 @@ Public Class MaterialService
                     HIDE_SOP()
                 End If
 
-                fileNum.Close()
-
             End If
             End Using
 
