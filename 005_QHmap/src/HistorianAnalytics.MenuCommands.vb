@@ -494,7 +494,7 @@ Partial Public Class HistorianAnalytics
         RefreshSelectedData()
     End Sub
     Private Sub OnOpenAnalyticsClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewWindowMenuItem.Click
-        Forms2.FormFactory.newForm.OpenHistorianAnalytics()
+        Forms2.FormFactory.MainForm.OpenHistorianAnalytics()
     End Sub
     Private Sub OnNoOpClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
@@ -530,7 +530,7 @@ Partial Public Class HistorianAnalytics
     Private Sub OnSettingsClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NetworkSettingsToolStripMenuItem.Click
         ' The fields change only when the dialog closes with OK. Cancel leaves the earlier values
         ' in use.
-        If Forms2.FormFactory.inst_lining_selection.ShowDialog = Windows.Forms.DialogResult.OK Then
+        If Forms2.FormFactory.ANN_Settings.ShowDialog = Windows.Forms.DialogResult.OK Then
             TextField23.Text = ChartBuilder.MaxIterations
             TextField24.Text = ChartBuilder.Tolerance
             TextField25.Text = ChartBuilder.Precision

@@ -400,11 +400,11 @@ Public Class MasterCurve
     ''' </summary>
     Private Sub DisplayCoreyFunctions() 'Отображение характеристик фаз
         Dim sWArr(), Krw_Arr(), kperc(), kcorey(), cpCorey() As String
-        sWArr = (Forms2.FormFactory.f.HeadVsFlowArrayTextBox.Text.Split(","))
-        Krw_Arr = (Forms2.FormFactory.f.FlowValuesArrayText.Text.Split(","))
-        kperc = (Forms2.FormFactory.f.EffVsFlowArrayTxt.Text.Split(","))
-        kcorey = (Forms2.FormFactory.f.SpeedValuesArrayTxt.Text.Split(","))
-        cpCorey = (Forms2.FormFactory.f.EffVsSpeedArrayTxt.Text.Split(","))
+        sWArr = (Forms2.FormFactory.MainForm.HeadVsFlowArrayTextBox.Text.Split(","))
+        Krw_Arr = (Forms2.FormFactory.MainForm.FlowValuesArrayText.Text.Split(","))
+        kperc = (Forms2.FormFactory.MainForm.EffVsFlowArrayTxt.Text.Split(","))
+        kcorey = (Forms2.FormFactory.MainForm.SpeedValuesArrayTxt.Text.Split(","))
+        cpCorey = (Forms2.FormFactory.MainForm.EffVsSpeedArrayTxt.Text.Split(","))
 
         For i = 1 To 7
             Me.Controls.Find("TextBox" & i, True)(0).Text = CDbl(sWArr(i - 1)) * 100
@@ -425,35 +425,35 @@ Public Class MasterCurve
     ''' skipped, so a written list can hold fewer values than the row.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Forms2.FormFactory.f.HeadVsFlowArrayTextBox.Text = ""
-        Forms2.FormFactory.f.FlowValuesArrayText.Text = ""
-        Forms2.FormFactory.f.EffVsFlowArrayTxt.Text = ""
-        Forms2.FormFactory.f.EffVsSpeedArrayTxt.Text = ""
-        Forms2.FormFactory.f.SpeedValuesArrayTxt.Text = ""
+        Forms2.FormFactory.MainForm.HeadVsFlowArrayTextBox.Text = ""
+        Forms2.FormFactory.MainForm.FlowValuesArrayText.Text = ""
+        Forms2.FormFactory.MainForm.EffVsFlowArrayTxt.Text = ""
+        Forms2.FormFactory.MainForm.EffVsSpeedArrayTxt.Text = ""
+        Forms2.FormFactory.MainForm.SpeedValuesArrayTxt.Text = ""
 
         For i = 1 To 7
             If Me.Controls.Find("TextBox" & i, True)(0).Text <> "" Then
                 If i < 7 Then
-                    Forms2.FormFactory.f.HeadVsFlowArrayTextBox.Text = Forms2.FormFactory.f.HeadVsFlowArrayTextBox.Text & CDbl(Me.Controls.Find("TextBox" & i, True)(0).Text) / 100 & StringTable.Q()
+                    Forms2.FormFactory.MainForm.HeadVsFlowArrayTextBox.Text = Forms2.FormFactory.MainForm.HeadVsFlowArrayTextBox.Text & CDbl(Me.Controls.Find("TextBox" & i, True)(0).Text) / 100 & StringTable.Q()
                 Else
-                    Forms2.FormFactory.f.HeadVsFlowArrayTextBox.Text = Forms2.FormFactory.f.HeadVsFlowArrayTextBox.Text & CDbl(Me.Controls.Find("TextBox" & i, True)(0).Text) / 100
+                    Forms2.FormFactory.MainForm.HeadVsFlowArrayTextBox.Text = Forms2.FormFactory.MainForm.HeadVsFlowArrayTextBox.Text & CDbl(Me.Controls.Find("TextBox" & i, True)(0).Text) / 100
                 End If
             End If
 
             If Me.Controls.Find("TextBox" & i + 7, True)(0).Text <> "" Then
                 ' i + 7 < 14 is the same test as i < 7; the offsets only mirror the box numbers.
                 If i + 7 < 14 Then
-                    Forms2.FormFactory.f.FlowValuesArrayText.Text = Forms2.FormFactory.f.FlowValuesArrayText.Text & CDbl(Me.Controls.Find("TextBox" & i + 7, True)(0).Text) / 100 & StringTable.Q()
+                    Forms2.FormFactory.MainForm.FlowValuesArrayText.Text = Forms2.FormFactory.MainForm.FlowValuesArrayText.Text & CDbl(Me.Controls.Find("TextBox" & i + 7, True)(0).Text) / 100 & StringTable.Q()
                 Else
-                    Forms2.FormFactory.f.FlowValuesArrayText.Text = Forms2.FormFactory.f.FlowValuesArrayText.Text & CDbl(Me.Controls.Find("TextBox" & i + 7, True)(0).Text) / 100
+                    Forms2.FormFactory.MainForm.FlowValuesArrayText.Text = Forms2.FormFactory.MainForm.FlowValuesArrayText.Text & CDbl(Me.Controls.Find("TextBox" & i + 7, True)(0).Text) / 100
                 End If
             End If
 
             If Me.Controls.Find("TextBox" & i + 14, True)(0).Text <> "" Then
                 If i + 14 < 21 Then
-                    Forms2.FormFactory.f.EffVsFlowArrayTxt.Text = Forms2.FormFactory.f.EffVsFlowArrayTxt.Text & CDbl(Me.Controls.Find("TextBox" & i + 14, True)(0).Text) / 100 & StringTable.Q()
+                    Forms2.FormFactory.MainForm.EffVsFlowArrayTxt.Text = Forms2.FormFactory.MainForm.EffVsFlowArrayTxt.Text & CDbl(Me.Controls.Find("TextBox" & i + 14, True)(0).Text) / 100 & StringTable.Q()
                 Else
-                    Forms2.FormFactory.f.EffVsFlowArrayTxt.Text = Forms2.FormFactory.f.EffVsFlowArrayTxt.Text & CDbl(Me.Controls.Find("TextBox" & i + 14, True)(0).Text) / 100
+                    Forms2.FormFactory.MainForm.EffVsFlowArrayTxt.Text = Forms2.FormFactory.MainForm.EffVsFlowArrayTxt.Text & CDbl(Me.Controls.Find("TextBox" & i + 14, True)(0).Text) / 100
                 End If
             End If
         Next
@@ -461,17 +461,17 @@ Public Class MasterCurve
         For i = 1 To 9
             If Me.Controls.Find("TextBox" & i + 21, True)(0).Text <> "" Then
                 If i + 21 < 30 Then
-                    Forms2.FormFactory.f.EffVsSpeedArrayTxt.Text = Forms2.FormFactory.f.EffVsSpeedArrayTxt.Text & CDbl(Me.Controls.Find("TextBox" & i + 21, True)(0).Text) / 100 & StringTable.Q()
+                    Forms2.FormFactory.MainForm.EffVsSpeedArrayTxt.Text = Forms2.FormFactory.MainForm.EffVsSpeedArrayTxt.Text & CDbl(Me.Controls.Find("TextBox" & i + 21, True)(0).Text) / 100 & StringTable.Q()
                 Else
-                    Forms2.FormFactory.f.EffVsSpeedArrayTxt.Text = Forms2.FormFactory.f.EffVsSpeedArrayTxt.Text & CDbl(Me.Controls.Find("TextBox" & i + 21, True)(0).Text) / 100
+                    Forms2.FormFactory.MainForm.EffVsSpeedArrayTxt.Text = Forms2.FormFactory.MainForm.EffVsSpeedArrayTxt.Text & CDbl(Me.Controls.Find("TextBox" & i + 21, True)(0).Text) / 100
                 End If
             End If
 
             If Me.Controls.Find("TextBox" & i + 30, True)(0).Text <> "" Then
                 If i + 30 < 39 Then
-                    Forms2.FormFactory.f.SpeedValuesArrayTxt.Text = Forms2.FormFactory.f.SpeedValuesArrayTxt.Text & CDbl(Me.Controls.Find("TextBox" & i + 30, True)(0).Text) / 100 & StringTable.Q()
+                    Forms2.FormFactory.MainForm.SpeedValuesArrayTxt.Text = Forms2.FormFactory.MainForm.SpeedValuesArrayTxt.Text & CDbl(Me.Controls.Find("TextBox" & i + 30, True)(0).Text) / 100 & StringTable.Q()
                 Else
-                    Forms2.FormFactory.f.SpeedValuesArrayTxt.Text = Forms2.FormFactory.f.SpeedValuesArrayTxt.Text & CDbl(Me.Controls.Find("TextBox" & i + 30, True)(0).Text) / 100
+                    Forms2.FormFactory.MainForm.SpeedValuesArrayTxt.Text = Forms2.FormFactory.MainForm.SpeedValuesArrayTxt.Text & CDbl(Me.Controls.Find("TextBox" & i + 30, True)(0).Text) / 100
                 End If
             End If
         Next
@@ -486,11 +486,11 @@ Public Class MasterCurve
     ''' charts. Button7 loads the same five strings.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Forms2.FormFactory.f.EffVsFlowArrayTxt.Text = StringTable.GetString907()
-        Forms2.FormFactory.f.EffVsSpeedArrayTxt.Text = StringTable.GetString901()
-        Forms2.FormFactory.f.SpeedValuesArrayTxt.Text = StringTable.GetString903()
-        Forms2.FormFactory.f.HeadVsFlowArrayTextBox.Text = StringTable.GetString909()
-        Forms2.FormFactory.f.FlowValuesArrayText.Text = StringTable.GetString905()
+        Forms2.FormFactory.MainForm.EffVsFlowArrayTxt.Text = StringTable.GetString907()
+        Forms2.FormFactory.MainForm.EffVsSpeedArrayTxt.Text = StringTable.GetString901()
+        Forms2.FormFactory.MainForm.SpeedValuesArrayTxt.Text = StringTable.GetString903()
+        Forms2.FormFactory.MainForm.HeadVsFlowArrayTextBox.Text = StringTable.GetString909()
+        Forms2.FormFactory.MainForm.FlowValuesArrayText.Text = StringTable.GetString905()
         DisplayCoreyFunctions()
 
     End Sub
@@ -536,38 +536,38 @@ Public Class MasterCurve
     ''' lists.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Forms2.FormFactory.f.EffVsFlowArrayTxt.Text = StringTable.GetString1588()
-        Forms2.FormFactory.f.EffVsSpeedArrayTxt.Text = StringTable.GetString1589()
-        Forms2.FormFactory.f.SpeedValuesArrayTxt.Text = StringTable.GetString903()
-        Forms2.FormFactory.f.HeadVsFlowArrayTextBox.Text = StringTable.GetString1590()
-        Forms2.FormFactory.f.FlowValuesArrayText.Text = StringTable.GetString1591()
+        Forms2.FormFactory.MainForm.EffVsFlowArrayTxt.Text = StringTable.GetString1588()
+        Forms2.FormFactory.MainForm.EffVsSpeedArrayTxt.Text = StringTable.GetString1589()
+        Forms2.FormFactory.MainForm.SpeedValuesArrayTxt.Text = StringTable.GetString903()
+        Forms2.FormFactory.MainForm.HeadVsFlowArrayTextBox.Text = StringTable.GetString1590()
+        Forms2.FormFactory.MainForm.FlowValuesArrayText.Text = StringTable.GetString1591()
         DisplayCoreyFunctions()
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        Forms2.FormFactory.f.EffVsSpeedArrayTxt.Text = StringTable.GetString1592()
-        Forms2.FormFactory.f.SpeedValuesArrayTxt.Text = StringTable.GetString903()
-        Forms2.FormFactory.f.EffVsFlowArrayTxt.Text = StringTable.GetString1593()
-        Forms2.FormFactory.f.HeadVsFlowArrayTextBox.Text = StringTable.GetString1594()
-        Forms2.FormFactory.f.FlowValuesArrayText.Text = StringTable.GetString1595()
+        Forms2.FormFactory.MainForm.EffVsSpeedArrayTxt.Text = StringTable.GetString1592()
+        Forms2.FormFactory.MainForm.SpeedValuesArrayTxt.Text = StringTable.GetString903()
+        Forms2.FormFactory.MainForm.EffVsFlowArrayTxt.Text = StringTable.GetString1593()
+        Forms2.FormFactory.MainForm.HeadVsFlowArrayTextBox.Text = StringTable.GetString1594()
+        Forms2.FormFactory.MainForm.FlowValuesArrayText.Text = StringTable.GetString1595()
         DisplayCoreyFunctions()
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        Forms2.FormFactory.f.EffVsSpeedArrayTxt.Text = StringTable.GetString1596()
-        Forms2.FormFactory.f.SpeedValuesArrayTxt.Text = StringTable.GetString903()
-        Forms2.FormFactory.f.EffVsFlowArrayTxt.Text = StringTable.GetString1597()
-        Forms2.FormFactory.f.HeadVsFlowArrayTextBox.Text = StringTable.GetString1598()
-        Forms2.FormFactory.f.FlowValuesArrayText.Text = StringTable.GetString1599()
+        Forms2.FormFactory.MainForm.EffVsSpeedArrayTxt.Text = StringTable.GetString1596()
+        Forms2.FormFactory.MainForm.SpeedValuesArrayTxt.Text = StringTable.GetString903()
+        Forms2.FormFactory.MainForm.EffVsFlowArrayTxt.Text = StringTable.GetString1597()
+        Forms2.FormFactory.MainForm.HeadVsFlowArrayTextBox.Text = StringTable.GetString1598()
+        Forms2.FormFactory.MainForm.FlowValuesArrayText.Text = StringTable.GetString1599()
         DisplayCoreyFunctions()
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        Forms2.FormFactory.f.EffVsFlowArrayTxt.Text = StringTable.GetString907()
-        Forms2.FormFactory.f.EffVsSpeedArrayTxt.Text = StringTable.GetString901()
-        Forms2.FormFactory.f.SpeedValuesArrayTxt.Text = StringTable.GetString903()
-        Forms2.FormFactory.f.HeadVsFlowArrayTextBox.Text = StringTable.GetString909()
-        Forms2.FormFactory.f.FlowValuesArrayText.Text = StringTable.GetString905()
+        Forms2.FormFactory.MainForm.EffVsFlowArrayTxt.Text = StringTable.GetString907()
+        Forms2.FormFactory.MainForm.EffVsSpeedArrayTxt.Text = StringTable.GetString901()
+        Forms2.FormFactory.MainForm.SpeedValuesArrayTxt.Text = StringTable.GetString903()
+        Forms2.FormFactory.MainForm.HeadVsFlowArrayTextBox.Text = StringTable.GetString909()
+        Forms2.FormFactory.MainForm.FlowValuesArrayText.Text = StringTable.GetString905()
         DisplayCoreyFunctions()
     End Sub
 

@@ -184,11 +184,11 @@ Public Class MaterialService
 
         ' This is how results reach the main window. The form closes right after LOAD, so these
         ' three fields are its only output.
-        Forms2.FormFactory.f.CalcRelHumText.Text = TextBox22.Text
+        Forms2.FormFactory.MainForm.CalcRelHumText.Text = TextBox22.Text
 
-        Forms2.FormFactory.f.SweetServText.Text = TextBox18.Text
+        Forms2.FormFactory.MainForm.SweetServText.Text = TextBox18.Text
 
-        Forms2.FormFactory.f.NacDomainText.Text = TextBox24.Text
+        Forms2.FormFactory.MainForm.NacDomainText.Text = TextBox24.Text
 
 
     End Sub
@@ -223,34 +223,34 @@ Public Class MaterialService
         Me.Height = Calculator.SmallHeight
 
         Dim pressureFactor As Double
-        If Forms2.FormFactory.f.PressureUnitCbox.SelectedIndex = 0 Then pressureFactor = 1
-        If Forms2.FormFactory.f.PressureUnitCbox.SelectedIndex = 1 Then pressureFactor = 0.001
-        If Forms2.FormFactory.f.PressureUnitCbox.SelectedIndex = 2 Then pressureFactor = 0.101325
-        If Forms2.FormFactory.f.PressureUnitCbox.SelectedIndex = 3 Then pressureFactor = 0.1
+        If Forms2.FormFactory.MainForm.PressureUnitCbox.SelectedIndex = 0 Then pressureFactor = 1
+        If Forms2.FormFactory.MainForm.PressureUnitCbox.SelectedIndex = 1 Then pressureFactor = 0.001
+        If Forms2.FormFactory.MainForm.PressureUnitCbox.SelectedIndex = 2 Then pressureFactor = 0.101325
+        If Forms2.FormFactory.MainForm.PressureUnitCbox.SelectedIndex = 3 Then pressureFactor = 0.1
         Dim temperatureOffset As Double
         Dim pressureOffset As Double = 0
-        If Forms2.FormFactory.f.PressureUnitCbox.SelectedIndex = 4 Then
+        If Forms2.FormFactory.MainForm.PressureUnitCbox.SelectedIndex = 4 Then
             pressureFactor = 0.1
             pressureOffset = 1.01325
         End If
-        If Forms2.FormFactory.f.PressureUnitCbox.SelectedIndex = 5 Then pressureFactor = 0.006894757293
+        If Forms2.FormFactory.MainForm.PressureUnitCbox.SelectedIndex = 5 Then pressureFactor = 0.006894757293
         Dim pressureScale As Double = 1
-        If Forms2.FormFactory.f.PressureUnitCbox.SelectedIndex = 6 Then
+        If Forms2.FormFactory.MainForm.PressureUnitCbox.SelectedIndex = 6 Then
             pressureScale = 0.06894757293
             pressureOffset = 1.01325
             pressureFactor = 0.1
         End If
-        If Forms2.FormFactory.f.PressureUnitCbox.SelectedIndex = 7 Then pressureFactor = 0.0980665
-        If Forms2.FormFactory.f.PressureUnitCbox.SelectedIndex = 8 Then
+        If Forms2.FormFactory.MainForm.PressureUnitCbox.SelectedIndex = 7 Then pressureFactor = 0.0980665
+        If Forms2.FormFactory.MainForm.PressureUnitCbox.SelectedIndex = 8 Then
             pressureScale = 0.980665
             pressureOffset = 1.01325
             pressureFactor = 0.1
         End If
 
-        If Forms2.FormFactory.f.TemperatureUnitCbox.SelectedIndex = 0 Then temperatureOffset = 0
-        If Forms2.FormFactory.f.TemperatureUnitCbox.SelectedIndex = 1 Then temperatureOffset = 273.15
+        If Forms2.FormFactory.MainForm.TemperatureUnitCbox.SelectedIndex = 0 Then temperatureOffset = 0
+        If Forms2.FormFactory.MainForm.TemperatureUnitCbox.SelectedIndex = 1 Then temperatureOffset = 273.15
         Dim temperatureScale As Double = 1
-        If Forms2.FormFactory.f.TemperatureUnitCbox.SelectedIndex = 2 Then
+        If Forms2.FormFactory.MainForm.TemperatureUnitCbox.SelectedIndex = 2 Then
             temperatureOffset = 459.67
             temperatureScale = 5 / 9
         End If
@@ -259,17 +259,17 @@ Public Class MaterialService
         ' pressureFactor. Index 4 with 5 gives (5 + 1.01325) * 0.1 = 0.601325. Index 6 with 14.5
         ' gives (14.5 * 0.06894757293 + 1.01325) * 0.1 ≈ 0.2013. For an index outside 0 to 8,
         ' pressureFactor stays 0, so pressure becomes 0 and LOAD rejects it.
-        Dim pressure As Double = CDbl(Forms2.FormFactory.f.P1Txt.Text)
-        Dim temperature As Double = CDbl(Forms2.FormFactory.f.T1Txt.Text)
+        Dim pressure As Double = CDbl(Forms2.FormFactory.MainForm.P1Txt.Text)
+        Dim temperature As Double = CDbl(Forms2.FormFactory.MainForm.T1Txt.Text)
         pressure = (pressure * pressureScale + pressureOffset) * pressureFactor
         ' The offset is added before scaling. For index 2, 32 gives (32 + 459.67) * 5/9 = 273.15.
         ' For index 1, 25 gives 298.15. Any other index passes the value through unchanged.
         temperature = (temperature + temperatureOffset) * temperatureScale
         TextBox6.Text = pressure
         TextBox7.Text = temperature
-        TextBox5.Text = CDbl(Forms2.FormFactory.f.TextBox18.Text)
-        TextBox4.Text = CDbl(Forms2.FormFactory.f.TextBox19.Text)
-        TextBox3.Text = CDbl(Forms2.FormFactory.f.TextBox3.Text)
+        TextBox5.Text = CDbl(Forms2.FormFactory.MainForm.TextBox18.Text)
+        TextBox4.Text = CDbl(Forms2.FormFactory.MainForm.TextBox19.Text)
+        TextBox3.Text = CDbl(Forms2.FormFactory.MainForm.TextBox3.Text)
         ' All the work happens inside the Load handler. The form calculates and closes before the
         ' user can interact with it.
         LOAD()

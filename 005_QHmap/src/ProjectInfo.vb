@@ -2,7 +2,7 @@ Public Class ProjectInfo
 
     Private Sub ProjectInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            With Global.App.Calculation.Forms2.FormFactory.f()
+            With Global.App.Calculation.Forms2.FormFactory.MainForm()
                 ' Fewer than six parts throws at the first missing index, and the empty Catch
                 ' leaves the remaining boxes blank. Parts after the sixth are ignored, and Save
                 ' overwrites the text without them.
@@ -19,11 +19,11 @@ Public Class ProjectInfo
 
         End Try
         ' Kept outside the Try so this value still shows when the split fails.
-        ReadOnlyBox.Text = Global.App.Calculation.Forms2.FormFactory.f().InpFileTxt.Text
+        ReadOnlyBox.Text = Global.App.Calculation.Forms2.FormFactory.MainForm().InpFileTxt.Text
     End Sub
 
     Private Sub ok(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
-        With Global.App.Calculation.Forms2.FormFactory.f()
+        With Global.App.Calculation.Forms2.FormFactory.MainForm()
             .PrjRefTxt.Text = FirstValueBox.Text & Global.App.Resources.StringTable.GetString1779() & ThirdValueBox.Text & Global.App.Resources.StringTable.GetString1779() & FourthValueBox.Text & Global.App.Resources.StringTable.GetString1779() & FifthValueBox.Text & Global.App.Resources.StringTable.GetString1779() & SixthValueBox.Text & Global.App.Resources.StringTable.GetString1779() & SeventhValueBox.Text
         End With
         Me.Close()

@@ -8,7 +8,7 @@ Partial Public Class StressAnalysis
     End Sub
 
     Public Sub Form24_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        CheckBox1.Checked = App.Calculation.Forms2.FormFactory.f().NaceChk.Checked
+        CheckBox1.Checked = App.Calculation.Forms2.FormFactory.MainForm().NaceChk.Checked
     End Sub
 
     ''' <summary>

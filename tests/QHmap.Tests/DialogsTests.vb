@@ -17,7 +17,7 @@ Public Class DialogsTests
 
     Private Shared ReadOnly Property Main As MainForm
         Get
-            Return Forms2.FormFactory.f
+            Return Forms2.FormFactory.MainForm
         End Get
     End Property
 
@@ -209,7 +209,7 @@ Public Class DialogsTests
     Private Shared Function MaterialServiceWith(h2s As String) As MaterialService
         SetInlet("0.2")
         Main.TextBox19.Text = h2s
-        Dim g = Forms2.FormFactory.g
+        Dim g = Forms2.FormFactory.MaterialService
         g.TextBox6.Text = "5"
         g.TextBox7.Text = "313.15"
         g.ComboBox1.SelectedIndex = 0

@@ -11,7 +11,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub OpenQHmap(sender As Object, e As EventArgs) Handles QHmapMenuItem.Click
-        Global.App.Calculation.Forms2.FormFactory.f.Show()
+        Global.App.Calculation.Forms2.FormFactory.MainForm.Show()
     End Sub
 
     Private Sub OpenHeadCalculation(sender As Object, e As EventArgs) Handles HeadCalculationGERG2008ToolStripMenuItem.Click
@@ -28,7 +28,7 @@ Partial Public Class Form1
     ''' the map is shown, and the user gives the inlet and then picks the risk item of its Tools menu,
     ''' as 005 is used.</summary>
     Private Sub OpenSulfideStressCracking(sender As Object, e As EventArgs) Handles SulfideStressCrackingRiskToolStripMenuItem.Click
-        Global.App.Calculation.Forms2.FormFactory.f.Show()
+        Global.App.Calculation.Forms2.FormFactory.MainForm.Show()
     End Sub
 
     Private Sub OpenBoilerFeedWaterInjection(sender As Object, e As EventArgs) Handles BoilerFeedWaterInjectionToolStripMenuItem.Click

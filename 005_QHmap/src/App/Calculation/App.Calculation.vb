@@ -26,50 +26,50 @@ Module Calculator
     ''' </summary>
     Sub Run()
         'Clear Result
-        If SkipPlot = 0 Then Forms2.FormFactory.g.RichTextBox1.Text = StringTable.p()
+        If SkipPlot = 0 Then Forms2.FormFactory.MaterialService.RichTextBox1.Text = StringTable.p()
 
-        Forms2.FormFactory.g.CheckBox11.Checked = False
+        Forms2.FormFactory.MaterialService.CheckBox11.Checked = False
 
         If ViewMode = 0 Then
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.LineBreakText())
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1706 + Forms2.FormFactory.g.TextBox10.Text + StringTable.GetString1707)
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.LineBreakText())
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.LineBreakText())
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1708)
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.LineBreakText())
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1709 + Forms2.FormFactory.g.TextBox6.Text + StringTable.LineBreakText())
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1710 + Forms2.FormFactory.g.TextBox7.Text + StringTable.LineBreakText())
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1711 + Forms2.FormFactory.g.TextBox8.Text + StringTable.LineBreakText())
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1712 + Forms2.FormFactory.g.TextBox9.Text + StringTable.LineBreakText())
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1713)
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1714 + Forms2.FormFactory.g.TextBox5.Text + StringTable.LineBreakText())
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1715 + Forms2.FormFactory.g.TextBox4.Text + StringTable.LineBreakText())
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1716 + Forms2.FormFactory.g.TextBox3.Text + StringTable.LineBreakText())
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.LineBreakText())
-            If Forms2.FormFactory.g.CheckBox1.Checked = True Then
-                Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1717)
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.LineBreakText())
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1706 + Forms2.FormFactory.MaterialService.TextBox10.Text + StringTable.GetString1707)
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.LineBreakText())
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.LineBreakText())
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1708)
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.LineBreakText())
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1709 + Forms2.FormFactory.MaterialService.TextBox6.Text + StringTable.LineBreakText())
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1710 + Forms2.FormFactory.MaterialService.TextBox7.Text + StringTable.LineBreakText())
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1711 + Forms2.FormFactory.MaterialService.TextBox8.Text + StringTable.LineBreakText())
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1712 + Forms2.FormFactory.MaterialService.TextBox9.Text + StringTable.LineBreakText())
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1713)
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1714 + Forms2.FormFactory.MaterialService.TextBox5.Text + StringTable.LineBreakText())
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1715 + Forms2.FormFactory.MaterialService.TextBox4.Text + StringTable.LineBreakText())
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1716 + Forms2.FormFactory.MaterialService.TextBox3.Text + StringTable.LineBreakText())
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.LineBreakText())
+            If Forms2.FormFactory.MaterialService.CheckBox1.Checked = True Then
+                Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1717)
             Else
-                Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1718)
+                Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1718)
             End If
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.LineBreakText())
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.LineBreakText())
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1719)
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.LineBreakText())
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1720())
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.LineBreakText())
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.LineBreakText())
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1721())
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.LineBreakText())
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.LineBreakText())
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1719)
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.LineBreakText())
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1720())
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.LineBreakText())
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.LineBreakText())
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1721())
 
         End If
         If ViewMode = 1 Then
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.LineBreakText())
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.LineBreakText())
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1722())
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.LineBreakText())
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1723)
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.LineBreakText())
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.LineBreakText())
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1721)
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.LineBreakText())
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.LineBreakText())
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1722())
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.LineBreakText())
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1723)
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.LineBreakText())
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.LineBreakText())
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1721)
 
         End If
 
@@ -84,37 +84,37 @@ Module Calculator
             ProcessPoint(pointIndex)
         Next
 
-        If pointCount = 0 Then Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1724())
-        Forms2.FormFactory.g.GroupBox3.Enabled = True
+        If pointCount = 0 Then Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1724())
+        Forms2.FormFactory.MaterialService.GroupBox3.Enabled = True
 
         ' Bf must hold an integer string; CInt throws on empty or non-numeric text.
-        If CInt(Forms2.FormFactory.g.Label213.Text) = 0 And pointCount <> 0 Then
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1725())
-            Forms2.FormFactory.g.GroupBox3.Enabled = False
+        If CInt(Forms2.FormFactory.MaterialService.Label213.Text) = 0 And pointCount <> 0 Then
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1725())
+            Forms2.FormFactory.MaterialService.GroupBox3.Enabled = False
         End If
 
-        If pointCount <> 0 And CInt(Forms2.FormFactory.g.Label213.Text) <> 0 Then
+        If pointCount <> 0 And CInt(Forms2.FormFactory.MaterialService.Label213.Text) <> 0 Then
             ' Bd overrides the label ProcessPoint set, so the final label follows the strict
             ' above-Threshold test.
-            If Forms2.FormFactory.g.CheckBox11.Checked = True Then
-                Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.LineBreakText())
-                Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1726)
-                Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1727())
-                Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1726)
-                If ViewMode = 0 Then Forms2.FormFactory.g.TextBox26.Text = StringTable.GetString1700
-                If ViewMode = 1 Then Forms2.FormFactory.g.TextBox25.Text = StringTable.GetString1700
+            If Forms2.FormFactory.MaterialService.CheckBox11.Checked = True Then
+                Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.LineBreakText())
+                Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1726)
+                Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1727())
+                Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1726)
+                If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox26.Text = StringTable.GetString1700
+                If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox25.Text = StringTable.GetString1700
             End If
 
 
-            If Forms2.FormFactory.g.CheckBox11.Checked = False Then
-                Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.LineBreakText())
-                Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1726)
-                Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1728)
-                Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1726)
+            If Forms2.FormFactory.MaterialService.CheckBox11.Checked = False Then
+                Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.LineBreakText())
+                Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1726)
+                Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1728)
+                Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1726)
 
 
-                If ViewMode = 0 Then Forms2.FormFactory.g.TextBox26.Text = StringTable.GetString1699()
-                If ViewMode = 1 Then Forms2.FormFactory.g.TextBox25.Text = StringTable.GetString1699()
+                If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox26.Text = StringTable.GetString1699()
+                If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox25.Text = StringTable.GetString1699()
             End If
         End If
 
@@ -148,14 +148,14 @@ Module Calculator
 
         'BEGIN
 
-        pressure = Forms2.FormFactory.g.TextBox1.Text
+        pressure = Forms2.FormFactory.MaterialService.TextBox1.Text
 
-        temperature = Forms2.FormFactory.g.TextBox2.Text
+        temperature = Forms2.FormFactory.MaterialService.TextBox2.Text
 
 
-        fractionA = Forms2.FormFactory.g.TextBox3.Text / 100
-        fractionF = Forms2.FormFactory.g.TextBox4.Text / 100
-        fractionR = Forms2.FormFactory.g.TextBox5.Text / 100
+        fractionA = Forms2.FormFactory.MaterialService.TextBox3.Text / 100
+        fractionF = Forms2.FormFactory.MaterialService.TextBox4.Text / 100
+        fractionR = Forms2.FormFactory.MaterialService.TextBox5.Text / 100
 
 
         ' Saturation pressure of water from the IAPWS-IF97 region 4 equation. Temperature must be
@@ -177,48 +177,48 @@ Module Calculator
 
         ' Nothing is reported or counted when A is 0 %; Bf then stays 0 and Run disables B.
         If DPM <> 0 Then
-            Forms2.FormFactory.g.Label213.Text = CInt(Forms2.FormFactory.g.Label213.Text) + 1
+            Forms2.FormFactory.MaterialService.Label213.Text = CInt(Forms2.FormFactory.MaterialService.Label213.Text) + 1
 
             ' These labels are provisional. Run rewrites H or i from Bd after this returns. Bd is
             ' set only above Threshold (strictly) or above 100, so a ratio exactly at Threshold
             ' ends with GetString1699.
             If Ta * 10000 >= Threshold And DPM > 0 Then
-                If ViewMode = 0 Then Forms2.FormFactory.g.TextBox26.Text = StringTable.GetString1700
-                If ViewMode = 1 Then Forms2.FormFactory.g.TextBox25.Text = StringTable.GetString1700
+                If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox26.Text = StringTable.GetString1700
+                If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox25.Text = StringTable.GetString1700
             End If
             If Ta * 10000 < Threshold And DPM > 0 Then
-                If ViewMode = 0 Then Forms2.FormFactory.g.TextBox26.Text = StringTable.GetString1699
-                If ViewMode = 1 Then Forms2.FormFactory.g.TextBox25.Text = StringTable.GetString1699
+                If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox26.Text = StringTable.GetString1699
+                If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox25.Text = StringTable.GetString1699
             End If
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1726)
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1726)
 
             If DPM > 0 Then
-                Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1729 & Format$(DPM, StringTable.GetString1730) & StringTable.GetString1731)
-                If ViewMode = 0 Then Forms2.FormFactory.g.TextBox11.Text = Format$(DPM, StringTable.GetString1730)
-                If ViewMode = 1 Then Forms2.FormFactory.g.TextBox12.Text = Format$(DPM, StringTable.GetString1730)
+                Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1729 & Format$(DPM, StringTable.GetString1730) & StringTable.GetString1731)
+                If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox11.Text = Format$(DPM, StringTable.GetString1730)
+                If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox12.Text = Format$(DPM, StringTable.GetString1730)
 
             End If
 
-            If Ta * 10000 = 0 Then Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1732)
+            If Ta * 10000 = 0 Then Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1732)
             ' Values above 100 take this branch whatever Threshold is. Bd checked here decides
             ' Run's final label.
             If Ta * 10000 > 100 Then
-                Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1733)
-                Forms2.FormFactory.g.CheckBox11.Checked = True
+                Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1733)
+                Forms2.FormFactory.MaterialService.CheckBox11.Checked = True
             Else
                 ' A ratio of zero or below gets none of these texts; zero already received
                 ' GetString1732.
-                If Ta * 10000 > 0 And Ta * 10000 <= Threshold Then Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1734 & Format$((Ta * 10000), StringTable.aI) & StringTable.GetString1735)
+                If Ta * 10000 > 0 And Ta * 10000 <= Threshold Then Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1734 & Format$((Ta * 10000), StringTable.aI) & StringTable.GetString1735)
                 If Ta * 10000 > Threshold Then
-                    Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1734 & Format$((Ta * 10000), StringTable.aI) & StringTable.GetString1736)
-                    Forms2.FormFactory.g.CheckBox11.Checked = True
+                    Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1734 & Format$((Ta * 10000), StringTable.aI) & StringTable.GetString1736)
+                    Forms2.FormFactory.MaterialService.CheckBox11.Checked = True
                 End If
             End If
-            If ViewMode = 0 Then Forms2.FormFactory.g.TextBox22.Text = Format$((Ta * 10000), StringTable.aI)
-            If ViewMode = 1 Then Forms2.FormFactory.g.TextBox21.Text = Format$((Ta * 10000), StringTable.aI)
+            If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox22.Text = Format$((Ta * 10000), StringTable.aI)
+            If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox21.Text = Format$((Ta * 10000), StringTable.aI)
 
             ' Moves the caret to the end so the newest report text scrolls into view.
-            Forms2.FormFactory.g.RichTextBox1.SelectionStart = Len(Forms2.FormFactory.g.RichTextBox1.Text) : Forms2.FormFactory.g.RichTextBox1.ScrollToCaret() : Forms2.FormFactory.g.RichTextBox1.Select()
+            Forms2.FormFactory.MaterialService.RichTextBox1.SelectionStart = Len(Forms2.FormFactory.MaterialService.RichTextBox1.Text) : Forms2.FormFactory.MaterialService.RichTextBox1.ScrollToCaret() : Forms2.FormFactory.MaterialService.RichTextBox1.Select()
 
         End If
     End Sub
@@ -226,12 +226,12 @@ Module Calculator
     ''' BE is cleared before replotting so only the new point can set it.
     ''' </summary>
     Sub ResetSeries()
-        Forms2.FormFactory.g.CheckBox12.Checked = False
+        Forms2.FormFactory.MaterialService.CheckBox12.Checked = False
 
         For pointIndex As Integer = 1 To 1 Step +1
             PlotSeries(pointIndex)
         Next
-        Forms2.FormFactory.g.CheckBox13.Checked = False
+        Forms2.FormFactory.MaterialService.CheckBox13.Checked = False
     End Sub
 
 
@@ -246,20 +246,20 @@ Module Calculator
 
         ' initialCount is never assigned, so BG starts at 0. BG counts plotted points and also
         ' gates the series rebuild in PlotSeries.
-        Forms2.FormFactory.g.Label214.Text = initialCount
+        Forms2.FormFactory.MaterialService.Label214.Text = initialCount
 
-        Forms2.FormFactory.g.Label213.Text = 0
+        Forms2.FormFactory.MaterialService.Label213.Text = 0
 
         Run()
 
         ' Cleared before PlotSeries so only this plot can set it.
-        Forms2.FormFactory.g.CheckBox12.Checked = False
+        Forms2.FormFactory.MaterialService.CheckBox12.Checked = False
 
-        Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.LineBreakText())
-        Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1737())
-        Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.LineBreakText())
-        Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1738())
-        Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1739)
+        Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.LineBreakText())
+        Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1737())
+        Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.LineBreakText())
+        Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1738())
+        Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1739)
 
         Dim pointIndex As Integer
 
@@ -270,72 +270,72 @@ Module Calculator
             PlotSeries(pointIndex)
         Next
 
-        Forms2.FormFactory.g.CheckBox13.Checked = False
+        Forms2.FormFactory.MaterialService.CheckBox13.Checked = False
 
-        If Forms2.FormFactory.g.CheckBox2.Checked = False Then
-            Forms2.FormFactory.g.Width = SmallWidth
-            Forms2.FormFactory.g.Height = SmallHeight
+        If Forms2.FormFactory.MaterialService.CheckBox2.Checked = False Then
+            Forms2.FormFactory.MaterialService.Width = SmallWidth
+            Forms2.FormFactory.MaterialService.Height = SmallHeight
         Else
-            Forms2.FormFactory.g.Width = LargeWidth
-            Forms2.FormFactory.g.Height = LargeHeight
+            Forms2.FormFactory.MaterialService.Width = LargeWidth
+            Forms2.FormFactory.MaterialService.Height = LargeHeight
         End If
 
         If pointCount = 0 Then
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1724())
-            If Forms2.FormFactory.g.CheckBox2.Checked = False Then
-                Forms2.FormFactory.g.Width = SmallWidth
-                Forms2.FormFactory.g.Height = SmallHeight
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1724())
+            If Forms2.FormFactory.MaterialService.CheckBox2.Checked = False Then
+                Forms2.FormFactory.MaterialService.Width = SmallWidth
+                Forms2.FormFactory.MaterialService.Height = SmallHeight
             Else
-                Forms2.FormFactory.g.Width = SmallWidth
-                Forms2.FormFactory.g.Height = SmallHeight
+                Forms2.FormFactory.MaterialService.Width = SmallWidth
+                Forms2.FormFactory.MaterialService.Height = SmallHeight
             End If
 
         End If
 
-        Forms2.FormFactory.g.GroupBox4.Enabled = True
-        If ViewMode = 0 Then Forms2.FormFactory.g.TextBox15.Enabled = True
-        If ViewMode = 1 Then Forms2.FormFactory.g.TextBox16.Enabled = True
+        Forms2.FormFactory.MaterialService.GroupBox4.Enabled = True
+        If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox15.Enabled = True
+        If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox16.Enabled = True
         ' With BG still 0 after plotting, the form takes the small size whatever V is, and K plus
         ' k or L are disabled.
-        If Forms2.FormFactory.g.Label214.Text = 0 And pointCount <> 0 Then
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1740)
-            Forms2.FormFactory.g.GroupBox4.Enabled = False
-            If ViewMode = 0 Then Forms2.FormFactory.g.TextBox15.Enabled = False
-            If ViewMode = 1 Then Forms2.FormFactory.g.TextBox16.Enabled = False
+        If Forms2.FormFactory.MaterialService.Label214.Text = 0 And pointCount <> 0 Then
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1740)
+            Forms2.FormFactory.MaterialService.GroupBox4.Enabled = False
+            If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox15.Enabled = False
+            If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox16.Enabled = False
 
-            If Forms2.FormFactory.g.CheckBox2.Checked = False Then
-                Forms2.FormFactory.g.Width = SmallWidth
-                Forms2.FormFactory.g.Height = SmallHeight
+            If Forms2.FormFactory.MaterialService.CheckBox2.Checked = False Then
+                Forms2.FormFactory.MaterialService.Width = SmallWidth
+                Forms2.FormFactory.MaterialService.Height = SmallHeight
             Else
-                Forms2.FormFactory.g.Width = SmallWidth
-                Forms2.FormFactory.g.Height = SmallHeight
+                Forms2.FormFactory.MaterialService.Width = SmallWidth
+                Forms2.FormFactory.MaterialService.Height = SmallHeight
             End If
 
         End If
 
-        If pointCount <> 0 And CInt(Forms2.FormFactory.g.Label214.Text) <> 0 Then
-            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.LineBreakText)
-            If Forms2.FormFactory.g.CheckBox12.Checked = True Then
-                Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1726)
-                Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1741)
-                Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.LineBreakText())
-                If ViewMode = 0 Then Forms2.FormFactory.g.TextBox27.Text = StringTable.GetString1700
-                If ViewMode = 1 Then Forms2.FormFactory.g.TextBox28.Text = StringTable.GetString1700
+        If pointCount <> 0 And CInt(Forms2.FormFactory.MaterialService.Label214.Text) <> 0 Then
+            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.LineBreakText)
+            If Forms2.FormFactory.MaterialService.CheckBox12.Checked = True Then
+                Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1726)
+                Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1741)
+                Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.LineBreakText())
+                If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox27.Text = StringTable.GetString1700
+                If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox28.Text = StringTable.GetString1700
             End If
 
-            If Forms2.FormFactory.g.CheckBox12.Checked = False Then
-                Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1726)
-                Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1742)
-                Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.LineBreakText())
-                If ViewMode = 0 Then Forms2.FormFactory.g.TextBox27.Text = StringTable.GetString1699
-                If ViewMode = 1 Then Forms2.FormFactory.g.TextBox28.Text = StringTable.GetString1699
+            If Forms2.FormFactory.MaterialService.CheckBox12.Checked = False Then
+                Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1726)
+                Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1742)
+                Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.LineBreakText())
+                If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox27.Text = StringTable.GetString1699
+                If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox28.Text = StringTable.GetString1699
             End If
         End If
-        Forms2.FormFactory.g.Show()
+        Forms2.FormFactory.MaterialService.Show()
         ' Turning TopMost on and then off brings the form to the front without keeping it always
         ' on top.
-        Forms2.FormFactory.g.TopMost = True
-        Forms2.FormFactory.g.TopMost = False
+        Forms2.FormFactory.MaterialService.TopMost = True
+        Forms2.FormFactory.MaterialService.TopMost = False
 
     End Sub
     ''' <summary>
@@ -358,7 +358,7 @@ Module Calculator
         ' qlim must match the value in ClassifyRegion. The chart choice here (pressure >= qlim /
         ' 10) and the branch chosen there (pressure * 10 >= qlim) are the same test. Example: with
         ' BJ checked, pressure 0.3 gives 3 < 4, so the point goes to BC and the first branch.
-        If Forms2.FormFactory.g.CheckBox1.Checked Then qlim = 4 Else qlim = 0
+        If Forms2.FormFactory.MaterialService.CheckBox1.Checked Then qlim = 4 Else qlim = 0
 
         GoldP = 0.0
 
@@ -367,32 +367,32 @@ Module Calculator
 
         ' Series are rebuilt only when BG equals BP() and SkipPlot is 0. Otherwise every series
         ' named below must already exist, because lookup by name fails for a missing series.
-        If Forms2.FormFactory.g.Label214.Text = CInt(StringTable.BP()) And SkipPlot = 0 Then
-            Forms2.FormFactory.g.Chart2.Series.Clear()
-            Forms2.FormFactory.g.Chart3.Series.Clear()
-            Forms2.FormFactory.g.Chart2.Series.Add(StringTable.GetString1743())
-            Forms2.FormFactory.g.Chart2.Series.Add(StringTable.GetString1744())
-            Forms2.FormFactory.g.Chart2.Series.Add(StringTable.GetString1745())
-            Forms2.FormFactory.g.Chart3.Series.Add(StringTable.GetString1746())
-            Forms2.FormFactory.g.Chart3.Series.Add(StringTable.GetString1747())
-            Forms2.FormFactory.g.Chart3.Series.Add(StringTable.GetString1748())
-            Forms2.FormFactory.g.Chart3.Series.Add(StringTable.GetString1749())
+        If Forms2.FormFactory.MaterialService.Label214.Text = CInt(StringTable.BP()) And SkipPlot = 0 Then
+            Forms2.FormFactory.MaterialService.Chart2.Series.Clear()
+            Forms2.FormFactory.MaterialService.Chart3.Series.Clear()
+            Forms2.FormFactory.MaterialService.Chart2.Series.Add(StringTable.GetString1743())
+            Forms2.FormFactory.MaterialService.Chart2.Series.Add(StringTable.GetString1744())
+            Forms2.FormFactory.MaterialService.Chart2.Series.Add(StringTable.GetString1745())
+            Forms2.FormFactory.MaterialService.Chart3.Series.Add(StringTable.GetString1746())
+            Forms2.FormFactory.MaterialService.Chart3.Series.Add(StringTable.GetString1747())
+            Forms2.FormFactory.MaterialService.Chart3.Series.Add(StringTable.GetString1748())
+            Forms2.FormFactory.MaterialService.Chart3.Series.Add(StringTable.GetString1749())
         End If
 
-        With Forms2.FormFactory.g.Chart2.ChartAreas.Item(0).AxisY
+        With Forms2.FormFactory.MaterialService.Chart2.ChartAreas.Item(0).AxisY
             .LabelStyle.Format = StringTable.CachedText470()
             .Title = StringTable.GetString1750
             .TitleFont = New Font(New FontFamily(StringTable.aX()), 7, FontStyle.Regular)
         End With
 
 
-        With Forms2.FormFactory.g.Chart3.ChartAreas.Item(0).AxisX
+        With Forms2.FormFactory.MaterialService.Chart3.ChartAreas.Item(0).AxisX
             .Title = StringTable.GetString1678
             .TitleFont = New Font(New FontFamily(StringTable.aX()), 7, FontStyle.Regular)
         End With
 
 
-        With Forms2.FormFactory.g.Chart3.ChartAreas.Item(0).AxisY
+        With Forms2.FormFactory.MaterialService.Chart3.ChartAreas.Item(0).AxisY
             .LabelStyle.Format = StringTable.CachedText470()
             .Title = StringTable.GetString1750
             .TitleFont = New Font(New FontFamily(StringTable.aX()), 7, FontStyle.Regular)
@@ -404,124 +404,124 @@ Module Calculator
         str(1) = C3
         str(2) = StringTable.GetString1753
         str(3) = StringTable.GetString1754
-        pressure = Forms2.FormFactory.g.TextBox1.Text
-        temperature = Forms2.FormFactory.g.TextBox2.Text
+        pressure = Forms2.FormFactory.MaterialService.TextBox1.Text
+        temperature = Forms2.FormFactory.MaterialService.TextBox2.Text
 
 
-        fractionA = Forms2.FormFactory.g.TextBox3.Text / 100
+        fractionA = Forms2.FormFactory.MaterialService.TextBox3.Text / 100
 
-        fractionF = Forms2.FormFactory.g.TextBox4.Text / 100
-        fractionR = Forms2.FormFactory.g.TextBox5.Text / 100
+        fractionF = Forms2.FormFactory.MaterialService.TextBox4.Text / 100
+        fractionR = Forms2.FormFactory.MaterialService.TextBox5.Text / 100
 
 
         ' Both charts use a log X axis from 1e-4 to 10. A point needs X above 0 to appear on it.
-        Forms2.FormFactory.g.Chart2.ChartAreas.Item(0).AxisX.IsLogarithmic = True
-        Forms2.FormFactory.g.Chart2.ChartAreas.Item(0).AxisY.IsLogarithmic = False
+        Forms2.FormFactory.MaterialService.Chart2.ChartAreas.Item(0).AxisX.IsLogarithmic = True
+        Forms2.FormFactory.MaterialService.Chart2.ChartAreas.Item(0).AxisY.IsLogarithmic = False
 
-        Forms2.FormFactory.g.Chart2.ChartAreas.Item(0).AxisX.IsStartedFromZero = False
-        Forms2.FormFactory.g.Chart2.ChartAreas.Item(0).AxisY.IsStartedFromZero = False
+        Forms2.FormFactory.MaterialService.Chart2.ChartAreas.Item(0).AxisX.IsStartedFromZero = False
+        Forms2.FormFactory.MaterialService.Chart2.ChartAreas.Item(0).AxisY.IsStartedFromZero = False
 
-        Forms2.FormFactory.g.Chart2.ChartAreas.Item(0).AxisX.Maximum = 1 * 10 ^ 1
-        Forms2.FormFactory.g.Chart2.ChartAreas.Item(0).AxisX.Minimum = 1 * 10 ^ -4
+        Forms2.FormFactory.MaterialService.Chart2.ChartAreas.Item(0).AxisX.Maximum = 1 * 10 ^ 1
+        Forms2.FormFactory.MaterialService.Chart2.ChartAreas.Item(0).AxisX.Minimum = 1 * 10 ^ -4
 
-        Forms2.FormFactory.g.Chart2.ChartAreas.Item(0).AxisY.Maximum = 6.5
-        Forms2.FormFactory.g.Chart2.ChartAreas.Item(0).AxisY.Minimum = 2.5
+        Forms2.FormFactory.MaterialService.Chart2.ChartAreas.Item(0).AxisY.Maximum = 6.5
+        Forms2.FormFactory.MaterialService.Chart2.ChartAreas.Item(0).AxisY.Minimum = 2.5
 
-        Forms2.FormFactory.g.Chart2.ChartAreas.Item(0).AxisY.Interval = 1
-        Forms2.FormFactory.g.Chart2.ChartAreas.Item(0).AxisY.MajorTickMark.Interval = 1
-        Forms2.FormFactory.g.Chart2.ChartAreas.Item(0).AxisX.MajorGrid.LineColor = Color.FromArgb(30, 30, 30)
+        Forms2.FormFactory.MaterialService.Chart2.ChartAreas.Item(0).AxisY.Interval = 1
+        Forms2.FormFactory.MaterialService.Chart2.ChartAreas.Item(0).AxisY.MajorTickMark.Interval = 1
+        Forms2.FormFactory.MaterialService.Chart2.ChartAreas.Item(0).AxisX.MajorGrid.LineColor = Color.FromArgb(30, 30, 30)
 
-        Forms2.FormFactory.g.Chart3.ChartAreas.Item(0).AxisX.IsLogarithmic = True
-        Forms2.FormFactory.g.Chart3.ChartAreas.Item(0).AxisY.IsLogarithmic = False
+        Forms2.FormFactory.MaterialService.Chart3.ChartAreas.Item(0).AxisX.IsLogarithmic = True
+        Forms2.FormFactory.MaterialService.Chart3.ChartAreas.Item(0).AxisY.IsLogarithmic = False
 
-        Forms2.FormFactory.g.Chart3.ChartAreas.Item(0).AxisX.IsStartedFromZero = False
-        Forms2.FormFactory.g.Chart2.ChartAreas.Item(0).AxisY.IsStartedFromZero = False
+        Forms2.FormFactory.MaterialService.Chart3.ChartAreas.Item(0).AxisX.IsStartedFromZero = False
+        Forms2.FormFactory.MaterialService.Chart2.ChartAreas.Item(0).AxisY.IsStartedFromZero = False
 
-        Forms2.FormFactory.g.Chart3.ChartAreas.Item(0).AxisX.Maximum = 1 * 10 ^ 1
-        Forms2.FormFactory.g.Chart3.ChartAreas.Item(0).AxisX.Minimum = 1 * 10 ^ -4
+        Forms2.FormFactory.MaterialService.Chart3.ChartAreas.Item(0).AxisX.Maximum = 1 * 10 ^ 1
+        Forms2.FormFactory.MaterialService.Chart3.ChartAreas.Item(0).AxisX.Minimum = 1 * 10 ^ -4
 
-        Forms2.FormFactory.g.Chart3.ChartAreas.Item(0).AxisY.Maximum = 6.5
-        Forms2.FormFactory.g.Chart3.ChartAreas.Item(0).AxisY.Minimum = 2.5
+        Forms2.FormFactory.MaterialService.Chart3.ChartAreas.Item(0).AxisY.Maximum = 6.5
+        Forms2.FormFactory.MaterialService.Chart3.ChartAreas.Item(0).AxisY.Minimum = 2.5
 
-        Forms2.FormFactory.g.Chart3.ChartAreas.Item(0).AxisY.Interval = 1
-        Forms2.FormFactory.g.Chart3.ChartAreas.Item(0).AxisY.MajorTickMark.Interval = 1
-        Forms2.FormFactory.g.Chart3.ChartAreas.Item(0).AxisX.MajorGrid.LineColor = Color.FromArgb(30, 30, 30)
+        Forms2.FormFactory.MaterialService.Chart3.ChartAreas.Item(0).AxisY.Interval = 1
+        Forms2.FormFactory.MaterialService.Chart3.ChartAreas.Item(0).AxisY.MajorTickMark.Interval = 1
+        Forms2.FormFactory.MaterialService.Chart3.ChartAreas.Item(0).AxisX.MajorGrid.LineColor = Color.FromArgb(30, 30, 30)
 
         'Chart Region Graphics
 
         '****************************************************************************************************************************
 
-        Forms2.FormFactory.g.Chart2.Series(StringTable.GetString1743).Points.Clear()
+        Forms2.FormFactory.MaterialService.Chart2.Series(StringTable.GetString1743).Points.Clear()
         ' BD boundaries on the log axis: 1743 rises from (0.001, 3.5) to (1, 6.5), which is y =
         ' log10(x) + 6.5, ClassifyRegion's line C.
-        Forms2.FormFactory.g.Chart2.Series(StringTable.GetString1743).ChartType = DataVisualization.Charting.SeriesChartType.Line
-        Forms2.FormFactory.g.Chart2.Series(StringTable.GetString1743).IsVisibleInLegend = False
-        Forms2.FormFactory.g.Chart2.Series(StringTable.GetString1743).BorderWidth = 1
-        Forms2.FormFactory.g.Chart2.Series(StringTable.GetString1743).Color = Color.Blue
-        Forms2.FormFactory.g.Chart2.Series(StringTable.GetString1743).Points.AddXY(0.0001, 3.5)
-        Forms2.FormFactory.g.Chart2.Series(StringTable.GetString1743).Points.AddXY(0.001, 3.5)
-        Forms2.FormFactory.g.Chart2.Series(StringTable.GetString1743).Points.AddXY(1, 6.5)
-        Forms2.FormFactory.g.Chart2.Series(StringTable.GetString1743).Points.AddXY(10, 6.5)
+        Forms2.FormFactory.MaterialService.Chart2.Series(StringTable.GetString1743).ChartType = DataVisualization.Charting.SeriesChartType.Line
+        Forms2.FormFactory.MaterialService.Chart2.Series(StringTable.GetString1743).IsVisibleInLegend = False
+        Forms2.FormFactory.MaterialService.Chart2.Series(StringTable.GetString1743).BorderWidth = 1
+        Forms2.FormFactory.MaterialService.Chart2.Series(StringTable.GetString1743).Color = Color.Blue
+        Forms2.FormFactory.MaterialService.Chart2.Series(StringTable.GetString1743).Points.AddXY(0.0001, 3.5)
+        Forms2.FormFactory.MaterialService.Chart2.Series(StringTable.GetString1743).Points.AddXY(0.001, 3.5)
+        Forms2.FormFactory.MaterialService.Chart2.Series(StringTable.GetString1743).Points.AddXY(1, 6.5)
+        Forms2.FormFactory.MaterialService.Chart2.Series(StringTable.GetString1743).Points.AddXY(10, 6.5)
 
-        Forms2.FormFactory.g.Chart2.Series(StringTable.GetString1744).Points.Clear()
+        Forms2.FormFactory.MaterialService.Chart2.Series(StringTable.GetString1744).Points.Clear()
         ' 1744 rises from (0.01, 3.5) to (1, 5.5), which is y = log10(x) + 5.5, line D.
-        Forms2.FormFactory.g.Chart2.Series(StringTable.GetString1744).ChartType = DataVisualization.Charting.SeriesChartType.Line
-        Forms2.FormFactory.g.Chart2.Series(StringTable.GetString1744).IsVisibleInLegend = False
-        Forms2.FormFactory.g.Chart2.Series(StringTable.GetString1744).BorderWidth = 1
-        Forms2.FormFactory.g.Chart2.Series(StringTable.GetString1744).Color = Color.Blue
-        Forms2.FormFactory.g.Chart2.Series(StringTable.GetString1744).Points.AddXY(0.0001, 3.5)
-        Forms2.FormFactory.g.Chart2.Series(StringTable.GetString1744).Points.AddXY(0.01, 3.5)
-        Forms2.FormFactory.g.Chart2.Series(StringTable.GetString1744).Points.AddXY(1, 5.5)
-        Forms2.FormFactory.g.Chart2.Series(StringTable.GetString1744).Points.AddXY(100, 5.5)
+        Forms2.FormFactory.MaterialService.Chart2.Series(StringTable.GetString1744).ChartType = DataVisualization.Charting.SeriesChartType.Line
+        Forms2.FormFactory.MaterialService.Chart2.Series(StringTable.GetString1744).IsVisibleInLegend = False
+        Forms2.FormFactory.MaterialService.Chart2.Series(StringTable.GetString1744).BorderWidth = 1
+        Forms2.FormFactory.MaterialService.Chart2.Series(StringTable.GetString1744).Color = Color.Blue
+        Forms2.FormFactory.MaterialService.Chart2.Series(StringTable.GetString1744).Points.AddXY(0.0001, 3.5)
+        Forms2.FormFactory.MaterialService.Chart2.Series(StringTable.GetString1744).Points.AddXY(0.01, 3.5)
+        Forms2.FormFactory.MaterialService.Chart2.Series(StringTable.GetString1744).Points.AddXY(1, 5.5)
+        Forms2.FormFactory.MaterialService.Chart2.Series(StringTable.GetString1744).Points.AddXY(100, 5.5)
 
-        Forms2.FormFactory.g.Chart2.Series(StringTable.GetString1745).Points.Clear()
+        Forms2.FormFactory.MaterialService.Chart2.Series(StringTable.GetString1745).Points.Clear()
         ' 1745 at x = 0.003 marks the dpf < 3e-3 split of the at-or-above-qlim branch.
-        Forms2.FormFactory.g.Chart2.Series(StringTable.GetString1745).ChartType = DataVisualization.Charting.SeriesChartType.Line
-        Forms2.FormFactory.g.Chart2.Series(StringTable.GetString1745).IsVisibleInLegend = False
-        Forms2.FormFactory.g.Chart2.Series(StringTable.GetString1745).BorderWidth = 1
-        Forms2.FormFactory.g.Chart2.Series(StringTable.GetString1745).Color = Color.Blue
-        Forms2.FormFactory.g.Chart2.Series(StringTable.GetString1745).Points.AddXY(0.003, 4)
-        Forms2.FormFactory.g.Chart2.Series(StringTable.GetString1745).Points.AddXY(0.003, 6.5)
+        Forms2.FormFactory.MaterialService.Chart2.Series(StringTable.GetString1745).ChartType = DataVisualization.Charting.SeriesChartType.Line
+        Forms2.FormFactory.MaterialService.Chart2.Series(StringTable.GetString1745).IsVisibleInLegend = False
+        Forms2.FormFactory.MaterialService.Chart2.Series(StringTable.GetString1745).BorderWidth = 1
+        Forms2.FormFactory.MaterialService.Chart2.Series(StringTable.GetString1745).Color = Color.Blue
+        Forms2.FormFactory.MaterialService.Chart2.Series(StringTable.GetString1745).Points.AddXY(0.003, 4)
+        Forms2.FormFactory.MaterialService.Chart2.Series(StringTable.GetString1745).Points.AddXY(0.003, 6.5)
 
         '********************************************************************************************************************************************
 
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1746).Points.Clear()
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1746).Points.Clear()
         ' BC boundaries: 1746 from (0.1, 3.5) to (3, 5) approximates line A, y = log10(x) + 4.5,
         ' which gives 4.98 at x = 3.
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1746).ChartType = DataVisualization.Charting.SeriesChartType.Line
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1746).IsVisibleInLegend = False
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1746).BorderWidth = 1
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1746).Color = Color.Blue
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1746).Points.AddXY(0.0001, 3.5)
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1746).Points.AddXY(0.1, 3.5)
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1746).Points.AddXY(3, 5)
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1746).ChartType = DataVisualization.Charting.SeriesChartType.Line
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1746).IsVisibleInLegend = False
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1746).BorderWidth = 1
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1746).Color = Color.Blue
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1746).Points.AddXY(0.0001, 3.5)
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1746).Points.AddXY(0.1, 3.5)
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1746).Points.AddXY(3, 5)
 
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1747).Points.Clear()
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1747).Points.Clear()
         ' 1747 from (1, 3.5) to (3, 4) approximates line B, y = log10(x) + 3.5.
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1747).ChartType = DataVisualization.Charting.SeriesChartType.Line
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1747).IsVisibleInLegend = False
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1747).BorderWidth = 1
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1747).Color = Color.Blue
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1747).Points.AddXY(0.0001, 3.5)
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1747).Points.AddXY(1, 3.5)
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1747).Points.AddXY(3, 4)
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1747).ChartType = DataVisualization.Charting.SeriesChartType.Line
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1747).IsVisibleInLegend = False
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1747).BorderWidth = 1
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1747).Color = Color.Blue
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1747).Points.AddXY(0.0001, 3.5)
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1747).Points.AddXY(1, 3.5)
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1747).Points.AddXY(3, 4)
 
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1748).Points.Clear()
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1748).Points.Clear()
         ' 1748 at x = 0.1 marks the dpf < 0.1 split of the below-qlim branch.
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1748).ChartType = DataVisualization.Charting.SeriesChartType.Line
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1748).IsVisibleInLegend = False
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1748).BorderWidth = 1
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1748).Color = Color.Blue
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1748).Points.AddXY(0.1, 3.5)
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1748).Points.AddXY(0.1, 6.5)
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1748).ChartType = DataVisualization.Charting.SeriesChartType.Line
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1748).IsVisibleInLegend = False
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1748).BorderWidth = 1
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1748).Color = Color.Blue
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1748).Points.AddXY(0.1, 3.5)
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1748).Points.AddXY(0.1, 6.5)
 
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1749).Points.Clear()
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1749).ChartType = DataVisualization.Charting.SeriesChartType.Line
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1749).IsVisibleInLegend = False
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1749).BorderWidth = 1
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1749).Color = Color.Blue
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1749).Points.AddXY(3, 2.5)
-        Forms2.FormFactory.g.Chart3.Series(StringTable.GetString1749).Points.AddXY(3, 6.5)
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1749).Points.Clear()
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1749).ChartType = DataVisualization.Charting.SeriesChartType.Line
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1749).IsVisibleInLegend = False
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1749).BorderWidth = 1
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1749).Color = Color.Blue
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1749).Points.AddXY(3, 2.5)
+        Forms2.FormFactory.MaterialService.Chart3.Series(StringTable.GetString1749).Points.AddXY(3, 6.5)
 
 
         ' Must stay identical to the table in ProcessPoint.
@@ -568,18 +568,18 @@ Module Calculator
                 ' Without BJ, pressures not above 0.46 skip classification. The labels get
                 ' GetString1701, and BG is set to 1 so Initialize does not treat this as nothing
                 ' plotted.
-                If Forms2.FormFactory.g.CheckBox1.Checked = False AndAlso Not (pressure > 0.46) Then
+                If Forms2.FormFactory.MaterialService.CheckBox1.Checked = False AndAlso Not (pressure > 0.46) Then
 
-                    If ViewMode = 0 Then Forms2.FormFactory.g.TextBox20.Text = StringTable.GetString1701()
-                    If ViewMode = 0 Then Forms2.FormFactory.g.TextBox15.Text = StringTable.GetString1701()
-                    If ViewMode = 0 Then Forms2.FormFactory.g.TextBox13.Text = StringTable.GetString1701()
-                    If ViewMode = 0 Then Forms2.FormFactory.g.TextBox24.Text = StringTable.GetString1755
-                    If ViewMode = 1 Then Forms2.FormFactory.g.TextBox19.Text = StringTable.GetString1701()
-                    If ViewMode = 1 Then Forms2.FormFactory.g.TextBox16.Text = StringTable.GetString1701()
-                    If ViewMode = 1 Then Forms2.FormFactory.g.TextBox14.Text = StringTable.GetString1701()
-                    If ViewMode = 1 Then Forms2.FormFactory.g.TextBox23.Text = StringTable.GetString1756()
+                    If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox20.Text = StringTable.GetString1701()
+                    If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox15.Text = StringTable.GetString1701()
+                    If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox13.Text = StringTable.GetString1701()
+                    If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox24.Text = StringTable.GetString1755
+                    If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox19.Text = StringTable.GetString1701()
+                    If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox16.Text = StringTable.GetString1701()
+                    If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox14.Text = StringTable.GetString1701()
+                    If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox23.Text = StringTable.GetString1756()
 
-                    Forms2.FormFactory.g.Label214.Text = 1
+                    Forms2.FormFactory.MaterialService.Label214.Text = 1
 
                 Else
                     ' Flag starts at 0 on every call, and ClassifyRegion sets it to 0 through 3 to
@@ -597,89 +597,89 @@ Module Calculator
                     ' 0.
                     If RD * 10000 = False And DPF > 0 Then
                         F = StringTable.GetString1757
-                        If ViewMode = 0 Then Forms2.FormFactory.g.TextBox20.Text = StringTable.GetString1699()
-                        If ViewMode = 1 Then Forms2.FormFactory.g.TextBox19.Text = StringTable.GetString1699()
+                        If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox20.Text = StringTable.GetString1699()
+                        If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox19.Text = StringTable.GetString1699()
                     End If
 
 
                     If RD * 10000 >= Threshold And DPF > 0 Then
-                        If ViewMode = 0 Then Forms2.FormFactory.g.TextBox20.Text = StringTable.GetString1700()
-                        If ViewMode = 1 Then Forms2.FormFactory.g.TextBox19.Text = StringTable.GetString1700()
+                        If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox20.Text = StringTable.GetString1700()
+                        If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox19.Text = StringTable.GetString1700()
                     End If
 
 
                     If RD * 10000 > 0 And RD * 10000 < Threshold And DPF > 0 Then
-                        If ViewMode = 0 Then Forms2.FormFactory.g.TextBox20.Text = StringTable.GetString1758
-                        If ViewMode = 1 Then Forms2.FormFactory.g.TextBox19.Text = StringTable.GetString1758
+                        If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox20.Text = StringTable.GetString1758
+                        If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox19.Text = StringTable.GetString1758
                     End If
 
                     If RD * 10000 >= Threshold And DPF = 0 And DPA > 0 Then
                         F = StringTable.GetString1759
-                        If ViewMode = 0 Then Forms2.FormFactory.g.TextBox26.Text = StringTable.GetString1700()
-                        If ViewMode = 1 Then Forms2.FormFactory.g.TextBox25.Text = StringTable.GetString1700()
+                        If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox26.Text = StringTable.GetString1700()
+                        If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox25.Text = StringTable.GetString1700()
                     End If
                     If RD * 10000 = 0 And DPF = 0 And DPA > 0 Then
                         F = StringTable.GetString1760()
-                        If ViewMode = 0 Then Forms2.FormFactory.g.TextBox26.Text = StringTable.GetString1699()
-                        If ViewMode = 1 Then Forms2.FormFactory.g.TextBox25.Text = StringTable.GetString1699()
+                        If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox26.Text = StringTable.GetString1699()
+                        If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox25.Text = StringTable.GetString1699()
                     End If
 
                     If RD * 10000 > 0 And RD * 10000 < Threshold And DPF = 0 And DPA > 0 Then
                         F = StringTable.GetString1760()
-                        If ViewMode = 0 Then Forms2.FormFactory.g.TextBox26.Text = StringTable.GetString1758()
-                        If ViewMode = 1 Then Forms2.FormFactory.g.TextBox25.Text = StringTable.GetString1758
+                        If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox26.Text = StringTable.GetString1758()
+                        If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox25.Text = StringTable.GetString1758
                     End If
 
                     If RD * 10000 > 0 And RD * 10000 < Threshold And DPA > 0 Then
-                        If ViewMode = 0 Then Forms2.FormFactory.g.TextBox26.Text = StringTable.GetString1758
-                        If ViewMode = 1 Then Forms2.FormFactory.g.TextBox25.Text = StringTable.GetString1758
+                        If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox26.Text = StringTable.GetString1758
+                        If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox25.Text = StringTable.GetString1758
                     End If
 
                     If RD * 10000 = 0 And DPA > 0 Then
-                        If ViewMode = 0 Then Forms2.FormFactory.g.TextBox26.Text = StringTable.GetString1699()
-                        If ViewMode = 1 Then Forms2.FormFactory.g.TextBox25.Text = StringTable.GetString1699()
+                        If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox26.Text = StringTable.GetString1699()
+                        If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox25.Text = StringTable.GetString1699()
                     End If
 
-                    Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.LineBreakText())
-                    Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1726)
+                    Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.LineBreakText())
+                    Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1726)
                     If DPF > 0 Then
-                        Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1761 & Format$(DPF, StringTable.GetString1730) & StringTable.GetString1731)
-                        If ViewMode = 0 Then Forms2.FormFactory.g.TextBox13.Text = Format$(DPF, StringTable.GetString1730)
-                        If ViewMode = 1 Then Forms2.FormFactory.g.TextBox14.Text = Format$(DPF, StringTable.GetString1730)
+                        Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1761 & Format$(DPF, StringTable.GetString1730) & StringTable.GetString1731)
+                        If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox13.Text = Format$(DPF, StringTable.GetString1730)
+                        If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox14.Text = Format$(DPF, StringTable.GetString1730)
                     End If
 
                     If DPA > 0 Then
-                        Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1729 & Format$(DPA, StringTable.GetString1730) & StringTable.GetString1731)
-                        If ViewMode = 0 Then Forms2.FormFactory.g.TextBox11.Text = Format$(DPA, StringTable.GetString1730)
-                        If ViewMode = 1 Then Forms2.FormFactory.g.TextBox12.Text = Format$(DPA, StringTable.GetString1730)
+                        Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1729 & Format$(DPA, StringTable.GetString1730) & StringTable.GetString1731)
+                        If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox11.Text = Format$(DPA, StringTable.GetString1730)
+                        If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox12.Text = Format$(DPA, StringTable.GetString1730)
                     End If
 
-                    If RD * 10000 = 0 Then Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1732)
+                    If RD * 10000 = 0 Then Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1732)
 
                     If RD * 10000 > 100 Then
-                        Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1762)
+                        Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1762)
                     Else
                         If RD * 10000 > 0 And RD * 10000 <= Threshold Then
-                            Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1734 & Format$((RD * 10000), StringTable.aI) & StringTable.GetString1735)
+                            Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1734 & Format$((RD * 10000), StringTable.aI) & StringTable.GetString1735)
                         End If
-                        If RD * 10000 > Threshold Then Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1734 & Format$((RD * 10000), StringTable.aI) & StringTable.GetString1763)
+                        If RD * 10000 > Threshold Then Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1734 & Format$((RD * 10000), StringTable.aI) & StringTable.GetString1763)
                     End If
 
-                    If ViewMode = 0 Then Forms2.FormFactory.g.TextBox22.Text = Format$((RD * 10000), StringTable.aI)
-                    If ViewMode = 1 Then Forms2.FormFactory.g.TextBox21.Text = Format$((RD * 10000), StringTable.aI)
+                    If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox22.Text = Format$((RD * 10000), StringTable.aI)
+                    If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox21.Text = Format$((RD * 10000), StringTable.aI)
 
-                    Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1764 & Format$(GoldP, StringTable.GetString1765) & StringTable.LineBreakText())
-                    If ViewMode = 0 Then Forms2.FormFactory.g.TextBox15.Text = Format$(GoldP, StringTable.GetString1765)
-                    If ViewMode = 1 Then Forms2.FormFactory.g.TextBox16.Text = Format$(GoldP, StringTable.GetString1765)
-                    Forms2.FormFactory.g.RichTextBox1.AppendText(StringTable.GetString1766 & F & StringTable.CachedText497)
-                    If ViewMode = 0 Then Forms2.FormFactory.g.TextBox24.Text = F
-                    If ViewMode = 1 Then Forms2.FormFactory.g.TextBox23.Text = F
-                    Forms2.FormFactory.g.RichTextBox1.SelectionStart = Len(Forms2.FormFactory.g.RichTextBox1.Text) : Forms2.FormFactory.g.RichTextBox1.ScrollToCaret() : Forms2.FormFactory.g.RichTextBox1.Select()
+                    Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1764 & Format$(GoldP, StringTable.GetString1765) & StringTable.LineBreakText())
+                    If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox15.Text = Format$(GoldP, StringTable.GetString1765)
+                    If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox16.Text = Format$(GoldP, StringTable.GetString1765)
+                    Forms2.FormFactory.MaterialService.RichTextBox1.AppendText(StringTable.GetString1766 & F & StringTable.CachedText497)
+                    If ViewMode = 0 Then Forms2.FormFactory.MaterialService.TextBox24.Text = F
+                    If ViewMode = 1 Then Forms2.FormFactory.MaterialService.TextBox23.Text = F
+                    Forms2.FormFactory.MaterialService.RichTextBox1.SelectionStart = Len(Forms2.FormFactory.MaterialService.RichTextBox1.Text) : Forms2.FormFactory.MaterialService.RichTextBox1.ScrollToCaret() : Forms2.FormFactory.MaterialService.RichTextBox1.Select()
 
                     ' Initialize reads this count to decide whether anything was plotted.
-                    Forms2.FormFactory.g.Label214.Text = CInt(Forms2.FormFactory.g.Label214.Text) + 1
+                    Forms2.FormFactory.MaterialService.Label214.Text = CInt(Forms2.FormFactory.MaterialService.Label214.Text) + 1
 
-                    Dim PN As Integer = Forms2.FormFactory.g.Label214.Text
+                    Dim PN As Integer = Forms2.FormFactory.MaterialService.Label214.Text
 
                     Dim PNumeric As Integer
 
@@ -694,20 +694,20 @@ Module Calculator
                         If ViewMode = 0 Then
                             PNumeric = 1
 
-                            Forms2.FormFactory.g.Chart2.Series.Add(StringTable.CachedText637 & PNumeric)
+                            Forms2.FormFactory.MaterialService.Chart2.Series.Add(StringTable.CachedText637 & PNumeric)
 
-                            Forms2.FormFactory.g.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).ChartType = DataVisualization.Charting.SeriesChartType.Point
-                            Forms2.FormFactory.g.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).IsVisibleInLegend = False
-                            Forms2.FormFactory.g.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).Color = Color.Black
-                            Forms2.FormFactory.g.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).MarkerStyle = DataVisualization.Charting.MarkerStyle.Triangle
-                            Forms2.FormFactory.g.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).MarkerSize = 8
-                            Forms2.FormFactory.g.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).Font = New Font(New FontFamily(StringTable.aX()), 7, FontStyle.Regular)
-                            Forms2.FormFactory.g.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).Points.AddXY(DPF, GoldP)
+                            Forms2.FormFactory.MaterialService.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).ChartType = DataVisualization.Charting.SeriesChartType.Point
+                            Forms2.FormFactory.MaterialService.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).IsVisibleInLegend = False
+                            Forms2.FormFactory.MaterialService.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).Color = Color.Black
+                            Forms2.FormFactory.MaterialService.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).MarkerStyle = DataVisualization.Charting.MarkerStyle.Triangle
+                            Forms2.FormFactory.MaterialService.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).MarkerSize = 8
+                            Forms2.FormFactory.MaterialService.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).Font = New Font(New FontFamily(StringTable.aX()), 7, FontStyle.Regular)
+                            Forms2.FormFactory.MaterialService.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).Points.AddXY(DPF, GoldP)
 
-                            Forms2.FormFactory.g.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).Points(0).Label = StringTable.GetString1767 & Format$(RD * 10000, StringTable.CO) & StringTable.GetString1768
+                            Forms2.FormFactory.MaterialService.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).Points(0).Label = StringTable.GetString1767 & Format$(RD * 10000, StringTable.CO) & StringTable.GetString1768
 
                             'Point coloring
-                            Forms2.FormFactory.g.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).LabelForeColor = Color.Black
+                            Forms2.FormFactory.MaterialService.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).LabelForeColor = Color.Black
 
                         End If
 
@@ -715,25 +715,25 @@ Module Calculator
 
 
                             PNumeric = 2
-                            Forms2.FormFactory.g.Chart2.Series.Add(StringTable.CachedText637 & PNumeric)
+                            Forms2.FormFactory.MaterialService.Chart2.Series.Add(StringTable.CachedText637 & PNumeric)
 
-                            Forms2.FormFactory.g.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).ChartType = DataVisualization.Charting.SeriesChartType.Point
-                            Forms2.FormFactory.g.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).IsVisibleInLegend = False
-                            Forms2.FormFactory.g.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).Color = Color.Black
-                            Forms2.FormFactory.g.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).MarkerStyle = DataVisualization.Charting.MarkerStyle.Triangle
-                            Forms2.FormFactory.g.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).MarkerSize = 8
-                            Forms2.FormFactory.g.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).Font = New Font(New FontFamily(StringTable.aX()), 7, FontStyle.Regular)
-                            Forms2.FormFactory.g.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).Points.AddXY(DPF, GoldP)
-                            Forms2.FormFactory.g.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).Points(0).Label = StringTable.GetString1769 & Format$(RD * 10000, StringTable.CO) & StringTable.GetString1768
+                            Forms2.FormFactory.MaterialService.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).ChartType = DataVisualization.Charting.SeriesChartType.Point
+                            Forms2.FormFactory.MaterialService.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).IsVisibleInLegend = False
+                            Forms2.FormFactory.MaterialService.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).Color = Color.Black
+                            Forms2.FormFactory.MaterialService.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).MarkerStyle = DataVisualization.Charting.MarkerStyle.Triangle
+                            Forms2.FormFactory.MaterialService.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).MarkerSize = 8
+                            Forms2.FormFactory.MaterialService.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).Font = New Font(New FontFamily(StringTable.aX()), 7, FontStyle.Regular)
+                            Forms2.FormFactory.MaterialService.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).Points.AddXY(DPF, GoldP)
+                            Forms2.FormFactory.MaterialService.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).Points(0).Label = StringTable.GetString1769 & Format$(RD * 10000, StringTable.CO) & StringTable.GetString1768
 
                             'Point coloring
-                            Forms2.FormFactory.g.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).LabelForeColor = Color.Blue
+                            Forms2.FormFactory.MaterialService.Chart2.Series.Item(StringTable.CachedText637 & PNumeric).LabelForeColor = Color.Blue
                         End If
                         ' BE records an above-Threshold point in region 2 or 3; Initialize turns
                         ' it into the l or m label.
                         If RD * 10000 >= Threshold And Flag >= 2 Then
 
-                            Forms2.FormFactory.g.CheckBox12.Checked = True
+                            Forms2.FormFactory.MaterialService.CheckBox12.Checked = True
                         End If
 
                     Else
@@ -741,44 +741,44 @@ Module Calculator
 
                         If ViewMode = 0 Then
                             PNumeric = 1
-                            Forms2.FormFactory.g.Chart3.Series.Add(StringTable.CachedText637 & PNumeric)
+                            Forms2.FormFactory.MaterialService.Chart3.Series.Add(StringTable.CachedText637 & PNumeric)
 
-                            Forms2.FormFactory.g.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).ChartType = DataVisualization.Charting.SeriesChartType.Point
-                            Forms2.FormFactory.g.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).IsVisibleInLegend = False
-                            Forms2.FormFactory.g.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).Color = Color.Black
-                            Forms2.FormFactory.g.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).MarkerStyle = DataVisualization.Charting.MarkerStyle.Triangle
-                            Forms2.FormFactory.g.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).MarkerSize = 8
-                            Forms2.FormFactory.g.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).Font = New Font(New FontFamily(StringTable.aX()), 7, FontStyle.Regular)
-                            Forms2.FormFactory.g.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).Points.AddXY(DPF, GoldP)
+                            Forms2.FormFactory.MaterialService.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).ChartType = DataVisualization.Charting.SeriesChartType.Point
+                            Forms2.FormFactory.MaterialService.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).IsVisibleInLegend = False
+                            Forms2.FormFactory.MaterialService.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).Color = Color.Black
+                            Forms2.FormFactory.MaterialService.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).MarkerStyle = DataVisualization.Charting.MarkerStyle.Triangle
+                            Forms2.FormFactory.MaterialService.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).MarkerSize = 8
+                            Forms2.FormFactory.MaterialService.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).Font = New Font(New FontFamily(StringTable.aX()), 7, FontStyle.Regular)
+                            Forms2.FormFactory.MaterialService.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).Points.AddXY(DPF, GoldP)
 
-                            Forms2.FormFactory.g.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).Points(0).Label = StringTable.GetString1767 & Format$(RD * 10000, StringTable.aI) & StringTable.GetString1768
+                            Forms2.FormFactory.MaterialService.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).Points(0).Label = StringTable.GetString1767 & Format$(RD * 10000, StringTable.aI) & StringTable.GetString1768
 
                             'Point coloring
-                            Forms2.FormFactory.g.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).LabelForeColor = Color.Black
+                            Forms2.FormFactory.MaterialService.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).LabelForeColor = Color.Black
                         End If
 
 
                         If ViewMode = 1 Then
                             PNumeric = 2
-                            Forms2.FormFactory.g.Chart3.Series.Add(StringTable.CachedText637 & PNumeric)
+                            Forms2.FormFactory.MaterialService.Chart3.Series.Add(StringTable.CachedText637 & PNumeric)
 
-                            Forms2.FormFactory.g.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).ChartType = DataVisualization.Charting.SeriesChartType.Point
-                            Forms2.FormFactory.g.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).IsVisibleInLegend = False
-                            Forms2.FormFactory.g.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).Color = Color.Black
-                            Forms2.FormFactory.g.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).MarkerStyle = DataVisualization.Charting.MarkerStyle.Triangle
-                            Forms2.FormFactory.g.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).MarkerSize = 8
-                            Forms2.FormFactory.g.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).Font = New Font(New FontFamily(StringTable.aX()), 7, FontStyle.Regular)
-                            Forms2.FormFactory.g.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).Points.AddXY(DPF, GoldP)
+                            Forms2.FormFactory.MaterialService.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).ChartType = DataVisualization.Charting.SeriesChartType.Point
+                            Forms2.FormFactory.MaterialService.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).IsVisibleInLegend = False
+                            Forms2.FormFactory.MaterialService.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).Color = Color.Black
+                            Forms2.FormFactory.MaterialService.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).MarkerStyle = DataVisualization.Charting.MarkerStyle.Triangle
+                            Forms2.FormFactory.MaterialService.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).MarkerSize = 8
+                            Forms2.FormFactory.MaterialService.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).Font = New Font(New FontFamily(StringTable.aX()), 7, FontStyle.Regular)
+                            Forms2.FormFactory.MaterialService.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).Points.AddXY(DPF, GoldP)
 
-                            Forms2.FormFactory.g.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).Points(0).Label = StringTable.GetString1769 & Format$(RD * 10000, StringTable.aI) & StringTable.GetString1768
+                            Forms2.FormFactory.MaterialService.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).Points(0).Label = StringTable.GetString1769 & Format$(RD * 10000, StringTable.aI) & StringTable.GetString1768
 
 
                             'Point coloring
-                            Forms2.FormFactory.g.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).LabelForeColor = Color.Blue
+                            Forms2.FormFactory.MaterialService.Chart3.Series.Item(StringTable.CachedText637 & PNumeric).LabelForeColor = Color.Blue
                         End If
                         If RD * 10000 >= Threshold And Flag >= 2 Then
 
-                            Forms2.FormFactory.g.CheckBox12.Checked = True
+                            Forms2.FormFactory.MaterialService.CheckBox12.Checked = True
                         End If
                     End If
 
@@ -787,33 +787,33 @@ Module Calculator
 
                 ' In ViewMode 1 with BJ unchecked and BC already visible, chart visibility and Bb
                 ' are left unchanged.
-                If ViewMode <> 1 Or Forms2.FormFactory.g.CheckBox1.Checked Or Not Forms2.FormFactory.g.Chart3.Visible Then
+                If ViewMode <> 1 Or Forms2.FormFactory.MaterialService.CheckBox1.Checked Or Not Forms2.FormFactory.MaterialService.Chart3.Visible Then
 
-                    If Forms2.FormFactory.g.CheckBox1.Checked = True Then
+                    If Forms2.FormFactory.MaterialService.CheckBox1.Checked = True Then
 
-                        Forms2.FormFactory.g.Chart2.Visible = True
-                        Forms2.FormFactory.g.Chart3.Visible = True
-                        Forms2.FormFactory.g.Label220.Visible = True
-                        Forms2.FormFactory.g.Label222.Visible = True
-                        Forms2.FormFactory.g.Label224.Visible = True
-                        Forms2.FormFactory.g.Label226.Visible = True
-                        Forms2.FormFactory.g.Label227.Visible = True
+                        Forms2.FormFactory.MaterialService.Chart2.Visible = True
+                        Forms2.FormFactory.MaterialService.Chart3.Visible = True
+                        Forms2.FormFactory.MaterialService.Label220.Visible = True
+                        Forms2.FormFactory.MaterialService.Label222.Visible = True
+                        Forms2.FormFactory.MaterialService.Label224.Visible = True
+                        Forms2.FormFactory.MaterialService.Label226.Visible = True
+                        Forms2.FormFactory.MaterialService.Label227.Visible = True
 
-                        Forms2.FormFactory.g.Label218.Text = StringTable.GetString1677()
+                        Forms2.FormFactory.MaterialService.Label218.Text = StringTable.GetString1677()
 
                     Else
 
                         ' Without BJ, qlim is 0, so every non-negative pressure plots on BD, and
                         ' BC and its companions are hidden.
-                        Forms2.FormFactory.g.Chart2.Visible = True
-                        Forms2.FormFactory.g.Chart3.Visible = False
-                        Forms2.FormFactory.g.Label220.Visible = False
-                        Forms2.FormFactory.g.Label222.Visible = False
-                        Forms2.FormFactory.g.Label224.Visible = False
-                        Forms2.FormFactory.g.Label226.Visible = False
-                        Forms2.FormFactory.g.Label227.Visible = False
+                        Forms2.FormFactory.MaterialService.Chart2.Visible = True
+                        Forms2.FormFactory.MaterialService.Chart3.Visible = False
+                        Forms2.FormFactory.MaterialService.Label220.Visible = False
+                        Forms2.FormFactory.MaterialService.Label222.Visible = False
+                        Forms2.FormFactory.MaterialService.Label224.Visible = False
+                        Forms2.FormFactory.MaterialService.Label226.Visible = False
+                        Forms2.FormFactory.MaterialService.Label227.Visible = False
 
-                        Forms2.FormFactory.g.Label218.Text = StringTable.GetString1770
+                        Forms2.FormFactory.MaterialService.Label218.Text = StringTable.GetString1770
                     End If
                 End If
 
@@ -831,7 +831,7 @@ Module Calculator
     Sub ClassifyRegion(ByRef dpa As Double, ByRef dpf As Double, ByRef temperature As Double, ByRef pressure As Double, ByRef goldP As Double, ByRef flag As Integer)
         Dim yStart1, yStart2, yEnd1, yEnd2, slope1, slope2, tempLow, tempHigh, tempC, xStart, xEnd, offset, intercept1, intercept2, flowSum, qlim, lineASlope, lineBSlope, lineAConst, lineBConst, lineCSlope, lineDSlope, lineCConst, lineDConst As Double
 
-        If Forms2.FormFactory.g.CheckBox1.Checked Then qlim = 4 Else qlim = 0
+        If Forms2.FormFactory.MaterialService.CheckBox1.Checked Then qlim = 4 Else qlim = 0
         xStart = 0.01
         xEnd = 100
         yStart1 = 4.9

@@ -9,27 +9,21 @@ Namespace Global.App.Calculation
 
             ' The running main window, also when asked from HistorianAnalytics' own thread, where
             ' My.Forms would make a second MainForm.
-            Public Shared ReadOnly Property f As MainForm
+            Public Shared ReadOnly Property MainForm As MainForm
                 Get
                     Dim running = Application.OpenForms.OfType(Of MainForm)().FirstOrDefault()
                     Return If(running, Global.QHmap.My.Forms.MainForm)
                 End Get
             End Property
 
-            Public Shared ReadOnly Property newForm As MainForm
-                Get
-                    Return f
-                End Get
-            End Property
-
             ' The sour-service form that Calculator draws and reports on.
-            Public Shared ReadOnly Property g As MaterialService
+            Public Shared ReadOnly Property MaterialService As MaterialService
                 Get
                     Return Global.QHmap.My.Forms.MaterialService
                 End Get
             End Property
 
-            Public Shared ReadOnly Property inst_lining_selection As ANN_Settings
+            Public Shared ReadOnly Property ANN_Settings As ANN_Settings
                 Get
                     Return Global.QHmap.My.Forms.ANN_Settings
                 End Get
@@ -38,13 +32,6 @@ Namespace Global.App.Calculation
             Public Shared ReadOnly Property Dealing_5_Feasible_Ranges As Dealing_5_Feasible_Ranges
                 Get
                     Return Global.QHmap.My.Forms.Dealing_5_Feasible_Ranges
-                End Get
-            End Property
-
-            ' ThermoProperties copies the inlet and outlet property boxes, numbered as 003's Form1 result area.
-            Public Shared ReadOnly Property MainForm As MainForm
-                Get
-                    Return f
                 End Get
             End Property
 
