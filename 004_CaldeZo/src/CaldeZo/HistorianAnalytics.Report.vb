@@ -56,8 +56,7 @@ Partial Public Class HistorianAnalytics
     ''' Returns the largest of vector(0) to vector(dimension).
     ''' </summary>
     Function max(ByRef vector As Array, ByRef dimension As Integer) As Double
-        Dim aux As Double
-        aux = vector(0)
+        Dim aux As Double = vector(0)
         For ais = 1 To dimension
             If vector(ais) > aux Then
                 aux = vector(ais)
