@@ -125,8 +125,12 @@ Public Class CalculationJobsTests
         Dim f = WithBaseCase()
         f.Chart1.Series.Clear()
         f.US.Text = "0"
-        f.LH1b.Checked = True
         f.ComboBox1.SelectedIndex = 0
+        ' Without the map point the series stays empty, and the next run still plots the case.
+        f.LH1b.Checked = False
+        f.RunToolStripMenuItem.PerformClick()
+        Assert.Empty(f.Chart1.Series.Single().Points)
+        f.LH1b.Checked = True
         f.RunToolStripMenuItem.PerformClick()
 
         ' qRes = 100 * 0.101325 * 288.15 / (5.1 * 273.15) = 2.096; area 0.19635 m2; volume 19.635 m3.
@@ -137,21 +141,6 @@ Public Class CalculationJobsTests
         Assert.Equal("1", f.US.Text)
         Assert.Equal(0, f.Combo10.SelectedIndex)
         ' The case's point on the map: pressure against line volume.
-        Dim point = f.Chart1.Series.Single().Points.Single()
-        Assert.Equal({5.1, 19.635}, {point.XValue, point.YValues(0)})
-    End Sub
-
-    <Fact>
-    Public Sub Solve_AfterARunWithoutTheMapPoint_PlotsTheCase()
-        Dim f = WithBaseCase()
-        f.Chart1.Series.Clear()
-        f.US.Text = "0"
-        f.ComboBox1.SelectedIndex = 0
-        f.LH1b.Checked = False
-        f.RunToolStripMenuItem.PerformClick()
-        Assert.Empty(f.Chart1.Series.Single().Points)
-        f.LH1b.Checked = True
-        f.RunToolStripMenuItem.PerformClick()
         Dim point = f.Chart1.Series.Single().Points.Single()
         Assert.Equal({5.1, 19.635}, {point.XValue, point.YValues(0)})
     End Sub

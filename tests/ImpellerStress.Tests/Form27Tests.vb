@@ -63,6 +63,14 @@ Public Class Form27Tests
         Dim second = {f.TextBox28.Text, f.TextBox29.Text}
         Dim bars2 = {f.ProgressBar20.Value, f.ProgressBar21.Value}
         Dim colours = {f.ProgressBar20.ForeColor, f.ProgressBar21.ForeColor}
+        ' Stage 2 dropped: its speeds, use and bar are cleared.
+        f.TextBox57.Text = ""
+        f.Button06.PerformClick()
+        Dim dropped = {f.TextBox29.Text, f.TextBox112.Text, f.TextBox102.Text, CStr(f.ProgressBar21.Value)}
+        ' Above a factor of about 0.583 the use turns negative, and the bar shows 0.
+        f.TextBox302.Text = "0.7"
+        f.Button06.PerformClick()
+        Dim negative = {CDbl(f.TextBox28.Text) < 0, f.ProgressBar20.Value = 0}
         f.Close()
 
         ' 300 mm at 10000 rpm: U = pi * 0.3 * 10000 / 60 = 157.08 m/s; D = 1.15 gives 180.64 m/s.
@@ -77,6 +85,8 @@ Public Class Form27Tests
         Assert.Equal({"108.88", "45.73"}, second)
         Assert.Equal({100, 46}, bars2)
         Assert.Equal({Color.Red, Color.Green}, colours)
+        Assert.Equal({"", "", "", "0"}, dropped)
+        Assert.Equal({True, True}, negative)
     End Sub
 
     <Fact>
@@ -92,27 +102,6 @@ Public Class Form27Tests
 
         Assert.Equal(1, stages)
         Assert.Equal({"48.39", "", "", ""}, result)
-    End Sub
-
-    <Fact>
-    Public Sub Calculate_AgainWithFewerStagesClearsTheDroppedStage_AndANegativeUseEmptiesTheBar()
-        Dim f = OpenForm()
-        SetStage(f.ComboBox1, 0, f.TextBox58, "300", f.TextBox302, "0.3")
-        SetStage(f.ComboBox2, 3, f.TextBox57, "300", f.TextBox31, "0.3")
-        f.Button06.PerformClick()
-        Dim before = {f.TextBox29.Text, CStr(f.ProgressBar21.Value)}
-        f.TextBox57.Text = ""
-        f.Button06.PerformClick()
-        Dim after = {f.TextBox28.Text, f.TextBox29.Text, f.TextBox112.Text, f.TextBox102.Text, CStr(f.ProgressBar21.Value)}
-        ' Above a factor of about 0.583 the use turns negative, and the bar shows 0.
-        f.TextBox302.Text = "0.7"
-        f.Button06.PerformClick()
-        Dim negative = {CDbl(f.TextBox28.Text) < 0, f.ProgressBar20.Value = 0}
-        f.Close()
-
-        Assert.Equal({"20.33", "20"}, before)
-        Assert.Equal({"48.39", "", "", "", "0"}, after)
-        Assert.Equal({True, True}, negative)
     End Sub
 
     <Fact>
