@@ -406,6 +406,11 @@ Public Class AcquisitionAndProjectTests
         f.ToolStripMenuItem16.PerformClick()
         Assert.Equal("N2", g(2, 0).Value)
         gas.Remove()
+        ' With no gas chosen the cells stay, and new rows are allowed again.
+        f.TreeView1.SelectedNode = Nothing
+        f.ToolStripMenuItem16.PerformClick()
+        Assert.Equal("N2", g(2, 0).Value)
+        Assert.True(g.AllowUserToAddRows)
         f.LOGDATAONLYToolStripMenuItem.PerformClick()
         Assert.False(g.Columns(9).Visible)
         Assert.True(g.Columns(8).Visible)
@@ -494,6 +499,14 @@ Public Class AcquisitionAndProjectTests
             Answering(DialogResult.OK, Sub() f.SaveAsToolStripMenuItem.PerformClick(), Path.Combine(parent, "copy1"))
             Assert.True(File.Exists(Path.Combine(parent, "copy1" & AppText.UiStrings.ReportSuffix() & AppText.UiStrings.GraphExtensionA())))
             Assert.Equal("pump1", f.DataGridView2(1, 0).Value)
+
+            ' A second project of the same name in the same folder is refused with a message.
+            f.DataGridView2(4, 0).Value = parent
+            f.NewToolStripMenuItem.PerformClick()
+            dialog = Global.My.MyProject.Forms.Form4
+            dialog.TextBox2.Text = "pump1"
+            shown = Answering(DialogResult.OK, Sub() dialog.Button2.PerformClick())
+            Assert.True(File.Exists(Path.Combine(folder, "pump1" & AppText.UiStrings.ProjectExtension())), String.Join("|", shown))
             Done(f)
         Finally
             Directory.Delete(parent, True)

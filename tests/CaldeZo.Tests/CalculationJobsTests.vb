@@ -239,6 +239,20 @@ Public Class CalculationJobsTests
         Assert.Equal({UiStrings.PrimaryCaseName(), "1", UCase(UiStrings.FirstCaseType()), UCase(UiStrings.SecondCaseType())},
                      cases.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).ToArray())
         Assert.Same(cases.Nodes("0"), f.TreeView1.SelectedNode)
+
+        ' With two stages each case type gets a case per stage, keyed on without a gap.
+        f = WithBaseCase()
+        f.EMOTORDOLToolStripMenuItem.PerformClick()
+        f.DIRECTCOUPLINGToolStripMenuItem.PerformClick()
+        f.INLINEDRIVETHROUGHToolStripMenuItem.PerformClick()
+        f.ToolStripMenuItem5.PerformClick()
+        Answer(Sub() f.AddCaseToolStripMenuItem.PerformClick())
+        Answer(Sub() f.AddCaseToolStripMenuItem.PerformClick())
+        cases = f.TreeView1.Nodes(UiStrings.CasesNodeKey())
+        f.TreeView1.SelectedNode = cases.Nodes("1")
+        Assert.Equal(1, Answer(Sub() f.allMenuItem.PerformClick()))
+        Assert.Equal({"0", "1", "2", "3", "4", "5", "6"}, cases.Nodes.Cast(Of TreeNode).Select(Function(n) n.Name).ToArray())
+        Assert.Equal({UCase(UiStrings.FirstCaseType()), UCase(UiStrings.SecondCaseType())}, {cases.Nodes("4").Text, cases.Nodes("6").Text})
     End Sub
 
     ''' <summary>The performance summary builds the report grid in the report window, one column per case.</summary>

@@ -233,6 +233,16 @@ Public Class DialogsTests
         Dim preview = Application.OpenForms.OfType(Of Form).Last()
         Assert.Equal(3, preview.Controls(0).Controls.Count)
         preview.Close()
+
+        ' Fewer rows than a later page starts at: the later pages stay empty, and the job still ends.
+        While r.ResultsGrid.Rows.Count > 3
+            r.ResultsGrid.Rows.RemoveAt(3)
+        End While
+        lastCols.Clear()
+        AddHandler r.PrintJob.PrintPage, Sub(s, e) e.HasMorePages = e.HasMorePages AndAlso lastCols.Count < 5
+        DialogDriver.Answer(Sub() r.PrintMenuItem.PerformClick())
+        Assert.Equal({"4", "8", "9"}, lastCols.ToArray())
+        Application.OpenForms.OfType(Of Form).Last().Close()
         r.Dispose()
     End Sub
 

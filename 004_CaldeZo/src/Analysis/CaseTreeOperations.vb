@@ -181,7 +181,7 @@ Module CaseTreeOperations
         ' Settings row 1 must exist before columns 22 and 23 are read.
         If My.Forms.MainForm.DataGridView3.Rows.Count < 2 Then : My.Forms.MainForm.DataGridView3.Rows.Add(UiStrings.EmptyValue) : End If
         ' An empty value in column 23 becomes 0, and numeric values are left alone.
-        If My.Forms.MainForm.DataGridView3.Item(23, 1).Value >= 0 Then
+        If IsNumeric(My.Forms.MainForm.DataGridView3.Item(23, 1).Value) AndAlso My.Forms.MainForm.DataGridView3.Item(23, 1).Value >= 0 Then
         ElseIf My.Forms.MainForm.DataGridView3.Item(23, 1).Value = UiStrings.EmptyValue Then
             My.Forms.MainForm.DataGridView3.Item(23, 1).Value = 0
         End If
@@ -231,16 +231,19 @@ Module CaseTreeOperations
 
 
     ''' <summary>
-    ''' Adds another copy of row _sourceColumn at the next group row. No tree node is added here, so
-    ''' only the counter and grid rows advance. _sourceColumn must be set by PromptAndAddCase first.
+    ''' Adds another copy of row _sourceColumn at the next group row, under a tree node of the same
+    ''' text as the last group, keyed like PromptAndAddCase's. _sourceColumn must be set by
+    ''' PromptAndAddCase first.
     ''' </summary>
     Sub CopyColumnData()
         If My.Forms.MainForm.DataGridView3.Rows.Count < 2 Then : My.Forms.MainForm.DataGridView3.Rows.Add(UiStrings.EmptyValue) : End If
-        If My.Forms.MainForm.DataGridView3.Item(23, 1).Value >= 0 Then
+        If IsNumeric(My.Forms.MainForm.DataGridView3.Item(23, 1).Value) AndAlso My.Forms.MainForm.DataGridView3.Item(23, 1).Value >= 0 Then
         ElseIf My.Forms.MainForm.DataGridView3.Item(23, 1).Value = UiStrings.EmptyValue Then
             My.Forms.MainForm.DataGridView3.Item(23, 1).Value = 0
         End If
 
+        Dim cases As TreeNode = My.Forms.MainForm.TreeView1.Nodes.Item(UiStrings.CasesNodeKey)
+        cases.Nodes.Add(cases.Nodes(CStr(My.Forms.MainForm.DataGridView3.Item(22, 1).Value)).Text).Name = My.Forms.MainForm.DataGridView3.Item(22, 1).Value + 1
         If My.Forms.MainForm.DataGridView3.Item(22, 1).Value >= 1 Then     ' last group is one or more
             My.Forms.MainForm.DataGridView3.Item(22, 1).Value = My.Forms.MainForm.DataGridView3.Item(22, 1).Value + 1
         ElseIf My.Forms.MainForm.DataGridView3.Item(22, 1).Value = 0 Then    ' first group

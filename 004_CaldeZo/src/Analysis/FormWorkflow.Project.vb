@@ -181,6 +181,7 @@ Partial Module FormWorkflow
         If CDbl(MainForm.ProjectTypeBox.Text) = 2 Then
             MsgBox(UiStrings.ProjectTypeMessage())
             Application.Exit()
+            Exit Sub
         End If
 
         MainForm.WindowState = FormWindowState.Normal
@@ -270,7 +271,13 @@ Partial Module FormWorkflow
                 ' and as the base for file copies.
                 MainForm.DataGridView2(4, 0).Value = ProjectName     'Add project folder name into Project Database-field 4
 
-                MkDir(ProjectName)      'Make project folder 
+                ' A folder of that name already there is reported, and nothing is made in it.
+                Try
+                    MkDir(ProjectName)      'Make project folder 
+                Catch ex As IOException
+                    MsgBox(ex.Message)
+                    Exit Sub
+                End Try
                 MainForm.DataGridView2(7, 0).Value = 1    'Write Project design to db
 
                 If MainForm.DataGridView2(7, 0).Value = 2 Then
@@ -540,6 +547,7 @@ Partial Module FormWorkflow
         If MainForm.ProjectMenu.Enabled = False Then
             MainForm.Close()
             MainForm.Dispose()
+            Exit Sub
         End If
 
         Dim msgIn As String = MsgBox(UiStrings.SavePrompt(), MsgBoxStyle.YesNo, UiStrings.SavePromptTitle())

@@ -26,7 +26,7 @@ Partial Module FormWorkflow
         Dim TotalCount(20, 21) As Double
         Call Utilities_ProcessTV.Update_DOP()
         Call Utilities_ProcessTV.Update_DGD()
-        If AG.TrendForm.DataGridView3(22, 1).Value >= 0 Then
+        If IsNumeric(AG.TrendForm.DataGridView3(22, 1).Value) AndAlso AG.TrendForm.DataGridView3(22, 1).Value >= 0 Then
             MSun = AG.TrendForm.DataGridView3(22, 1).Value
         ElseIf AG.TrendForm.DataGridView3(22, 1).Value = UiStrings.EmptyValue() Then
         End If

@@ -194,12 +194,14 @@ Partial Public Class Form1
 
     Private Sub ApplyTreeNodeTextToCells(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem16.Click
         ' New rows are turned off during the loop, so the new-row placeholder cannot be written to
-        ' and turned into a real row. A null SelectedNode throws before the setting is restored.
+        ' and turned into a real row. With no node selected the cells are left as they are.
         DataGridView19.AllowUserToAddRows = False
-        For Each cell As Object In DataGridView19.SelectedCells
-            ' This sets the cell property named by UiStrings.Sm() through late binding.
-            CallByName(cell, UiStrings.Sm(), CallType.Let, TreeView1.SelectedNode.Text)
-        Next
+        If TreeView1.SelectedNode IsNot Nothing Then
+            For Each cell As Object In DataGridView19.SelectedCells
+                ' This sets the cell property named by UiStrings.Sm() through late binding.
+                CallByName(cell, UiStrings.Sm(), CallType.Let, TreeView1.SelectedNode.Text)
+            Next
+        End If
         DataGridView19.AllowUserToAddRows = True
     End Sub
 
@@ -243,11 +245,11 @@ Partial Public Class Form1
         Try
             Clipboard.SetDataObject(DataGridView19.GetClipboardContent())
         Catch ex As Exception
-
+            Exit Sub
         End Try
 
         ' The copy must come first, or the clipboard would receive the overwritten values. The
-        ' cells are overwritten even when the copy failed.
+        ' cells are overwritten only once the copy succeeded.
         For Each cell As Object In DataGridView19.SelectedCells
             CallByName(cell, UiStrings.Sm(), CallType.Let, UiStrings.z())
         Next

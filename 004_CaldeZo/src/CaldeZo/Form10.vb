@@ -114,9 +114,8 @@ Public Class Form10
             x = e.MarginBounds.Left + labelWidth
             y += row.Height
         Next
-        ' After the loop col is lastCol + 1, so this stores the last column printed. With no rows,
-        ' col stays 0 and -1 is stored.
-        StatusLabel.Text = CStr(col - 1)
+        ' This stores the last column of this page, also when no row was printed on it.
+        StatusLabel.Text = CStr(Math.Min(CInt(StatusLabel.Text) + 4, ResultsGrid.Columns.Count - 1))
         x = e.MarginBounds.Left
         y = e.MarginBounds.Top
     End Sub
