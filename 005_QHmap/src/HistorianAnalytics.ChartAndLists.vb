@@ -458,8 +458,9 @@ Partial Public Class HistorianAnalytics
     Private Sub ExportReport(ByVal sender As System.Object,
          ByVal e As System.EventArgs) Handles ViewTrainingDatasetToolStripMenuItem.Click
 
-        ' Both the start and the end of the range are required before anything is written.
-        If InputTextBox4.Text = StringTable.EmptyText() Or InputTextBox5.Text = StringTable.EmptyText() Then
+        ' Both the start and the end of the range are required before anything is written, and
+        ' the end may not lie before the start.
+        If InputTextBox4.Text = StringTable.EmptyText() OrElse InputTextBox5.Text = StringTable.EmptyText() OrElse CDbl(InputTextBox5.Text) < CDbl(InputTextBox4.Text) Then
             MsgBox(StringTable.CachedText445())
             Exit Sub
         End If

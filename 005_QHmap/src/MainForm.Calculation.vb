@@ -454,15 +454,15 @@ ende:
         End If
     End Sub
     ''' <summary>
-    ''' Sets CHELF to 1 if any of rows 0 to 36 in column 1 is non-empty, and to 0 otherwise. The
-    ''' grid must have at least 37 rows.
+    ''' Sets CHELF to 1 if any of rows 0 to 36 in column 1 or in the selected case's column is
+    ''' non-empty, and to 0 otherwise. The grid must have at least 37 rows.
     ''' </summary>
     Private Sub CheckAnyRowFilled(ByRef CHELF As Integer)
         Dim i As Integer
         CHELF = 0
         i = 0
         Do While i <= 36
-            If DataGridView1.Item(1, i).Value <> StringTable.p() Then
+            If DataGridView1.Item(1, i).Value <> StringTable.p() OrElse DataGridView1.Item(OperatingCaseCbox.SelectedIndex + 1, i).Value <> StringTable.p() Then
                 CHELF = 1
                 Exit Do
             End If

@@ -534,8 +534,8 @@ Partial Public Class MainForm
 
 
     ''' <summary>
-    ''' Both outputs are cleared first, so a blank inflation field, or text that fails the implicit
-    ''' numeric conversion, leaves them empty.
+    ''' Both outputs are cleared first, so a blank inflation field, or text in any cost field that
+    ''' is not a number, leaves them empty.
     ''' </summary>
     Sub Calculate_Cost()
 
@@ -543,7 +543,8 @@ Partial Public Class MainForm
         GetTxtICost().Text = StringTable.Blank()
 
 
-        If GetTxtInflation().Text <> StringTable.Blank() Then
+        If GetTxtInflation().Text <> StringTable.Blank() AndAlso IsNumeric(GetTxtInflation().Text) AndAlso
+           {GetTxtPower().Text, GetTxtExtra().Text, GetTxtInstFact().Text}.All(Function(t) t = StringTable.Blank() OrElse IsNumeric(t)) Then
             Dim dia As Double = GetTxtInflation().Text
             Dim MtoI As Double
             Dim Capex As Double

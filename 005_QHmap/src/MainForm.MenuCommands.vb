@@ -388,6 +388,7 @@ Partial Public Class MainForm
                             dataRow(j) = cellValuesInClipboardRow(j - currCol)
                         End If
                     Next
+                    DataGridView1.Rows.Add(dataRow)
                 End If
             Next
         Catch ex As Exception
@@ -410,10 +411,10 @@ Partial Public Class MainForm
             Clipboard.SetDataObject(DataGridView1.GetClipboardContent)
 
         Catch ex As Exception
-
+            Exit Sub
         End Try
 
-        ' Copy then clear makes this a cut; the cells are cleared even when the copy threw.
+        ' Copy then clear makes this a cut; the cells are cleared only once the copy succeeded.
         For Each cell In DataGridView1.SelectedCells
             ' Sets the property named by CachedText605 to DefaultText on each cell through late
             ' binding.
@@ -646,7 +647,7 @@ Partial Public Class MainForm
                 ElseIf sK < 2.5 Then
                     tAv = 0.0156 * Math.Log(volumeM3MIN) / lnOfe + 0.7805
                 ElseIf sK < 3 Then
-                    tAv = 0.0148 * Math.Log(volumeM3MIN) / lnOfe + 0.7924
+                    tAv = 0.0148 * Math.Log(volumeM3MIN) / lnOfe + 0.7767
                 ElseIf sK < 3.25 Then
                     tAv = 0.0141 * Math.Log(volumeM3MIN) / lnOfe + 0.7728
                 ElseIf sK < 4.3 Then

@@ -251,6 +251,9 @@ Public Class HistorianAnalyticsTests
     Public Sub NoRangePicked_ReportRangesAndTrainingStopAtTheMessage()
         Dim f = Open("20260102")
         Pick(f, "20260102", 2, 8)
+        ' An end typed in before the start is refused with the same message.
+        f.InputTextBox5.Text = "0"
+        Assert.Equal(1, Answered(Sub() f.ViewTrainingDatasetToolStripMenuItem.PerformClick()))
         ' Refreshing the plot reads the logs again and drops the pick.
         f.RefreshPlotToolStripMenuItem.PerformClick()
         Assert.Equal("", f.InputTextBox4.Text)

@@ -248,6 +248,19 @@ Public Class MainFormJobsTests
             Dim keyDown = GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
             keyDown.Invoke(f, {New KeyEventArgs(Keys.Delete)})
             Assert.Equal("", f.DataGridView1.Item(1, 1).Value)
+
+            ' With the first case's column empty, picking case 2 still loads its values.
+            f.DataGridView1.Item(2, 1).Value = "0.6"
+            Answer(Sub() f.OperatingCaseCbox.SelectedIndex = 1)
+            Assert.Equal("0.6", f.P1Txt.Text)
+
+            ' Rows pasted past the last grid row are added to the grid.
+            Dim rows = f.DataGridView1.Rows.Count
+            f.DataGridView1.CurrentCell = f.DataGridView1.Item(1, rows - 1)
+            Clipboard.SetText("a" & vbCrLf & "b" & vbCrLf)
+            f.PasteMenuItem.PerformClick()
+            Assert.Equal(rows + 1, f.DataGridView1.Rows.Count)
+            Assert.Equal({"a", "b"}, {f.DataGridView1.Item(1, rows - 1).Value, f.DataGridView1.Item(1, rows).Value})
         Finally
             Finish(f)
         End Try
@@ -306,6 +319,9 @@ Public Class MainFormJobsTests
             f.D2Dsn1Txt.Text = CStr(Math.Round(d2 * 1.05))
             f.IterateSpeedBtn.PerformClick()
             Assert.True(CDbl(f.rpmDsn1Txt.Text) < rpm, "a wider impeller runs slower")
+            ' The stage efficiency estimate falls band by band as sK grows, for six stages too.
+            Dim bands = {2.0F, 2.7F, 3.1F}.Select(Function(k) f.EffeciencyEst(6, 36000, k)).ToArray()
+            Assert.True(bands(0) > bands(1) AndAlso bands(1) > bands(2), String.Join(" ", bands))
         Finally
             Finish(f)
         End Try
@@ -492,8 +508,17 @@ Public Class MainFormJobsTests
 
             f.ShowIsoPowerMenuItem.PerformClick()
             Assert.False(f.ShowContourColorsToolStripMenuItem.Checked)
-            Dim iso = f.Chart1.Series.Where(Function(s) s.Name.StartsWith(StringTable.GetString1806())).Sum(Function(s) s.Points.Count)
-            Assert.True(iso > 0, "iso-power points")
+            Dim iso = f.Chart1.Series.Where(Function(s) s.Name.StartsWith(StringTable.GetString1806())).SelectMany(Function(s) s.Points.Cast(Of DataPoint)()).ToList()
+            Assert.True(iso.Count > 0, "iso-power points")
+            ' Each line holds only its own map points, none at the origin.
+            Assert.DoesNotContain(iso, Function(p) p.XValue = 0)
+
+            ' From a minimum speed of 30 % the lowest speed line lies on the map too.
+            f.MinSpeedCbox.SelectedIndex = 0
+            f.ShowContourColorsToolStripMenuItem.PerformClick()
+            Dim lines = f.Chart1.Series.Where(Function(s) s.Name.StartsWith(StringTable.GetString1805())).SelectMany(Function(s) s.Points.Cast(Of DataPoint)()).ToList()
+            Assert.NotEmpty(lines)
+            Assert.All(lines, Sub(p) Assert.True(p.XValue > 0 AndAlso Not Double.IsInfinity(p.YValues(0)) AndAlso Not Double.IsNaN(p.YValues(0))))
         Finally
             Finish(f)
         End Try
@@ -516,6 +541,14 @@ Public Class MainFormJobsTests
             Dim label = f.Chart1.Series(StringTable.GetString1809() & 1).Points(0).Label
             Assert.StartsWith(StringTable.GetString1830(), label)
             Assert.True(CDbl(label.Substring(StringTable.GetString1830().Length)) > 0, "Cv at 105 %")
+
+            ' A blank composition cell in the design column stops the overlays at their message
+            ' (off, then on again).
+            f.DataGridView1.Item(1, 9).Value = ""
+            Assert.Single(Answer(Sub()
+                                     f.ShowIsoTemperaturesMenuItem.PerformClick()
+                                     f.ShowIsoTemperaturesMenuItem.PerformClick()
+                                 End Sub))
         Finally
             Finish(f)
         End Try
@@ -541,7 +574,13 @@ Public Class MainFormJobsTests
             f.DdlDriver.SelectedIndex = 2
             Assert.False(f.DdlStType.Visible)
             Assert.Equal((base + (7.31 + 96.3 + 61.5 + 115.18) * 1.2) / 1000, CDbl(f.TxtECost.Text), 9)
-            ' No inflation factor: no cost.
+            ' No inflation factor, or a lone sign typed on the way to a number: no cost.
+            f.TxtInflation.Text = "-"
+            Assert.Equal("", f.TxtECost.Text)
+            f.TxtInflation.Text = "1"
+            f.TxtExtra.Text = "-"
+            Assert.Equal("", f.TxtECost.Text)
+            f.TxtExtra.Text = 
             f.TxtInflation.Text = ""
             Assert.Equal("", f.TxtECost.Text)
         Finally

@@ -66,9 +66,8 @@ Namespace Global.App.Calculation
             If MainForm.GetShowIsoTemperaturesMenuItem().Checked Or MainForm.GetAntisurgeValveCvToolStripMenuItem().Checked Then
                 ' The arguments fill, in order, suction pressure crit_p, discharge pressure
                 ' p2_cal, suction temperature crit_t and discharge temperature rv. rv = 0 is the
-                ' only failure signal. It is 0 for the CachedText590 design entry or an empty
-                ' grid. It is also 0 when parsing stopped before row 5; a failure in the
-                ' composition rows leaves rv set.
+                ' only failure signal. It is 0 for the CachedText590 design entry, an empty
+                ' grid or a design column cell that does not parse.
                 LoadStateRow(crit_p, p2_cal, crit_t, rv, mol_mass, Cp)
                 If rv = 0 Then
                     MsgBox(StringTable.GetString1803())
@@ -465,22 +464,22 @@ Namespace Global.App.Calculation
                                         speedValues(wv) = CDbl(word_db(wv - 1))
                                     Next
                                     ' 5/7 is the share of a 0 to 1.05 range taken by 0.30 to 1.05.
-                                    ' If word_db runs from 0.30 to 1.05, the splineCount points
-                                    ' keep the 1.05 / m spacing of the q steps, and index
-                                    ' splineCount − m + q lands on speed q × 1.05 / m. Example: m
-                                    ' = 210 gives 150 points, and q = 210 reads index 150.
+                                    ' If word_db runs from 0.30 to 1.05, the splineCount + 1 points
+                                    ' from element 0 keep the 1.05 / m spacing of the q steps, and
+                                    ' index splineCount − m + q lands on speed q × 1.05 / m.
+                                    ' Example: m = 210 gives points 0 to 150, q = 210 reads index
+                                    ' 150 and q = 60, speed 30%, reads index 0.
                                     ' speedGrid is assigned nowhere else in this module, so its
                                     ' values come from this call. The spline is rebuilt for every
                                     ' q from the same nine pairs.
                                     splineCount = 5 / 7 * m
                                     'interpolate the efficiency factor over the speed steps with a natural cubic spline
-                                    CSpline(speedValues(1), effSpeedValues(1), speedGrid(1), effFactorGrid(1), 9, Convert.ToInt16(splineCount))
+                                    CSpline(speedValues(1), effSpeedValues(1), speedGrid(0), effFactorGrid(0), 9, Convert.ToInt16(splineCount) + 1)
                                 End If
 
                                 ' Step q maps to spline index splineCount − m + q, with q = m at
-                                ' the last point. That index must stay at 1 or above, because the
-                                ' arrays are filled from element 1. With m = 210 this needs q ≥
-                                ' 61, a speed of 30.5%, so minimum speeds at 30% reach index 0.
+                                ' the last point, and a minimum speed of 30% at index 0, the
+                                ' first point.
                                 effSpeed(k, q) = CDbl(weight(k - 1)) * effFactorGrid(CInt(splineCount - m + q)) * G02_value
                                 flowSpeed(k, q) = speedGrid(CInt(splineCount - m + q)) * omggL_norm(k, 1) / GAMMA00
                                 headSpeed(k, q) = asv_ptpx_rho3(k, 1) * speedGrid(CInt(splineCount - m + q)) ^ 2 / GAMMA00
@@ -740,7 +739,7 @@ replace_loop_1st:
                                     sortX(pointNo - 1) = isoX(isoNo, pointNo)
                                     sortY(pointNo - 1) = isoY(isoNo, pointNo)
                                     If pointNo = isoPointCount(isoNo) Then
-                                        Array.Sort(Of Double, Double)(sortX, sortY, New ItemComparer())
+                                        Array.Sort(Of Double, Double)(sortX, sortY, 0, isoPointCount(isoNo), New ItemComparer())
                                         For sortedNo As Integer = 1 To isoPointCount(isoNo)
                                             isoX(isoNo, sortedNo) = sortX(sortedNo - 1)
                                             isoY(isoNo, sortedNo) = sortY(sortedNo - 1)
@@ -1612,9 +1611,8 @@ replace_loop_1st:
                 ' Grid columns are one above the combo index.
                 col = row + 1
                 Dim pressureOffset, gaugeScale, tempScale As Double
-                ' A parse failure exits with whatever outputs were already assigned, unconverted.
-                ' The caller checks only dischargeTemperature, which is read before the
-                ' composition rows.
+                ' A parse failure exits with dischargeTemperature 0, the failure signal the caller
+                ' checks.
                 Try
                     suctionPressure = CDbl(MainForm.GetDataGridView1().Item(col, 1).Value)
                     suctionTemperature = CDbl(MainForm.GetDataGridView1().Item(col, 2).Value)
@@ -1624,6 +1622,7 @@ replace_loop_1st:
                         composition(v) = CDbl(MainForm.GetDataGridView1().Item(col, v + 7).Value)
                     Next
                 Catch ex As Exception
+                    dischargeTemperature = 0
                     Exit Sub
                 End Try
                 total = 0
